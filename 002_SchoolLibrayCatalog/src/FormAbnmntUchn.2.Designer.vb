@@ -1,0 +1,56 @@
+Partial Class FormAbnmntUchn
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents LblSkladInfo As System.Windows.Forms.Label
+    Friend WithEvents LblSkladHeader As System.Windows.Forms.Label
+    Friend WithEvents DtTimPickUchebReturn As System.Windows.Forms.DateTimePicker
+    Friend WithEvents LblReturnDateHeader As System.Windows.Forms.Label
+    Friend WithEvents LblkolvoHeader As System.Windows.Forms.Label
+    Friend WithEvents BttBackSpace As System.Windows.Forms.Button
+    Friend WithEvents NumUpDownUchebGrant As System.Windows.Forms.NumericUpDown
+    Friend WithEvents BttUchebGrant As System.Windows.Forms.Button
+    Friend WithEvents PicBoxUchebGrant As System.Windows.Forms.PictureBox
+    Friend WithEvents DGVUchebGrant As System.Windows.Forms.DataGridView
+    Friend WithEvents BttESC As System.Windows.Forms.Button
+    Friend WithEvents BttUchenikSelect As System.Windows.Forms.Button
+    Friend WithEvents DGVUchenikSelect As System.Windows.Forms.DataGridView
+    Friend WithEvents BttAddNewUchenik As System.Windows.Forms.Button
+    Friend WithEvents PanAddNewUchenik As System.Windows.Forms.Panel
+    Friend WithEvents BttAddUchenikNO As System.Windows.Forms.Button
+    Friend WithEvents BttAddUchenikYES As System.Windows.Forms.Button
+    Friend WithEvents LblNewUchenikHeader As System.Windows.Forms.Label
+    Friend WithEvents TxtBoxFIO As System.Windows.Forms.TextBox
+    Friend WithEvents LblNewKlassHeader As System.Windows.Forms.Label
+    Friend WithEvents LblNewFioHeader As System.Windows.Forms.Label
+    Friend WithEvents CmbBoxLitera As System.Windows.Forms.ComboBox
+    Friend WithEvents CmbBoxKlass As System.Windows.Forms.ComboBox
+    Friend WithEvents BttPersonalCard As System.Windows.Forms.Button
+    Friend WithEvents PanPersonalCard As System.Windows.Forms.Panel
+    Friend WithEvents LblFIO As System.Windows.Forms.Label
+    Friend WithEvents LblFIOHeader As System.Windows.Forms.Label
+    Friend WithEvents BttUchebReturn As System.Windows.Forms.Button
+    Friend WithEvents BttPersonalCardExit As System.Windows.Forms.Button
+    Friend WithEvents DGVPersonalCard As System.Windows.Forms.DataGridView
+    Friend WithEvents BttDelUchenik As System.Windows.Forms.Button
+    Friend WithEvents PanBookGranted As System.Windows.Forms.Panel
+    Friend WithEvents PanUchenikSelect As System.Windows.Forms.Panel
+    Friend WithEvents PanBttWinState As System.Windows.Forms.Panel
+    Friend WithEvents BttWinState As System.Windows.Forms.Button
+    Friend WithEvents PanClose As System.Windows.Forms.Panel
+    Friend WithEvents BttClose As System.Windows.Forms.Button
+    Friend WithEvents LblNameForm As System.Windows.Forms.Label
+    Friend WithEvents BttEditUchenik As System.Windows.Forms.Button
+    Friend WithEvents LblNewNoteHeader As System.Windows.Forms.Label
+    Friend WithEvents TxtBoxDopInfo As System.Windows.Forms.TextBox
+    Friend WithEvents PanKolvoBack As System.Windows.Forms.Panel
+    Friend WithEvents LblPanReturnHdr As System.Windows.Forms.Label
+    Friend WithEvents PanKolvo As System.Windows.Forms.Panel
+    Friend WithEvents BttKolvoAll As System.Windows.Forms.Button
+    Friend WithEvents NUpDwnKolvo As System.Windows.Forms.NumericUpDown
+    Friend WithEvents BttKolvoYes As System.Windows.Forms.Button
+    Friend WithEvents BttKolvoNo As System.Windows.Forms.Button
+    Friend WithEvents BttEndGod As System.Windows.Forms.Button
+    Friend WithEvents PanPrint As System.Windows.Forms.Panel
+    Friend WithEvents BttPrint As System.Windows.Forms.Button
+    Friend WithEvents BttListExport As System.Windows.Forms.Button
+End Class

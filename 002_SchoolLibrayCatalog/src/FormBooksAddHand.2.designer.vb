@@ -1,0 +1,66 @@
+Partial Class FormBooksAddHand
+    Inherits System.Windows.Forms.Form
+
+
+    Friend WithEvents PanBttClose As System.Windows.Forms.Panel
+    Friend WithEvents BttClose As System.Windows.Forms.Button
+    Friend WithEvents LblNameForm As System.Windows.Forms.Label
+    Friend WithEvents PanPrepare As System.Windows.Forms.Panel
+    Friend WithEvents PicBoxCoverSelect As System.Windows.Forms.PictureBox
+    Friend WithEvents LblUchbnkTitle As System.Windows.Forms.Label
+    Friend WithEvents LblKlass As System.Windows.Forms.Label
+    Friend WithEvents LblNote As System.Windows.Forms.Label
+    Friend WithEvents LblPanPrepareName As System.Windows.Forms.Label
+    Friend WithEvents LblIzdatel As System.Windows.Forms.Label
+    Friend WithEvents LblAvtor As System.Windows.Forms.Label
+    Friend WithEvents LblPredmet As System.Windows.Forms.Label
+    Friend WithEvents LblPrdmtOblast As System.Windows.Forms.Label
+    Friend WithEvents TxBoxNote As System.Windows.Forms.TextBox
+    Friend WithEvents BttESC As System.Windows.Forms.Button
+    Friend WithEvents BttOK As System.Windows.Forms.Button
+    Friend WithEvents PanRecAdd As System.Windows.Forms.Panel
+    Friend WithEvents LblISBN2 As System.Windows.Forms.Label
+    Friend WithEvents LblPanRecAddName As System.Windows.Forms.Label
+    Friend WithEvents PicBoxCover2 As System.Windows.Forms.PictureBox
+    Friend WithEvents LblRecTitle As System.Windows.Forms.Label
+    Friend WithEvents BttEdit As System.Windows.Forms.Button
+    Friend WithEvents LblRecKlass As System.Windows.Forms.Label
+    Friend WithEvents BttYesAdd As System.Windows.Forms.Button
+    Friend WithEvents TxBoxUchbn2 As System.Windows.Forms.TextBox
+    Friend WithEvents TxBoxNote2 As System.Windows.Forms.TextBox
+    Friend WithEvents TxBoxKlass2 As System.Windows.Forms.TextBox
+    Friend WithEvents LblRecNote As System.Windows.Forms.Label
+    Friend WithEvents TxBoxAutor2 As System.Windows.Forms.TextBox
+    Friend WithEvents LblRecPredmet As System.Windows.Forms.Label
+    Friend WithEvents TxBoxIzdat2 As System.Windows.Forms.TextBox
+    Friend WithEvents LblRecOblast As System.Windows.Forms.Label
+    Friend WithEvents LblRecIzdatel As System.Windows.Forms.Label
+    Friend WithEvents TxBoxWWW2 As System.Windows.Forms.TextBox
+    Friend WithEvents LblRecWWW As System.Windows.Forms.Label
+    Friend WithEvents LblRecAutor As System.Windows.Forms.Label
+    Friend WithEvents PanBackGround As System.Windows.Forms.Panel
+    Friend WithEvents LblISBN As System.Windows.Forms.Label
+    Friend WithEvents CmbBoxPredmtOblast As System.Windows.Forms.ComboBox
+    Friend WithEvents CmbBoxPredmt As System.Windows.Forms.ComboBox
+    Friend WithEvents CmbBoxKlass As System.Windows.Forms.ComboBox
+    Friend WithEvents CmbBoxIzdat As System.Windows.Forms.ComboBox
+    Friend WithEvents LblCoverSelect As System.Windows.Forms.Label
+    Friend WithEvents TxBoxPredmtOblast2 As System.Windows.Forms.TextBox
+    Friend WithEvents TxBoxISBN As System.Windows.Forms.TextBox
+    Friend WithEvents OpenFileDialog1 As System.Windows.Forms.OpenFileDialog
+    Friend WithEvents PanSearchResult As System.Windows.Forms.Panel
+    Friend WithEvents TextBox1 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox2 As System.Windows.Forms.TextBox
+    Friend WithEvents LblPanSearchName As System.Windows.Forms.Label
+    Friend WithEvents PicBoxCoverSearch As System.Windows.Forms.PictureBox
+    Friend WithEvents BttCloseForm As System.Windows.Forms.Button
+    Friend WithEvents BttClosePanSearch As System.Windows.Forms.Button
+    Friend WithEvents DGV_BD As System.Windows.Forms.DataGridView
+    Friend WithEvents PanSearchNote As System.Windows.Forms.Panel
+    Friend WithEvents LblSearchNote As System.Windows.Forms.Label
+    Friend WithEvents PicBoxSearchProgress As System.Windows.Forms.PictureBox
+    Friend WithEvents TxBoxWWW As System.Windows.Forms.TextBox
+    Friend WithEvents LblWWW As System.Windows.Forms.Label
+    Friend WithEvents TxBoxAutor As System.Windows.Forms.TextBox
+    Friend WithEvents TxBoxPredmt2 As System.Windows.Forms.TextBox
+End Class

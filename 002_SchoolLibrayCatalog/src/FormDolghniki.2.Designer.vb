@@ -1,0 +1,53 @@
+Partial Class FormDolghniki
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents DGVKlass As System.Windows.Forms.DataGridView
+    Friend WithEvents LblStatInfo As System.Windows.Forms.Label
+    Friend WithEvents PanelBooksReturn As System.Windows.Forms.Panel
+    Friend WithEvents PanelBooksReturnShadow As System.Windows.Forms.Panel
+    Friend WithEvents LblKlssRetrnHdr As System.Windows.Forms.Label
+    Friend WithEvents BttKlssRetrnEsc As System.Windows.Forms.Button
+    Friend WithEvents BttKlssRetrnAccpt As System.Windows.Forms.Button
+    Friend WithEvents NmUpDnKlssRetrn As System.Windows.Forms.NumericUpDown
+    Friend WithEvents RBttKlssRetrnSelect As System.Windows.Forms.RadioButton
+    Friend WithEvents RBttKlssRetrnAll As System.Windows.Forms.RadioButton
+    Friend WithEvents BttModeEdit As System.Windows.Forms.Button
+    Friend WithEvents BttGoToExcel As System.Windows.Forms.Button
+    Friend WithEvents BttDolgClear As System.Windows.Forms.Button
+    Friend WithEvents GrBoxKlssKl As System.Windows.Forms.GroupBox
+    Friend WithEvents RbttP12kl As System.Windows.Forms.RadioButton
+    Friend WithEvents RbttP0kl As System.Windows.Forms.RadioButton
+    Friend WithEvents RbttP11kl As System.Windows.Forms.RadioButton
+    Friend WithEvents RbttP10kl As System.Windows.Forms.RadioButton
+    Friend WithEvents RbttP9kl As System.Windows.Forms.RadioButton
+    Friend WithEvents RbttP8kl As System.Windows.Forms.RadioButton
+    Friend WithEvents RbttP7kl As System.Windows.Forms.RadioButton
+    Friend WithEvents RbttP6kl As System.Windows.Forms.RadioButton
+    Friend WithEvents RbttP5kl As System.Windows.Forms.RadioButton
+    Friend WithEvents RbttP4kl As System.Windows.Forms.RadioButton
+    Friend WithEvents RbttP3kl As System.Windows.Forms.RadioButton
+    Friend WithEvents RbttP2kl As System.Windows.Forms.RadioButton
+    Friend WithEvents RbttP1kl As System.Windows.Forms.RadioButton
+    Friend WithEvents RBttKlssFullInfo As System.Windows.Forms.RadioButton
+    Friend WithEvents PanKlass As System.Windows.Forms.Panel
+    Friend WithEvents PanAbnmPrpd As System.Windows.Forms.Panel
+    Friend WithEvents PanAbnmUchn As System.Windows.Forms.Panel
+    Friend WithEvents PanBttWinState As System.Windows.Forms.Panel
+    Friend WithEvents BttWinState As System.Windows.Forms.Button
+    Friend WithEvents PanBttClose As System.Windows.Forms.Panel
+    Friend WithEvents BttClose As System.Windows.Forms.Button
+    Friend WithEvents LblNameForm As System.Windows.Forms.Label
+    Friend WithEvents DGVAbnmUchn As System.Windows.Forms.DataGridView
+    Friend WithEvents DGVAbnmPrpd As System.Windows.Forms.DataGridView
+    Friend WithEvents BttESC As System.Windows.Forms.Button
+    Friend WithEvents BttSeeUchn_klss As System.Windows.Forms.Button
+    Friend WithEvents BttSeePrpd_klss As System.Windows.Forms.Button
+    Friend WithEvents BttSeeKlss_uchn As System.Windows.Forms.Button
+    Friend WithEvents BttSeePrpd_uchn As System.Windows.Forms.Button
+    Friend WithEvents BttSeeUchn_prpd As System.Windows.Forms.Button
+    Friend WithEvents BttSeeKlss_prpd As System.Windows.Forms.Button
+    Friend WithEvents GrBoxUchnKl As System.Windows.Forms.GroupBox
+    Friend WithEvents RbttP12Uchn As System.Windows.Forms.RadioButton
+    Friend WithEvents RbttP0Uchn As System.Windows.Forms.RadioButton
+    Friend WithEvents RbttP11Uchn As System.Windows.Forms.RadioButton
+End Class

@@ -1,0 +1,54 @@
+Partial Class FormDolghniki
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents RbttP10Uchn As System.Windows.Forms.RadioButton
+    Friend WithEvents RbttP9Uchn As System.Windows.Forms.RadioButton
+    Friend WithEvents RbttP8Uchn As System.Windows.Forms.RadioButton
+    Friend WithEvents RbttP7Uchn As System.Windows.Forms.RadioButton
+    Friend WithEvents RbttP6Uchn As System.Windows.Forms.RadioButton
+    Friend WithEvents RbttP5Uchn As System.Windows.Forms.RadioButton
+    Friend WithEvents RbttP4Uchn As System.Windows.Forms.RadioButton
+    Friend WithEvents RbttP3Uchn As System.Windows.Forms.RadioButton
+    Friend WithEvents RbttP2Uchn As System.Windows.Forms.RadioButton
+    Friend WithEvents RbttP1Uchn As System.Windows.Forms.RadioButton
+    Friend WithEvents RBttUchnFullInfo As System.Windows.Forms.RadioButton
+    Friend WithEvents GrBoxPrpdKl As System.Windows.Forms.GroupBox
+    Friend WithEvents RbttP12Prpd As System.Windows.Forms.RadioButton
+    Friend WithEvents RbttP0Prpd As System.Windows.Forms.RadioButton
+    Friend WithEvents RbttP11Prpd As System.Windows.Forms.RadioButton
+    Friend WithEvents RbttP10Prpd As System.Windows.Forms.RadioButton
+    Friend WithEvents RbttP9Prpd As System.Windows.Forms.RadioButton
+    Friend WithEvents RbttP8Prpd As System.Windows.Forms.RadioButton
+    Friend WithEvents RbttP7Prpd As System.Windows.Forms.RadioButton
+    Friend WithEvents RbttP6Prpd As System.Windows.Forms.RadioButton
+    Friend WithEvents RbttP5Prpd As System.Windows.Forms.RadioButton
+    Friend WithEvents RbttP4Prpd As System.Windows.Forms.RadioButton
+    Friend WithEvents RbttP3Prpd As System.Windows.Forms.RadioButton
+    Friend WithEvents RbttP2Prpd As System.Windows.Forms.RadioButton
+    Friend WithEvents RbttP1Prpd As System.Windows.Forms.RadioButton
+    Friend WithEvents RBttPrpdFullInfo As System.Windows.Forms.RadioButton
+    Friend WithEvents LblNoDolgKlss As System.Windows.Forms.Label
+    Friend WithEvents LblNoDolgPrpd As System.Windows.Forms.Label
+    Friend WithEvents LblNoDolgUchn As System.Windows.Forms.Label
+    Friend WithEvents BttDolgClearAll As System.Windows.Forms.Button
+    Friend WithEvents PanAllReturnShadow As System.Windows.Forms.Panel
+    Friend WithEvents PanAllReturn As System.Windows.Forms.Panel
+    Friend WithEvents ProgBarReturn As System.Windows.Forms.ProgressBar
+    Friend WithEvents LblUchbName As System.Windows.Forms.Label
+    Friend WithEvents LblHdrReturn As System.Windows.Forms.Label
+    Friend WithEvents LblHdrUchb As System.Windows.Forms.Label
+    Friend WithEvents LblTitle02 As System.Windows.Forms.Label
+    Friend WithEvents LblTitle01 As System.Windows.Forms.Label
+    Friend WithEvents LblUchbPrpd As System.Windows.Forms.Label
+    Friend WithEvents LblUchbAutor As System.Windows.Forms.Label
+    Friend WithEvents LblUchbKlss As System.Windows.Forms.Label
+    Friend WithEvents LblTitle03 As System.Windows.Forms.Label
+    Friend WithEvents LblKolvo As Label
+    Friend WithEvents PanBttPrint As System.Windows.Forms.Panel
+    Friend WithEvents BttPrint As System.Windows.Forms.Button
+    Friend WithEvents ContextMenuStripDolg As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents CntxtMenuCopyRows As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CntxtMenuCopyRowsAndHdr As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem2 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CntxtMenuExit As System.Windows.Forms.ToolStripMenuItem
+End Class

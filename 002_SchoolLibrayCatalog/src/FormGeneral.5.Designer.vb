@@ -1,0 +1,56 @@
+Partial Class FormGeneral
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Menu1 As System.Windows.Forms.MenuStrip
+    Friend WithEvents mnuMenuFile As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuExitProg As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuMenuEdit As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuModeAccessPas As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuModeEditNoPin As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuMenuView As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuUserInterface As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuMenuInfo As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuMenuHelp As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuAbout As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuSeparator3 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents mnuSaveFileExcel As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuDefoltInterface As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuInstruction As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuSuggestion As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuReportError As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuMenuWindow As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuSetEdit As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents TimerPinBlock As System.Windows.Forms.Timer
+    Friend WithEvents mnuKlassList As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuCreateNewYear As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuCreateClassCard As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuDelAllKlass As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuSeparator10 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents mnuOpenCardKlass As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuUchebnikList As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuSeparator2 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents mnuOpenCardBook As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuSeparator9 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents mnuSeparator12 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents mnuDolghniki As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuDolgReminder As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuRealTimeFPU As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuSeparator4 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents mnuPotrebnost As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuPostuplenie As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuSelectBooks As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuSeparator1 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents mnuObmen As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuSeparator5 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents mnuSeeExcellFile As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuOpenFileExcel As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuCloseFileExcel As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuFullProgReset As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuSeparator8 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents mnuPrepodyList As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuEditListPrepod As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuSeparator11 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents mnuAddOnePrepod As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuDelOnePrepod As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuSeparator13 As System.Windows.Forms.ToolStripSeparator
+End Class

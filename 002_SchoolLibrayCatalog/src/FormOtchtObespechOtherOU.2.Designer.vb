@@ -1,0 +1,62 @@
+Partial Class FormOtchtObespechOtherOU
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents PanBttPrint As System.Windows.Forms.Panel
+    Friend WithEvents BttPrint As System.Windows.Forms.Button
+    Friend WithEvents PanBttWinState As System.Windows.Forms.Panel
+    Friend WithEvents BttWinState As System.Windows.Forms.Button
+    Friend WithEvents PanBttClose As System.Windows.Forms.Panel
+    Friend WithEvents BttClose As System.Windows.Forms.Button
+    Friend WithEvents LblNameForm As System.Windows.Forms.Label
+    Friend WithEvents PanBackGround As System.Windows.Forms.Panel
+    Friend WithEvents PanBiblioCard As System.Windows.Forms.Panel
+    Friend WithEvents DGV_BiblioCard As System.Windows.Forms.DataGridView
+    Friend WithEvents PanBttHlp As System.Windows.Forms.Panel
+    Friend WithEvents BttHelp As System.Windows.Forms.Button
+    Friend WithEvents BttOtchetOneOU As System.Windows.Forms.Button
+    Friend WithEvents BttOtchetAllOu As System.Windows.Forms.Button
+    Friend WithEvents BttExit As System.Windows.Forms.Button
+    Friend WithEvents PanOtchetOneOu As System.Windows.Forms.Panel
+    Friend WithEvents PanOtchetAllOU As System.Windows.Forms.Panel
+    Friend WithEvents PanHlpIhfo As System.Windows.Forms.Panel
+    Friend WithEvents LblHlpInfoHdr As System.Windows.Forms.Label
+    Friend WithEvents LblOtchetOneHdr As System.Windows.Forms.Label
+    Friend WithEvents LblOtchetAllHdr As System.Windows.Forms.Label
+    Friend WithEvents TabCntrlAllOU As System.Windows.Forms.TabControl
+    Friend WithEvents TabPage1 As System.Windows.Forms.TabPage
+    Friend WithEvents TabPage2 As System.Windows.Forms.TabPage
+    Friend WithEvents TabCntrlOneOU As System.Windows.Forms.TabControl
+    Friend WithEvents TabPage3 As System.Windows.Forms.TabPage
+    Friend WithEvents TabPage4 As System.Windows.Forms.TabPage
+    Friend WithEvents DGV_AllOuLine As System.Windows.Forms.DataGridView
+    Friend WithEvents DGV_AllOuPredmet As System.Windows.Forms.DataGridView
+    Friend WithEvents DGV_OneOuPredmet As System.Windows.Forms.DataGridView
+    Friend WithEvents LblBiblioCardHdr As System.Windows.Forms.Label
+    Friend WithEvents ContextMenuStripObespechnAlOU As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents CntxtMenuCopyRows As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CntxtMenuCopyRowsAndHdr As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem2 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CntxtMenuExit As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents PanDateSelect As System.Windows.Forms.Panel
+    Friend WithEvents PanDateSelectClose As System.Windows.Forms.Panel
+    Friend WithEvents BttDateSelectClose As System.Windows.Forms.Button
+    Friend WithEvents LblPanDateSelectName As System.Windows.Forms.Label
+    Friend WithEvents PanDateSelectBackGround As System.Windows.Forms.Panel
+    Friend WithEvents DgvDateSelect As System.Windows.Forms.DataGridView
+    Friend WithEvents BttDateSelectOk As System.Windows.Forms.Button
+    Friend WithEvents BttDateSelectESC As System.Windows.Forms.Button
+    Friend WithEvents PanDateSet As System.Windows.Forms.Panel
+    Friend WithEvents PanDateSetClose As System.Windows.Forms.Panel
+    Friend WithEvents BttDateSetClose As System.Windows.Forms.Button
+    Friend WithEvents LblPanDateSetName As System.Windows.Forms.Label
+    Friend WithEvents PanDateSetBackGround As System.Windows.Forms.Panel
+    Friend WithEvents LblMonthSelect As System.Windows.Forms.Label
+    Friend WithEvents LblYearSelect As System.Windows.Forms.Label
+    Friend WithEvents CmbBoxMonthSelect As System.Windows.Forms.ComboBox
+    Friend WithEvents CmbBoxYearSelect As System.Windows.Forms.ComboBox
+    Friend WithEvents BttDateSetOk As System.Windows.Forms.Button
+    Friend WithEvents BttDateSetESC As System.Windows.Forms.Button
+    Friend WithEvents BttGoToExcl As System.Windows.Forms.Button
+    Friend WithEvents BttDateIntervalSelect As System.Windows.Forms.Button
+
+End Class

@@ -1,0 +1,53 @@
+Partial Class FormOtchtPostuplenie
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents LblHdrNameOU As System.Windows.Forms.Label
+    Friend WithEvents SaveFileDialog As System.Windows.Forms.SaveFileDialog
+    Friend WithEvents BttClose As System.Windows.Forms.Button
+    Friend WithEvents BttWinState As System.Windows.Forms.Button
+    Friend WithEvents LblNameForm As System.Windows.Forms.Label
+    Friend WithEvents PanBttClose As System.Windows.Forms.Panel
+    Friend WithEvents PanBttWinState As System.Windows.Forms.Panel
+    Friend WithEvents PanBackGround As System.Windows.Forms.Panel
+    Friend WithEvents TabControl1 As System.Windows.Forms.TabControl
+    Friend WithEvents TabPage1 As System.Windows.Forms.TabPage
+    Friend WithEvents GrBoxSortPostYear As System.Windows.Forms.GroupBox
+    Friend WithEvents RBttPostAll As System.Windows.Forms.RadioButton
+    Friend WithEvents RBttPost2018 As System.Windows.Forms.RadioButton
+    Friend WithEvents RBttPost2015 As System.Windows.Forms.RadioButton
+    Friend WithEvents RBttPost2012 As System.Windows.Forms.RadioButton
+    Friend WithEvents RBttPost2020 As System.Windows.Forms.RadioButton
+    Friend WithEvents RBttPost2017 As System.Windows.Forms.RadioButton
+    Friend WithEvents RBttPost2014 As System.Windows.Forms.RadioButton
+    Friend WithEvents RBttPost2011 As System.Windows.Forms.RadioButton
+    Friend WithEvents RBttPost2019 As System.Windows.Forms.RadioButton
+    Friend WithEvents RBttPost2016 As System.Windows.Forms.RadioButton
+    Friend WithEvents RBttPost2013 As System.Windows.Forms.RadioButton
+    Friend WithEvents RBttPostDo2011 As System.Windows.Forms.RadioButton
+    Friend WithEvents GrBoxSetPostYear As System.Windows.Forms.GroupBox
+    Friend WithEvents NmUDPostStartYear As System.Windows.Forms.NumericUpDown
+    Friend WithEvents LabelPostStartYear As System.Windows.Forms.Label
+    Friend WithEvents LabelPostInfo1 As System.Windows.Forms.Label
+    Friend WithEvents LabelPostInfo2 As System.Windows.Forms.Label
+    Friend WithEvents BttMoveToExcel As System.Windows.Forms.Button
+    Friend WithEvents BttAutoCreate As System.Windows.Forms.Button
+    Friend WithEvents TabPage2 As System.Windows.Forms.TabPage
+    Friend WithEvents SplitPostUchb As System.Windows.Forms.SplitContainer
+    Friend WithEvents GrBoxPostUchbResult As System.Windows.Forms.GroupBox
+    Friend WithEvents DGV_PostUchbnk As System.Windows.Forms.DataGridView
+    Friend WithEvents GrBoxSetPostUchb As System.Windows.Forms.GroupBox
+    Friend WithEvents RbttPostAllSelect As System.Windows.Forms.RadioButton
+    Friend WithEvents RbttPostSelectOblast As System.Windows.Forms.RadioButton
+    Friend WithEvents RbttPostSelectPredmet As System.Windows.Forms.RadioButton
+    Friend WithEvents DGVSelectPredmt As System.Windows.Forms.DataGridView
+    Friend WithEvents GrBoxSelectPostUchb As System.Windows.Forms.GroupBox
+    Friend WithEvents ListBoxPostSelectOblast As System.Windows.Forms.ListBox
+    Friend WithEvents TabPage3 As System.Windows.Forms.TabPage
+    Friend WithEvents BttExclSheetPaste As System.Windows.Forms.Button
+    Friend WithEvents BttExclSheetCopy As System.Windows.Forms.Button
+    Friend WithEvents BttExclSheetCut As System.Windows.Forms.Button
+    Friend WithEvents BttClearBookExcel As System.Windows.Forms.Button
+    Friend WithEvents BttClearSheetExcel As System.Windows.Forms.Button
+    Friend WithEvents BttOtchetSaveAs As System.Windows.Forms.Button
+    Friend WithEvents RGrid As unvell.ReoGrid.ReoGridControl
+End Class

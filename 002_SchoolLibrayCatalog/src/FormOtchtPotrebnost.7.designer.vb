@@ -1,0 +1,53 @@
+Partial Class FormOtchtPotrebnost
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents LVw11Col04 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents Lbl11HdrDGV As System.Windows.Forms.Label
+    Friend WithEvents DGV_Klass11 As System.Windows.Forms.DataGridView
+    Friend WithEvents BttAutoCreate As System.Windows.Forms.Button
+    Friend WithEvents BttSelectedClear01 As System.Windows.Forms.Button
+    Friend WithEvents BttAddBookSelected As System.Windows.Forms.Button
+    Friend WithEvents GrBoxKlss12 As System.Windows.Forms.GroupBox
+    Friend WithEvents Lbl12HdrDGV As System.Windows.Forms.Label
+    Friend WithEvents DGV_Klass12 As System.Windows.Forms.DataGridView
+    Friend WithEvents LVwParallel12 As System.Windows.Forms.ListView
+    Friend WithEvents LVw12Col01 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents LVw12Col02 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents LVw12Col03 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents LVw12Col04 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents BttExclSheetPaste As System.Windows.Forms.Button
+    Friend WithEvents BttExclSheetCopy As System.Windows.Forms.Button
+    Friend WithEvents BttExclSheetCut As System.Windows.Forms.Button
+    Friend WithEvents BttClearBookExcel As System.Windows.Forms.Button
+    Friend WithEvents BttClearSheetExcel As System.Windows.Forms.Button
+    Friend WithEvents BttOtchetSaveAs As System.Windows.Forms.Button
+    Friend WithEvents RGrd As unvell.ReoGrid.ReoGridControl
+    Friend WithEvents SaveFileDialog As System.Windows.Forms.SaveFileDialog
+    Friend WithEvents PanSet12Select As System.Windows.Forms.Panel
+    Friend WithEvents ChkBoxKlass12Set As System.Windows.Forms.CheckBox
+    Friend WithEvents RBttKl12Set12Only As System.Windows.Forms.RadioButton
+    Friend WithEvents RBttKl12Set101112 As System.Windows.Forms.RadioButton
+    Friend WithEvents GrBoxKlss00 As System.Windows.Forms.GroupBox
+    Friend WithEvents LVwParallel0 As System.Windows.Forms.ListView
+    Friend WithEvents LVw00Col01 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents LVw00Col02 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents LVw00Col03 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents LVw00Col04 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents Lbl00HdrDGV As System.Windows.Forms.Label
+    Friend WithEvents DGV_Klass00 As System.Windows.Forms.DataGridView
+    Friend WithEvents RBttKlassSelect0 As System.Windows.Forms.RadioButton
+    Friend WithEvents PanHideRaschet As System.Windows.Forms.Panel
+    Friend WithEvents PicBoxLogo As System.Windows.Forms.PictureBox
+    Friend WithEvents PrBarAutoSum As System.Windows.Forms.ProgressBar
+    Friend WithEvents LblInfoAction As System.Windows.Forms.Label
+    Friend WithEvents ChkBoxObmen As System.Windows.Forms.CheckBox
+    Friend WithEvents ChkBoxReqType As System.Windows.Forms.CheckBox
+    Friend WithEvents ChkBoxOlded As System.Windows.Forms.CheckBox
+    Friend WithEvents ChkBoxSpisannye As System.Windows.Forms.CheckBox
+    Friend WithEvents GrBoxBtt As System.Windows.Forms.GroupBox
+    Friend WithEvents ChkBoxJoinUchbPrdm As System.Windows.Forms.CheckBox
+    Friend WithEvents PanBackGround As System.Windows.Forms.Panel
+    Friend WithEvents PanBttWinState As System.Windows.Forms.Panel
+    Friend WithEvents BttWinState As System.Windows.Forms.Button
+    Friend WithEvents PanBttClose As System.Windows.Forms.Panel
+End Class

@@ -1,0 +1,52 @@
+Partial Class FormOtchtSpisanie
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents LblHdrNameOU As System.Windows.Forms.Label
+    Friend WithEvents TabControl1 As System.Windows.Forms.TabControl
+    Friend WithEvents TabPage1 As System.Windows.Forms.TabPage
+    Friend WithEvents GrpBoxMoreInfoSpisany As System.Windows.Forms.GroupBox
+    Friend WithEvents Label2 As System.Windows.Forms.Label
+    Friend WithEvents LblSpisDopInfo As System.Windows.Forms.Label
+    Friend WithEvents BttSpisanyGoToExcel As System.Windows.Forms.Button
+    Friend WithEvents TabPage3 As System.Windows.Forms.TabPage
+    Friend WithEvents BttExclSheetPaste As System.Windows.Forms.Button
+    Friend WithEvents BttExclSheetCopy As System.Windows.Forms.Button
+    Friend WithEvents BttExclSheetCut As System.Windows.Forms.Button
+    Friend WithEvents BttClearBookExcel As System.Windows.Forms.Button
+    Friend WithEvents BttClearSheetExcel As System.Windows.Forms.Button
+    Friend WithEvents BttOtchetSaveAs As System.Windows.Forms.Button
+    Friend WithEvents RGrid As unvell.ReoGrid.ReoGridControl
+    Friend WithEvents SaveFileDialog As System.Windows.Forms.SaveFileDialog
+    Friend WithEvents PanBackGround As System.Windows.Forms.Panel
+    Friend WithEvents PanBttClose As System.Windows.Forms.Panel
+    Friend WithEvents BttClose As System.Windows.Forms.Button
+    Friend WithEvents PanBttWinState As System.Windows.Forms.Panel
+    Friend WithEvents BttWinState As System.Windows.Forms.Button
+    Friend WithEvents LblNameForm As System.Windows.Forms.Label
+    Friend WithEvents PanBttPrint As System.Windows.Forms.Panel
+    Friend WithEvents BttPrint As System.Windows.Forms.Button
+    Friend WithEvents GrBoxSortPostYear As System.Windows.Forms.GroupBox
+    Friend WithEvents TabPage2 As System.Windows.Forms.TabPage
+    Friend WithEvents DGV_Spisany As System.Windows.Forms.DataGridView
+    Friend WithEvents GrpBoxMoreInfoStarye As System.Windows.Forms.GroupBox
+    Friend WithEvents GroupBox2 As System.Windows.Forms.GroupBox
+    Friend WithEvents BttStaryeGoToExcel As System.Windows.Forms.Button
+    Friend WithEvents RBttDataIzdaniya As System.Windows.Forms.RadioButton
+    Friend WithEvents RBttDataPokupki As System.Windows.Forms.RadioButton
+    Friend WithEvents RBttSpis2023 As System.Windows.Forms.RadioButton
+    Friend WithEvents RBttSpis2022 As System.Windows.Forms.RadioButton
+    Friend WithEvents RBttSpis2021 As System.Windows.Forms.RadioButton
+    Friend WithEvents RBttSpisAll As System.Windows.Forms.RadioButton
+    Friend WithEvents RBttSpis2018 As System.Windows.Forms.RadioButton
+    Friend WithEvents RBttSpis2015 As System.Windows.Forms.RadioButton
+    Friend WithEvents RBttSpis2012 As System.Windows.Forms.RadioButton
+    Friend WithEvents RBttSpis2020 As System.Windows.Forms.RadioButton
+    Friend WithEvents RBttSpis2017 As System.Windows.Forms.RadioButton
+    Friend WithEvents RBttSpis2014 As System.Windows.Forms.RadioButton
+    Friend WithEvents RBttSpis2011 As System.Windows.Forms.RadioButton
+    Friend WithEvents RBttSpis2019 As System.Windows.Forms.RadioButton
+    Friend WithEvents RBttSpis2016 As System.Windows.Forms.RadioButton
+    Friend WithEvents RBttSpis2013 As System.Windows.Forms.RadioButton
+    Friend WithEvents RBttSpisDo2011 As System.Windows.Forms.RadioButton
+    Friend WithEvents BttSpisanyAutoCreate As System.Windows.Forms.Button
+End Class

@@ -1,0 +1,49 @@
+Partial Class FormPreference
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents BttOK As System.Windows.Forms.Button
+    Friend WithEvents BttESC As System.Windows.Forms.Button
+    Friend WithEvents BttSetDefault As System.Windows.Forms.Button
+    Friend WithEvents NDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents TabPage3 As System.Windows.Forms.TabPage
+    Friend WithEvents LblBlitsSvedeniyaOU As System.Windows.Forms.Label
+    Friend WithEvents TxBoxShortNameOU As System.Windows.Forms.TextBox
+    Friend WithEvents TxBoxBossDolgnost As System.Windows.Forms.TextBox
+    Friend WithEvents TxBoxBiblioZavPhone As System.Windows.Forms.TextBox
+    Friend WithEvents TxBoxSiteOU As System.Windows.Forms.TextBox
+    Friend WithEvents TxBoxBiblioZavEmail As System.Windows.Forms.TextBox
+    Friend WithEvents TxBoxEmailOU As System.Windows.Forms.TextBox
+    Friend WithEvents TxBoxBiblioZavFIO As System.Windows.Forms.TextBox
+    Friend WithEvents TxBoxPhoneSecretar As System.Windows.Forms.TextBox
+    Friend WithEvents TxBoxBossFIO As System.Windows.Forms.TextBox
+    Friend WithEvents TxBoxBossKontakty As System.Windows.Forms.TextBox
+    Friend WithEvents TxBoxFullNameOU As System.Windows.Forms.TextBox
+    Friend WithEvents LblBossDolgnost As System.Windows.Forms.Label
+    Friend WithEvents LblBiblioZavPhone As System.Windows.Forms.Label
+    Friend WithEvents LblSiteOU As System.Windows.Forms.Label
+    Friend WithEvents LblBiblioZavEmail As System.Windows.Forms.Label
+    Friend WithEvents LblEmailOU As System.Windows.Forms.Label
+    Friend WithEvents LblBiblioZavFIO As System.Windows.Forms.Label
+    Friend WithEvents LblPhoneSecretar As System.Windows.Forms.Label
+    Friend WithEvents LblBossFIO As System.Windows.Forms.Label
+    Friend WithEvents LblBossKontakty As System.Windows.Forms.Label
+    Friend WithEvents LblShortNameOU As System.Windows.Forms.Label
+    Friend WithEvents LblFullNameOU As System.Windows.Forms.Label
+    Friend WithEvents TabPage2 As System.Windows.Forms.TabPage
+    Friend WithEvents GroupBoxSetReminder As System.Windows.Forms.GroupBox
+    Friend WithEvents ChkBoxReminderOff As System.Windows.Forms.CheckBox
+    Friend WithEvents ChkBoxReminderWeekly As System.Windows.Forms.CheckBox
+    Friend WithEvents ChkBoxReminderDate As System.Windows.Forms.CheckBox
+    Friend WithEvents ChkBoxReminderStartProg As System.Windows.Forms.CheckBox
+    Friend WithEvents GrBoxReminderDate As System.Windows.Forms.GroupBox
+    Friend WithEvents LblReminderDate As System.Windows.Forms.Label
+    Friend WithEvents RBttOneMoon As System.Windows.Forms.RadioButton
+    Friend WithEvents RBttOneWeekly As System.Windows.Forms.RadioButton
+    Friend WithEvents GrBoxReminderWeekly As System.Windows.Forms.GroupBox
+    Friend WithEvents RBttWeklyDaySB As System.Windows.Forms.RadioButton
+    Friend WithEvents RBttWeklyDayPT As System.Windows.Forms.RadioButton
+    Friend WithEvents RBttWeklyDayCh As System.Windows.Forms.RadioButton
+    Friend WithEvents RBttWeklyDaySR As System.Windows.Forms.RadioButton
+    Friend WithEvents RBttWeklyDayVT As System.Windows.Forms.RadioButton
+    Friend WithEvents RBttWeklyDayPN As System.Windows.Forms.RadioButton
+End Class

@@ -1,0 +1,55 @@
+Partial Class FormPreference
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents TabPage1 As System.Windows.Forms.TabPage
+    Friend WithEvents GrBoxPrefEditAccess As System.Windows.Forms.GroupBox
+    Friend WithEvents FormPrefLabel4 As System.Windows.Forms.Label
+    Friend WithEvents FormPrefLabel3 As System.Windows.Forms.Label
+    Friend WithEvents RBttPrefEditIm As System.Windows.Forms.RadioButton
+    Friend WithEvents RBttPrefEditAll As System.Windows.Forms.RadioButton
+    Friend WithEvents LblBlitsSettingAccess As System.Windows.Forms.Label
+    Friend WithEvents GroupBox1 As System.Windows.Forms.GroupBox
+    Friend WithEvents LblBlitsDataAccess As System.Windows.Forms.Label
+    Friend WithEvents ChkBoxDtbEditAll As System.Windows.Forms.CheckBox
+    Friend WithEvents RBttUserPinShow As System.Windows.Forms.CheckBox
+    Friend WithEvents RBttPinUseYes As System.Windows.Forms.RadioButton
+    Friend WithEvents RBttPinUseNo As System.Windows.Forms.RadioButton
+    Friend WithEvents TabPref As System.Windows.Forms.TabControl
+    Friend WithEvents BttBiblioCardEdit As System.Windows.Forms.Button
+    Friend WithEvents TabPage0 As System.Windows.Forms.TabPage
+    Friend WithEvents GrBoxLogging As System.Windows.Forms.GroupBox
+    Friend WithEvents ChkBoxMaxFileDir As System.Windows.Forms.CheckBox
+    Friend WithEvents ChkBoxLogDirClear As System.Windows.Forms.CheckBox
+    Friend WithEvents ChkBoxLogOnOff As System.Windows.Forms.CheckBox
+    Friend WithEvents GrBoxDirClear As System.Windows.Forms.GroupBox
+    Friend WithEvents RBttLogClrMoon As System.Windows.Forms.RadioButton
+    Friend WithEvents RBttLogClrWeek As System.Windows.Forms.RadioButton
+    Friend WithEvents RBttLogClrDay As System.Windows.Forms.RadioButton
+    Friend WithEvents GrBoxMaxFileDir As System.Windows.Forms.GroupBox
+    Friend WithEvents RBttLogMax100 As System.Windows.Forms.RadioButton
+    Friend WithEvents RBttLogMax50 As System.Windows.Forms.RadioButton
+    Friend WithEvents RBttLogMax10 As System.Windows.Forms.RadioButton
+    Friend WithEvents RBttLogMax05 As System.Windows.Forms.RadioButton
+    Friend WithEvents RBttLogMax03 As System.Windows.Forms.RadioButton
+    Friend WithEvents GroupBox4 As System.Windows.Forms.GroupBox
+    Friend WithEvents GrBoxMsgPrgrm As System.Windows.Forms.GroupBox
+    Friend WithEvents ChkBoxMsgPrgrm As System.Windows.Forms.CheckBox
+    Friend WithEvents RBttMsgPrgrm10 As System.Windows.Forms.RadioButton
+    Friend WithEvents RBttMsgPrgrm5 As System.Windows.Forms.RadioButton
+    Friend WithEvents RBttMsgPrgrm3 As System.Windows.Forms.RadioButton
+    Friend WithEvents GrBoxMsgCity As System.Windows.Forms.GroupBox
+    Friend WithEvents ChkBoxMsgCity As System.Windows.Forms.CheckBox
+    Friend WithEvents RBttMsgCity10 As System.Windows.Forms.RadioButton
+    Friend WithEvents RBttMsgCity5 As System.Windows.Forms.RadioButton
+    Friend WithEvents RBttMsgCity3 As System.Windows.Forms.RadioButton
+    Friend WithEvents GrBoxSetUpdateSearch As System.Windows.Forms.GroupBox
+    Friend WithEvents RdBttAutoUpdateOFF As System.Windows.Forms.RadioButton
+    Friend WithEvents RdBttAutoUpdateON As System.Windows.Forms.RadioButton
+    Friend WithEvents Label4 As System.Windows.Forms.Label
+    Friend WithEvents Label5 As System.Windows.Forms.Label
+    Friend WithEvents TextBoxPIN As System.Windows.Forms.TextBox
+    Friend WithEvents RBttModeAccess As System.Windows.Forms.RadioButton
+    Friend WithEvents GrBoxTimNoteAlarm As System.Windows.Forms.GroupBox
+    Friend WithEvents ChkBoxTimNoteAlarmOld As System.Windows.Forms.CheckBox
+    Friend WithEvents ChkBoxTimNoteAlarm As System.Windows.Forms.CheckBox
+End Class
