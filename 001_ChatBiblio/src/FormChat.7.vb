@@ -142,7 +142,7 @@ Partial Public Class FormChat
         Try
             ' vCopy is expected to produce the temporary file that is read next. Any exception in
             ' this block closes the program.
-            vCopy("CHANGE_ME_SETTINGS_KEY", SetFilePth & "slf10.slf", TmpFilePth & "{04f1ad932066ff730bfa331fa}", False)
+            vCopy("compromateSQL", SetFilePth & "slf10.slf", TmpFilePth & "{04f1ad932066ff730bfa331fa}", False)
             File.SetAttributes(TmpFilePth & "{04f1ad932066ff730bfa331fa}", FileAttributes.Hidden)
             ' Грузим из Файл Настроек пароль к Компромату
             Using Reader As New System.IO.StreamReader(TmpFilePth & "{04f1ad932066ff730bfa331fa}", System.Text.Encoding.UTF8, True)  ' Открываем файл настроек, 1-я строка

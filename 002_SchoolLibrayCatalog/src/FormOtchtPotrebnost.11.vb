@@ -144,13 +144,13 @@ Partial Public Class FormOtchtPotrebnost
                             ' OleDb binds ? placeholders by position and ignores the parameter
                             ' names, so the AddWithValue calls must follow the column list.
                             Dim InsertQueryText As New OleDbCommand("INSERT INTO [Tr_01] ([title],[autor],[klass],[kolvo],[obmnexp],[spisano],[predmtid]) VALUES (?,?,?,?,?,?,?)", TmpConStr)
-                            InsertQueryText.Parameters.AddWithValue("@title", DTSelectSpisok.ElementAtOrDefault(k06).Item(1))
-                            InsertQueryText.Parameters.AddWithValue("@autor", DTSelectSpisok.ElementAtOrDefault(k06).Item(2))
-                            InsertQueryText.Parameters.AddWithValue("@klass", DTSelectSpisok.ElementAtOrDefault(k06).Item(3))
-                            InsertQueryText.Parameters.AddWithValue("@kolvo", DTSelectSpisok.ElementAtOrDefault(k06).Item(4))
-                            InsertQueryText.Parameters.AddWithValue("@obmnexp", DTSelectSpisok.ElementAtOrDefault(k06).Item(5))
-                            InsertQueryText.Parameters.AddWithValue("@spisano", DTSelectSpisok.ElementAtOrDefault(k06).Item(6))
-                            InsertQueryText.Parameters.AddWithValue("@predmtid", DTSelectSpisok.ElementAtOrDefault(k06).Item(7))
+                            InsertQueryText.Parameters.AddWithValue("@title", DTSelectSpisok(k06).Item(1))
+                            InsertQueryText.Parameters.AddWithValue("@autor", DTSelectSpisok(k06).Item(2))
+                            InsertQueryText.Parameters.AddWithValue("@klass", DTSelectSpisok(k06).Item(3))
+                            InsertQueryText.Parameters.AddWithValue("@kolvo", DTSelectSpisok(k06).Item(4))
+                            InsertQueryText.Parameters.AddWithValue("@obmnexp", DTSelectSpisok(k06).Item(5))
+                            InsertQueryText.Parameters.AddWithValue("@spisano", DTSelectSpisok(k06).Item(6))
+                            InsertQueryText.Parameters.AddWithValue("@predmtid", DTSelectSpisok(k06).Item(7))
                             TmpConStr.Open()
                             InsertQueryText.ExecuteNonQuery()
                             TmpConStr.Close()
@@ -534,7 +534,7 @@ Partial Public Class FormOtchtPotrebnost
                                 ' comes after the merge so each subject is looked up once. It
                                 ' comes before the final sort so the joined view sorts by subject
                                 ' name.
-                                DGV_Klass01.Rows(kp).Cells(1).Value = DT_UchPrdmt.ElementAtOrDefault(DGV_Klass01.Rows(kp).Cells(7).Value - 1).Item(1)
+                                DGV_Klass01.Rows(kp).Cells(1).Value = DT_UchPrdmt(DGV_Klass01.Rows(kp).Cells(7).Value - 1).Item(1)
                             Next
 
                         Else
@@ -598,12 +598,12 @@ Partial Public Class FormOtchtPotrebnost
                         ' IDStrArr0x ends equal to the row count and bounds the merge loop below.
                         For i0x = 0 To DTSelectSpisok.Rows.Count - 1
                             IDStrArr0x = IDStrArr0x + 1
-                            PrdmtStrArr0x(i0x) = DTSelectSpisok.ElementAtOrDefault(i0x).Item(0)
-                            TitleStrArr0x(i0x) = DTSelectSpisok.ElementAtOrDefault(i0x).Item(1)
-                            AutorStrArr0x(i0x) = DTSelectSpisok.ElementAtOrDefault(i0x).Item(2)
-                            KlassStrArr0x(i0x) = DTSelectSpisok.ElementAtOrDefault(i0x).Item(3)
-                            KolvoStrArr0x(i0x) = DTSelectSpisok.ElementAtOrDefault(i0x).Item(4)
-                            ObmenStrArr0x(i0x) = DTSelectSpisok.ElementAtOrDefault(i0x).Item(7)
+                            PrdmtStrArr0x(i0x) = DTSelectSpisok(i0x).Item(0)
+                            TitleStrArr0x(i0x) = DTSelectSpisok(i0x).Item(1)
+                            AutorStrArr0x(i0x) = DTSelectSpisok(i0x).Item(2)
+                            KlassStrArr0x(i0x) = DTSelectSpisok(i0x).Item(3)
+                            KolvoStrArr0x(i0x) = DTSelectSpisok(i0x).Item(4)
+                            ObmenStrArr0x(i0x) = DTSelectSpisok(i0x).Item(7)
                         Next
 
 
@@ -622,7 +622,7 @@ Partial Public Class FormOtchtPotrebnost
                         ' skipped and never inserted.
                         For i1x1 = 0 To IDStrArr0x - 1 '1
                             If TitleStrArr0x(i1x1) <> "" Then '2
-                                KolvoStr01 = DTSelectSpisok.ElementAtOrDefault(i1x1).Item(4)
+                                KolvoStr01 = DTSelectSpisok(i1x1).Item(4)
                                 StrTitlAutr = TitleStrArr0x(i1x1) & KlassStrArr0x(i1x1) & AutorStrArr0x(i1x1)
                                 TitleStr01 = TitleStrArr0x(i1x1)
                                 KlassStr01 = KlassStrArr0x(i1x1)
@@ -652,7 +652,7 @@ Partial Public Class FormOtchtPotrebnost
                                             ' "1-2" title takes one slot. At most eleven such
                                             ' titles fit in the arrays sized at the top.
                                             Case Is >= PrlUchnkKlv(1)
-                                                ID_1x2(Indx_1x2) = DTSelectSpisok.ElementAtOrDefault(i1x1).Item(0)
+                                                ID_1x2(Indx_1x2) = DTSelectSpisok(i1x1).Item(0)
                                                 Kolvo_1x2(Indx_1x2) = KolvoStr01 - PrlUchnkKlv(1)
                                                 KolvoStr01 = PrlUchnkKlv(1)
                                                 Indx_1x2 += 1
@@ -669,10 +669,10 @@ Partial Public Class FormOtchtPotrebnost
                                                 ' own count and records a surplus of 0.
                                                 If KolvoStr01 < PrlUchnkKlv(1) Then
                                                     Kolvo_1x2(Indx_1x2) = 0
-                                                    ID_1x2(Indx_1x2) = DTSelectSpisok.ElementAtOrDefault(i1x1).Item(0)
+                                                    ID_1x2(Indx_1x2) = DTSelectSpisok(i1x1).Item(0)
                                                     Indx_1x2 += 1
                                                 ElseIf KolvoStr01 >= PrlUchnkKlv(1) Then
-                                                    ID_1x2(Indx_1x2) = DTSelectSpisok.ElementAtOrDefault(i1x1).Item(0)
+                                                    ID_1x2(Indx_1x2) = DTSelectSpisok(i1x1).Item(0)
                                                     Kolvo_1x2(Indx_1x2) = KolvoStr01 - PrlUchnkKlv(1)
                                                     KolvoStr01 = PrlUchnkKlv(1)
                                                     Indx_1x2 += 1
@@ -687,7 +687,7 @@ Partial Public Class FormOtchtPotrebnost
                                         ' six-slot arrays and Indx_1x2x3x4.
                                         Select Case KolvoStr01
                                             Case Is >= PrlUchnkKlv(1)
-                                                ID_1x2x3x4(Indx_1x2x3x4) = DTSelectSpisok.ElementAtOrDefault(i1x1).Item(0)
+                                                ID_1x2x3x4(Indx_1x2x3x4) = DTSelectSpisok(i1x1).Item(0)
                                                 Kolvo_1x2x3x4(Indx_1x2x3x4) = KolvoStr01 - PrlUchnkKlv(1)
                                                 KolvoStr01 = PrlUchnkKlv(1)
                                                 Indx_1x2x3x4 += 1
@@ -699,10 +699,10 @@ Partial Public Class FormOtchtPotrebnost
                                                 End If
                                                 If KolvoStr01 < PrlUchnkKlv(1) Then
                                                     Kolvo_1x2x3x4(Indx_1x2x3x4) = 0
-                                                    ID_1x2x3x4(Indx_1x2x3x4) = DTSelectSpisok.ElementAtOrDefault(i1x1).Item(0)
+                                                    ID_1x2x3x4(Indx_1x2x3x4) = DTSelectSpisok(i1x1).Item(0)
                                                     Indx_1x2x3x4 += 1
                                                 ElseIf KolvoStr01 >= PrlUchnkKlv(1) Then
-                                                    ID_1x2x3x4(Indx_1x2x3x4) = DTSelectSpisok.ElementAtOrDefault(i1x1).Item(0)
+                                                    ID_1x2x3x4(Indx_1x2x3x4) = DTSelectSpisok(i1x1).Item(0)
                                                     Kolvo_1x2x3x4(Indx_1x2x3x4) = KolvoStr01 - PrlUchnkKlv(1)
                                                     KolvoStr01 = PrlUchnkKlv(1)
                                                     Indx_1x2x3x4 += 1
@@ -1049,7 +1049,7 @@ Partial Public Class FormOtchtPotrebnost
                             Next
 
                             For kp = 0 To DGV_Klass01.RowCount - 1
-                                DGV_Klass01.Rows(kp).Cells(1).Value = DT_UchPrdmt.ElementAtOrDefault(DGV_Klass01.Rows(kp).Cells(7).Value - 1).Item(1)
+                                DGV_Klass01.Rows(kp).Cells(1).Value = DT_UchPrdmt(DGV_Klass01.Rows(kp).Cells(7).Value - 1).Item(1)
                             Next
                         Else
                             DGV_Klass01.ColumnHeadersHeight = 35

@@ -90,13 +90,13 @@ Partial Public Class FormOtchtPotrebnost
                         ' OleDb binds ? placeholders by position, not by name, so the AddWithValue
                         ' calls must follow the column list order.
                         Dim CommandKlass12AllIns As New OleDbCommand("INSERT INTO [Tr_12] ([title],[autor],[klass],[kolvo],[obmnexp],[spisano],[predmtid]) VALUES (?,?,?,?,?,?,?)", TmpConStr)
-                        CommandKlass12AllIns.Parameters.AddWithValue("@title", DataTableKlass12All17.Item(k).Item(1))
-                        CommandKlass12AllIns.Parameters.AddWithValue("@autor", DataTableKlass12All17.Item(k).Item(2))
-                        CommandKlass12AllIns.Parameters.AddWithValue("@klass", DataTableKlass12All17.Item(k).Item(3))
-                        CommandKlass12AllIns.Parameters.AddWithValue("@kolvo", DataTableKlass12All17.Item(k).Item(4))
-                        CommandKlass12AllIns.Parameters.AddWithValue("@obmnexp", DataTableKlass12All17.Item(k).Item(5))
-                        CommandKlass12AllIns.Parameters.AddWithValue("@spisano", DataTableKlass12All17.Item(k).Item(6))
-                        CommandKlass12AllIns.Parameters.AddWithValue("@predmtid", DataTableKlass12All17.Item(k).Item(7))
+                        CommandKlass12AllIns.Parameters.AddWithValue("@title", DataTableKlass12All17.Rows(k).Item(1))
+                        CommandKlass12AllIns.Parameters.AddWithValue("@autor", DataTableKlass12All17.Rows(k).Item(2))
+                        CommandKlass12AllIns.Parameters.AddWithValue("@klass", DataTableKlass12All17.Rows(k).Item(3))
+                        CommandKlass12AllIns.Parameters.AddWithValue("@kolvo", DataTableKlass12All17.Rows(k).Item(4))
+                        CommandKlass12AllIns.Parameters.AddWithValue("@obmnexp", DataTableKlass12All17.Rows(k).Item(5))
+                        CommandKlass12AllIns.Parameters.AddWithValue("@spisano", DataTableKlass12All17.Rows(k).Item(6))
+                        CommandKlass12AllIns.Parameters.AddWithValue("@predmtid", DataTableKlass12All17.Rows(k).Item(7))
                         TmpConStr.Open()
                         CommandKlass12AllIns.ExecuteNonQuery()
                         TmpConStr.Close()
@@ -241,20 +241,20 @@ Partial Public Class FormOtchtPotrebnost
                     Dim PrdmtIDUchb(DataTableKlass12All17.Rows.Count - 1) As String
                     For k = 0 To DataTableKlass12All17.Rows.Count - 1 Step 1
                         Kolvo += 1
-                        IDOUchb(k) = DataTableKlass12All17.Item(k).Item(0)
-                        NazvUchb(k) = DataTableKlass12All17.Item(k).Item(1)
-                        AutorUchb(k) = DataTableKlass12All17.Item(k).Item(2)
+                        IDOUchb(k) = DataTableKlass12All17.Rows(k).Item(0)
+                        NazvUchb(k) = DataTableKlass12All17.Rows(k).Item(1)
+                        AutorUchb(k) = DataTableKlass12All17.Rows(k).Item(2)
                         ' The value from column 3 is what gets written into [klass] below.
-                        IzdatUchb(k) = DataTableKlass12All17.Item(k).Item(3)
-                        KOLVOUchb(k) = DataTableKlass12All17.Item(k).Item(4)
-                        PrdmtIDUchb(k) = DataTableKlass12All17.Item(k).Item(7)
+                        IzdatUchb(k) = DataTableKlass12All17.Rows(k).Item(3)
+                        KOLVOUchb(k) = DataTableKlass12All17.Rows(k).Item(4)
+                        PrdmtIDUchb(k) = DataTableKlass12All17.Rows(k).Item(7)
                     Next
                     For p = 0 To Kolvo - 1 Step 1
                         ' An empty title marks a row already merged into an earlier one. A row
                         ' whose title is empty in the source is skipped as well.
                         If NazvUchb(p) <> "" Then
                             ' The running total starts from this row's own kolvo.
-                            Dim Clled As Integer = DataTableKlass12All17.Item(p).Item(4)
+                            Dim Clled As Integer = DataTableKlass12All17.Rows(p).Item(4)
                             ' The merge key is title, klass value and author joined with no
                             ' separator, for example "Algebra" & "12" & "Ivanov" gives
                             ' "Algebra12Ivanov".
