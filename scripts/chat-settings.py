@@ -8,7 +8,7 @@ import os, sqlite3, sys
 
 top = os.path.dirname(os.path.dirname(os.path.abspath(__file__)))
 base = os.path.join(os.path.expanduser("~"), ".local", "share", "SchoolLibray")
-settings, tmp, log = (os.path.join(base, d) for d in ("Settings", "tmp", "Log"))
+settings, tmp, log = (os.path.join(base, d) for d in ("Settings", "tmp", "Logs"))
 run_db = os.path.join(base, "Data", "Run", "SchLibDBWrk.sldb")
 # The catalog takes this 50-character key from its licence data (vKeyData(19)); any value
 # serves the chat as long as slf10 and slf20 agree.

@@ -2,6 +2,7 @@
 # Starts the project's MariaDB on 127.0.0.1:${DB_PORT:-3306} and loads the server schemas
 # (001_ChatBiblio/db/*.sql, 002_SchoolLibrayCatalog/db/server/*.sql) into database $DB_NAME,
 # owned by user $DB_NAME with password $DB_PASS (the catalog uses the same name for both).
+# NO_NULL_COLLATION_IDS keeps SHOW COLLATION free of NULL ids, which MySql.Data cannot read.
 # Usage: scripts/mariadb.sh [start|stop|reload]
 set -euo pipefail
 top=$(cd "$(dirname "$0")/.." && pwd)
@@ -31,7 +32,7 @@ case "${1:-start}" in
         mariadb-install-db --user=root --datadir="$DATA" --auth-root-authentication-method=socket >/dev/null
       fi
       mariadbd --user=root --datadir="$DATA" --socket="$SOCK" --bind-address=127.0.0.1 --port="$PORT" \
-        --pid-file="$DATA/mysqld.pid" --log-error="$DATA/error.log" --skip-name-resolve >/dev/null 2>&1 &
+        --old-mode=UTF8_IS_UTF8MB3,NO_NULL_COLLATION_IDS --pid-file="$DATA/mysqld.pid" --log-error="$DATA/error.log" --skip-name-resolve >/dev/null 2>&1 &
       for _ in $(seq 1 60); do sql -e "SELECT 1" >/dev/null 2>&1 && break; sleep 0.5; done
     fi
     load ;;

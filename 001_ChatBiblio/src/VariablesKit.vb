@@ -6,7 +6,7 @@ Module VariablesKit
     Public vAPPLOCAL As String = Environment.GetFolderPath(Environment.SpecialFolder.LocalApplicationData)
     Public SetFilePth As String = vAPPLOCAL & "\SchoolLibray\Settings\"
     Public TmpFilePth As String = vAPPLOCAL & "\SchoolLibray\tmp\"
-    Public LogFilePth As String = vAPPLOCAL & "\SchoolLibray\Log\"
+    Public LogFilePth As String = vAPPLOCAL & "\SchoolLibray\Logs\"
     Public DBFlPthRun As String = vAPPLOCAL & "\SchoolLibray\Data\Run\SchLibDBWrk.sldb"
     Public FormChatOpen As Boolean
     Public FrmChtLctX, FrmChtLctY, FrmChtSizX, FrmChtSizY As Integer

@@ -97,8 +97,8 @@ Public Class FormAccsSyst
                     Application.DoEvents()
                     File.Copy(FlPthWrkDB, FlPthRunDB, True)
                 Case "FormUserFPU"
-                    FormUserFPU.Show(FormGeneral)
-                    FormUserFPU.Activate()
+                    FormBooksAddHand.Show(FormGeneral)
+                    FormBooksAddHand.Activate()
                 Case "FormOtchtObmen01", "FormOtchtObmen02"
                     FormOtchtObmen.Show(FormGeneral)
                     FormOtchtObmen.Activate()
@@ -183,8 +183,8 @@ Public Class FormAccsSyst
                     FormPrepodDel.Show(FormGeneral)
                     FormPrepodDel.Activate()
                 Case "FormPrepodPhoto"
-                    FormPrepodPhoto.Show(FormGeneral)
-                    FormPrepodPhoto.Activate()
+                    FormPrepody.Show(FormGeneral)
+                    FormPrepody.Activate()
                 Case "FormDolghniki"
                     FormDolghniki.Show(FormGeneral)
                     FormDolghniki.Activate()

@@ -525,7 +525,7 @@ Partial Public Class FormGeneral
         Try
             ' Invoke runs InvokeMsgProgTh on the thread that owns WebBrInfo and returns only when
             ' it has finished. The flag below is therefore set after the update.
-            WebBrInfo.Invoke(New DoSeMkDevelop(AddressOf InvokeMsgProgTh))
+            WebBrInfo.Invoke(New DoSeMkDevelop(AddressOf NavigateInfo))
         Catch
         End Try
         ' This flag must be set on every path, including a failed Invoke, or the wait loop in

@@ -17,8 +17,8 @@ Partial Public Class FormGeneral
             ' Control.Invoke runs BrVrPO and then BrHlp on the UI thread that owns the browsers,
             ' one after the other. Any exception is swallowed, and if the first call throws, the
             ' second never runs.
-            WebBrVerPO.Invoke(New BrInvk(AddressOf BrVrPO))         'Выделяем поток под задачу насыщения браузера страницей об обновлениях
-            WebBrHelp.Invoke(New BrInvk(AddressOf BrHlp))           'Выделяем поток под задачу насыщения браузера страницей Справки ПО
+            WebBrVerPO.Invoke(New BrInvk(AddressOf NavigateVerPO))         'Выделяем поток под задачу насыщения браузера страницей об обновлениях
+            WebBrHelp.Invoke(New BrInvk(AddressOf NavigateHelp))           'Выделяем поток под задачу насыщения браузера страницей Справки ПО
         Catch
         End Try
 

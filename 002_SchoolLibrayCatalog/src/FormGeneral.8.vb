@@ -375,8 +375,8 @@ Partial Public Class FormGeneral
         Else
             If VariablesKit.PinsUseYes = False Then
                 VariablesKit.FPUSost = False
-                FormUserFPU.Show(Me)
-                FormUserFPU.Activate()
+                FormBooksAddHand.Show(Me)
+                FormBooksAddHand.Activate()
                 Me.Enabled = False
             ElseIf VariablesKit.PinsUseYes = True Then
                 VariablesKit.FrmOpnAcss = "FormUserFPU"

@@ -586,8 +586,8 @@ Partial Public Class FormGeneral
 
         If PinsUseYes = False Then
             Me.Enabled = False
-            FormPrepodPhoto.Show(Me)
-            FormPrepodPhoto.Activate()
+            FormPrepody.Show(Me)
+            FormPrepody.Activate()
 
         ElseIf PinsUseYes = True Then
             FrmOpnAcss = "FormPrepodPhoto"

@@ -115,8 +115,8 @@ Partial Public Class FormNewYear
                             End Using
                         End If
 
-                        Dim SQLcommand = New OleDb.OleDbCommand("SELECT * FROM [KlassCard]", LclConStr)
-                        Dim DataAdapt = New OleDb.OleDbDataAdapter(SQLcommand)
+                        Dim SQLcommandKC = New OleDb.OleDbCommand("SELECT * FROM [KlassCard]", LclConStr)
+                        Dim DataAdapt = New OleDb.OleDbDataAdapter(SQLcommandKC)
                         Dim Data = New DataTable
                         Try
                             DataAdapt.Fill(Data)
@@ -225,8 +225,8 @@ Partial Public Class FormNewYear
                             End Using
                         End If
 
-                        Dim SQLcommand = New OleDb.OleDbCommand("SELECT * FROM [KlassCard]", LclConStr)
-                        Dim DataAdapt = New OleDb.OleDbDataAdapter(SQLcommand)
+                        Dim SQLcommandKC = New OleDb.OleDbCommand("SELECT * FROM [KlassCard]", LclConStr)
+                        Dim DataAdapt = New OleDb.OleDbDataAdapter(SQLcommandKC)
                         Dim Data = New DataTable
                         Try
                             DataAdapt.Fill(Data)

@@ -506,7 +506,7 @@ Partial Public Class FormOtchtObespech
         SameName = 0
         Pass = 0
         ' The temporary database is deleted only if it exists, so clearing twice does not fail.
-        If IO.File.Exists(ObsphTmpDB) = True Then
+        If System.IO.File.Exists(ObsphTmpDB) = True Then
             System.IO.File.Delete(ObsphTmpDB)
         End If
 

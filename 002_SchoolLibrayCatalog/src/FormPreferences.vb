@@ -25,7 +25,7 @@ Partial Public Class FormPreference
             If LogEnabled = True And FormPreferenceOpen = True Then
                 ' The log file is opened in append mode and closed again for each entry, so every
                 ' line is written to disk immediately in UTF-8.
-                Using wrtr As New IO.StreamWriter(LogFilePth, True, System.Text.Encoding.UTF8)
+                Using wrtr As New System.IO.StreamWriter(LogFilePth, True, System.Text.Encoding.UTF8)
                     wrtr.WriteLine(TimeString & "  В организации действуют два книгохранилища.")
                 End Using
             End If
@@ -39,7 +39,7 @@ Partial Public Class FormPreference
             TxBoxKorpKlv04.Enabled = False
             TxBoxKorpKlv04.Text = "корп4"
             If LogEnabled = True And FormPreferenceOpen = True Then
-                Using wrtr As New IO.StreamWriter(LogFilePth, True, System.Text.Encoding.UTF8)
+                Using wrtr As New System.IO.StreamWriter(LogFilePth, True, System.Text.Encoding.UTF8)
                     wrtr.WriteLine(TimeString & "  В организации действуют три книгохранилища.")
                 End Using
             End If
@@ -54,7 +54,7 @@ Partial Public Class FormPreference
             ' reset here.
             TxBoxKorpKlv04.Enabled = True
             If LogEnabled = True And FormPreferenceOpen = True Then
-                Using wrtr As New IO.StreamWriter(LogFilePth, True, System.Text.Encoding.UTF8)
+                Using wrtr As New System.IO.StreamWriter(LogFilePth, True, System.Text.Encoding.UTF8)
                     wrtr.WriteLine(TimeString & "  В организации действуют четыре книгохранилища.")
                 End Using
             End If
@@ -80,7 +80,7 @@ Partial Public Class FormPreference
                 BttSetDefault.Enabled = True
             End If
             If LogEnabled = True And FormPreferenceOpen = True Then
-                Using wrtr As New IO.StreamWriter(LogFilePth, True, System.Text.Encoding.UTF8)
+                Using wrtr As New System.IO.StreamWriter(LogFilePth, True, System.Text.Encoding.UTF8)
                     wrtr.WriteLine(TimeString & "  Использовать в работе программы линейную литерацию классов на параллелях (1А, 1Б, 1В и т.д.).")
                 End Using
             End If
@@ -94,7 +94,7 @@ Partial Public Class FormPreference
                 BttSetDefault.Enabled = True
             End If
             If LogEnabled = True And FormPreferenceOpen = True Then
-                Using wrtr As New IO.StreamWriter(LogFilePth, True, System.Text.Encoding.UTF8)
+                Using wrtr As New System.IO.StreamWriter(LogFilePth, True, System.Text.Encoding.UTF8)
                     wrtr.WriteLine(TimeString & "  Использовать в работе программы нелинейную литерацию классов на параллелях (1А, 1К, 1И и т.д.).")
                 End Using
             End If
@@ -336,7 +336,7 @@ Partial Public Class FormPreference
                 BttSetDefault.Enabled = True
             End If
             If LogEnabled = True And FormPreferenceOpen = True Then
-                Using wrtr As New IO.StreamWriter(LogFilePth, True, System.Text.Encoding.UTF8)
+                Using wrtr As New System.IO.StreamWriter(LogFilePth, True, System.Text.Encoding.UTF8)
                     wrtr.WriteLine(TimeString & "  Выбран автоматичексий поиск обновлений программы и ФПУ при каждом запуске.")
                 End Using
             End If
@@ -350,7 +350,7 @@ Partial Public Class FormPreference
                 BttSetDefault.Enabled = True
             End If
             If LogEnabled = True And FormPreferenceOpen = True Then
-                Using wrtr As New IO.StreamWriter(LogFilePth, True, System.Text.Encoding.UTF8)
+                Using wrtr As New System.IO.StreamWriter(LogFilePth, True, System.Text.Encoding.UTF8)
                     wrtr.WriteLine(TimeString & "  Выбран ручной режим проверки наличия обновлений программы и ФПУ по требованию.")
                 End Using
             End If
