@@ -9,14 +9,6 @@ Imports MySql.Data.MySqlClient
 Partial Public Class FormGeneral
     Inherits System.Windows.Forms.Form
 
-    Private Sub ProcLogLine(ByVal vText As String)
-        If LogEnabled Then
-            Using sw As New StreamWriter(LogFilePth, True, Encoding.UTF8)
-                sw.WriteLine(TimeString & "  " & vText)
-            End Using
-        End If
-    End Sub
-
 #Region "Папки, сетевой путь, данные ключа"
     ''' <summary>
     ''' Creates whichever of the program's folders is missing. The log folder comes first, so the
@@ -27,7 +19,7 @@ Partial Public Class FormGeneral
             FlPthBkpDB, FlPthCover, FlPthPhoto, Strings.Left(FlPthRunDB, InStrRev(FlPthRunDB, "\")), Strings.Left(FlPthWrkDB, InStrRev(FlPthWrkDB, "\"))}
             If Not Directory.Exists(DirPth) Then
                 Directory.CreateDirectory(DirPth)
-                ProcLogLine("Восстановлена папка программы: " & DirPth)
+                LogLine("Восстановлена папка программы: " & DirPth)
             End If
         Next
     End Sub
@@ -39,7 +31,7 @@ Partial Public Class FormGeneral
         Using sr As New StreamReader(SetFilePth & "slf36.slf", Encoding.UTF8, True)
             IpAdrSite = sr.ReadLine()
         End Using
-        ProcLogLine("Сетевой путь сформирован: " & IpAdrSite)
+        LogLine("Сетевой путь сформирован: " & IpAdrSite)
     End Sub
 
     ''' <summary>
@@ -85,7 +77,7 @@ Partial Public Class FormGeneral
 #Region "Сеть и время"
     Private Sub LanState()
         DisConn01 = Not My.Computer.Network.IsAvailable
-        ProcLogLine(If(DisConn01, "Сетевое подключение отсутствует.", "Сетевое подключение присутствует."))
+        LogLine(If(DisConn01, "Сетевое подключение отсутствует.", "Сетевое подключение присутствует."))
     End Sub
 
     ''' <summary>
@@ -93,7 +85,7 @@ Partial Public Class FormGeneral
     ''' </summary>
     Private Sub ProcTimeControl()
         If TimeZoneInfo.Local.GetUtcOffset(Now).TotalHours <> 3 + Val(vKeyData(25)) Then
-            ProcLogLine("Часовой пояс компьютера не соответствует часовому поясу, указанному в лицензионном ключе.")
+            LogLine("Часовой пояс компьютера не соответствует часовому поясу, указанному в лицензионном ключе.")
             MsgBox("Часовой пояс, установленный на компьютере, не соответствует Вашему региону." & vbNewLine &
                    "Проверьте настройки даты и времени.", MsgBoxStyle.Exclamation, "Школьная БИБЛИОТЕКА")
         End If
@@ -108,11 +100,11 @@ Partial Public Class FormGeneral
             Call New MySqlDataAdapter(New MySqlCommand("SELECT NOW()", JobConStr)).Fill(tbl)
         Catch ex As Exception
             If JobConStr.State = ConnectionState.Open Then JobConStr.Close()
-            ProcLogLine("Не удалось получить время коллективного сервера." & vbNewLine & Strings.Left(ex.ToString, 250))
+            LogLine("Не удалось получить время коллективного сервера." & vbNewLine & Strings.Left(ex.ToString, 250))
             Exit Sub
         End Try
         If Math.Abs(DateDiff(DateInterval.Minute, CDate(tbl.Rows(0)(0)).AddHours(Val(vKeyData(25))), Now)) > 10 Then
-            ProcLogLine("Время компьютера отличается от времени коллективного сервера.")
+            LogLine("Время компьютера отличается от времени коллективного сервера.")
             MsgBox("Время, установленное на компьютере, отличается от времени коллективного сервера." & vbNewLine &
                    "Проверьте настройки даты и времени.", MsgBoxStyle.Exclamation, "Школьная БИБЛИОТЕКА")
         End If

@@ -8,7 +8,7 @@ Imports MySql.Data.MySqlClient
 ''' </summary>
 Module ProcKit
 
-    Private Sub LogLine(ByVal vText As String)
+    Friend Sub LogLine(ByVal vText As String)
         If LogEnabled Then
             Using sw As New StreamWriter(LogFilePth, True, Encoding.UTF8)
                 sw.WriteLine(TimeString & "  " & vText)
