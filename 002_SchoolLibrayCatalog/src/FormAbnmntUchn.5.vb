@@ -183,7 +183,7 @@ Partial Public Class FormAbnmntUchn
                   "INSERT INTO [Uchenik] ([fio],[Klass],[note]) VALUES (?, ?, ?)"
             Dim CustomCMD As New OleDbCommand(s, VariablesKit.LclConStr)
             CustomCMD.Parameters.AddWithValue("@fio", Convert.ToString(DGV.Rows(i).Cells(0).Value))
-            CustomCMD.Parameters.AddWithValue("@klass", Convert.ToString(DGV.Rows(i).Cells(1).Value))
+            CustomCMD.Parameters.AddWithValue("@klass", sht_klass(i))
             ' The note column receives the import date as a short date string in the current
             ' culture.
             CustomCMD.Parameters.AddWithValue("@note", Today.ToShortDateString)

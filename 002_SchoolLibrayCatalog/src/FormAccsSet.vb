@@ -49,6 +49,10 @@ Public Class FormAccsSet
         Me.Close()
     End Sub
 
+    Private Sub BttClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BttClose.Click
+        BttPinEsc.PerformClick()
+    End Sub
+
     Private Sub BttPinOk_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BttPinOk.Click
         ' The box forces upper case and caps input at 5 characters, so a stored PIN must also be
         ' upper case and at most 5 long to ever match. This is the plain-access case: no mode

@@ -309,7 +309,8 @@ Public Class FormBooksCard
 			End Using
 		End If
 		' The next form is shown before this one closes, so the closing logic runs with it already
-		' open.
+		' open. The button writes off, whatever mode the menu's reversal left.
+		WriteActOff = True
 		FormBooksSpisanie.Show(FormGeneral)
 		Me.Close()
 	End Sub

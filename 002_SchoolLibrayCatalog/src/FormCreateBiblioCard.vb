@@ -23,14 +23,18 @@ Public Class FormCreateBiblioCard
 
     Private Sub BttOk_Click(ByVal sender As Object, ByVal e As EventArgs) Handles BttOk.Click
         Dim Cmd As New MySql.Data.MySqlClient.MySqlCommand("UPDATE `BiblioCard` SET `bibzavfio`=@fio,`bibzavmail`=@mail,`bibzavphone`=@phone WHERE `idcard`=@idcard", JobConStr)
+        'Карточки еще нет (ProcSrvDBCnct): новая карточка для учреждения из реестра клиентов (Clients.fullname = vKeyData(1))
+        If BibNewCard Then Cmd.CommandText = "INSERT INTO `BiblioCard` (`clientid`,`bibzavfio`,`bibzavmail`,`bibzavphone`) SELECT `idclient`,@fio,@mail,@phone FROM `Clients` WHERE `fullname`=@fullname"
+        Cmd.Parameters.AddWithValue("@fullname", vKeyData(1))
         Cmd.Parameters.AddWithValue("@fio", BiblioFio)
         Cmd.Parameters.AddWithValue("@mail", BiblioMail)
         Cmd.Parameters.AddWithValue("@phone", BiblioPhne)
         Cmd.Parameters.AddWithValue("@idcard", vMyCardID)
         Try
             JobConStr.Open()
-            Cmd.ExecuteNonQuery()
+            If Cmd.ExecuteNonQuery() = 0 And BibNewCard Then Throw New InvalidOperationException("Учреждение «" & vKeyData(1) & "» не найдено в реестре клиентов коллективного сервера.")
             JobConStr.Close()
+            BibNewCard = False
         Catch ex As Exception
             If JobConStr.State = ConnectionState.Open Then JobConStr.Close()
             MsgBox("Произошла ошибка при обращении к серверной базе данных." & vbNewLine & "Не удалось сохранить сведения о библиотеке.", MsgBoxStyle.Information, "Школьная БИБЛИОТЕКА")

@@ -503,7 +503,7 @@ Partial Public Class FormNewYear
             LblPrepod5s04.Enabled = True
             CmBxPrepod5s04.Enabled = True
 
-            ' Rows 5 to 10 are disabled here, and no shown handler enables them.
+            ' Rows 5 to 10 are disabled here; RBtt5s05..RBtt5s10 enable them.
             LblKlassNum5s05.Enabled = False
             LblLiter5s05.Enabled = False
             LblUchnKlv5s05.Enabled = False
@@ -594,6 +594,63 @@ Partial Public Class FormNewYear
             CmBxPrepod5s10.SelectedIndex = "-1"
         End If
 
+    End Sub
+
+    Private Sub RBtt5s05_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RBtt5s05.CheckedChanged
+        ProcKlass5Rows(RBtt5s05, 5)
+    End Sub
+
+    Private Sub RBtt5s06_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RBtt5s06.CheckedChanged
+        ProcKlass5Rows(RBtt5s06, 6)
+    End Sub
+
+    Private Sub RBtt5s07_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RBtt5s07.CheckedChanged
+        ProcKlass5Rows(RBtt5s07, 7)
+    End Sub
+
+    Private Sub RBtt5s08_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RBtt5s08.CheckedChanged
+        ProcKlass5Rows(RBtt5s08, 8)
+    End Sub
+
+    Private Sub RBtt5s09_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RBtt5s09.CheckedChanged
+        ProcKlass5Rows(RBtt5s09, 9)
+    End Sub
+
+    Private Sub RBtt5s10_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RBtt5s10.CheckedChanged
+        ProcKlass5Rows(RBtt5s10, 10)
+    End Sub
+
+    ''' <summary>
+    ''' Five to ten fifth-grade classes, laid out as RBtt6s05..RBtt6s10 do for the sixth grade:
+    ''' rows 1 to n (and their letter boxes while LitersLine is False) on, the rest off and emptied.
+    ''' </summary>
+    Private Sub ProcKlass5Rows(ByVal RBtt As RadioButton, ByVal n As Integer)
+        BttListLoad.Enabled = False
+        If RBtt.Checked = False Then Exit Sub
+        Class5 = n
+        Dim Rows()() As Control = {
+            New Control() {LblKlassNum5s01, LblLiter5s01, LblUchnKlv5s01, CmBxUchnKlv5s01, LblPrepod5s01, CmBxPrepod5s01, TxtBxLitMnl05s01},
+            New Control() {LblKlassNum5s02, LblLiter5s02, LblUchnKlv5s02, CmBxUchnKlv5s02, LblPrepod5s02, CmBxPrepod5s02, TxtBxLitMnl05s02},
+            New Control() {LblKlassNum5s03, LblLiter5s03, LblUchnKlv5s03, CmBxUchnKlv5s03, LblPrepod5s03, CmBxPrepod5s03, TxtBxLitMnl05s03},
+            New Control() {LblKlassNum5s04, LblLiter5s04, LblUchnKlv5s04, CmBxUchnKlv5s04, LblPrepod5s04, CmBxPrepod5s04, TxtBxLitMnl05s04},
+            New Control() {LblKlassNum5s05, LblLiter5s05, LblUchnKlv5s05, CmBxUchnKlv5s05, LblPrepod5s05, CmBxPrepod5s05, TxtBxLitMnl05s05},
+            New Control() {LblKlassNum5s06, LblLiter5s06, LblUchnKlv5s06, CmBxUchnKlv5s06, LblPrepod5s06, CmBxPrepod5s06, TxtBxLitMnl05s06},
+            New Control() {LblKlassNum5s07, LblLiter5s07, LblUchnKlv5s07, CmBxUchnKlv5s07, LblPrepod5s07, CmBxPrepod5s07, TxtBxLitMnl05s07},
+            New Control() {LblKlassNum5s08, LblLiter5s08, LblUchnKlv5s08, CmBxUchnKlv5s08, LblPrepod5s08, CmBxPrepod5s08, TxtBxLitMnl05s08},
+            New Control() {LblKlassNum5s09, LblLiter5s09, LblUchnKlv5s09, CmBxUchnKlv5s09, LblPrepod5s09, CmBxPrepod5s09, TxtBxLitMnl05s09},
+            New Control() {LblKlassNum5s10, LblLiter5s10, LblUchnKlv5s10, CmBxUchnKlv5s10, LblPrepod5s10, CmBxPrepod5s10, TxtBxLitMnl05s10}}
+        For s = 0 To 9
+            For c = 0 To 5
+                Rows(s)(c).Enabled = s < n
+            Next
+            If VariablesKit.LitersLine = False Then Rows(s)(6).Enabled = s < n
+            If s >= n Then
+                For Each Cb As ComboBox In {Rows(s)(3), Rows(s)(5)}
+                    Cb.Text = ""
+                    Cb.SelectedIndex = -1
+                Next
+            End If
+        Next
     End Sub
 
     '----------------------------------------------

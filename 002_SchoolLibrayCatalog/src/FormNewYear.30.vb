@@ -383,7 +383,7 @@ Partial Public Class FormNewYear
         End If
     End Sub
 
-    Private Sub LblKlassNum2s01_EnabledChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LblKlassNum0s02.EnabledChanged
+    Private Sub LblKlassNum2s01_EnabledChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LblKlassNum2s01.EnabledChanged
         If LblKlassNum2s01.Enabled Then
             BttYES.Enabled = True
         End If

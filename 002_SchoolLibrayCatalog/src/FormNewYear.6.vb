@@ -283,6 +283,10 @@ Partial Public Class FormNewYear
                 ' raises SelectedIndexChanged, so handlers on that list box run once per saved
                 ' class.
                 ListBoxKlassy.SetSelected(i, True)
+                ' Under Mono the other lists bound to the same table do not follow, so row i is
+                ' selected in them too.
+                ListBoxPrepody.SetSelected(i, True)
+                ListBoxUchnKolvo.SetSelected(i, True)
 
                 ' The class name must equal one of the case strings: a grade number followed by
                 ' one capital Cyrillic letter, with no spaces. A name that matches no case, such

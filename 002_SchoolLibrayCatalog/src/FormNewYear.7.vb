@@ -374,6 +374,88 @@ Partial Public Class FormNewYear
     End Sub
 
     ''' <summary>
+    ''' ПРИМЕНИТЬ: every class switched on in the parallels (Class0..Class12 rows, the letter of its
+    ''' LblLiter label) is written to UchGod for the chosen year with its pupil count and form
+    ''' teacher; the rows of a year formed before are replaced. A class without a teacher or a pupil
+    ''' count stops before any write with ProcMsgPrepodNO or ProcMsgUchKolvoNO.
+    ''' </summary>
+    Private Sub BttYES_Click(sender As Object, e As EventArgs) Handles BttYES.Click
+        BttYES.Enabled = False
+        BttBack.Enabled = False
+        BttESC.Enabled = False
+        BttMeClose.Enabled = False
+        Dim Klassov() As Integer = {Class0, Class1, Class2, Class3, Class4, Class5, Class6, Class7, Class8, Class9, Class10, Class11, Class12}
+        Dim Vsego As Integer = 0
+        For k = 0 To 12
+            For s = 1 To Klassov(k)
+                Dim Nm As String = k & "s" & Format(s, "00")
+                FioComboText(k, s) = Controls.Find("CmBxPrepod" & Nm, True)(0).Text
+                LiterComboText(k, s) = Controls.Find("LblLiter" & Nm, True)(0).Text
+                KolvoUchenikovComboText(k, s) = CInt(Val(Controls.Find("CmBxUchnKlv" & Nm, True)(0).Text))
+                If FioComboText(k, s) = "" Then
+                    ProcMsgPrepodNO()
+                    Exit Sub
+                ElseIf KolvoUchenikovComboText(k, s) = 0 Then
+                    ProcMsgUchKolvoNO()
+                    Exit Sub
+                End If
+                Vsego += 1
+            Next
+        Next
+        If ChBoxYearManual.Checked = False Then UchGodAccept = UchGodAuto
+        If MsgBox("Сформировать классы (" & Vsego & ") на " & UchGodAccept & " учебный год?", MsgBoxStyle.Question + MsgBoxStyle.YesNo, "Школьная БИБЛИОТЕКА") = MsgBoxResult.No Then
+            BttYES.Enabled = True
+            BttBack.Enabled = True
+            BttESC.Enabled = True
+            BttMeClose.Enabled = True
+            Exit Sub
+        End If
+        Try
+            LclConStr.Open()
+            Dim Udalenie As New OleDbCommand("DELETE FROM [UchGod]", LclConStr)
+            Udalenie.ExecuteNonQuery()
+            For k = 0 To 12
+                For s = 1 To Klassov(k)
+                    Dim Prepod As New OleDbCommand("SELECT [id] FROM [Prepody] WHERE [fio]=?", LclConStr)
+                    Prepod.Parameters.AddWithValue("?", FioComboText(k, s))
+                    Dim Zapis As New OleDbCommand("INSERT INTO [UchGod] ([period],[klass],[prepodid],[uchnkolvo]) VALUES (?,?,?,?)", LclConStr)
+                    Zapis.Parameters.AddWithValue("?", UchGodAccept)
+                    Zapis.Parameters.AddWithValue("?", k & LiterComboText(k, s))
+                    Zapis.Parameters.AddWithValue("?", Prepod.ExecuteScalar())
+                    Zapis.Parameters.AddWithValue("?", KolvoUchenikovComboText(k, s))
+                    Zapis.ExecuteNonQuery()
+                Next
+            Next
+            LclConStr.Close()
+        Catch ex As Exception
+            If LclConStr.State = ConnectionState.Open Then LclConStr.Close()
+            If LogEnabled = True Then
+                Using LogFile As New System.IO.StreamWriter(LogFilePth, True, System.Text.Encoding.UTF8)
+                    LogFile.WriteLine(TimeString & "  Не удалось записать классы учебного года." & vbNewLine & Strings.Left(ex.ToString, 250))
+                End Using
+            End If
+            MsgBox("Не удалось записать данные о классах. Учебный год не сформирован.", MsgBoxStyle.Exclamation, "Школьная БИБЛИОТЕКА")
+            BttYES.Enabled = True
+            BttBack.Enabled = True
+            BttESC.Enabled = True
+            BttMeClose.Enabled = True
+            Exit Sub
+        End Try
+        ' Kept for the next opening, which reads the two settings back in Load.
+        File.WriteAllText(SetFilePth & "\slf12.slf", Kl00YesNo, System.Text.Encoding.UTF8)
+        File.WriteAllText(SetFilePth & "\slf13.slf", Kl12YesNo, System.Text.Encoding.UTF8)
+        UchGodVal = UchGodAccept
+        If LogEnabled = True Then
+            Using LogFile As New System.IO.StreamWriter(LogFilePth, True, System.Text.Encoding.UTF8)
+                LogFile.WriteLine(TimeString & "  Сформирован " & UchGodAccept & " учебный год, классов: " & Vsego)
+            End Using
+        End If
+        MsgBox(UchGodAccept & " учебный год сформирован.", MsgBoxStyle.Information, "Школьная БИБЛИОТЕКА")
+        FormGeneral.mnuDelAllKlass.Enabled = True
+        Me.Close()
+    End Sub
+
+    ''' <summary>
     ''' Class0 is the number of class-0 rows in use (1 to 5). Any radio change disables list
     ''' loading, including the change that unchecks the previous button.
     ''' </summary>

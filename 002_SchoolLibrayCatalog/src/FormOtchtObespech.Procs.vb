@@ -15,10 +15,12 @@ Partial Public Class FormOtchtObespech
     End Sub
 
     ''' <summary>
-    ''' Reads the grade-12 options panel into Books12Only, which the
-    ''' grade-12 selection tests right after this call; adds no condition to WherePlus.
+    ''' The extra condition the grade selections append to WhereKlass; it must begin with " And "
+    ''' or be empty. The filters carry their own conditions (WhereObmen, WhereOlded, WhereSpisn) and
+    ''' Books12Only is kept by RBttKl12Set12Only_CheckedChanged, as in FormOtchtPotrebnost, so none
+    ''' is left to add.
     ''' </summary>
     Private Sub ProcWherePlus(ByRef vWherePlus As String)
-        Books12Only = RBttKl12Set12Only.Checked
+        vWherePlus = ""
     End Sub
 End Class

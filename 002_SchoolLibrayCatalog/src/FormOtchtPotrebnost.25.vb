@@ -68,10 +68,10 @@ Partial Public Class FormOtchtPotrebnost
             Application.DoEvents()
             ' Each row of the grade grid is passed in turn to the double-click handler, with
             ' RowGridSelect set to its index first. The handler gets this button's sender and
-            ' arguments, not a real mouse event.
+            ' no mouse arguments: a click from the keyboard carries none to convert.
             For j = 0 To DGV_Klass00.Rows.Count - 1
                 RowGridSelect = j
-                DGV_Klass00_MouseDoubleClick(sender, e)
+                DGV_Klass00_MouseDoubleClick(sender, Nothing)
             Next
             ' OtchetAddBook runs once per grade, after all of that grade's rows have been
             ' replayed.
@@ -93,7 +93,7 @@ Partial Public Class FormOtchtPotrebnost
         Application.DoEvents()
         For j = 0 To DGV_Klass01.Rows.Count - 1
             RowGridSelect = j
-            DGV_Klass01_MouseDoubleClick(sender, e)
+            DGV_Klass01_MouseDoubleClick(sender, Nothing)
         Next
         OtchetAddBook()
         PrBarAutoSum.Value = 3
@@ -107,7 +107,7 @@ Partial Public Class FormOtchtPotrebnost
         Application.DoEvents()
         For j = 0 To DGV_Klass02.Rows.Count - 1
             RowGridSelect = j
-            DGV_Klass02_MouseDoubleClick(sender, e)
+            DGV_Klass02_MouseDoubleClick(sender, Nothing)
         Next
         OtchetAddBook()
         PrBarAutoSum.Value = 4
@@ -121,7 +121,7 @@ Partial Public Class FormOtchtPotrebnost
         Application.DoEvents()
         For j = 0 To DGV_Klass03.Rows.Count - 1
             RowGridSelect = j
-            DGV_Klass03_MouseDoubleClick(sender, e)
+            DGV_Klass03_MouseDoubleClick(sender, Nothing)
         Next
         OtchetAddBook()
         PrBarAutoSum.Value = 5
@@ -135,7 +135,7 @@ Partial Public Class FormOtchtPotrebnost
         Application.DoEvents()
         For j = 0 To DGV_Klass04.Rows.Count - 1
             RowGridSelect = j
-            DGV_Klass04_MouseDoubleClick(sender, e)
+            DGV_Klass04_MouseDoubleClick(sender, Nothing)
         Next
         OtchetAddBook()
         PrBarAutoSum.Value = 6
@@ -149,7 +149,7 @@ Partial Public Class FormOtchtPotrebnost
         Application.DoEvents()
         For j = 0 To DGV_Klass05.Rows.Count - 1
             RowGridSelect = j
-            DGV_Klass05_MouseDoubleClick(sender, e)
+            DGV_Klass05_MouseDoubleClick(sender, Nothing)
         Next
         OtchetAddBook()
         PrBarAutoSum.Value = 7
@@ -163,7 +163,7 @@ Partial Public Class FormOtchtPotrebnost
         Application.DoEvents()
         For j = 0 To DGV_Klass06.Rows.Count - 1
             RowGridSelect = j
-            DGV_Klass06_MouseDoubleClick(sender, e)
+            DGV_Klass06_MouseDoubleClick(sender, Nothing)
         Next
         OtchetAddBook()
         PrBarAutoSum.Value = 8
@@ -177,7 +177,7 @@ Partial Public Class FormOtchtPotrebnost
         Application.DoEvents()
         For j = 0 To DGV_Klass07.Rows.Count - 1
             RowGridSelect = j
-            DGV_Klass07_MouseDoubleClick(sender, e)
+            DGV_Klass07_MouseDoubleClick(sender, Nothing)
         Next
         OtchetAddBook()
         PrBarAutoSum.Value = 9
@@ -191,7 +191,7 @@ Partial Public Class FormOtchtPotrebnost
         Application.DoEvents()
         For j = 0 To DGV_Klass08.Rows.Count - 1
             RowGridSelect = j
-            DGV_Klass08_MouseDoubleClick(sender, e)
+            DGV_Klass08_MouseDoubleClick(sender, Nothing)
         Next
         OtchetAddBook()
         PrBarAutoSum.Value = 10
@@ -205,7 +205,7 @@ Partial Public Class FormOtchtPotrebnost
         Application.DoEvents()
         For j = 0 To DGV_Klass09.Rows.Count - 1
             RowGridSelect = j
-            DGV_Klass09_MouseDoubleClick(sender, e)
+            DGV_Klass09_MouseDoubleClick(sender, Nothing)
         Next
         OtchetAddBook()
         PrBarAutoSum.Value = 11
@@ -219,7 +219,7 @@ Partial Public Class FormOtchtPotrebnost
         Application.DoEvents()
         For j = 0 To DGV_Klass10.Rows.Count - 1
             RowGridSelect = j
-            DGV_Klass10_MouseDoubleClick(sender, e)
+            DGV_Klass10_MouseDoubleClick(sender, Nothing)
         Next
         OtchetAddBook()
         PrBarAutoSum.Value = 12
@@ -233,7 +233,7 @@ Partial Public Class FormOtchtPotrebnost
         Application.DoEvents()
         For j = 0 To DGV_Klass11.Rows.Count - 1
             RowGridSelect = j
-            DGV_Klass11_MouseDoubleClick(sender, e)
+            DGV_Klass11_MouseDoubleClick(sender, Nothing)
         Next
         OtchetAddBook()
         PrBarAutoSum.Value = 13
@@ -249,7 +249,7 @@ Partial Public Class FormOtchtPotrebnost
             Application.DoEvents()
             For j = 0 To DGV_Klass12.Rows.Count - 1
                 RowGridSelect = j
-                DGV_Klass12_MouseDoubleClick(sender, e)
+                DGV_Klass12_MouseDoubleClick(sender, Nothing)
             Next
             OtchetAddBook()
         End If

@@ -284,6 +284,56 @@ Partial Public Class FormOtchtPotrebnost
     End Sub
 
     ''' <summary>
+    ''' Writes the grade sheet RgList01 from StrExlInfoParll, rows 0 to StrExlIdParll - 1, in its 10
+    ''' columns: rows flagged 1 in IdRowPool9Parll (headings and separators) are merged across the
+    ''' table, totals rows flagged in IdRowPool4Parll are bold. It sets ExlParallel to True.
+    ''' </summary>
+    Private Sub BttMoveToExlParll_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BttMoveToExlParll.Click
+        Dim CntrRow, CntrCol As Integer
+        ExlParallel = True
+        BttMoveToExlParll.Enabled = False
+        Dim NmbrArgs = New DataFormat.NumberDataFormatter.NumberFormatArgs()
+        NmbrArgs.DecimalPlaces = 0
+        RgList01.SetRangeDataFormat(RangePosition.EntireRange, DataFormat.CellDataFormatFlag.Number, NmbrArgs)
+        For CntrRow = 0 To StrExlIdParll - 1
+            For CntrCol = 0 To 9
+                RgList01.Item(CntrRow, CntrCol) = StrExlInfoParll(CntrRow, CntrCol)
+            Next CntrCol
+            If IdRowPool9Parll(CntrRow) = 1 Then
+                RgList01.MergeRange(New RangePosition(CntrRow, 0, 1, 10))
+                If CntrRow > 7 Then RgList01.Cells(CntrRow, 0).Style.BackColor = Color.LightGray
+            ElseIf CntrRow > 7 Then
+                For CntrCol = 4 To 9
+                    RgList01.Cells(CntrRow, CntrCol).Style.HAlign = ReoGridHorAlign.Center
+                    RgList01.Cells(CntrRow, CntrCol).Style.Bold = (IdRowPool4Parll(CntrRow) = 1)
+                Next CntrCol
+                RgList01.Cells(CntrRow, 0).Style.Bold = (IdRowPool4Parll(CntrRow) = 1)
+            End If
+        Next CntrRow
+        RgList01.ColumnHeaders(0).Width = 75
+        RgList01.ColumnHeaders(1).Width = 75
+        RgList01.ColumnHeaders(2).Width = 250
+        RgList01.ColumnHeaders(3).Width = 200
+        For CntrCol = 4 To 9
+            RgList01.ColumnHeaders(CntrCol).Width = 90
+        Next CntrCol
+        RgList01.Cells(0, 0).Style.FontName = "Times New Roman"
+        RgList01.Cells(0, 0).Style.Bold = True
+        RgList01.Cells(0, 0).Style.FontSize = 14
+        For CntrCol = 0 To 9
+            For CntrRow = 2 To 4
+                RgList01.Cells(CntrRow, CntrCol).Style.BackColor = Color.LightGray
+            Next CntrRow
+            RgList01.Cells(6, CntrCol).Style.TextWrap = TextWrapMode.WordBreak
+            RgList01.Cells(6, CntrCol).Style.VAlign = ReoGridVerAlign.Top
+            RgList01.Cells(6, CntrCol).Style.Bold = True
+        Next CntrCol
+        Application.DoEvents()
+        Me.TabControl1.SelectedIndex = 3
+        RGrd.CurrentWorksheet = RgList01
+    End Sub
+
+    ''' <summary>
     ''' Saves every sheet of the workbook, not just the current one, as an Excel 2007 .xlsx file.
     ''' ExelFlPthSaved changes only when the dialog is confirmed, so Cancel keeps the previous path.
     ''' </summary>

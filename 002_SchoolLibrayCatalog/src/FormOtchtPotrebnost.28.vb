@@ -161,6 +161,86 @@ Partial Public Class FormOtchtPotrebnost
     End Sub
 #End Region
 
+#Region "Выгрузка отчета на коллективный сервер"
+    ''' <summary>
+    ''' Sends the report as FormOtchtObespech sends its own: the grade rows of StrExlInfoParll go to
+    ''' OtchtPotrbParallel (column 5 klvis, 6 klvmin, 8 klvnew, as BttSeeSrv reads them back), the
+    ''' subject rows of the shown subject grid to OtchtPotrbPredmet. BttSeeSrv reads a month at a
+    ''' time, so a version sent earlier this month is deleted first.
+    ''' </summary>
+    Private Sub BttMsgSrvData_Click(sender As System.Object, e As System.EventArgs) Handles BttMsgSrvData.Click
+        Call ProcSrvStandBy()
+        If SrvDbOnOf = False Then
+            MsgBox("В настоящий момент на коллективном сервере производятся технические работы. Не закрывайте форму отчета и попробуйте повторить отправку буквально через 2-3 минуты.", MsgBoxStyle.Information, "Школьная БИБЛИОТЕКА") : Exit Sub
+        End If
+        Dim WhereMonth As String = " WHERE `cardid`=@cardid AND MONTH(`datecreate`)=MONTH(NOW()) AND YEAR(`datecreate`)=YEAR(NOW())"
+        Dim sCmd As New MySqlCommand("SELECT `id` FROM `OtchtPotrbParallel`" & WhereMonth & " UNION ALL SELECT `id` FROM `OtchtPotrbPredmet`" & WhereMonth, JobConStr)
+        sCmd.Parameters.AddWithValue("@cardid", vMyCardID)
+        Dim sDT As New DataTable
+        Try
+            Call New MySqlDataAdapter(sCmd).Fill(sDT)
+        Catch ex As Exception
+            If JobConStr.State = ConnectionState.Open Then JobConStr.Close()
+            MsgBox("Не удалось выяснить наличие/отсутствие данного отчета на коллективном сервере." & vbCrLf & vbCrLf & Strings.Left(ex.ToString, 150), MsgBoxStyle.Information, "Школьная БИБЛИОТЕКА")
+            Exit Sub
+        End Try
+        If sDT.Rows.Count > 0 Then
+            If MsgBox("На коллективном сервере уже присутствует версия данного отчета на выбранный учебный период." & vbCrLf & vbCrLf & "Прежде, чем продолжить запись нового отчета, необходимо удалить старый." & vbCrLf & vbCrLf & "Удалить старую версию отчета?", MsgBoxStyle.YesNo + MsgBoxStyle.Information, "Школьная БИБЛИОТЕКА") = MsgBoxResult.No Then Exit Sub
+            sCmd.CommandText = "DELETE FROM `OtchtPotrbParallel`" & WhereMonth & ";DELETE FROM `OtchtPotrbPredmet`" & WhereMonth
+            Try
+                JobConStr.Open() : sCmd.ExecuteNonQuery() : JobConStr.Close()
+            Catch ex As Exception
+                If JobConStr.State = ConnectionState.Open Then JobConStr.Close()
+                MsgBox("Не удалось удалить старую версию данного отчета с коллективного сервера.", MsgBoxStyle.Information, "Школьная БИБЛИОТЕКА") : Exit Sub
+            End Try
+        End If
+        If MsgBox("Будет произведена выгрузка результатов отчета на коллективный сервер." & vbCrLf & vbCrLf & "Продолжить?", MsgBoxStyle.YesNo + MsgBoxStyle.Question, "Школьная БИБЛИОТЕКА") = MsgBoxResult.No Then Exit Sub
+
+        Dim vQntHoods As New StringBuilder
+        Dim sCmd1 As New MySqlCommand("", JobConStr)
+        sCmd1.Parameters.AddWithValue("@cardid", vMyCardID)
+        ' Grade rows hold the grade number in column 0; headings and totals hold text there.
+        For iRow = 8 To StrExlIdParll - 1
+            If IsNumeric(StrExlInfoParll(iRow, 0)) And IdRowPool4Parll(iRow) <> 1 Then
+                vQntHoods.Append("INSERT INTO `OtchtPotrbParallel`(`cardid`,`parallel`,`prdmtname`,`klvis`,`klvmin`,`klvnew`) VALUES(@cardid,@p" & iRow & "_0,@p" & iRow & "_2,@p" & iRow & "_5,@p" & iRow & "_6,@p" & iRow & "_8);")
+                For Each iCol In {0, 2, 5, 6, 8}
+                    sCmd1.Parameters.AddWithValue("@p" & iRow & "_" & iCol, StrExlInfoParll(iRow, iCol))
+                Next
+            End If
+        Next iRow
+        ' The 18-cell layout keeps cells 6, 12, 16 and 17 for totals; the cabinet heading row is
+        ' flagged in IdRowPool17Prdmt as in BttMoveToExlPrdmt.
+        Dim DgvPrdmt As DataGridView = If(ChkBoxItog.Checked, DgvPrdmtAll17, DgvPrdmtAll13)
+        Dim KlCells() As Integer = If(ChkBoxItog.Checked, {1, 2, 3, 4, 5, 7, 8, 9, 10, 11, 13, 14, 15}, {1, 2, 3, 4, 5, 6, 7, 8, 9, 10, 11, 12, 13})
+        For iRow = 0 To DgvPrdmt.Rows.Count - 1
+            If IdRowPool17Prdmt(iRow + 7) <> 1 Then
+                vQntHoods.Append("INSERT INTO `OtchtPotrbPredmet`(`cardid`,`prdmtname`,`kl00`,`kl01`,`kl02`,`kl03`,`kl04`,`kl05`,`kl06`,`kl07`,`kl08`,`kl09`,`kl10`,`kl11`,`kl12`) VALUES(@cardid,@s" & iRow)
+                sCmd1.Parameters.AddWithValue("@s" & iRow, DgvPrdmt.Rows(iRow).Cells(0).Value)
+                For iKl = 0 To 12
+                    Dim vKl As Object = DgvPrdmt.Rows(iRow).Cells(KlCells(iKl)).Value
+                    vQntHoods.Append(",@s" & iRow & "_" & iKl)
+                    sCmd1.Parameters.AddWithValue("@s" & iRow & "_" & iKl, If(IsNumeric(vKl), CInt(vKl), 0))
+                Next
+                vQntHoods.Append(");")
+            End If
+        Next iRow
+        sCmd1.CommandText = vQntHoods.ToString
+        Try
+            JobConStr.Open() : sCmd1.ExecuteNonQuery() : JobConStr.Close()
+        Catch ex As Exception
+            If JobConStr.State = ConnectionState.Open Then JobConStr.Close()
+            MsgBox("Сбой при попытке записи отчета в коллективную базу данных." & vbCrLf & vbCrLf & Strings.Left(ex.ToString, 150), MsgBoxStyle.Information, "Школьная БИБЛИОТЕКА")
+            If LogEnabled Then
+                Using SorLogInh As New System.IO.StreamWriter(LogFilePth, True, System.Text.Encoding.UTF8)
+                    SorLogInh.WriteLine(TimeString & "  " & "Сбой при попытке записи отчета по потребности в коллективную базу данных..." & vbCrLf & Strings.Left(ex.ToString, 250))
+                End Using
+            End If
+            Exit Sub
+        End Try
+        MsgBox("Передача отчета по потребности Вашего ОУ в учебниках на коллективный сервер успешно выполнена!", MsgBoxStyle.Information, "Школьная БИБЛИОТЕКА")
+    End Sub
+#End Region
+
 #Region "При наведении на таблицу - обновляем"
     ''' <summary>
     ''' Focus moves to the grid on hover so the mouse wheel scrolls it without a click first.

@@ -248,4 +248,291 @@ Partial Public Class FormOtchtPotrebnostOtherOU
             End If
         End If
     End Sub
+
+    Private Sub FormOtchtPotrebnostOtherOU_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        If VariablesKit.LogEnabled Then
+            Using sw As New StreamWriter(VariablesKit.LogFilePth, True, Encoding.UTF8)
+                sw.WriteLine(vbCrLf & TimeString & "  FormOtchtPotrebnostOtherOU start loading...")
+            End Using
+        End If
+        ' The menu item stays disabled while this form is open; FormClosed enables it again.
+        My.Forms.FormGeneral.mnuPotrebnostOtherOU.Enabled = False
+        PanHlpIhfo.Enabled = False
+        PanHlpIhfo.Visible = False
+        If Not VariablesKit.ServerOk Then
+            PanHlpIhfo.Visible = True
+            PanHlpIhfo.Enabled = True
+        Else
+            PanBiblioCard.Visible = True
+            PanBiblioCard.Enabled = True
+        End If
+        Dim cmd As New MySqlCommand("SELECT `BiblioCard`.`idcard`,`BiblioCard`.`clientid`,`Clients`.`shortname`,`Clients`.`phone1`,`Clients`.`email`,`BiblioCard`.`bibzavfio`,`BiblioCard`.`bibzavphone`,`BiblioCard`.`bibzavmail` FROM `BiblioCard` INNER JOIN `Clients` ON `BiblioCard`.`clientid`=`Clients`.`idclient` ORDER BY `Clients`.`shortname`", VariablesKit.JobConStr)
+        DT_BiblioCard = New DataTable
+        Try
+            Call New MySqlDataAdapter(cmd).Fill(DT_BiblioCard)
+            DGV_BiblioCard.DataSource = DT_BiblioCard
+            DGVBiblioCardExt()
+            If DGV_BiblioCard.Rows.Count <= 0 Then
+                DGV_BiblioCard.Visible = False
+                BttOtchetOneOU.Enabled = False
+                BttOtchetAllOu.Enabled = False
+                BttDateIntervalSelect.Enabled = False
+            Else
+                LblOuKolvo.Text = "Участников системы:   " & CStr(DGV_BiblioCard.Rows.Count)
+                ' Making the first row current raises SelectionChanged, which sets vCardID.
+                DGV_BiblioCard.CurrentCell = DGV_BiblioCard.Rows(0).Cells(2)
+                DGVBiblioCardExt()
+                DGV_BiblioCard.Visible = True
+            End If
+            LblNameForm.Text = "Отчеты по текущей потребности - образовательные учреждения"
+        Catch ex As Exception
+            If VariablesKit.LogEnabled Then
+                Using sw As New StreamWriter(VariablesKit.LogFilePth, True, Encoding.UTF8)
+                    sw.WriteLine(TimeString & "  Не удалось получить данные библиотекарей..." & vbCrLf & Strings.Left(ex.ToString, 250))
+                End Using
+            End If
+            If VariablesKit.JobConStr.State = ConnectionState.Open Then VariablesKit.JobConStr.Close()
+            Close()
+        End Try
+        TimeIntervalCreate()
+    End Sub
+
+    Private Sub FormOtchtPotrebnostOtherOU_Shown(sender As Object, e As EventArgs) Handles Me.Shown
+        FormOtchtPotrebAllOpen = True
+        If VariablesKit.LogEnabled Then
+            Using sw As New StreamWriter(VariablesKit.LogFilePth, True, Encoding.UTF8)
+                sw.WriteLine(TimeString & "  FormOtchtPotrebnostOtherOU Load - Ok.")
+            End Using
+        End If
+    End Sub
+
+    Private Sub DGV_BiblioCard_CellContentDoubleClick(sender As Object, e As DataGridViewCellEventArgs) Handles DGV_BiblioCard.CellContentDoubleClick
+        Application.DoEvents()
+        BttOtchetOneOU.PerformClick()
+    End Sub
+
+    Private Sub DGV_BiblioCard_MouseEnter(sender As Object, e As EventArgs) Handles DGV_BiblioCard.MouseEnter
+        DGV_BiblioCard.Focus()
+    End Sub
+
+    ''' <summary>
+    ''' One selected row names the school of the single report (vCardID); several selected rows give
+    ''' the schools of the summary (ArrCardID, ArrNameOU, in grid order) and enable its button.
+    ''' </summary>
+    Private Sub DGV_BiblioCard_SelectionChanged(sender As Object, e As EventArgs) Handles DGV_BiblioCard.SelectionChanged
+        If DGV_BiblioCard.CurrentRow Is Nothing Then Exit Sub
+        If DGV_BiblioCard.SelectedRows.Count = 1 Then
+            vCardID = CInt(DGV_BiblioCard.Rows(DGV_BiblioCard.CurrentRow.Index).Cells(0).Value)
+            BttOtchetAllOu.Enabled = False
+        End If
+        If DGV_BiblioCard.SelectedRows.Count > 1 Then
+            ReDim ArrCardID(DGV_BiblioCard.SelectedRows.Count - 1)
+            ReDim ArrNameOU(DGV_BiblioCard.SelectedRows.Count - 1)
+            Dim idx As Integer = 0
+            For rowIdx As Integer = 0 To DGV_BiblioCard.Rows.Count - 1
+                If DGV_BiblioCard.Rows(rowIdx).Selected Then
+                    ArrCardID(idx) = CInt(DGV_BiblioCard.Rows(rowIdx).Cells(0).Value)
+                    ArrNameOU(idx) = CStr(DGV_BiblioCard.Rows(rowIdx).Cells(2).Value)
+                    idx += 1
+                End If
+            Next
+            BttOtchetAllOu.Enabled = True
+        End If
+    End Sub
+
+    Private Sub DGV_AllOuParallel_MouseEnter(sender As Object, e As EventArgs) Handles DGV_AllOuParallel.MouseEnter
+        DGV_AllOuParallel.Focus()
+    End Sub
+
+    Private Sub DGV_AllOuPredmet_MouseEnter(sender As Object, e As EventArgs) Handles DGV_AllOuPredmet.MouseEnter
+        DGV_AllOuPredmet.Focus()
+    End Sub
+
+    Private Sub DGV_OneOuParallel_MouseEnter(sender As Object, e As EventArgs) Handles DGV_OneOuParallel.MouseEnter
+        DGV_OneOuParallel.Focus()
+    End Sub
+
+    Private Sub DGV_OneOuPredmet_MouseEnter(sender As Object, e As EventArgs) Handles DGV_OneOuPredmet.MouseEnter
+        DGV_OneOuPredmet.Focus()
+    End Sub
+
+    ''' <summary>
+    ''' The caption is the state, as in FormOtchtObespechOtherOU. The report opens on the grade tab
+    ''' and loads it here; the subject tab loads on its first visit (FirstSearch).
+    ''' </summary>
+    Private Sub BttOtchetOneOU_Click(sender As Object, e As EventArgs) Handles BttOtchetOneOU.Click
+        Select Case BttOtchetOneOU.Text
+            Case "ОТЧЕТ   УЧРЕЖДЕНИЯ"
+                If DGV_BiblioCard.CurrentRow Is Nothing Then Exit Sub
+                AllOrOneOU = "OneOuOtchet"
+                TipOtcheta = "parallel"
+                BttGoToExcl.Visible = True
+                BttGoToExcl.Enabled = True
+                LblNameForm.Text = "Текущая потребность (по параллелям): " & DGV_BiblioCard.Rows(DGV_BiblioCard.CurrentRow.Index).Cells(2).Value
+                PanBiblioCard.Enabled = False
+                PanBiblioCard.Visible = False
+                PanOtchetOneOu.Visible = True
+                PanOtchetOneOu.Enabled = True
+                BttOtchetAllOu.Enabled = False
+                BttOtchetOneOU.Text = "НАЗАД"
+                Dim CmdToMs_OuPotrb As New MySqlCommand("SELECT `OtchtPotrbParallel`.`parallel`,`OtchtPotrbParallel`.`prdmtname`,`OtchtPotrbParallel`.`klvis`,`OtchtPotrbParallel`.`klvmin`,`OtchtPotrbParallel`.`klvnew` " &
+                        "FROM `OtchtPotrbParallel` WHERE `OtchtPotrbParallel`.`cardid`=@cardid And (`OtchtPotrbParallel`.`datecreate` BETWEEN " & ReqTimeInterval & ")", JobConStr)
+                CmdToMs_OuPotrb.Parameters.AddWithValue("@cardid", vCardID)
+                DT_PotrebParallelOne = New DataTable
+                Try
+                    Call New MySqlDataAdapter(CmdToMs_OuPotrb).Fill(DT_PotrebParallelOne)
+                    DGV_OneOuParallel.DataSource = DT_PotrebParallelOne
+                    If DGV_OneOuParallel.Rows.Count <= 0 Then
+                        DGV_OneOuParallel.Visible = False
+                        If MsgBox("Актуальных сведений по выбранному ОУ не найдено, можно проверить наличие более старых отчетов." & vbNewLine &
+                                  "Выполнить поиск по предыдущим периодам?", MsgBoxStyle.Question + MsgBoxStyle.YesNo, "Школьная БИБЛИОТЕКА") = MsgBoxResult.Yes Then
+                            SearchOld = New MySqlCommand("SELECT DISTINCT `OtchtPotrbParallel`.`datecreate` FROM `OtchtPotrbParallel` WHERE `OtchtPotrbParallel`.`cardid`=" & vCardID, JobConStr)
+                            SearchDateOldOtchet()
+                        End If
+                    Else
+                        DGV_OneOuParallel.Visible = True
+                        DGV_OneOuParallel.Enabled = True
+                        DGVOneOuParallelExt()
+                    End If
+                Catch ex As Exception
+                    If JobConStr.State = ConnectionState.Open Then JobConStr.Close()
+                    If VariablesKit.LogEnabled Then
+                        Using LogWriter As New StreamWriter(LogFilePth, True, Encoding.UTF8)
+                            LogWriter.WriteLine(TimeString & "  Не удалось получить данные отчета учреждения (потребность/параллели)..." & vbNewLine & Strings.Left(ex.ToString, 250))
+                        End Using
+                    End If
+                    Close()
+                End Try
+            Case "НАЗАД"
+                DGV_OneOuParallel.Visible = False
+                DGV_OneOuPredmet.Visible = False
+                LblNameForm.Text = "Отчеты по текущей потребности - образовательные учреждения"
+                PanBiblioCard.Enabled = True
+                PanBiblioCard.Visible = True
+                PanOtchetOneOu.Enabled = False
+                PanOtchetOneOu.Visible = False
+                BttOtchetAllOu.Enabled = False
+                BttOtchetOneOU.Text = "ОТЧЕТ   УЧРЕЖДЕНИЯ"
+                BttGoToExcl.Visible = False
+                BttGoToExcl.Enabled = False
+                TabCntrlOneOU.SelectedIndex = 0
+                FirstSearch = True
+                AllOrOneOU = ""
+                TipOtcheta = ""
+                TimeIntervalCreate()
+        End Select
+    End Sub
+
+    ''' <summary>
+    ''' The summary of the schools selected in the card list (ArrCardID): their reports of the period
+    ''' added up per grade and subject, and per subject over the grades.
+    ''' </summary>
+    Private Sub BttOtchetAllOu_Click(sender As Object, e As EventArgs) Handles BttOtchetAllOu.Click
+        Select Case BttOtchetAllOu.Text
+            Case "СВОДНЫЙ   ОТЧЕТ   МО"
+                If DGV_BiblioCard.CurrentRow Is Nothing Then Exit Sub
+                AllOrOneOU = "AllOuOtchet"
+                TipOtcheta = "parallel"
+                PanBiblioCard.Enabled = False
+                PanBiblioCard.Visible = False
+                PanOtchetAllOU.Visible = True
+                PanOtchetAllOU.Enabled = True
+                TabCntrlAllOU.SelectedIndex = 0
+                LblNameForm.Text = "Текущая потребность (сводка по параллелям)"
+                BttOtchetOneOU.Enabled = False
+                BttOtchetAllOu.Text = "НАЗАД"
+                Dim InCards As String = String.Join(",", ArrCardID.Select(Function(c, i) "@c" & i))
+                Dim CmdAll As New MySqlCommand("SELECT `parallel`,`prdmtname`,SUM(`klvis`) AS `klvis`,SUM(`klvmin`) AS `klvmin`,SUM(`klvnew`) AS `klvnew` FROM `OtchtPotrbParallel` " &
+                        "WHERE `cardid` IN (" & InCards & ") And (`datecreate` BETWEEN " & ReqTimeInterval & ") GROUP BY `parallel`,`prdmtname` ORDER BY CAST(`parallel` AS UNSIGNED),`prdmtname`;" &
+                        "SELECT `prdmtname`,SUM(`kl00`) AS `kl00`,SUM(`kl01`) AS `kl01`,SUM(`kl02`) AS `kl02`,SUM(`kl03`) AS `kl03`,SUM(`kl04`) AS `kl04`,SUM(`kl05`) AS `kl05`,SUM(`kl06`) AS `kl06`," &
+                        "SUM(`kl07`) AS `kl07`,SUM(`kl08`) AS `kl08`,SUM(`kl09`) AS `kl09`,SUM(`kl10`) AS `kl10`,SUM(`kl11`) AS `kl11`,SUM(`kl12`) AS `kl12` FROM `OtchtPotrbPredmet` " &
+                        "WHERE `cardid` IN (" & InCards & ") And (`datecreate` BETWEEN " & ReqTimeInterval & ") GROUP BY `prdmtname` ORDER BY `prdmtname`", JobConStr)
+                For i As Integer = 0 To ArrCardID.Length - 1
+                    CmdAll.Parameters.AddWithValue("@c" & i, ArrCardID(i))
+                Next
+                Dim DS_All As New DataSet
+                Try
+                    Call New MySqlDataAdapter(CmdAll).Fill(DS_All)
+                    DT_PotrebParallelAll = DS_All.Tables(0)
+                    DT_PotrebPredmtAll = DS_All.Tables(1)
+                    DGV_AllOuParallel.DataSource = DT_PotrebParallelAll
+                    DGV_AllOuPredmet.DataSource = DT_PotrebPredmtAll
+                    DGVAllOuParallelExt()
+                    DGV_AllOuPredmet.Columns(0).AutoSizeMode = DataGridViewAutoSizeColumnMode.Fill
+                Catch ex As Exception
+                    If JobConStr.State = ConnectionState.Open Then JobConStr.Close()
+                    If VariablesKit.LogEnabled Then
+                        Using LogWriter As New StreamWriter(LogFilePth, True, Encoding.UTF8)
+                            LogWriter.WriteLine(TimeString & "  Не удалось получить данные сводного отчета (потребность)..." & vbNewLine & Strings.Left(ex.ToString, 250))
+                        End Using
+                    End If
+                    Close()
+                End Try
+            Case "НАЗАД"
+                PanBiblioCard.Enabled = True
+                PanBiblioCard.Visible = True
+                PanOtchetAllOU.Enabled = False
+                PanOtchetAllOU.Visible = False
+                LblNameForm.Text = "Отчеты по текущей потребности - образовательные учреждения"
+                BttOtchetOneOU.Enabled = True
+                BttOtchetAllOu.Text = "СВОДНЫЙ   ОТЧЕТ   МО"
+                AllOrOneOU = ""
+                TipOtcheta = ""
+                TimeIntervalCreate()
+        End Select
+    End Sub
+
+    Private Sub BttDateSelectClose_Click(sender As Object, e As EventArgs) Handles BttDateSelectClose.Click
+        BttDateSelectESC.PerformClick()
+    End Sub
+
+    Private Sub BttDateSelectESC_Click(sender As Object, e As EventArgs) Handles BttDateSelectESC.Click
+        PanDateSelect.Enabled = False
+        PanDateSelect.Visible = False
+        TabCntrlOneOU.Enabled = True
+        TabCntrlAllOU.Enabled = True
+        If AllOrOneOU = "OneOuOtchet" Then
+            BttOtchetOneOU.Enabled = True
+        ElseIf AllOrOneOU = "AllOuOtchet" Then
+            BttOtchetAllOu.Enabled = True
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' The period is set on the card list, before a report is opened.
+    ''' </summary>
+    Private Sub PanBiblioCard_EnabledChanged(sender As Object, e As EventArgs) Handles PanBiblioCard.EnabledChanged
+        BttDateIntervalSelect.Enabled = PanBiblioCard.Enabled
+    End Sub
+
+    Private Sub BttDateIntervalSelect_Click(sender As Object, e As EventArgs) Handles BttDateIntervalSelect.Click
+        BttOtchetOneOU.Enabled = False
+        BttOtchetAllOu.Enabled = False
+        PanDateSet.Visible = True
+        PanDateSet.Enabled = True
+    End Sub
+
+    ''' <summary>
+    ''' Sets the period from the first day of the chosen month to now, as TimeIntervalCreate does for
+    ''' the current month; SetTimeStop then keeps it when a report is left.
+    ''' </summary>
+    Private Sub BttDateSetOk_Click(sender As Object, e As EventArgs) Handles BttDateSetOk.Click
+        ProcMonthNum()
+        Dim vYearSelect As String = CStr(CInt(Val(CmbBoxYearSelect.Text)))
+        ReqTimeInterval = "'" & vYearSelect & "-" & vMonthSelect & "-01 00:00:00' And now()"
+        LblPeriodSelected.Text = "Период выборки отчетов:  с 01." & vMonthSelect & "." & vYearSelect & " 00:00:00  по  " & Now.ToString
+        SetTimeStop = True
+        BttDateSetESC.PerformClick()
+    End Sub
+
+    Private Sub BttDateSetClose_Click(sender As Object, e As EventArgs) Handles BttDateSetClose.Click
+        BttDateSetESC.PerformClick()
+    End Sub
+
+    Private Sub BttDateSetESC_Click(sender As Object, e As EventArgs) Handles BttDateSetESC.Click
+        PanDateSet.Enabled = False
+        PanDateSet.Visible = False
+        BttOtchetOneOU.Enabled = True
+        BttOtchetAllOu.Enabled = DGV_BiblioCard.SelectedRows.Count > 1
+    End Sub
 End Class

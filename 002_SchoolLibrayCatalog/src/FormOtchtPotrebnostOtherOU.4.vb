@@ -448,4 +448,117 @@ Partial Public Class FormOtchtPotrebnostOtherOU
 
     End Sub
 
+    ''' <summary>
+    ''' Copies the selected cells of the grid in view (the card list while no report is open), with
+    ''' or without the column headers.
+    ''' </summary>
+    Private Sub CntxtMenuCopyRows_Click(sender As Object, e As EventArgs) Handles CntxtMenuCopyRows.Click, CntxtMenuCopyRowsAndHdr.Click
+        Dim DgvCopy As DataGridView = DGV_BiblioCard
+        If AllOrOneOU = "OneOuOtchet" And TipOtcheta = "parallel" Then DgvCopy = DGV_OneOuParallel
+        If AllOrOneOU = "OneOuOtchet" And TipOtcheta = "predmety" Then DgvCopy = DGV_OneOuPredmet
+        If AllOrOneOU = "AllOuOtchet" And TipOtcheta = "parallel" Then DgvCopy = DGV_AllOuParallel
+        If AllOrOneOU = "AllOuOtchet" And TipOtcheta = "predmety" Then DgvCopy = DGV_AllOuPredmet
+        DgvCopy.ClipboardCopyMode = If(sender Is CntxtMenuCopyRowsAndHdr, DataGridViewClipboardCopyMode.EnableAlwaysIncludeHeaderText, DataGridViewClipboardCopyMode.EnableWithoutHeaderText)
+        If DgvCopy.GetCellCount(DataGridViewElementStates.Selected) > 0 Then
+            Try
+                Clipboard.SetDataObject(DgvCopy.GetClipboardContent())
+            Catch ex As Exception
+            End Try
+        End If
+    End Sub
+
+    Private Sub CntxtMenuExit_Click(sender As Object, e As EventArgs) Handles CntxtMenuExit.Click
+        Me.Close()
+    End Sub
+
+    Private Sub BttExclSheetCut_Click(sender As Object, e As EventArgs) Handles BttExclSheetCut.Click
+        If RGrid.CurrentWorksheet.CanCut Then RGrid.CurrentWorksheet.Cut()
+    End Sub
+
+    Private Sub BttExclSheetCopy_Click(sender As Object, e As EventArgs) Handles BttExclSheetCopy.Click
+        If RGrid.CurrentWorksheet.CanCopy Then RGrid.CurrentWorksheet.Copy()
+    End Sub
+
+    Private Sub BttExclSheetPaste_Click(sender As Object, e As EventArgs) Handles BttExclSheetPaste.Click
+        If RGrid.CurrentWorksheet.CanPaste Then RGrid.CurrentWorksheet.Paste()
+    End Sub
+
+    Private Sub BttExclSheetCut_MouseLeave(sender As Object, e As EventArgs) Handles BttExclSheetCut.MouseLeave
+        BttExclSheetCut.BackColor = SystemColors.Control
+    End Sub
+
+    Private Sub BttExclSheetCut_MouseEnter(sender As Object, e As EventArgs) Handles BttExclSheetCut.MouseEnter
+        BttExclSheetCut.BackColor = Color.LightBlue
+    End Sub
+
+    Private Sub BttExclSheetCopy_MouseLeave(sender As Object, e As EventArgs) Handles BttExclSheetCopy.MouseLeave
+        BttExclSheetCopy.BackColor = SystemColors.Control
+    End Sub
+
+    Private Sub BttExclSheetCopy_MouseEnter(sender As Object, e As EventArgs) Handles BttExclSheetCopy.MouseEnter
+        BttExclSheetCopy.BackColor = Color.LightBlue
+    End Sub
+
+    Private Sub BttExclSheetPaste_MouseLeave(sender As Object, e As EventArgs) Handles BttExclSheetPaste.MouseLeave
+        BttExclSheetPaste.BackColor = SystemColors.Control
+    End Sub
+
+    Private Sub BttExclSheetPaste_MouseEnter(sender As Object, e As EventArgs) Handles BttExclSheetPaste.MouseEnter
+        BttExclSheetPaste.BackColor = Color.LightBlue
+    End Sub
+
+    Private Sub RGrid_MouseEnter(sender As Object, e As EventArgs) Handles RGrid.MouseEnter
+        RGrid.Focus()
+    End Sub
+
+    ''' <summary>
+    ''' A sheet added with "+" is named after the sheet count, e.g. the second becomes "Лист2".
+    ''' </summary>
+    Private Sub RGrid_WorksheetInserted(sender As Object, e As unvell.ReoGrid.Events.WorksheetInsertedEventArgs) Handles RGrid.WorksheetInserted
+        RGrid.Worksheets(RGrid.Worksheets.Count - 1).Name = "Лист" & CStr(RGrid.Worksheets.Count)
+    End Sub
+
+    ''' <summary>
+    ''' The whole workbook is saved as .xlsx; the name offered is the report type, the school and
+    ''' the year and month.
+    ''' </summary>
+    Private Sub BttOtchetSaveAs_Click(sender As Object, e As EventArgs) Handles BttOtchetSaveAs.Click
+        SaveFileDialog.FileName = TypeOtcheta & " " & DGV_BiblioCard.CurrentRow.Cells(2).Value.ToString & " " & Year(Today).ToString & "-" & Month(Today).ToString
+        If SaveFileDialog.ShowDialog() = DialogResult.OK Then
+            ExelFlPthSaved = SaveFileDialog.FileName
+            RGrid.Save(ExelFlPthSaved, unvell.ReoGrid.IO.FileFormat.Excel2007, System.Text.Encoding.UTF8)
+        End If
+    End Sub
+
+    Private Sub BttClearSheetExcel_Click(sender As Object, e As EventArgs) Handles BttClearSheetExcel.Click
+        RGrid.CurrentWorksheet.Reset()
+        vOpenFileExcel = False
+        FormGeneral.mnuCloseFileExcel.Enabled = False
+        FormGeneral.mnuSaveFileExcel.Enabled = False
+    End Sub
+
+    ''' <summary>
+    ''' Empties the workbook and goes back to the card list with both report buttons.
+    ''' </summary>
+    Private Sub BttClearBookExcel_Click(sender As Object, e As EventArgs) Handles BttClearBookExcel.Click
+        RGrid.Reset()
+        vOpenFileExcel = False
+        FormGeneral.mnuCloseFileExcel.Enabled = False
+        FormGeneral.mnuSaveFileExcel.Enabled = False
+        BttOtchetOneOU.Visible = True
+        BttOtchetOneOU.Enabled = True
+        BttOtchetAllOu.Visible = True
+        BttOtchetAllOu.Enabled = True
+        BttDateIntervalSelect.Visible = True
+        BttDateIntervalSelect.Enabled = True
+        BttOtchetOneOU.Text = "ОТЧЕТ   УЧРЕЖДЕНИЯ"
+        BttOtchetAllOu.Text = "СВОДНЫЙ   ОТЧЕТ   МО"
+        PanExcel.Visible = False
+        PanExcel.Enabled = False
+        PanBiblioCard.Visible = True
+        PanBiblioCard.Enabled = True
+        AllOrOneOU = ""
+        TipOtcheta = ""
+    End Sub
+
 End Class

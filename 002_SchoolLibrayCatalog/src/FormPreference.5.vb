@@ -51,6 +51,7 @@ Partial Public Class FormPreference
             FormPreferenceOpen = False
             ProcSetDefault()
             ProcNameOU()
+            Me.Enabled = True                   ' Mono ignores Close on a disabled form.
             Me.Close()
             Exit Sub
         End If
@@ -96,6 +97,7 @@ Partial Public Class FormPreference
             ModeAccess = True : PinsUseYes = True : DtbsSeeAll = True : DtbEditAll = True
         End If
 
+        SetEditAll = RBttPrefEditAll.Checked
         DefSetAcсs = SetDefault()                       'Настройки доступа по умолчанию
 
         If ChkBoxReminderOff.Checked = True Then                        'Задание настроек напоминания о возврате
@@ -198,6 +200,7 @@ Partial Public Class FormPreference
                 sv.WriteLine(TimeString & "  Настройки программы успешно сохранены.")
             End Using
         End If
+        Me.Enabled = True
         Me.Close()
     End Sub
     Private Sub RBttWeklyDayPN_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles RBttWeklyDayPN.CheckedChanged

@@ -232,11 +232,13 @@ Public Class FormX_Print
     Private Sub FormX_Print_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
         MinMax = False
 
-        ' Relies on the preview dialog's internal control order: Controls(1) is its toolbar.
-        ' Hiding item 0, the dialog's own print button, leaves printing to BttPrintGo and its
-        ' PrintDialog.
-        Dim toolStrip = CType(PrintPreviewDialog1.Controls(1), ToolStrip)
-        toolStrip.Items(0).Visible = False
+        ' Hiding item 0 of the preview dialog's toolbar, the dialog's own print button, leaves
+        ' printing to BttPrintGo and its PrintDialog. The toolbar is a ToolStrip on .NET and a
+        ' ToolBar under Mono.
+        For Each Ctl As Control In PrintPreviewDialog1.Controls
+            If TypeOf Ctl Is ToolStrip Then CType(Ctl, ToolStrip).Items(0).Visible = False
+            If TypeOf Ctl Is ToolBar Then CType(Ctl, ToolBar).Buttons(0).Visible = False
+        Next
 
         ' PageSettings must exist before its Margins are set below. PageSetupDialog also needs
         ' PageSettings or PrinterSettings before ShowDialog.

@@ -17,8 +17,9 @@ Module VariablesKit
     Public FlPthWrkDB As String = vAPPLOCAL & "\SchoolLibray\Data\WrkngDB\SchLibDBWrk.sldb"
     Public FlPthBkpDB As String = vAPPLOCAL & "\SchoolLibray\Data\BackupDB\"
     Public FlPthHisDB As String = vAPPLOCAL & "\SchoolLibray\Data\ObmnHis.sldb"
-    Public FlPthCover As String = vAPPLOCAL & "\SchoolLibray\Data\Cover\"
-    Public FlPthPhoto As String = vAPPLOCAL & "\SchoolLibray\Data\Photo\"
+    ' Built with the system's separator: covers and photos go to Image.FromFile, whose GDI+ takes the path as it stands.
+    Public FlPthCover As String = IO.Path.Combine(vAPPLOCAL, "SchoolLibray", "Data", "Cover") & IO.Path.DirectorySeparatorChar
+    Public FlPthPhoto As String = IO.Path.Combine(vAPPLOCAL, "SchoolLibray", "Data", "Photo") & IO.Path.DirectorySeparatorChar
     Public ObsphTmpDB As String = TmpFilePth & "ObsphTmp.sldb"
     Public PotrbTmpDB As String = TmpFilePth & "PotrbTmp.sldb"
     Public ObsphPrdDB As String = TmpFilePth & "ObsphPrd.sldb"

@@ -13,8 +13,12 @@ Friend Module CatalogEnv
     Public ReadOnly DbName As String = If(Environment.GetEnvironmentVariable("DB_NAME"), "schlib")
     Public ReadOnly Root As String = Path.Combine(Path.GetTempPath(), "catalogtest-" & Process.GetCurrentProcess().Id)
 
-    ''' <summary>Every path of VariablesKit moves from the user's folder into this run's folder.</summary>
-    Sub New()
+    ''' <summary>
+    ''' Every global of VariablesKit takes its value of a new program start again, and every path
+    ''' moves from the user's folder into this run's folder.
+    ''' </summary>
+    Private Sub NewProgramStart()
+        GetType(VariablesKit).TypeInitializer.Invoke(Nothing, Nothing)
         Dim Home = VariablesKit.vAPPLOCAL
         For Each f In GetType(VariablesKit).GetFields().Where(Function(x) x.FieldType Is GetType(String))
             Dim v = CStr(f.GetValue(Nothing))
@@ -31,6 +35,7 @@ Friend Module CatalogEnv
     ''' <summary>A fresh school: new folders, database and settings; returns the main window.</summary>
     Function Start() As FormGeneral
         CloseForms()
+        NewProgramStart()
         If Directory.Exists(VariablesKit.KernellPth) Then Directory.Delete(VariablesKit.KernellPth, True)
         For Each Folder In {VariablesKit.SetFilePth, VariablesKit.TmpFilePth, VariablesKit.LogingPath, VariablesKit.FlPthBkpDB,
                             VariablesKit.FlPthCover, VariablesKit.FlPthPhoto, VariablesKit.StrtFlSLC,
@@ -42,6 +47,12 @@ Friend Module CatalogEnv
         File.Copy(VariablesKit.FlPthWrkDB, VariablesKit.FlPthRunDB, True)
         File.WriteAllBytes(VariablesKit.FlPthHisDB, Global.SchoolLibrayCatalog.My.Resources.Resource1.TMPLOBMNHIS)
         File.WriteAllBytes(VariablesKit.SetFilePth & "slf27.slf", Global.SchoolLibrayCatalog.My.Resources.Resource1.TMPLMESG)
+        File.WriteAllText(VariablesKit.SetFilePth & "slf12.slf", "Klass0ExistsNo")
+        File.WriteAllText(VariablesKit.SetFilePth & "slf13.slf", "Klass12ExistsNo")
+        VariablesKit.Kl00YesNo = "Klass0ExistsNo" : VariablesKit.Kl12YesNo = "Klass12ExistsNo"
+        ' The installer's blank cover and portrait, which the forms show when a book or teacher has none.
+        Global.SchoolLibrayCatalog.My.Resources.Resource1.no_cover.Save(VariablesKit.FlPthCover & "_noimg.png")
+        Global.SchoolLibrayCatalog.My.Resources.Resource1.no_cover.Save(VariablesKit.FlPthPhoto & "no-image-prepod.png")
         VariablesKit.LogFilePth = VariablesKit.LogingPath & "\" & Format(Today, "yyyy-MM-dd")
         VariablesKit.vKeyData(1) = "Municipal school No. 1"
         VariablesKit.vKeyData(14) = "127.0.0.1"
@@ -56,7 +67,11 @@ Friend Module CatalogEnv
         VariablesKit.LclMsgStr = OleDb("OleDbConnection", "Provider=Microsoft.ACE.OLEDB.12.0;Data Source=" & VariablesKit.SetFilePth & "slf27.slf")
         Global.SchoolLibrayCatalog.My.MyProject.Forms.FormPreference.ProcSetDefault()
         ProcKit.ProcSaveSet()
-        Return New FormGeneral
+        ' The program's main window is My.Forms' FormGeneral: the other forms reach it there.
+        Global.SchoolLibrayCatalog.My.MyProject.Forms.FormGeneral = Nothing
+        Dim General = Global.SchoolLibrayCatalog.My.MyProject.Forms.FormGeneral
+        ProcKit.PrepareConnect()
+        Return General
     End Function
 
     ''' <summary>The program's own System.Data.OleDb stand-in types (the test also sees System.Data's).</summary>
@@ -64,8 +79,10 @@ Friend Module CatalogEnv
         Return Activator.CreateInstance(GetType(VariablesKit).Assembly.GetType("System.Data.OleDb." & typeName), args)
     End Function
 
+    ''' <summary>Closes the open windows as a user would (their closing code runs), answering what they ask.</summary>
     Sub CloseForms()
         For Each f In Application.OpenForms.Cast(Of Form)().ToList()
+            If Not f.IsDisposed Then Answering(Sub() f.Close())
             f.Dispose()
         Next
     End Sub

@@ -1,17 +1,18 @@
 -- Central server of the catalog (JobConStr): exchange fund, all-schools reports, orders, versions, licence registry.
 -- ProgramReg holds no key. StandBy says the server is open, Version names the newest FPU list the catalog knows (FormGeneral.8).
 SET NAMES utf8mb4;
+-- A booking (Ordered) goes with the offer it books (ObmenIzbtk): closing an offer closes its bookings.
 CREATE TABLE IF NOT EXISTS `StandBy` (`id` INT NOT NULL PRIMARY KEY, `dbonoff` BOOLEAN NOT NULL DEFAULT 1) ENGINE=InnoDB DEFAULT CHARSET=utf8mb4;
 INSERT IGNORE INTO `StandBy` (`id`,`dbonoff`) VALUES (1,1);
-CREATE TABLE IF NOT EXISTS `Version` (`id` INT NOT NULL PRIMARY KEY, `fpuversn` VARCHAR(20), `bibladrs` VARCHAR(255), `fpuaddress` VARCHAR(255), `biblupdtadrs` VARCHAR(255)) ENGINE=InnoDB DEFAULT CHARSET=utf8mb4;
+CREATE TABLE IF NOT EXISTS `Version` (`id` INT NOT NULL PRIMARY KEY, `fpuversn` VARCHAR(20), `bibladrs` VARCHAR(255), `fpuaddress` VARCHAR(255), `biblupdtadrs` VARCHAR(255), `biblversn` VARCHAR(20) NOT NULL DEFAULT '0.0.0.000', `biblupdtversn` VARCHAR(20) NOT NULL DEFAULT '0.0.0.000') ENGINE=InnoDB DEFAULT CHARSET=utf8mb4;
 INSERT IGNORE INTO `Version` (`id`,`fpuversn`) VALUES (1,'202105');
 CREATE TABLE IF NOT EXISTS `ProgramReg` (`keyid` VARCHAR(255) NOT NULL PRIMARY KEY, `datereg` DATE, `dateend` DATE, `regklv` INT NOT NULL DEFAULT 0) ENGINE=InnoDB DEFAULT CHARSET=utf8mb4;
 CREATE TABLE IF NOT EXISTS `FpuServ` (`id` INT NOT NULL AUTO_INCREMENT PRIMARY KEY, `number` VARCHAR(50), `autor` TEXT, `title` TEXT, `klass` VARCHAR(20), `izdatel` VARCHAR(255), `oblastid` INT, `predmetid` INT, `uchstupen` VARCHAR(10), `type` INT, `inoutfpu` BOOLEAN NOT NULL DEFAULT 0, `www1` VARCHAR(255), `isbn` VARCHAR(100), `note` TEXT, KEY (`number`)) ENGINE=InnoDB DEFAULT CHARSET=utf8mb4;
 CREATE TABLE IF NOT EXISTS `UchbPredm` (`id` INT NOT NULL AUTO_INCREMENT PRIMARY KEY, `nameprdmt` VARCHAR(255)) ENGINE=InnoDB DEFAULT CHARSET=utf8mb4;
 CREATE TABLE IF NOT EXISTS `Clients` (`idclient` INT NOT NULL AUTO_INCREMENT PRIMARY KEY, `shortname` VARCHAR(255), `fullname` VARCHAR(500), `phone1` VARCHAR(100), `email` VARCHAR(255)) ENGINE=InnoDB DEFAULT CHARSET=utf8mb4;
 CREATE TABLE IF NOT EXISTS `BiblioCard` (`idcard` INT NOT NULL AUTO_INCREMENT PRIMARY KEY, `clientid` INT, `bibzavfio` VARCHAR(255), `bibzavphone` VARCHAR(100), `bibzavmail` VARCHAR(255), KEY (`clientid`)) ENGINE=InnoDB DEFAULT CHARSET=utf8mb4;
-CREATE TABLE IF NOT EXISTS `ObmenIzbtk` (`id` INT NOT NULL AUTO_INCREMENT PRIMARY KEY, `cardid` INT, `numfpu` VARCHAR(50), `kitall` INT NOT NULL DEFAULT 0, `orderkolvo` INT NOT NULL DEFAULT 0, KEY (`cardid`)) ENGINE=InnoDB DEFAULT CHARSET=utf8mb4;
-CREATE TABLE IF NOT EXISTS `Ordered` (`id` INT NOT NULL AUTO_INCREMENT PRIMARY KEY, `izbytokid` INT, `cardid` INT, `orderkolvo` INT NOT NULL DEFAULT 0, `orderdate` DATETIME DEFAULT CURRENT_TIMESTAMP, KEY (`izbytokid`)) ENGINE=InnoDB DEFAULT CHARSET=utf8mb4;
+CREATE TABLE IF NOT EXISTS `ObmenIzbtk` (`id` INT NOT NULL AUTO_INCREMENT PRIMARY KEY, `cardid` INT, `numfpu` VARCHAR(50), `kitall` INT NOT NULL DEFAULT 0, `orderkolvo` INT NOT NULL DEFAULT 0, `izdan` INT, `note` TEXT, KEY (`cardid`)) ENGINE=InnoDB DEFAULT CHARSET=utf8mb4;
+CREATE TABLE IF NOT EXISTS `Ordered` (`id` INT NOT NULL AUTO_INCREMENT PRIMARY KEY, `izbytokid` INT, `cardid` INT, `orderkolvo` INT NOT NULL DEFAULT 0, `orderdate` DATETIME DEFAULT CURRENT_TIMESTAMP, KEY (`izbytokid`), FOREIGN KEY (`izbytokid`) REFERENCES `ObmenIzbtk` (`id`) ON DELETE CASCADE) ENGINE=InnoDB DEFAULT CHARSET=utf8mb4;
 CREATE TABLE IF NOT EXISTS `OtchtObspLine` (`id` INT NOT NULL AUTO_INCREMENT PRIMARY KEY, `cardid` INT, `idprch` INT, `kolvouchb` INT, `parallel` VARCHAR(20), `kolvouchn` INT, `uchgod` INT, `datecreate` DATETIME NOT NULL DEFAULT CURRENT_TIMESTAMP, KEY (`cardid`)) ENGINE=InnoDB DEFAULT CHARSET=utf8mb4;
 CREATE TABLE IF NOT EXISTS `OtchtObspPrdmt` (`id` INT NOT NULL AUTO_INCREMENT PRIMARY KEY, `cardid` INT, `idprdmt` INT,
  `kls00` INT, `kls01` INT, `kls02` INT, `kls03` INT, `kls04` INT, `itg0-4` INT, `kls05` INT, `kls06` INT, `kls07` INT, `kls08` INT, `kls09` INT, `itg5-9` INT,

@@ -1,0 +1,188 @@
+Imports System.Drawing
+Imports System.Drawing.Printing
+Imports SchoolLibrayCatalog
+
+''' <summary>
+''' Reports on a school that bought books in 2019 and 2020 and wrote some off in both years:
+''' Алгебра 7 (2019: 10 copies for 3000, edition 2018, 5 years; 2020: 15 copies for 4500,
+''' edition 2020, 10 years), Биология 6 (2019: 8 copies for 2000, edition 2010, 12 years);
+''' written off 2 Алгебра in 2019 (600), 3 Биология (750) and 1 Алгебра of 2020 (300) in 2020.
+''' </summary>
+<Collection("catalog")>
+Public Class ReportsTests
+    ReadOnly Forms As SchoolLibrayCatalog.My.MyProject.MyForms = Global.SchoolLibrayCatalog.My.MyProject.Forms
+
+    ''' <summary>Books written as FormBooksAddHand, FormBooksAdd and FormBooksSpisanie write them.</summary>
+    Private Function School() As FormGeneral
+        Dim general = CatalogEnv.Start()
+        CatalogEnv.Local("UPDATE [InfoOU] SET [shortnameou]=?,[bibzavfio]=?,[bibzavmail]=?,[bibzavphone]=?", "МБОУ СОШ №1", "Иванова А.П.", "lib@school.test", "123-45-67")
+        ProcKit.PrepareConnect()
+        Dim fpu = "INSERT INTO [FPU]([number],[autor],[title],[klass],[izdatel],[oblastid],[predmetid],[uchstupen],[type],[inoutfpu],[www1],[isbn],[note]) VALUES (?,?,?,?,?,{0},{1},?,2,False,?,?,?)"
+        CatalogEnv.Local(String.Format(fpu, 1, 1), "s.1", "Макарычев Ю.Н.", "Алгебра", "7", "Просвещение", "", "", "", "")
+        CatalogEnv.Local(String.Format(fpu, 2, 3), "s.2", "Пасечник В.В.", "Биология", "6", "Дрофа", "", "", "", "")
+        Dim book = "INSERT INTO [SchoolBook] ([fpuid],[numlocal],[izdan],[kuplen],[actual],[rate],[summ],[kolvo],[grantou],[grantobm],[spisano],[sklad],[moreparty],[registration],[obmen]) VALUES ({0},?,?,?,?,?,?,?,0,0,0,?,0,?,False)"
+        CatalogEnv.Local(String.Format(book, 1), "A-1", "2018", CStr(New Date(2019, 3, 15)), "5", CStr(300D), "3000", "10", "10", "Накладная 1")
+        CatalogEnv.Local(String.Format(book, 2), "B-1", "2010", CStr(New Date(2019, 9, 20)), "12", CStr(250D), "2000", "8", "8", "Накладная 2")
+        CatalogEnv.Local(String.Format(book, 1), "A-2", "2020", CStr(New Date(2020, 2, 10)), "10", CStr(300D), "4500", "15", "15", "Накладная 3")
+        For Each w In {({1, 1, 2, 600, 2019, 11, 5}), ({2, 2, 3, 750, 2020, 5, 12}), ({3, 1, 1, 300, 2020, 12, 1})}
+            CatalogEnv.Local("INSERT INTO [Spisanie] ([schoolboockid],[fpuid],[numlocal],[numparty],[kolvo],[summ],[purchdate],[trashdate],[reason]) VALUES (?,?,?,?,?,?,?,?,?)",
+                             w(0), w(1), "N" & w(0), 0, w(2), w(3), New Date(2019, 3, 15), New Date(w(4), w(5), w(6)), "Ветхость")
+            CatalogEnv.Local("UPDATE [SchoolBook] SET [spisano]=[spisano]+?,[sklad]=[sklad]-? WHERE [id]=?", w(2), w(2), w(0))
+        Next
+        Return general
+    End Function
+
+    Private Function Labels(ParamArray l() As Label) As String
+        Return String.Join("/", l.Select(Function(x) x.Text))
+    End Function
+
+    <Fact>
+    Public Sub ArrivalsByYearAllYearsAndSubjectGoToTheSpreadsheet()
+        Dim general = School()
+        CatalogEnv.Answering(Sub() general.mnuPostuplenie.PerformClick())
+        Dim f = Forms.FormOtchtPostuplenie
+        Assert.Equal("3/33/9500", Labels(f.LabelPostInfo2, f.LabelPostInfo3, f.LabelPostInfo4))
+        f.RBttPost2019.Checked = True
+        Assert.Equal("2/18/5000", Labels(f.LabelPostInfo2, f.LabelPostInfo3, f.LabelPostInfo4))
+        f.BttMoveToExcel.PerformClick()
+        Dim sheet = f.RGrid.CurrentWorksheet
+        Assert.Equal(2, f.TabControl1.SelectedIndex)
+        Assert.Equal("Учебники, поступившие в 2019-м году", sheet(9, 0))
+        Assert.Equal({"Алгебра", "Биология"}, {sheet(10, 0), sheet(11, 0)})
+        Assert.Equal({"18", "5000"}, {sheet(12, 5), CStr(CDec(sheet(12, 6)))})
+        f.TabControl1.SelectedIndex = 1
+        CatalogEnv.Pump(200)
+        f.DGVSelectPredmt.CurrentCell = f.DGVSelectPredmt.Rows.Cast(Of DataGridViewRow).First(Function(r) r.Cells(1).Value = "Алгебра").Cells(1)
+        Assert.Equal(2, f.DGV_PostUchbnk.RowCount)
+        f.RbttPostSelectOblast.Checked = True
+        f.ListBoxPostSelectOblast.SelectedIndex = f.ListBoxPostSelectOblast.FindStringExact("Искусство")
+        Assert.Equal("Биология", f.DGV_PostUchbnk.Rows.Cast(Of DataGridViewRow).Single().Cells(0).Value)
+    End Sub
+
+    <Fact>
+    Public Sub ArrivalsAutoReportListsEachYearFromTheStartYear()
+        Dim general = School()
+        CatalogEnv.Answering(Sub() general.mnuPostuplenie.PerformClick())
+        Dim f = Forms.FormOtchtPostuplenie
+        f.NmUDPostStartYear.Value = 2019
+        Dim seen = CatalogEnv.Answering(Sub() f.BttAutoCreate.PerformClick())
+        Assert.Contains("В 2021-м году учебники на учет библиотеки не поступали.", seen)
+        Dim sheet = f.RGrid.CurrentWorksheet
+        Dim col0 = Enumerable.Range(0, 40).Select(Function(r) CStr(sheet(r, 0))).ToList()
+        Assert.Equal(12, col0.IndexOf("Итого в 2019 году поступило:"))
+        Assert.Equal("15", sheet(col0.IndexOf("Итого в 2020 году поступило:"), 5))
+    End Sub
+
+    <Fact>
+    Public Sub AYearWithoutArrivalsSaysSoAndOffersNoTransfer()
+        Dim general = School()
+        CatalogEnv.Answering(Sub() general.mnuPostuplenie.PerformClick())
+        Dim f = Forms.FormOtchtPostuplenie
+        Dim seen = CatalogEnv.Answering(Sub() f.RBttPost2015.Checked = True)
+        Assert.Equal({"В указанном периоде учебники не приобретались."}, seen)
+        Assert.Equal("0/0/0", Labels(f.LabelPostInfo2, f.LabelPostInfo3, f.LabelPostInfo4))
+        Assert.False(f.BttMoveToExcel.Enabled)
+    End Sub
+
+    <Fact>
+    Public Sub WriteOffSummaryByYearAndOutdatedByPurchaseOrEditionDate()
+        Dim general = School()
+        CatalogEnv.Answering(Sub() general.mnuSpisanie.PerformClick())
+        Dim f = Forms.FormOtchtSpisanie
+        Assert.Equal("6/1650", Labels(f.LabelPostInfo2, f.LabelPostInfo3))
+        f.RBttSpis2020.Checked = True
+        Assert.Equal("4/1050", Labels(f.LabelPostInfo2, f.LabelPostInfo3))
+        f.TabControl1.SelectedIndex = 1
+        Assert.True(f.RBttDataPokupki.Checked)
+        Assert.Equal({"Алгебра|8"}, f.DGV_Starye.Rows.Cast(Of DataGridViewRow).Select(Function(r) r.Cells(0).Value & "|" & r.Cells(6).Value))
+        f.RBttDataIzdaniya.Checked = True
+        Assert.Equal({"Биология|5", "Алгебра|8"}, f.DGV_Starye.Rows.Cast(Of DataGridViewRow).Select(Function(r) r.Cells(0).Value & "|" & r.Cells(6).Value))
+    End Sub
+
+    <Fact>
+    Public Sub LedgerShowsTheBalanceOfEachYear()
+        Dim general = School()
+        CatalogEnv.Answering(Sub() general.mnuKSU.PerformClick())
+        Dim f = Forms.FormKSU
+        Dim itg = f.DgvItg.Rows.Cast(Of DataGridViewRow).Where(Function(r) CStr(r.Cells(1).Value) <> "").ToDictionary(Function(r) CStr(r.Cells(1).Value), Function(r) CStr(r.Cells(2).Value), StringComparer.Ordinal)
+        Assert.StartsWith("27 экземпляров,   на сумму 7850", itg("Состоит на 2020 год"))
+        Assert.StartsWith("16 экземпляров,   на сумму 4400", itg("Состоит на 2019 год"))
+        Assert.StartsWith("0 экземпляров", itg("Состоит на 2018 год"))
+        Assert.StartsWith("4 экземпляров,   на сумму 1050", itg("Выбыло за 2020 год"))
+    End Sub
+
+    ''' <summary>Fills in a file dialog as a user would: types the name (the second plain combo box, after the file types) and presses its button.</summary>
+    Private Shared Sub PickFile(dlg As Form, path As String)
+        Dim all = Flatten(dlg).ToList()
+        all.Where(Function(c) c.GetType() Is GetType(ComboBox)).ElementAt(1).Text = path
+        all.OfType(Of Button)().First(Function(b) b.Text.Contains("Open") Or b.Text.Contains("Save")).PerformClick()
+    End Sub
+    Private Shared Function Flatten(c As Control) As IEnumerable(Of Control)
+        Return c.Controls.Cast(Of Control).SelectMany(Function(x) {x}.Concat(Flatten(x)))
+    End Function
+
+    <Fact>
+    Public Sub SavedReportOpensAgainInTheReportViewer()
+        Dim general = School()
+        CatalogEnv.Answering(Sub() general.mnuPostuplenie.PerformClick())
+        Dim f = Forms.FormOtchtPostuplenie
+        f.RBttPost2020.Checked = True
+        f.BttMoveToExcel.PerformClick()
+        Dim file = Path.Combine(VariablesKit.TmpFilePth, "postuplenie.xlsx")
+        CatalogEnv.Answering(Sub() f.BttOtchetSaveAs.PerformClick(), dialog:=Sub(d) PickFile(d, file))
+        Assert.True(IO.File.Exists(file))
+        CatalogEnv.Answering(Sub() general.mnuSeeExcellFile.PerformClick(), dialog:=Sub(d) PickFile(d, file))
+        Dim x = Forms.FormOtchtExcel
+        Assert.False(x.LblMssgNotFile.Visible)
+        Assert.Equal("Учебники, поступившие в 2020-м году", x.RGrid.CurrentWorksheet(9, 0))
+        Assert.Equal("Алгебра", x.RGrid.CurrentWorksheet(10, 0))
+        Assert.True(VariablesKit.vOpenFileExcel)
+        ' The report forms switch the menu of the program's main window, FormGeneral's default instance.
+        Assert.True(Forms.FormGeneral.mnuSaveFileExcel.Enabled)
+        Forms.FormGeneral.mnuCloseFileExcel.PerformClick()
+        Assert.False(VariablesKit.FormOtchtExcelOpen)
+    End Sub
+
+    <Fact>
+    Public Sub TheViewerRefusesAFileThatIsNotXlsx()
+        Dim general = School()
+        Dim file = Path.Combine(VariablesKit.TmpFilePth, "list.txt")
+        IO.File.WriteAllText(file, "x")
+        Dim seen = CatalogEnv.Answering(Sub() general.mnuSeeExcellFile.PerformClick(), dialog:=Sub(d) PickFile(d, file))
+        Assert.Contains(seen, Function(s) s.StartsWith("Вы пытаетесь открыть файл недопустимого формата."))
+        Assert.True(Forms.FormOtchtExcel.LblMssgNotFile.Visible)
+    End Sub
+
+    <Fact>
+    Public Sub PrintPreviewOfTheWriteOffTableRendersItsRows()
+        Dim general = School()
+        CatalogEnv.Answering(Sub() general.mnuSpisanie.PerformClick())
+        Dim f = Forms.FormOtchtSpisanie
+        f.BttPrint.PerformClick()
+        Dim p = Forms.FormX_Print
+        Assert.True(p.Visible)
+        Assert.False(f.Enabled)
+        Assert.Equal(3, p.DGV_Print.RowCount)
+        ' The pages the preview dialog rendered are kept by its PrintPreviewControl until it closes.
+        Dim pages As PreviewPageInfo() = Nothing
+        Dim page As Bitmap = Nothing
+        CatalogEnv.Answering(Sub() p.BttPrintSee.PerformClick(), dialog:=Sub(d)
+                                                                            CatalogEnv.Pump(1000)
+                                                                            Dim ctl = p.PrintPreviewDialog1.PrintPreviewControl
+                                                                            pages = ctl.GetType().GetFields(Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).
+                                                                                Where(Function(fi) fi.FieldType Is GetType(PreviewPageInfo())).Select(Function(fi) CType(fi.GetValue(ctl), PreviewPageInfo())).First()
+                                                                            page = New Bitmap(pages(0).Image)
+                                                                            d.Close()
+                                                                        End Sub)
+        Assert.Equal(1, pages.Length)
+        ' The table's rules: its left border is the first tall dark column; a rule is a row of the
+        ' page dark over the first 400 points from it: above and below the header and below each row.
+        Using bmp = page
+            Dim x = Enumerable.Range(0, bmp.Width).First(Function(i) Enumerable.Range(0, bmp.Height).Count(Function(y) bmp.GetPixel(i, y).GetBrightness() < 0.3) > 50)
+            Dim lines = Enumerable.Range(0, bmp.Height).Count(Function(y) Enumerable.Range(x, 400).All(Function(i) bmp.GetPixel(i, y).GetBrightness() < 0.5))
+            Assert.Equal(5, lines)
+        End Using
+        p.Close()
+        Assert.True(f.Enabled)
+    End Sub
+End Class

@@ -1,0 +1,243 @@
+Imports SchoolLibrayCatalog
+
+''' <summary>
+''' The collective server: connection, the exchange fund between two schools (each a fresh local
+''' database against the same MariaDB database), bookings and their cancellation.
+''' </summary>
+<Collection("catalog")>
+Public Class ServerTests
+    Const SchoolA As String = "Server test school A", SchoolB As String = "Server test school B"
+
+    Public Sub New()
+        CatalogEnv.Server("DELETE FROM `ObmenIzbtk` WHERE `numfpu` LIKE 'SRV-%'; DELETE `BiblioCard` FROM `BiblioCard` JOIN `Clients` ON `clientid`=`idclient` WHERE `fullname` LIKE 'Server test%';" &
+                          "DELETE FROM `Clients` WHERE `fullname` LIKE 'Server test%'; DELETE FROM `FpuServ` WHERE `number` LIKE 'SRV-%';" &
+                          "INSERT INTO `Clients` (`shortname`,`fullname`) VALUES ('School A','" & SchoolA & "'),('School B','" & SchoolB & "');" &
+                          "INSERT INTO `FpuServ` (`number`,`autor`,`title`,`klass`) VALUES ('SRV-1','Author One','Algebra','7'),('SRV-2','Author Two','Geography','5')")
+    End Sub
+
+    ''' <summary>A school (fresh, or the saved database files of an earlier one) with its institution data and FPU list.</summary>
+    Private Function School(name As String, Optional saved As String = Nothing) As FormGeneral
+        Dim general = CatalogEnv.Start()
+        VariablesKit.vKeyData(1) = name
+        ' The cover placeholder the installed program keeps beside the covers.
+        Global.SchoolLibrayCatalog.My.Resources.Resource1.no_cover.Save(VariablesKit.FlPthCover & "_noimg.png", Drawing.Imaging.ImageFormat.Png)
+        If saved IsNot Nothing Then
+            File.Copy(saved & ".run", VariablesKit.FlPthRunDB, True)
+            File.Copy(saved & ".his", VariablesKit.FlPthHisDB, True)
+        Else
+            CatalogEnv.Local("UPDATE [InfoOU] SET [fullnameou]=?,[shortnameou]=?,[bibzavfio]=?,[bibzavmail]=?,[bibzavphone]=?", name, name, "Librarian of " & name, "lib@school.test", "123")
+            For Each f In {({"SRV-1", "Author One", "Algebra", "7", 1}), ({"SRV-2", "Author Two", "Geography", "5", 7})}
+                CatalogEnv.Local("INSERT INTO [FPU]([number],[autor],[title],[klass],[oblastid],[predmetid],[uchstupen]) VALUES (?,?,?,?,?,?,?)", f(0), f(1), f(2), f(3), 1, f(4), "ООО")
+            Next
+        End If
+        Return general
+    End Function
+
+    Private Sub Save(name As String)
+        File.Copy(VariablesKit.FlPthRunDB, name & ".run", True)
+        File.Copy(VariablesKit.FlPthHisDB, name & ".his", True)
+    End Sub
+
+    Private Function Frm() As Global.SchoolLibrayCatalog.My.MyProject.MyForms
+        Return Global.SchoolLibrayCatalog.My.MyProject.Forms
+    End Function
+
+    ''' <summary>Connects as a user would: a school without a library card on the server fills it in first.</summary>
+    Private Function Connect(general As FormGeneral) As List(Of String)
+        Dim seen = CatalogEnv.Answering(Sub() general.mnuSrvConct.PerformClick())
+        If Application.OpenForms.OfType(Of FormCreateBiblioCard).Any() Then
+            seen.AddRange(CatalogEnv.Answering(Sub() Frm.FormCreateBiblioCard.BttOk.PerformClick()))
+            seen.AddRange(CatalogEnv.Answering(Sub() general.mnuSrvConct.PerformClick()))
+        End If
+        Return seen
+    End Function
+
+    ''' <summary>What the mouse does to a control: its protected On... method.</summary>
+    Private Sub Raise(c As Control, method As String, e As EventArgs)
+        c.GetType().GetMethod(method, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance, Nothing, {e.GetType()}, Nothing).Invoke(c, {e})
+    End Sub
+
+    Private Function Obmen() As FormOtchtObmen
+        Return Frm.FormOtchtObmen
+    End Function
+
+    <Fact>
+    Public Sub ConnectCreatesTheLibraryCardThenDisconnects()
+        Dim general = School(SchoolA)
+        Dim seen = Connect(general)
+        Assert.Contains(seen, Function(t) t.Contains("карточка Вашего учреждения на коллективном сервере не найдена"))
+        Assert.Contains(seen, Function(t) t.StartsWith("Соединение с коллективным сервером установлено"))
+        Dim card = CatalogEnv.Server("SELECT `idcard`,`bibzavfio` FROM `BiblioCard` JOIN `Clients` ON `clientid`=`idclient` WHERE `fullname`='" & SchoolA & "'")
+        Assert.Equal("Librarian of " & SchoolA, card.Rows(0)(1))
+        Assert.True(VariablesKit.SrvConnect)
+        Assert.Equal(CInt(card.Rows(0)(0)), VariablesKit.vMyCardID)
+        Assert.True(general.mnuSrvDisConct.Enabled)
+        Assert.False(general.mnuSrvConct.Enabled)
+
+        CatalogEnv.Answering(Sub() general.mnuSrvDisConct.PerformClick())
+        Assert.False(VariablesKit.SrvConnect)
+        Assert.True(general.mnuSrvConct.Enabled)
+        Assert.Equal("Соединение с сервером разорвано.", general.LblStatusProg.Text)
+    End Sub
+
+    <Fact>
+    Public Sub PublishWithoutConnectionGivesTheCodesMessage()
+        Dim general = School(SchoolA)
+        CatalogEnv.Local("INSERT INTO [SchoolBook]([fpuid],[izdan],[kolvo],[sklad]) VALUES (1,2020,6,6)")
+        CatalogEnv.Answering(Sub() general.mnuObmenOutSrv.PerformClick())
+        Assert.Equal(1, Obmen.LVwMoveObFond.Items.Count)
+        Dim seen = CatalogEnv.Answering(Sub() Obmen.BttSrvMove.PerformClick())
+        Assert.Contains(seen, Function(t) t.StartsWith("Соединение с коллективным сервером не установлено."))
+        Assert.Equal(0, CatalogEnv.Server("SELECT * FROM `ObmenIzbtk` WHERE `numfpu` LIKE 'SRV-%'").Rows.Count)
+    End Sub
+
+    ''' <summary>
+    ''' A publishes two titles (one with a note), B sees and books one, A sees the booking, hands the
+    ''' copies over and takes the offer off, B takes them in and returns them, A takes them back.
+    ''' </summary>
+    <Fact>
+    Public Sub TwoSchoolsExchangeThroughTheServer()
+        Dim saveA = Path.Combine(Path.GetTempPath(), "srv-schoolA-" & Process.GetCurrentProcess().Id)
+        Dim saveB = saveA.Replace("schoolA", "schoolB")
+        ' School A: 6 algebra and 4 geography books on the shelf.
+        Dim a = School(SchoolA)
+        CatalogEnv.Local("INSERT INTO [SchoolBook]([fpuid],[numlocal],[izdan],[kolvo],[sklad],[grantobm]) VALUES (1,'A1',2020,6,6,0),(2,'A2',2019,4,4,0)")
+        Connect(a)
+        Dim cardA = VariablesKit.vMyCardID
+        CatalogEnv.Answering(Sub() a.mnuObmenOutSrv.PerformClick())
+        Assert.Same(Obmen.TabPage3, Obmen.TabControl1.SelectedTab)
+        Assert.Equal(2, Obmen.LVwMoveObFond.Items.Count)
+        Obmen.LVwMoveObFond.Items.Cast(Of ListViewItem).First(Function(i) i.SubItems(5).Text = "SRV-1").Checked = True
+        Dim seen = CatalogEnv.Answering(Sub() Obmen.BttSrvMove.PerformClick(), dialog:=
+            Sub(f)
+                Dim editor = CType(f, FormOtchtObmenSetEditor)
+                editor.TxtBoxNote.Text = "Clean copies"
+                editor.BttAcceptCanged.PerformClick()
+            End Sub)
+        Assert.Contains(seen, Function(t) t.StartsWith("В обменном фонде опубликовано учебников: 2."))
+        Dim offers = CatalogEnv.Server("SELECT `numfpu`,`kitall`,`orderkolvo`,`izdan`,`note` FROM `ObmenIzbtk` WHERE `cardid`=" & cardA & " ORDER BY `numfpu`")
+        Assert.Equal({"SRV-1|6|0|2020|Clean copies", "SRV-2|4|0|2019|"}, offers.Rows.Cast(Of DataRow).Select(Function(r) String.Join("|", r.ItemArray)).ToArray())
+        Obmen.BttClose.PerformClick()
+        Save(saveA)
+
+        ' School B sees A's offers and books 2 algebra books.
+        Dim b = School(SchoolB)
+        Connect(b)
+        Dim cardB = VariablesKit.vMyCardID
+        CatalogEnv.Answering(Sub() b.mnuObmenInSrv.PerformClick())
+        Assert.Equal(2, Obmen.DGVsql20.Rows.Count)
+        Dim row = Obmen.DGVsql20.Rows.Cast(Of DataGridViewRow).First(Function(r) CStr(r.Cells(10).Value) = "SRV-1")
+        Obmen.DGVsql20.CurrentCell = row.Cells(2)
+        Assert.Equal("Clean copies", Obmen.LblNoteText.Text)
+        Assert.True(Obmen.BttUchOrdering.Enabled)
+        Obmen.BttUchOrdering.PerformClick()
+        Assert.Equal(6D, Obmen.NumUpDownOrdrKolvo.Maximum)
+        Obmen.NumUpDownOrdrKolvo.Value = 2
+        seen = CatalogEnv.Answering(Sub() Obmen.BttKolvoAccept.PerformClick())
+        Assert.Contains(seen, Function(t) t.StartsWith("Забронировано экземпляров учебника «Algebra»: 2"))
+        Assert.Equal("2", CatalogEnv.Server("SELECT `orderkolvo` FROM `Ordered` WHERE `cardid`=" & cardB).Rows(0)(0).ToString)
+        Assert.Equal("2", CatalogEnv.Server("SELECT `orderkolvo` FROM `ObmenIzbtk` WHERE `cardid`=" & cardA & " AND `numfpu`='SRV-1'").Rows(0)(0).ToString)
+        Obmen.BttClose.PerformClick()
+        Save(saveB)
+
+        ' School A sees who booked, hands 2 algebra books to B and takes that offer off the server.
+        a = School(SchoolA, saveA)
+        Connect(a)
+        CatalogEnv.Answering(Sub() a.mnuObmenInSrv.PerformClick())
+        row = Obmen.DGVsql20.Rows.Cast(Of DataGridViewRow).First(Function(r) CStr(r.Cells(10).Value) = "SRV-1")
+        Obmen.DGVsql20.CurrentCell = row.Cells(2)
+        Assert.False(Obmen.BttUchOrdering.Enabled)
+        CatalogEnv.Answering(Sub() Raise(Obmen.DGVsql20, "OnCellContentDoubleClick", New DataGridViewCellEventArgs(2, row.Index)))
+        Assert.Contains("School B", Frm.FormBooksObmenOrders.TxBoxOrdr.Text)
+        Assert.Contains("School A", Frm.FormBooksObmenOrders.TxBoxOwner.Text)
+        Frm.FormBooksObmenOrders.BttClose.PerformClick()
+        Obmen.BttClose.PerformClick()
+
+        CatalogEnv.Answering(Sub() a.mnuObmenOutLocal.PerformClick())
+        Dim local = Frm.FormBooksObmen
+        local.DGVExport.CurrentCell = local.DGVExport.Rows.Cast(Of DataGridViewRow).First(Function(r) CStr(r.Cells(9).Value) = "SRV-1").Cells(2)
+        local.BttOtdat.PerformClick()
+        local.TxtBoxExportOU.Text = "School B"
+        local.NumUpDownExportKolvo.Value = 2
+        CatalogEnv.Answering(Sub() local.BttExportYES.PerformClick())
+        local.BttMeClose.PerformClick()
+        Assert.Equal("4|2", String.Join("|", CatalogEnv.Local("SELECT [sklad],[grantobm] FROM [SchoolBook] WHERE [fpuid]=1").Rows(0).ItemArray))
+
+        CatalogEnv.Answering(Sub() a.mnuObmenClosePublic.PerformClick())
+        Dim publicClose = Frm.FormBooksObmenPublicClose
+        publicClose.DGV.CurrentCell = publicClose.DGV.Rows.Cast(Of DataGridViewRow).First(Function(r) CStr(r.Cells(1).Value) = "SRV-1").Cells(3)
+        seen = CatalogEnv.Answering(Sub() publicClose.BttDelSelect.PerformClick(), "Yes")
+        Assert.Contains(seen, Function(t) t.StartsWith("2 экз. данного учебника уже забронировно"))
+        publicClose.BttClose.PerformClick()
+        Assert.Equal({"SRV-2"}, CatalogEnv.Server("SELECT `numfpu` FROM `ObmenIzbtk` WHERE `cardid`=" & cardA).Rows.Cast(Of DataRow).Select(Function(r) CStr(r(0))).ToArray())
+        Assert.Equal(0, CatalogEnv.Server("SELECT * FROM `Ordered` WHERE `cardid`=" & cardB).Rows.Count)
+        Save(saveA)
+
+        ' School B takes the 2 books in, then returns every borrowed book.
+        b = School(SchoolB, saveB)
+        CatalogEnv.Answering(Sub() b.mnuObmenInLocal.PerformClick())
+        local = Frm.FormBooksObmen
+        local.RBttImportSetOOO.Checked = True
+        local.CbBoxPredmet.Text = "Алгебра"
+        local.DGVPerechen.CurrentCell = local.DGVPerechen.Rows(0).Cells(3)
+        local.BttPrinyat.PerformClick()
+        local.TxtBoxOrgDonorName.Text = "School A"
+        local.NumUpDwnImport.Value = 2
+        CatalogEnv.Answering(Sub() local.BttImportAccept.PerformClick())
+        ' The book card opens on its summary; the year of publication is chosen on the first panel.
+        Dim card = Frm.FormBooksAdd
+        card.BttEdit.PerformClick()
+        card.CmBoxYearPublish.Text = "2020"
+        Raise(card.CmBoxYearPublish, "OnLostFocus", EventArgs.Empty)
+        CatalogEnv.Answering(Sub() card.BttOK.PerformClick())
+        CatalogEnv.Answering(Sub() card.BttYesAdd.PerformClick())
+        Assert.Equal("2|2", String.Join("|", CatalogEnv.Local("SELECT [kolvo],[sklad] FROM [SchoolBook] WHERE [fpuid]=1").Rows(0).ItemArray))
+        Assert.Equal("SRV-1|2|School A", String.Join("|", CatalogEnv.Local("SELECT [numfpu],[kolvo],[donor] FROM [ObmenImport]").Rows(0).ItemArray))
+        CatalogEnv.CloseForms()
+
+        CatalogEnv.Answering(Sub() b.mnuObmenReturnForeignAuto.PerformClick())
+        seen = CatalogEnv.Answering(Sub() Frm.FormBooksObmenReturn.BttReturn.PerformClick(), "Yes")
+        Assert.Contains("Все учебники успешно возвращены их владельцам.", seen)
+        Assert.Equal(0, CatalogEnv.Local("SELECT * FROM [SchoolBook]").Rows.Count)
+        Assert.Equal(0, CatalogEnv.Local("SELECT * FROM [ObmenImport]").Rows.Count)
+
+        ' School A takes its 2 books back by hand.
+        a = School(SchoolA, saveA)
+        CatalogEnv.Answering(Sub() a.mnuObmenReturnMyHands.PerformClick())
+        seen = CatalogEnv.Answering(Sub() Frm.FormBooksObmenReturn.BttReturn.PerformClick(), "Yes")
+        Assert.Contains("Учебник успешно возвращен на склад библиотеки.", seen)
+        Assert.Equal("6|0", String.Join("|", CatalogEnv.Local("SELECT [sklad],[grantobm] FROM [SchoolBook] WHERE [fpuid]=1").Rows(0).ItemArray))
+        Assert.Equal(0, CatalogEnv.Local("SELECT * FROM [ObmenExport]").Rows.Count)
+        For Each saved In {saveA, saveB}
+            File.Delete(saved & ".run") : File.Delete(saved & ".his")
+        Next
+    End Sub
+
+    ''' <summary>B cancels its booking of A's offer: the booked count of the offer goes back.</summary>
+    <Fact>
+    Public Sub BookingIsCancelledByItsSchool()
+        CatalogEnv.Server("INSERT INTO `BiblioCard` (`clientid`,`bibzavfio`,`bibzavmail`,`bibzavphone`) SELECT `idclient`,'x','x','x' FROM `Clients` WHERE `fullname`='" & SchoolA & "';" &
+                          "INSERT INTO `ObmenIzbtk` (`cardid`,`numfpu`,`kitall`,`orderkolvo`) SELECT MAX(`idcard`),'SRV-2',5,3 FROM `BiblioCard`")
+        Dim b = School(SchoolB)
+        Connect(b)
+        Dim offer = CatalogEnv.Server("SELECT `id` FROM `ObmenIzbtk` WHERE `numfpu`='SRV-2'").Rows(0)(0)
+        CatalogEnv.Server("INSERT INTO `Ordered` (`izbytokid`,`cardid`,`orderkolvo`) VALUES (" & offer & "," & VariablesKit.vMyCardID & ",3)")
+        CatalogEnv.Answering(Sub() b.mnuOrderSrvClose.PerformClick())
+        Dim seen = CatalogEnv.Answering(Sub() Frm.FormBooksObmenOrderClose.BttDelSelect.PerformClick(), "Yes")
+        Assert.Contains(seen, Function(t) t.Contains("Geography"))
+        Assert.Equal(0, CatalogEnv.Server("SELECT * FROM `Ordered` WHERE `izbytokid`=" & offer).Rows.Count)
+        Assert.Equal("0", CatalogEnv.Server("SELECT `orderkolvo` FROM `ObmenIzbtk` WHERE `id`=" & offer).Rows(0)(0).ToString)
+    End Sub
+    ''' <summary>A school takes back every book it lent in one go: each loan goes back to the shelf and into the history.</summary>
+    <Fact>
+    Public Sub OwnBooksComeBackAutomatically()
+        Dim a = School(SchoolA)
+        CatalogEnv.Local("INSERT INTO [SchoolBook]([fpuid],[izdan],[kolvo],[sklad],[grantobm]) VALUES (1,2020,6,3,3),(2,2019,4,3,1)")
+        CatalogEnv.Local("INSERT INTO [ObmenExport]([uchebid],[numfpu],[kolvo],[accept]) VALUES (1,'SRV-1',3,'Передан в School B. 01.09.2024'),(2,'SRV-2',1,'Передан в School C. 01.09.2024')")
+        CatalogEnv.Answering(Sub() a.mnuObmenReturnMyAuto.PerformClick())
+        Dim seen = CatalogEnv.Answering(Sub() Frm.FormBooksObmenReturn.BttReturn.PerformClick(), "Yes")
+        Assert.Contains("Все учебники успешно возвращены на склад библиотеки.", seen)
+        Assert.Equal({"1|6|0", "2|4|0"}, CatalogEnv.Local("SELECT [fpuid],[sklad],[grantobm] FROM [SchoolBook] ORDER BY [fpuid]").Rows.Cast(Of DataRow).Select(Function(r) String.Join("|", r.ItemArray)).ToArray())
+        Assert.Equal(0, CatalogEnv.Local("SELECT * FROM [ObmenExport]").Rows.Count)
+    End Sub
+End Class
