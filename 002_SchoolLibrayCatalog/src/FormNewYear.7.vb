@@ -403,13 +403,6 @@ Partial Public Class FormNewYear
             Next
         Next
         If ChBoxYearManual.Checked = False Then UchGodAccept = UchGodAuto
-        If MsgBox("Сформировать классы (" & Vsego & ") на " & UchGodAccept & " учебный год?", MsgBoxStyle.Question + MsgBoxStyle.YesNo, "Школьная БИБЛИОТЕКА") = MsgBoxResult.No Then
-            BttYES.Enabled = True
-            BttBack.Enabled = True
-            BttESC.Enabled = True
-            BttMeClose.Enabled = True
-            Exit Sub
-        End If
         Try
             LclConStr.Open()
             Dim Udalenie As New OleDbCommand("DELETE FROM [UchGod]", LclConStr)

@@ -54,8 +54,8 @@ Public Class NewYearTests
             counts(i).SelectedItem = CStr(20 + i)
         Next
         Assert.True(f.BttYES.Enabled)
-        Dim seen = CatalogEnv.Answering(Sub() f.BttYES.PerformClick(), "Yes")
-        Assert.Contains(seen, Function(m) m.Contains("Сформировать классы (5) на " & period))
+        Dim seen = CatalogEnv.Answering(Sub() f.BttYES.PerformClick())
+        Assert.Contains(seen, Function(m) m.Contains(period & " учебный год сформирован."))
         Dim t = UchGod()
         Assert.Equal({"5А", "5Б", "5В", "5Г", "5Д"}, t.Rows.Cast(Of DataRow).Select(Function(r) CStr(r("klass"))).ToArray())
         Assert.Equal(Teachers, t.Rows.Cast(Of DataRow).Select(Function(r) CStr(r("fio"))).ToArray())
@@ -89,7 +89,7 @@ Public Class NewYearTests
         f.RBtt5s02.Checked = True
         f.CmBxPrepod5s02.SelectedItem = Teachers(4)
         f.CmBxUchnKlv5s02.SelectedItem = "18"
-        CatalogEnv.Answering(Sub() f.BttYES.PerformClick(), "Yes")
+        CatalogEnv.Answering(Sub() f.BttYES.PerformClick())
         Assert.Equal({"2024-2025|5А|30|" & Teachers(1), "2024-2025|5Б|18|" & Teachers(4)},
                      UchGod().Rows.Cast(Of DataRow).Select(Function(r) String.Join("|", r.ItemArray)).ToArray())
     End Sub
