@@ -187,12 +187,11 @@ Public Class FormConctLanDb
             Dim old34Dbwrk As String = FlPthWrkDB
             Dim old34Dbrun As String = FlPthRunDB
             Dim old34DbBkp As String = FlPthBkpDB
-            ' Example: with D:\Share chosen, C:\ProgramData\SchoolLibray\Data\Run\SchLibDBWrk.sldb
-            ' becomes D:\Share\SchoolLibray\Data\Run\SchLibDBWrk.sldb; a path without that prefix
-            ' stays unchanged.
-            Dim upto34Dbbkp As String = old34DbBkp.Replace("C:\ProgramData", TxBoxDbPathCreate.Text)
-            Dim upto34Dbrun As String = old34Dbrun.Replace("C:\ProgramData", TxBoxDbPathCreate.Text)
-            Dim upto34Dbwrkng As String = old34Dbwrk.Replace("C:\ProgramData", TxBoxDbPathCreate.Text)
+            ' Example: with D:\Share chosen, vAPPLOCAL\SchoolLibray\Data\Run\SchLibDBWrk.sldb
+            ' becomes D:\Share\SchoolLibray\Data\Run\SchLibDBWrk.sldb.
+            Dim upto34Dbbkp As String = old34DbBkp.Replace(vAPPLOCAL, TxBoxDbPathCreate.Text)
+            Dim upto34Dbrun As String = old34Dbrun.Replace(vAPPLOCAL, TxBoxDbPathCreate.Text)
+            Dim upto34Dbwrkng As String = old34Dbwrk.Replace(vAPPLOCAL, TxBoxDbPathCreate.Text)
             ' Создаем директории назначения
             My.Computer.FileSystem.CreateDirectory(TxBoxDbPathCreate.Text + "\SchoolLibray")
             My.Computer.FileSystem.CreateDirectory(TxBoxDbPathCreate.Text + "\SchoolLibray\Data")

@@ -10,48 +10,48 @@ Partial Public Class FormOtchtObmen
 
 #Region "Выбор параллели 0-11"
     Private Sub RBttKlassSelectOF0_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs) Handles RBttKlassSelectOF0.CheckedChanged
-        ProcKlassSelectOF(0, RBttKlassSelectOF0, GrBoxOF00, DGVObFond00)
+        ProcKlassSelectOF(0, RBttKlassSelectOF0, GrBoxOF00, DGVObFond00, "([FPU].[klass]='0')")
     End Sub
     Private Sub RBttKlassSelectOF1_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs) Handles RBttKlassSelectOF1.CheckedChanged
-        ProcKlassSelectOF(1, RBttKlassSelectOF1, GrBoxOF01, DGVObFond01)
+        ProcKlassSelectOF(1, RBttKlassSelectOF1, GrBoxOF01, DGVObFond01, "([FPU].[klass]='1' Or [FPU].[klass]='1-2' Or [FPU].[klass]='1-2-3-4')")
     End Sub
     Private Sub RBttKlassSelectOF2_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs) Handles RBttKlassSelectOF2.CheckedChanged
-        ProcKlassSelectOF(2, RBttKlassSelectOF2, GrBoxOF02, DGVObFond02)
+        ProcKlassSelectOF(2, RBttKlassSelectOF2, GrBoxOF02, DGVObFond02, "([FPU].[klass]='2' Or [FPU].[klass]='1-2' Or [FPU].[klass]='1-2-3-4')")
     End Sub
     Private Sub RBttKlassSelectOF3_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs) Handles RBttKlassSelectOF3.CheckedChanged
-        ProcKlassSelectOF(3, RBttKlassSelectOF3, GrBoxOF03, DGVObFond03)
+        ProcKlassSelectOF(3, RBttKlassSelectOF3, GrBoxOF03, DGVObFond03, "([FPU].[klass]='3' Or [FPU].[klass]='3-4' Or [FPU].[klass]='1-2-3-4')")
     End Sub
     Private Sub RBttKlassSelectOF4_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs) Handles RBttKlassSelectOF4.CheckedChanged
-        ProcKlassSelectOF(4, RBttKlassSelectOF4, GrBoxOF04, DGVObFond04)
+        ProcKlassSelectOF(4, RBttKlassSelectOF4, GrBoxOF04, DGVObFond04, "([FPU].[klass]='4' Or [FPU].[klass]='3-4' Or [FPU].[klass]='4-5' Or [FPU].[klass]='1-2-3-4')")
     End Sub
     Private Sub RBttKlassSelectOF5_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs) Handles RBttKlassSelectOF5.CheckedChanged
-        ProcKlassSelectOF(5, RBttKlassSelectOF5, GrBoxOF05, DGVObFond05)
+        ProcKlassSelectOF(5, RBttKlassSelectOF5, GrBoxOF05, DGVObFond05, "([FPU].[klass]='5' Or [FPU].[klass]='4-5' Or [FPU].[klass]='5-6' Or [FPU].[klass]='5-6-7' Or [FPU].[klass]='5-6-7-8-9')")
     End Sub
     Private Sub RBttKlassSelectOF6_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs) Handles RBttKlassSelectOF6.CheckedChanged
-        ProcKlassSelectOF(6, RBttKlassSelectOF6, GrBoxOF06, DGVObFond06)
+        ProcKlassSelectOF(6, RBttKlassSelectOF6, GrBoxOF06, DGVObFond06, "([FPU].[klass]='6' Or [FPU].[klass]='5-6' Or [FPU].[klass]='5-6-7' Or [FPU].[klass]='5-6-7-8-9' Or [FPU].[klass]='6-7')")
     End Sub
     Private Sub RBttKlassSelectOF7_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs) Handles RBttKlassSelectOF7.CheckedChanged
-        ProcKlassSelectOF(7, RBttKlassSelectOF7, GrBoxOF07, DGVObFond07)
+        ProcKlassSelectOF(7, RBttKlassSelectOF7, GrBoxOF07, DGVObFond07, "([FPU].[klass]='7' Or [FPU].[klass]='5-6-7' Or [FPU].[klass]='5-6-7-8-9' Or [FPU].[klass]='6-7' Or [FPU].[klass]='7-8' Or [FPU].[klass]='7-8-9')")
     End Sub
     Private Sub RBttKlassSelectOF8_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs) Handles RBttKlassSelectOF8.CheckedChanged
-        ProcKlassSelectOF(8, RBttKlassSelectOF8, GrBoxOF08, DGVObFond08)
+        ProcKlassSelectOF(8, RBttKlassSelectOF8, GrBoxOF08, DGVObFond08, "([FPU].[klass]='8' Or [FPU].[klass]='5-6-7-8-9' Or [FPU].[klass]='7-8' Or [FPU].[klass]='7-8-9' Or [FPU].[klass]='8-9')")
     End Sub
     Private Sub RBttKlassSelectOF9_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs) Handles RBttKlassSelectOF9.CheckedChanged
-        ProcKlassSelectOF(9, RBttKlassSelectOF9, GrBoxOF09, DGVObFond09)
+        ProcKlassSelectOF(9, RBttKlassSelectOF9, GrBoxOF09, DGVObFond09, "([FPU].[klass]='9' Or [FPU].[klass]='5-6-7-8-9' Or [FPU].[klass]='7-8-9' Or [FPU].[klass]='8-9')")
     End Sub
     Private Sub RBttKlassSelectOF10_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs) Handles RBttKlassSelectOF10.CheckedChanged
-        ProcKlassSelectOF(10, RBttKlassSelectOF10, GrBoxOF10, DGVObFond10)
+        ProcKlassSelectOF(10, RBttKlassSelectOF10, GrBoxOF10, DGVObFond10, "([FPU].[klass]='10' Or [FPU].[klass]='10-11')")
     End Sub
     Private Sub RBttKlassSelectOF11_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs) Handles RBttKlassSelectOF11.CheckedChanged
-        ProcKlassSelectOF(11, RBttKlassSelectOF11, GrBoxOF11, DGVObFond11)
+        ProcKlassSelectOF(11, RBttKlassSelectOF11, GrBoxOF11, DGVObFond11, "([FPU].[klass]='11' Or [FPU].[klass]='10-11')")
     End Sub
 
     ''' <summary>
     ''' The grade-12 selection for grades 0 to 11: shows the grade's panel and fills its grid with
-    ''' the stock on the shelf per FPU number, less the reserve. A range of grades ("5-9", "10-11")
-    ''' counts with its first grade, so the automatic report lists it once.
+    ''' the stock on the shelf per FPU number, less the reserve. As in the sibling reports, a grade
+    ''' takes its own books and every range that holds it (WhereKlass).
     ''' </summary>
-    Private Sub ProcKlassSelectOF(ByVal vKlass As Integer, ByVal RBtt As RadioButton, ByVal GrBox As GroupBox, ByVal DGV As DataGridView)
+    Private Sub ProcKlassSelectOF(ByVal vKlass As Integer, ByVal RBtt As RadioButton, ByVal GrBox As GroupBox, ByVal DGV As DataGridView, ByVal WhereKlass As String)
         If RBtt.Checked = False Then Exit Sub
         DGV.Rows.Clear()
         DGV.Columns.Clear()
@@ -68,9 +68,7 @@ Partial Public Class FormOtchtObmen
         Application.DoEvents()
 
         Dim cb As New OleDb.OleDbCommand("SELECT [FPU].[title],[FPU].[autor],[FPU].[klass],[SchoolBook].[sklad],[SchoolBook].[izdan],[FPU].[number] " &
-            "FROM [SchoolBook] INNER JOIN [FPU] ON [SchoolBook].[fpuid]=[FPU].[id] WHERE ([FPU].[klass]=? OR [FPU].[klass] LIKE ?) AND [SchoolBook].[sklad]>0", LclConStr)
-        cb.Parameters.AddWithValue("@klass", CStr(vKlass))
-        cb.Parameters.AddWithValue("@range", vKlass & "-%")
+            "FROM [SchoolBook] INNER JOIN [FPU] ON [SchoolBook].[fpuid]=[FPU].[id] WHERE " & WhereKlass & " AND [SchoolBook].[sklad]>0", LclConStr)
         Dim ds As New DataTable
         Call New OleDb.OleDbDataAdapter(cb).Fill(ds)
         If ds.Rows.Count = 0 Then
@@ -165,10 +163,6 @@ Partial Public Class FormOtchtObmen
     ''' The checked lines leave the list to be published.
     ''' </summary>
     Private Sub BttDELItemSelection_Click(ByVal sender As Object, ByVal e As EventArgs) Handles BttDELItemSelection.Click
-        If LVwMoveObFond.CheckedItems.Count = 0 Then
-            MsgBox("Не отмечено ни одного элемента списка.", MsgBoxStyle.Information, "Школьная БИБЛИОТЕКА")
-            Exit Sub
-        End If
         For i As Integer = LVwMoveObFond.Items.Count - 1 To 0 Step -1
             If LVwMoveObFond.Items(i).Checked Then LVwMoveObFond.Items.RemoveAt(i)
         Next
@@ -385,10 +379,6 @@ Partial Public Class FormOtchtObmen
         If FormXPrintOpen = True Then
             MsgBox("Модуль печати уже вызван с другой формы." & vbCrLf &
                    "Чтобы распечатать данные с текущей формы, предварительно закройте открытый ранее модуль подготовки к печати.", MsgBoxStyle.Information, "Школьная БИБЛИОТЕКА")
-            Exit Sub
-        End If
-        If DGVsql20.Rows.Count = 0 Then
-            MsgBox("Нет сведений об обменном фонде.", MsgBoxStyle.Information, "Школьная БИБЛИОТЕКА")
             Exit Sub
         End If
         FormOtchtObmenPrint = True

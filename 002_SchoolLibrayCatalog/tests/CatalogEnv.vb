@@ -18,6 +18,10 @@ Friend Module CatalogEnv
     ''' moves from the user's folder into this run's folder.
     ''' </summary>
     Private Sub NewProgramStart()
+        ' Fields declared without a value (flags such as SetPrgRebt or UsngLanDB) start empty too.
+        For Each f In GetType(VariablesKit).GetFields().Where(Function(x) Not x.IsLiteral AndAlso Not x.IsInitOnly)
+            f.SetValue(Nothing, If(f.FieldType.IsValueType, Activator.CreateInstance(f.FieldType), Nothing))
+        Next
         GetType(VariablesKit).TypeInitializer.Invoke(Nothing, Nothing)
         Dim Home = VariablesKit.vAPPLOCAL
         For Each f In GetType(VariablesKit).GetFields().Where(Function(x) x.FieldType Is GetType(String))

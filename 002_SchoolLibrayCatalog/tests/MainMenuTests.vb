@@ -6,11 +6,12 @@ Public Class MainMenuTests
     Public Sub EachMenuFormOpensBehindTheLicenceCheck()
         Dim general = CatalogEnv.Start()
         general.mnuPotrebnostOtherOU.Enabled = True   ' centre mode (MnuModeProgCenter) enables it
+        general.mnuObespechOtherOU.Enabled = True
         Dim items = {"mnuAbonementUchenik", "mnuAbonemetPrepod", "mnuAbout", "mnuAddOnePrepod", "mnuBackUpsBD", "mnuBooksDel",
                      "mnuBooksEdit", "mnuConnctLanBD", "mnuCreateClassCard", "mnuCreateNewYear", "mnuDelOnePrepod",
                      "mnuEditListPrepod", "mnuGrantBook", "mnuHandsCreateCardBook", "mnuKSU", "mnuLicenziya", "mnuNoFPU",
                      "mnuObmenInLocal", "mnuObmenOutLocal", "mnuOpenCardKlass", "mnuOpenExistDB",
-                     "mnuOpenShortDB", "mnuOtchtObespech", "mnuPostuplenie", "mnuPotrebnost", "mnuPotrebnostOtherOU",
+                     "mnuOpenShortDB", "mnuOtchtObespech", "mnuPostuplenie", "mnuPotrebnost", "mnuPotrebnostOtherOU", "mnuObespechOtherOU",
                      "mnuSeeExcellFile", "mnuSetEdit", "mnuSpisanie", "mnuDolghniki", "mnuOpenCardBook", "mnuCreateCardBook"}
         Dim failures As New List(Of String)
         For Each name In items

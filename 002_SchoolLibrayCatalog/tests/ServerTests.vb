@@ -240,4 +240,87 @@ Public Class ServerTests
         Assert.Equal({"1|6|0", "2|4|0"}, CatalogEnv.Local("SELECT [fpuid],[sklad],[grantobm] FROM [SchoolBook] ORDER BY [fpuid]").Rows.Cast(Of DataRow).Select(Function(r) String.Join("|", r.ItemArray)).ToArray())
         Assert.Equal(0, CatalogEnv.Local("SELECT * FROM [ObmenExport]").Rows.Count)
     End Sub
+
+    ''' <summary>The fund as read from the server goes to the print window; closing it gives the form back.</summary>
+    <Fact>
+    Public Sub PrintHandsTheFundToThePrintWindow()
+        CatalogEnv.Server("INSERT INTO `BiblioCard` (`clientid`,`bibzavfio`,`bibzavmail`,`bibzavphone`) SELECT `idclient`,'x','x','x' FROM `Clients` WHERE `fullname`='" & SchoolA & "';" &
+                          "INSERT INTO `ObmenIzbtk` (`cardid`,`numfpu`,`kitall`,`orderkolvo`) SELECT MAX(`idcard`),'SRV-1',6,2 FROM `BiblioCard`")
+        Dim b = School(SchoolB)
+        Connect(b)
+        CatalogEnv.Answering(Sub() b.mnuObmenInSrv.PerformClick())
+        Obmen.BttPrint.PerformClick()
+        Dim p = Frm.FormX_Print
+        Assert.True(p.Visible)
+        Assert.False(Obmen.Enabled)
+        Assert.Equal({"Наименование", "Прл", "Автор (коллектив)", "Клв", "Бронь", "Владелец"}, p.DGV_Print.Columns.Cast(Of DataGridViewColumn).Select(Function(c) c.HeaderText).ToArray())
+        Assert.Equal({"Algebra|7|Author One|6|2|School A"}, p.DGV_Print.Rows.Cast(Of DataGridViewRow).Select(Function(r) String.Join("|", r.Cells.Cast(Of DataGridViewCell).Select(Function(c) c.Value))).ToArray())
+        Assert.StartsWith("Обменный фонд: сведения с коллективного сервера.  Библиотека  " & SchoolB, p.TxBoxColontitul.Text)
+        p.Close()
+        Assert.True(Obmen.Enabled)
+    End Sub
+
+    <Fact>
+    Public Sub WindowButtonMaximizesAndRestoresTheForm()
+        Dim a = School(SchoolA)
+        CatalogEnv.Answering(Sub() a.mnuObmenOutSrv.PerformClick())
+        Raise(Obmen.BttWinState, "OnMouseEnter", EventArgs.Empty)
+        Assert.Equal("| |", Obmen.BttWinState.Text)
+        Assert.Equal(0, Obmen.Controls.GetChildIndex(Obmen.PanBttWinState))
+        Obmen.BttWinState.PerformClick()
+        Assert.Equal(FormWindowState.Maximized, Obmen.WindowState)
+        Assert.Equal(DataGridViewAutoSizeColumnsMode.Fill, Obmen.DGVsql20.AutoSizeColumnsMode)
+        Obmen.BttWinState.PerformClick()
+        Assert.Equal(FormWindowState.Normal, Obmen.WindowState)
+        Raise(Obmen.BttWinState, "OnMouseLeave", EventArgs.Empty)
+        Assert.Equal("//", Obmen.BttWinState.Text)
+    End Sub
+
+    <Fact>
+    Public Sub DeleteSelectedTakesCheckedLinesOffThePublishList()
+        Dim a = School(SchoolA)
+        CatalogEnv.Local("INSERT INTO [SchoolBook]([fpuid],[izdan],[kolvo],[sklad]) VALUES (1,2020,6,6),(2,2019,4,4)")
+        CatalogEnv.Answering(Sub() a.mnuObmenOutSrv.PerformClick())
+        Obmen.LVwMoveObFond.Items.Cast(Of ListViewItem).First(Function(i) i.SubItems(5).Text = "SRV-1").Checked = True
+        Obmen.BttDELItemSelection.PerformClick()
+        Assert.Equal({"SRV-2"}, Obmen.LVwMoveObFond.Items.Cast(Of ListViewItem).Select(Function(i) i.SubItems(5).Text).ToArray())
+    End Sub
+
+    ''' <summary>A book for a range of grades is surplus in each grade of the range, as the other reports count it.</summary>
+    <Fact>
+    Public Sub RangeBookCountsInEachGradeOfItsRange()
+        Dim a = School(SchoolA)
+        CatalogEnv.Local("INSERT INTO [FPU]([number],[autor],[title],[klass],[oblastid],[predmetid],[uchstupen]) VALUES ('SRV-3','Author Three','Music','7-8-9',1,1,'ООО')")
+        CatalogEnv.Local("INSERT INTO [SchoolBook]([fpuid],[izdan],[kolvo],[sklad]) VALUES (3,2021,5,5)")
+        CatalogEnv.Answering(Sub() a.mnuObmenOutSrv.PerformClick())
+        Dim grids = {Obmen.DGVObFond06, Obmen.DGVObFond07, Obmen.DGVObFond08, Obmen.DGVObFond09, Obmen.DGVObFond10}
+        Assert.Equal({0, 1, 1, 1, 0}, grids.Select(Function(g) g.Rows.Cast(Of DataGridViewRow).Count(Function(r) CStr(r.Cells(5).Value) = "SRV-3")).ToArray())
+    End Sub
+
+    ''' <summary>By hand, the chosen borrowed book goes back to its owner, then the chosen lent book comes back to the shelf.</summary>
+    <Fact>
+    Public Sub ChosenBooksGoBackByHand()
+        Dim b = School(SchoolB)
+        CatalogEnv.Local("INSERT INTO [SchoolBook]([fpuid],[izdan],[kolvo],[sklad],[grantobm]) VALUES (1,2020,2,2,0),(2,2019,3,3,0),(1,2018,5,3,2),(2,2018,4,3,1)")
+        CatalogEnv.Local("INSERT INTO [ObmenImport]([uchebid],[numfpu],[kolvo],[donor]) VALUES (1,'SRV-1',2,'School A'),(2,'SRV-2',3,'School C')")
+        CatalogEnv.Local("INSERT INTO [ObmenExport]([uchebid],[numfpu],[kolvo],[accept]) VALUES (3,'SRV-1',2,'Передан в School D. 01.09.2024'),(4,'SRV-2',1,'Передан в School E. 01.09.2024')")
+        CatalogEnv.Answering(Sub() b.mnuObmenReturnForeignHands.PerformClick())
+        Dim f = Frm.FormBooksObmenReturn
+        f.DGVSeeImport.CurrentCell = f.DGVSeeImport.Rows(1).Cells(2)
+        Dim seen = CatalogEnv.Answering(Sub() f.BttReturn.PerformClick(), "Yes")
+        Assert.Contains(seen, Function(t) t.Contains("Geography. Для 5-го класса (Author Two). Количество экземпляров: 3"))
+        Assert.Contains("Учебник успешно возвращен владельцу.", seen)
+        Assert.Equal({"1", "3", "4"}, CatalogEnv.Local("SELECT [id] FROM [SchoolBook] ORDER BY [id]").Rows.Cast(Of DataRow).Select(Function(r) r(0).ToString).ToArray())
+        Assert.Equal("SRV-1", CatalogEnv.Local("SELECT [numfpu] FROM [ObmenImport]").Rows.Cast(Of DataRow).Single()(0))
+        Dim his As New DataTable
+        CallByName(CatalogEnv.OleDb("OleDbDataAdapter", CatalogEnv.OleDb("OleDbCommand", "SELECT [numfpu],[title],[donor],[kolvo] FROM [Import]", VariablesKit.HisConStr)), "Fill", CallType.Method, his)
+        Assert.Equal("SRV-2|Geography|School C|3", String.Join("|", his.Rows.Cast(Of DataRow).Single().ItemArray))
+
+        f.BttSeeExport.PerformClick()
+        f.DGVSeeExport.CurrentCell = f.DGVSeeExport.Rows(1).Cells(2)
+        seen = CatalogEnv.Answering(Sub() f.BttReturn.PerformClick(), "Yes")
+        Assert.Contains("Учебник успешно возвращен на склад библиотеки.", seen)
+        Assert.Equal({"3|3|2", "4|4|0"}, CatalogEnv.Local("SELECT [id],[sklad],[grantobm] FROM [SchoolBook] WHERE [id]>2 ORDER BY [id]").Rows.Cast(Of DataRow).Select(Function(r) String.Join("|", r.ItemArray)).ToArray())
+        Assert.Equal("SRV-1", CatalogEnv.Local("SELECT [numfpu] FROM [ObmenExport]").Rows.Cast(Of DataRow).Single()(0))
+    End Sub
 End Class

@@ -311,4 +311,103 @@ Public Class SettingsTests
         Assert.True(Frm.FormUpdate.LblResultUpdNot.Visible)
         Assert.False(Frm.FormUpdate.BttUPDATE.Enabled)
     End Sub
+
+    <Fact>
+    Public Sub ASharedDatabaseIsCreatedAndAnotherComputerConnectsToIt()
+        Dim general = CatalogEnv.Start()
+        CatalogEnv.Local("UPDATE [Version] SET [fpu]=?", "202105")
+        CatalogEnv.Local("INSERT INTO [Prepody] ([fio],[kabinet]) VALUES (?,?)", "Сидорова А.А.", "12")
+        Dim share = Path.Combine(CatalogEnv.Root, "share")
+        If Directory.Exists(share) Then Directory.Delete(share, True)
+        Directory.CreateDirectory(share)
+        Dim oldRun = VariablesKit.FlPthRunDB, oldBkp = VariablesKit.FlPthBkpDB
+        CatalogEnv.Answering(Sub() general.mnuConnctLanBD.PerformClick(), "Yes")
+        Dim lan = Frm.FormConctLanDb
+        Assert.True(lan.PanCreate.Enabled)
+        lan.TxBoxDbPathCreate.Text = share
+        CatalogEnv.Answering(Sub() lan.BttCreateOk.PerformClick())
+        Dim lanDb = share & "\SchoolLibray\Data\Run\SchLibDBWrk.sldb"
+        Assert.Equal({share & "\SchoolLibray\Data\WrkngDB\SchLibDBWrk.sldb", lanDb, share & "\SchoolLibray\Data\BackupDB\"},
+                     File.ReadAllLines(VariablesKit.SetFilePth & "slf34.slf"))
+        Assert.True(File.Exists(lanDb))
+        Assert.False(File.Exists(oldRun))
+        Assert.Single(Directory.GetFiles(oldBkp, "mono-*.slfr"))
+        Assert.True(VariablesKit.UsngLanDB And VariablesKit.LanDbRestrt)
+
+        ' Another computer, with the same version of the federal list, connects to it.
+        general = CatalogEnv.Start()
+        CatalogEnv.Local("UPDATE [Version] SET [fpu]=?", "202105")
+        ProcKit.VersionPerechen(VariablesKit.LclVersFPU, VariablesKit.DateUpdFPU)
+        CatalogEnv.Answering(Sub() general.mnuConnctLanBD.PerformClick(), "No")
+        lan = Frm.FormConctLanDb
+        lan.TxBoxDbPathCnnct.Text = lanDb
+        CatalogEnv.Answering(Sub() lan.BttCnnctOk.PerformClick())
+        Assert.Equal(lanDb, File.ReadAllLines(VariablesKit.SetFilePth & "slf34.slf")(1))
+        Assert.True(VariablesKit.LanDbFirstConnct)
+        ' The restart opens the database slf34.slf names.
+        VariablesKit.LclConStr = CatalogEnv.OleDb("OleDbConnection", "Provider=Microsoft.ACE.OLEDB.12.0;Data Source=" & VariablesKit.FlPthRunDB)
+        Assert.Equal("Сидорова А.А.", CatalogEnv.Local("SELECT [fio] FROM [Prepody]").Rows(0)(0))
+    End Sub
+
+    <Fact>
+    Public Sub AFullResetWithThePinKeepsACopyAndStartsAnEmptyDatabase()
+        Dim general = CatalogEnv.Start()
+        SetPin(general, "A12")
+        CatalogEnv.Local("INSERT INTO [Prepody] ([fio],[kabinet]) VALUES (?,?)", "Сидорова А.А.", "12")
+        Dim used = File.ReadAllBytes(VariablesKit.FlPthRunDB)
+        Dim seen = CatalogEnv.Answering(Sub() general.mnuFullProgReset.PerformClick(), "Yes")
+        Assert.Contains(seen, Function(t) t.StartsWith("ВНИМАНИЕ!"))
+        Frm.FormAccsSet.TxBoxPin.Text = "A12"
+        CatalogEnv.Answering(Sub() Frm.FormAccsSet.BttPinOk.PerformClick())
+        Assert.True(VariablesKit.vProgFullReset)
+        Assert.False(File.Exists(VariablesKit.SetFilePth & "slf01.slf"))
+        Assert.Equal("", File.ReadAllText(VariablesKit.SetFilePth & "slf02.slf"))
+        Assert.Equal(used, File.ReadAllBytes(Directory.GetFiles(VariablesKit.FlPthBkpDB, "FullResetBckpDB_*.slfr").Single()))
+        Assert.False(File.Exists(VariablesKit.FlPthRunDB))
+        Assert.Equal(Global.SchoolLibrayCatalog.My.Resources.Resource1.TMPLNEWDB, File.ReadAllBytes(VariablesKit.FlPthWrkDB))
+    End Sub
+
+    <Fact>
+    Public Sub TheInterfaceAndToolPanelModesAreSavedAndReadBack()
+        Dim general = CatalogEnv.Start()
+        general.mnuUserInterface.PerformClick()
+        general.mnuTPanLarge.PerformClick()
+        Assert.True(general.TPanLargeSdw.Enabled)
+        Assert.False(general.TPanSmallSdw.Enabled Or general.mnuTPanLarge.Enabled)
+        general.mnuTPanSeeOff.PerformClick()
+        Assert.False(general.TPanLargeSdw.Enabled Or general.mnuTPanSmall.Enabled Or general.mnuTPanLarge.Enabled)
+        Assert.True(general.mnuUserInterface.Checked)
+        Assert.False(general.mnuDefoltInterface.Checked)
+        ' The restart reads slf01.slf back.
+        VariablesKit.IntrfcPref = 1 : VariablesKit.ToolPanVis = True : VariablesKit.ToolPanSiz = "small"
+        ProcKit.ProcReadSet()
+        Assert.Equal(2, VariablesKit.IntrfcPref)
+        Assert.False(VariablesKit.ToolPanVis)
+        Assert.Equal("large", VariablesKit.ToolPanSiz)
+    End Sub
+
+    <Fact>
+    Public Sub TheStartAsksThePasswordAndRefusesAWrongOne()
+        Dim general = CatalogEnv.Start()
+        Dim seen = CatalogEnv.Answering(Sub() general.mnuModeAccessPas.PerformClick())
+        Assert.Contains(seen, Function(t) t.Contains("введите желаемый пароль"))
+        Frm.FormPreference.TextBoxPIN.Text = "Q7"
+        seen = CatalogEnv.Answering(Sub() Frm.FormPreference.BttOK.PerformClick())
+        Assert.Contains(seen, Function(t) t.StartsWith("Для вступления новых параметров в силу необходимо перезапустить"))
+        Assert.True(VariablesKit.SetPrgRebt)
+        ' The restart reads the settings back; with the password mode on, FormStartProgramm shows FormPassRequest.
+        VariablesKit.SetPrgRebt = False : VariablesKit.ModeAccess = False : VariablesKit.UserPinVal = ""
+        ProcKit.ProcReadSet()
+        Assert.True(VariablesKit.ModeAccess)
+        Dim pass = Frm.FormPassRequest
+        pass.Show(Frm.FormGeneral)
+        pass.TextBoxPass.Text = "Q8"
+        pass.BttAccept.PerformClick()
+        Assert.Equal("", pass.TextBoxPass.Text)
+        Assert.False(pass.BttAccept.Enabled Or VariablesKit.PassOkWait)
+        pass.TextBoxPass.Text = "Q7"
+        pass.BttAccept.PerformClick()
+        Assert.True(VariablesKit.PassOkWait)
+        Assert.True(pass.IsDisposed)
+    End Sub
 End Class
