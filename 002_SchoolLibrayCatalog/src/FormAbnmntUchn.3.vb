@@ -344,8 +344,8 @@ Partial Public Class FormAbnmntUchn
     End Sub
 
     Private Sub DGVUchenikSelect_SelectionChanged(sender As Object, e As EventArgs) Handles DGVUchenikSelect.SelectionChanged
-        ' With no rows there is no current row to read from.
-        If DGVUchenikSelect.Rows.Count = 0 Then
+        ' With no rows, or while the grid is being rebound, there is no current row to read from.
+        If DGVUchenikSelect.CurrentRow Is Nothing Then
             Exit Sub
         End If
         TxtBoxFIO.Text = DGVUchenikSelect.CurrentRow.Cells(1).Value.ToString

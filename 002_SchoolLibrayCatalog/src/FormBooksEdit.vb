@@ -575,7 +575,7 @@ Public Class FormBooksEdit
                                     sw.WriteLine(TimeString & "  Сведения о выбранном учебнике (" & DGVCenaKolvo.CurrentRow.Cells(3).Value & ") успешно исправлены.")
                                 End Using
                             End If
-                            MsgBox("Сведения об учебнике:" & vbNewLine & DGVCenaKolvo.CurrentRow.Cells(3).Value & vbNewLine & DGVCenaKolvo.CurrentRow.Cells(4).Value & " кл." & vbNewLine & DGVCenaKolvo.CurrentRow.Cells(5).Value & vbNewLine & vbNewLine & "успешно изменены.", 64, "Школьная БИБЛИОТЕКА")
+                            MsgBox("Сведения об учебнике:" & vbNewLine & DGVCenaKolvo.CurrentRow.Cells(2).Value & vbNewLine & DGVCenaKolvo.CurrentRow.Cells(3).Value & " кл." & vbNewLine & DGVCenaKolvo.CurrentRow.Cells(4).Value & vbNewLine & vbNewLine & "успешно изменены.", 64, "Школьная БИБЛИОТЕКА")
                         Catch ex As Exception
                             If LclConStr.State = ConnectionState.Open Then
                                 LclConStr.Close()

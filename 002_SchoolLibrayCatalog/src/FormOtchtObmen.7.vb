@@ -115,6 +115,8 @@ Partial Public Class FormOtchtObmen
         PrBarRecord.Maximum = LVwMoveObFond.Items.Count : PrBarRecord.Value = 0
         Dim Cmd As New MySqlCommand("", JobConStr)
         Dim x As Integer = 0
+        ' A title for a range of grades stands on one line per grade; the server keeps one row per FPU number.
+        Dim Published As New HashSet(Of String)
         For Each Itm As ListViewItem In LVwMoveObFond.Items
             PrBarRecord.Value += 1
             ' A surplus of 0 (all the stock kept in reserve) is not published.
@@ -133,6 +135,7 @@ Partial Public Class FormOtchtObmen
             Cmd.Parameters.AddWithValue("@kit" & x, CInt(Val(Itm.SubItems(3).Text)))
             Cmd.Parameters.AddWithValue("@izd" & x, CInt(Val(Itm.SubItems(4).Text)))
             Cmd.Parameters.AddWithValue("@note" & x, LblTransitNote.Text)
+            Published.Add(Itm.SubItems(5).Text)
             x += 1
         Next
         Cmd.Parameters.AddWithValue("@cardid", vMyCardID)
@@ -155,8 +158,8 @@ Partial Public Class FormOtchtObmen
             Exit Sub
         End If
         BttSrvMove.Enabled = False
-        ProcLogObmen("В обменном фонде опубликовано учебников: " & x)
-        MsgBox("В обменном фонде опубликовано учебников: " & x & "." & vbNewLine & "Автоудаление данных с сервера: " & LblPublicationDateOff.Text, MsgBoxStyle.Information, "Школьная БИБЛИОТЕКА")
+        ProcLogObmen("В обменном фонде опубликовано учебников: " & Published.Count)
+        MsgBox("В обменном фонде опубликовано учебников: " & Published.Count & "." & vbNewLine & "Автоудаление данных с сервера: " & LblPublicationDateOff.Text, MsgBoxStyle.Information, "Школьная БИБЛИОТЕКА")
     End Sub
 
     ''' <summary>
@@ -316,19 +319,28 @@ Partial Public Class FormOtchtObmen
     End Sub
 
     ''' <summary>
-    ''' The bookings of this library and its publications are edited in their own dialogs, then
-    ''' the fund is read again. Those dialogs enable the main window when they close; it stays
-    ''' disabled while this form is open.
+    ''' The bookings of this library and its publications are edited in their own dialogs, opened
+    ''' as the main menu opens them (this form disabled, Show), since they close themselves when
+    ''' there is nothing to show. When they close the fund is read again. They enable the main
+    ''' window when they close; it stays disabled while this form is open.
     ''' </summary>
     Private Sub BttCloseOrdrSrv_Click(ByVal sender As Object, ByVal e As EventArgs) Handles BttCloseOrdrSrv.Click
-        FormBooksObmenOrderClose.ShowDialog(Me)
-        FormGeneral.Enabled = False
-        BttSrvReading_Click(BttSrvReading, EventArgs.Empty)
+        Me.Enabled = False
+        AddHandler FormBooksObmenOrderClose.FormClosed, AddressOf ProcCloseFormClosed
+        FormBooksObmenOrderClose.Show(Me)
+        FormBooksObmenOrderClose.Activate()
     End Sub
 
     Private Sub BttClosePublic_Click(ByVal sender As Object, ByVal e As EventArgs) Handles BttClosePublic.Click
-        FormBooksObmenPublicClose.ShowDialog(Me)
+        Me.Enabled = False
+        AddHandler FormBooksObmenPublicClose.FormClosed, AddressOf ProcCloseFormClosed
+        FormBooksObmenPublicClose.Show(Me)
+        FormBooksObmenPublicClose.Activate()
+    End Sub
+
+    Private Sub ProcCloseFormClosed(ByVal sender As Object, ByVal e As FormClosedEventArgs)
         FormGeneral.Enabled = False
+        Me.Enabled = True
         BttSrvReading_Click(BttSrvReading, EventArgs.Empty)
     End Sub
 

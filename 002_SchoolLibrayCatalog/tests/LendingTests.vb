@@ -274,4 +274,22 @@ Public Class LendingTests
         Assert.Equal({"Укажите ФИО Ученика."}, seen)
         Assert.Equal(0, CatalogEnv.Local("SELECT [id] FROM [Uchenik]").Rows.Count)
     End Sub
+
+    ''' <summary>A pupil added by hand to a list of three shows in the grid, and the panel is usable again.</summary>
+    <Fact>
+    Public Sub PupilIsAddedByHandToAList()
+        Dim general = School()
+        For Each p In {"Kotov Pavel", "Lisina Olga", "Mukhin Denis"}
+            CatalogEnv.Local("INSERT INTO [Uchenik] ([fio],[Klass]) VALUES (?,?)", p, "5А")
+        Next
+        general.mnuAbonementUchenik.PerformClick()
+        Dim abn = Forms.FormAbnmntUchn
+        abn.BttAddNewUchenik.PerformClick()
+        abn.TxtBoxFIO.Text = "Orlov Ivan"
+        abn.CmbBoxKlass.Text = "7"
+        Dim seen = CatalogEnv.Answering(Sub() abn.BttAddUchenikYES.PerformClick())
+        Assert.Contains("Сведения о новом ученике успешно добавлены в базу данных.", seen)
+        Assert.Contains("Orlov Ivan|7А", abn.DGVUchenikSelect.Rows.Cast(Of DataGridViewRow)().Select(Function(r) CStr(r.Cells(1).Value & "|" & r.Cells(2).Value)))
+        Assert.True(abn.DGVUchenikSelect.Enabled And abn.BttAddNewUchenik.Enabled And abn.BttEditUchenik.Enabled)
+    End Sub
 End Class

@@ -260,6 +260,23 @@ Public Class ServerTests
         Assert.True(Obmen.Enabled)
     End Sub
 
+    ''' <summary>With nothing of its own to take off or unbook, each close button gives its form's message and the fund window stays usable.</summary>
+    <Fact>
+    Public Sub NothingToCloseGivesTheMessageAndKeepsTheFundWindow()
+        CatalogEnv.Server("INSERT INTO `BiblioCard` (`clientid`,`bibzavfio`,`bibzavmail`,`bibzavphone`) SELECT `idclient`,'x','x','x' FROM `Clients` WHERE `fullname`='" & SchoolA & "';" &
+                          "INSERT INTO `ObmenIzbtk` (`cardid`,`numfpu`,`kitall`,`orderkolvo`) SELECT MAX(`idcard`),'SRV-1',6,0 FROM `BiblioCard`")
+        Dim b = School(SchoolB)
+        Connect(b)
+        CatalogEnv.Answering(Sub() b.mnuObmenInSrv.PerformClick())
+        Dim seen = CatalogEnv.Answering(Sub() Obmen.BttClosePublic.PerformClick())
+        Assert.Equal({"Наличие учебников, опубликованных Вами в обменном фонде, не обнаружено."}, seen)
+        Assert.True(Obmen.Enabled)
+        seen = CatalogEnv.Answering(Sub() Obmen.BttCloseOrdrSrv.PerformClick())
+        Assert.Equal({"Забронированных Вами учебников в обменном фонде не обнаружено."}, seen)
+        Assert.True(Obmen.Enabled)
+        Assert.Equal(1, Obmen.DGVsql20.Rows.Count)
+    End Sub
+
     <Fact>
     Public Sub WindowButtonMaximizesAndRestoresTheForm()
         Dim a = School(SchoolA)
