@@ -319,7 +319,7 @@ Partial Public Class FormGeneral
             ' The file is checked first, so a missing module shows a message instead of an
             ' exception from Process.Start.
             If IO.File.Exists(Application.StartupPath & "\ChatBiblio.exe") Then
-                myChatProcess = System.Diagnostics.Process.Start(Application.StartupPath & "\ChatBiblio.exe")
+                myChatProcess = System.Diagnostics.Process.Start(IO.Path.Combine(Application.StartupPath, "ChatBiblio.exe"))
             Else
                 MsgBox("Файл модуля системы сообщений удален, либо поврежден." & vbNewLine &
                        "Перезапуск программы может помочь в устранении возникшей проблемы",

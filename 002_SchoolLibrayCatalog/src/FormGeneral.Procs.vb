@@ -156,6 +156,8 @@ Partial Public Class FormGeneral
 #Region "Система сообщений"
     Private Sub ProcSearchChat()
         SearchProcess = Process.GetProcessesByName("ChatBiblio")
+        ' Under Mono a running chat bears the runtime's name, so the chat this catalog started is added by itself.
+        If myChatProcess IsNot Nothing AndAlso Not myChatProcess.HasExited AndAlso Not SearchProcess.Any(Function(p) p.Id = myChatProcess.Id) Then SearchProcess = SearchProcess.Concat({myChatProcess}).ToArray()
     End Sub
 
     Private Sub ProcChatKill()

@@ -64,7 +64,7 @@ Friend Module CatalogEnv
         VariablesKit.vKeyData(17) = "schlib"
         VariablesKit.vKeyData(19) = "CatalogTestKeyFieldNineteenOfFiftyCharacters012345"
         VariablesKit.vKeyData(25) = "0"
-        VariablesKit.JobConStr = New MySqlConnection(ServerConStr)
+        VariablesKit.JobConStr = New MySqlConnection("server='" & VariablesKit.vKeyData(14) & "'; User Id='" & VariablesKit.vKeyData(16) & "'; password='" & VariablesKit.vKeyData(17) & "'; Persist Security Info=True; database='" & VariablesKit.vKeyData(16) & "'")
         VariablesKit.LclConStr = OleDb("OleDbConnection", "Provider=Microsoft.ACE.OLEDB.12.0;Data Source=" & VariablesKit.FlPthRunDB)
         VariablesKit.HisConStr = OleDb("OleDbConnection", "Provider=Microsoft.ACE.OLEDB.12.0;Data Source=" & VariablesKit.FlPthHisDB)
         VariablesKit.TmpPrdStr = OleDb("OleDbConnection", "Provider=Microsoft.ACE.OLEDB.12.0;Data Source=" & VariablesKit.ObsphPrdDB)

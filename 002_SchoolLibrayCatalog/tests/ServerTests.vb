@@ -80,6 +80,52 @@ Public Class ServerTests
         Assert.Equal("Соединение с сервером разорвано.", general.LblStatusProg.Text)
     End Sub
 
+    ''' <summary>
+    ''' After connecting, mnuChat starts the message system, which goes on line with its school; a
+    ''' second click finds it running and starts no other.
+    ''' </summary>
+    <Fact>
+    Public Sub ChatStartsOnceFromTheMenu()
+        Dim general = School(SchoolA)
+        Connect(general)
+        ' What the start writes after the check: the chat and its MySql.Data beside the program (here the
+        ' test runner) when missing, and slf06.slf. The program's other libraries (System.*) the chat finds
+        ' through MONO_PATH; it reads the catalog's folders under its LocalApplicationData.
+        Dim written As New List(Of String)
+        For Each f In {({"ChatBiblio.exe", Global.SchoolLibrayCatalog.My.Resources.Resource1.ChatBiblio}), ({"MySql.Data.dll", Global.SchoolLibrayCatalog.My.Resources.Resource1.MySql_Data_dll})}
+            Dim target = Path.Combine(Application.StartupPath, CStr(f(0)))
+            If Not File.Exists(target) Then File.WriteAllBytes(target, f(1)) : written.Add(target)
+        Next
+        Dim libs = Directory.CreateDirectory(Path.Combine(CatalogEnv.Root, "libs")).FullName
+        For Each f In Directory.GetFiles(AppDomain.CurrentDomain.BaseDirectory, "System.*.dll")
+            File.Copy(f, Path.Combine(libs, Path.GetFileName(f)), True)
+        Next
+        File.WriteAllText(VariablesKit.SetFilePth & "slf06.slf", VariablesKit.vKeyData(25))
+        ' The chat's own settings of an earlier run: a first start holds it in a box of its own process.
+        File.WriteAllLines(VariablesKit.SetFilePth & "slf05.slf", Enumerable.Repeat("True", 10).Concat({"15", "-1"}))
+        Environment.SetEnvironmentVariable("MONO_PATH", libs)
+        Environment.SetEnvironmentVariable("XDG_DATA_HOME", CatalogEnv.Root)
+        CatalogEnv.Server("DELETE FROM `UserOnLine`")
+        CatalogEnv.Answering(Sub() general.mnuChat.PerformClick())
+        Dim chat = VariablesKit.myChatProcess
+        Try
+            Dim until = DateTime.Now.AddSeconds(60)
+            Do Until chat.HasExited OrElse CatalogEnv.Server("SELECT * FROM `UserOnLine`").Rows.Count > 0 OrElse DateTime.Now > until
+                CatalogEnv.Pump(500)
+            Loop
+            Assert.Equal({SchoolA}, CatalogEnv.Server("SELECT `UserOU` FROM `UserOnLine`").Rows.Cast(Of DataRow).Select(Function(r) CStr(r(0))).ToArray())
+            Dim seen = CatalogEnv.Answering(Sub() general.mnuChat.PerformClick())
+            Assert.Contains("СИСТЕМА СООБЩЕНИЙ УЖЕ ЗАПУЩЕНА", seen)
+            Assert.Same(chat, VariablesKit.myChatProcess)
+            Assert.False(chat.HasExited)
+        Finally
+            Environment.SetEnvironmentVariable("MONO_PATH", Nothing)
+            Environment.SetEnvironmentVariable("XDG_DATA_HOME", Nothing)
+            If Not chat.HasExited Then Process.GetProcessById(chat.Id).Kill() : chat.WaitForExit()
+            written.ForEach(AddressOf File.Delete)
+        End Try
+    End Sub
+
     <Fact>
     Public Sub PublishWithoutConnectionGivesTheCodesMessage()
         Dim general = School(SchoolA)
