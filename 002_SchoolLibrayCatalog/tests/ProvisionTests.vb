@@ -26,11 +26,11 @@ Public Class ProvisionTests
         Next
         For Each b In {({1, "Математика 5", "Виленкин Н.Я.", "5", 18}), ({2, "История 5-6", "Вигасин А.А.", "5-6", 14}), ({3, "Русский язык 6", "Баранов М.Т.", "6", 32})}
             CatalogEnv.Local("INSERT INTO [FPU]([id],[number],[autor],[title],[klass],[izdatel],[oblastid],[predmetid],[uchstupen],[type],[inoutfpu],[www1],[isbn],[note]) VALUES (?,?,?,?,?,'Просвещение',1,?,'ООО',2,False,'','','')",
-                             b(0), "1.2." & b(0), b(2), b(1), b(3), b(4))
+                             100 + b(0), "1.2." & b(0), b(2), b(1), b(3), b(4))
         Next
         For Each s In {({1, 30}), ({1, 10}), ({2, 50}), ({3, 15})}
             CatalogEnv.Local("INSERT INTO [SchoolBook] ([fpuid],[numlocal],[izdan],[kuplen],[actual],[rate],[summ],[kolvo],[grantou],[grantobm],[spisano],[sklad],[moreparty],[registration],[obmen]) VALUES (?,'',2023,?,5,100,0,?,0,0,0,?,0,'',False)",
-                             s(0), Today.AddMonths(-2), s(1), s(1))
+                             100 + s(0), Today.AddMonths(-2), s(1), s(1))
         Next
         ' Sets given to the classes: SchoolBook 1 to 5А, 2 to 5Б, 3 to 5А, 5Б and 6А, 4 to 6А.
         For Each g In {({"5А", 1}), ({"5Б", 2}), ({"5А", 3}), ({"5Б", 3}), ({"6А", 3}), ({"6А", 4})}
@@ -38,12 +38,12 @@ Public Class ProvisionTests
         Next
     End Sub
 
-    ''' <summary>The school's card on the server, then mnuSrvConct.</summary>
+    ''' <summary>The school's card on the server (its three titles beside the shipped federal list, ids from 101), then mnuSrvConct.</summary>
     Private Shared Sub Connect(general As FormGeneral)
-        CatalogEnv.Server("DELETE FROM `OtchtObspLine`; DELETE FROM `OtchtObspPrdmt`; DELETE FROM `BiblioCard`; DELETE FROM `Clients`; DELETE FROM `FpuServ`;" &
+        CatalogEnv.Server("DELETE FROM `OtchtObspLine`; DELETE FROM `OtchtObspPrdmt`; DELETE FROM `BiblioCard`; DELETE FROM `Clients`;" &
                           "INSERT INTO `Clients` (`idclient`,`shortname`,`fullname`,`phone1`,`email`) VALUES (1,'Школа №1','" & School & "','111-11-11','school1@example.org');" &
                           "INSERT INTO `BiblioCard` (`idcard`,`clientid`,`bibzavfio`,`bibzavphone`,`bibzavmail`) VALUES (1,1,'Иванова И.И.','222-22-22','lib1@example.org');" &
-                          "INSERT INTO `FpuServ` (`id`,`number`,`autor`,`title`,`klass`,`predmetid`) VALUES (1,'1.2.1','Виленкин Н.Я.','Математика 5','5',18),(2,'1.2.2','Вигасин А.А.','История 5-6','5-6',14),(3,'1.2.3','Баранов М.Т.','Русский язык 6','6',32)")
+                          "REPLACE INTO `FpuServ` (`id`,`number`,`autor`,`title`,`klass`,`predmetid`) VALUES (101,'1.2.1','Виленкин Н.Я.','Математика 5','5',18),(102,'1.2.2','Вигасин А.А.','История 5-6','5-6',14),(103,'1.2.3','Баранов М.Т.','Русский язык 6','6',32)")
         ProcKit.PingServ()
         Assert.Contains("Соединение с коллективным сервером установлено.", CatalogEnv.Answering(Sub() general.mnuSrvConct.PerformClick()))
     End Sub
@@ -99,7 +99,7 @@ Public Class ProvisionTests
         Dim seen = CatalogEnv.Answering(Sub() form.BttDataSrvGo.PerformClick(), "Yes")
         Assert.Contains("Передача отчета по обеспеченности Вашего ОУ учебниками на коллективный сервер успешно выполнена!", seen)
         Dim up = CatalogEnv.Server("SELECT `idprch`,`parallel`,`kolvouchn`,`kolvouchb` FROM `OtchtObspLine` WHERE `cardid`=1 ORDER BY `idprch`")
-        Assert.Equal({"1 5 45 40", "2 5-6 75 50", "3 6 30 15"}, up.Rows.Cast(Of DataRow).Select(Function(x) String.Join(" ", x.ItemArray)).ToArray())
+        Assert.Equal({"101 5 45 40", "102 5-6 75 50", "103 6 30 15"}, up.Rows.Cast(Of DataRow).Select(Function(x) String.Join(" ", x.ItemArray)).ToArray())
     End Sub
 
     ''' <summary>
@@ -163,8 +163,8 @@ Public Class ProvisionTests
         Connect(general)
         CatalogEnv.Server("INSERT INTO `Clients` (`idclient`,`shortname`,`fullname`,`phone1`,`email`) VALUES (2,'Школа №2','Municipal school No. 2','333-33-33','school2@example.org');" &
                           "INSERT INTO `BiblioCard` (`idcard`,`clientid`,`bibzavfio`,`bibzavphone`,`bibzavmail`) VALUES (2,2,'Сидорова С.С.','444-44-44','lib2@example.org');" &
-                          "INSERT INTO `OtchtObspLine` (`cardid`,`idprch`,`kolvouchb`,`parallel`,`kolvouchn`,`uchgod`) VALUES (1,1,40,'5',45,2024),(2,2,60,'5-6',70,2024);" &
-                          "INSERT INTO `OtchtObspLine` (`cardid`,`idprch`,`kolvouchb`,`parallel`,`kolvouchn`,`uchgod`,`datecreate`) VALUES (2,3,10,'6',28,2022,NOW() - INTERVAL 2 YEAR);" &
+                          "INSERT INTO `OtchtObspLine` (`cardid`,`idprch`,`kolvouchb`,`parallel`,`kolvouchn`,`uchgod`) VALUES (1,101,40,'5',45,2024),(2,102,60,'5-6',70,2024);" &
+                          "INSERT INTO `OtchtObspLine` (`cardid`,`idprch`,`kolvouchb`,`parallel`,`kolvouchn`,`uchgod`,`datecreate`) VALUES (2,103,10,'6',28,2022,NOW() - INTERVAL 2 YEAR);" &
                           "INSERT INTO `OtchtObspPrdmt` (`cardid`,`idprdmt`,`kls05`,`kls06`,`itg5-9`,`itgall`,`uchgod`) VALUES (2,14,100,17,58,58,2024)")
         CentreMode(general)
         CatalogEnv.Answering(Sub() general.mnuObespechOtherOU.PerformClick())

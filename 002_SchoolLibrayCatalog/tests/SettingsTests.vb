@@ -138,21 +138,24 @@ Public Class SettingsTests
     <Fact>
     Public Sub DeletingTheDatabaseCreatesANewOneFromTheServer()
         Dim general = CatalogEnv.Start()
-        CatalogEnv.Server("DELETE FROM FpuServ; INSERT INTO FpuServ (id,number,autor,title,klass,izdatel) VALUES " &
-                          "(1,'1.1.1.1.1.1','Иванов И.И.','Азбука','1','Просвещение'),(2,'1.1.1.1.2.1','Петров П.П.','Математика','1','Просвещение')")
         CatalogEnv.Local("INSERT INTO [Prepody] ([fio],[kabinet]) VALUES (?,?)", "Сидорова А.А.", "12")
         Dim seen = CatalogEnv.Answering(Sub() general.mnuDelBD.PerformClick(), "Yes")
         CatalogEnv.Pump(3000)
         Assert.Contains(seen, Function(t) t.Contains("Отсутствует файл базы данных"))
         Dim create = Frm.FormCreateDB
         Assert.True(create.PanFinish.Visible)
+        Assert.Equal("Версия загруженного ФПУ - 202105", create.LblVersionInfo.Text)
         Assert.Equal("202105", CatalogEnv.Local("SELECT [fpu] FROM [Version]").Rows(0)(0))
-        Assert.Equal(2, CatalogEnv.Local("SELECT [title] FROM [FPU]").Rows.Count)
+        ' The federal list shipped with the server schema (db/server/server.sql).
+        Assert.Equal(11, CatalogEnv.Local("SELECT [title] FROM [FPU] WHERE [type]=1 AND [inoutfpu]=True").Rows.Count)
         Assert.Equal(0, CatalogEnv.Local("SELECT [fio] FROM [Prepody]").Rows.Count)
         Assert.True(File.Exists(VariablesKit.FlPthWrkDB))
         Assert.Single(Directory.GetFiles(VariablesKit.FlPthBkpDB, "DeleteDB-*.slfr"))
         create.BttMeClose.PerformClick()
         Assert.True(VariablesKit.CrDbComplt)
+        general.mnuRealTimeFPU.PerformClick()
+        Assert.Equal(11, Frm.FormFPU.DGV.Rows.Count)
+        Assert.Contains(Frm.FormFPU.DGV.Rows.Cast(Of DataGridViewRow), Function(r) CStr(r.Cells(3).Value) = "Геометрия" AndAlso CStr(r.Cells(2).Value).StartsWith("Атанасян Л.С."))
     End Sub
 
     <Fact>
