@@ -53,6 +53,11 @@ Friend Module CatalogEnv
         File.WriteAllBytes(VariablesKit.SetFilePth & "slf27.slf", Global.SchoolLibrayCatalog.My.Resources.Resource1.TMPLMESG)
         File.WriteAllText(VariablesKit.SetFilePth & "slf12.slf", "Klass0ExistsNo")
         File.WriteAllText(VariablesKit.SetFilePth & "slf13.slf", "Klass12ExistsNo")
+        ' The installer's first copies: no settings window after a restart, the day the logs are counted
+        ' from, no start without the Internet so far.
+        File.WriteAllText(VariablesKit.SetFilePth & "slf08.slf", Environment.NewLine)
+        File.WriteAllText(VariablesKit.SetFilePth & "slf23.slf", Now.ToString() & Environment.NewLine)
+        File.WriteAllText(VariablesKit.SetFilePth & "slf24.slf", "0")
         VariablesKit.Kl00YesNo = "Klass0ExistsNo" : VariablesKit.Kl12YesNo = "Klass12ExistsNo"
         ' The installer's blank cover and portrait, which the forms show when a book or teacher has none.
         Global.SchoolLibrayCatalog.My.Resources.Resource1.no_cover.Save(VariablesKit.FlPthCover & "_noimg.png")
