@@ -80,6 +80,13 @@ Public Class FormKSU
             DgvItg.Columns(2).AutoSizeMode = DataGridViewAutoSizeColumnMode.Fill
         End If
     End Sub
+    ''' <summary>
+    ''' Under Mono a grid on a tab page not yet shown makes its bound columns again when the page is
+    ''' first shown, so the titles are set again whenever a binding completes.
+    ''' </summary>
+    Private Sub DgvOutItg_DataBindingComplete(sender As Object, e As DataGridViewBindingCompleteEventArgs) Handles DgvOut.DataBindingComplete, DgvItg.DataBindingComplete
+        If sender Is DgvOut Then ProcDgvOutView() Else ProcDgvItgView()
+    End Sub
     Private Sub BttESC_Click(sender As Object, e As EventArgs) Handles BttESC.Click
         ' Clears the workbook held by the viewer before the form closes.
         RGrid.Reset()
@@ -591,7 +598,7 @@ Public Class FormKSU
         RGrid.AddWorksheet(Wk4)
         RGrid.Worksheets(2).Name = "Итоги учета"
 
-        df = RGrid.Worksheets(2).RowCount - (Me.DgvItg.Rows.Count + 5)
+        df = RGrid.Worksheets(2).RowCount - (Me.DgvItg.Rows.Count + 6)
         If df < 0 Then RGrid.Worksheets(2).AppendRows(df * -1)
         RGrid.Worksheets(2).Item(0, 0) = "КНИГА  СУММАРНОГО  УЧЕТА  УЧЕБНИКОВ  " & VariablesKit.DT_InfoOu(0)(0)
         RGrid.Worksheets(2).Item(1, 0) = VariablesKit.DT_InfoOu(0)(4) & ": " & VariablesKit.DT_InfoOu(0)(5) & ".       секретарь тел.: " & VariablesKit.DT_InfoOu(0)(6)
@@ -635,7 +642,7 @@ Public Class FormKSU
             RGrid.Worksheets(2).Cells(i, 1).DataFormat = DataFormat.CellDataFormatFlag.Text
         Next
 
-        For i As Integer = 6 To DgvItg.Rows.Count + 3
+        For i As Integer = 6 To DgvItg.Rows.Count + 5
             RGrid.Worksheets(2).Item(i, 0) = DgvItg.Rows(i - 6).Cells(1).Value
             RGrid.Worksheets(2).Item(i, 1) = DgvItg.Rows(i - 6).Cells(2).Value
 
@@ -708,11 +715,10 @@ Public Class FormKSU
             FormKsuPrint = True
             Me.Enabled = False
             ' Show comes first so the print form loads before its grid and list are filled here.
-            ' It stays hidden until filling ends.
+            ' It stays hidden until filling ends; its Load reads PaperAlbum.
+            PaperAlbum = False
             FormX_Print.Show()
             FormX_Print.Visible = False
-
-            PaperAlbum = False
 
             FormX_Print.LblFormHeader.Text = Me.LblNameForm.Text
             FormX_Print.TxBoxColontitul.Text = Me.LblNameForm.Text + ".  Библиотека  " & VariablesKit.DT_InfoOu(0)(0) & vbNewLine & _

@@ -67,17 +67,20 @@ Partial Public Class FormOtchtObespechOtherOU
         DGV_AllOuLine.ColumnHeadersDefaultCellStyle.BackColor = Color.LightSkyBlue
         DGV_AllOuLine.ColumnHeadersDefaultCellStyle.Font = New Font("", 10)
 
-        DGV_AllOuLine.Columns(0).HeaderText = "Параллель"
+        ' The columns of the one-school line report (DGVOneOuLineExt), the counts summed.
+        DGV_AllOuLine.Columns(0).HeaderText = "№ ФПУ"
         DGV_AllOuLine.Columns(1).HeaderText = "Предмет"
-        DGV_AllOuLine.Columns(2).HeaderText = "Наличие"
-        DGV_AllOuLine.Columns(3).HeaderText = "Необходимо"
-        DGV_AllOuLine.Columns(4).HeaderText = "Обновление"
+        DGV_AllOuLine.Columns(2).HeaderText = "Автор"
+        DGV_AllOuLine.Columns(3).HeaderText = "Парлл"
+        DGV_AllOuLine.Columns(4).HeaderText = "Клв.Учб."
+        DGV_AllOuLine.Columns(5).HeaderText = "Клв.Учн."
 
         DGV_AllOuLine.Columns(0).Width = 100
         DGV_AllOuLine.Columns(1).AutoSizeMode = DataGridViewAutoSizeColumnMode.Fill
-        DGV_AllOuLine.Columns(2).Width = 100
+        DGV_AllOuLine.Columns(2).AutoSizeMode = DataGridViewAutoSizeColumnMode.Fill
         DGV_AllOuLine.Columns(3).Width = 100
         DGV_AllOuLine.Columns(4).Width = 100
+        DGV_AllOuLine.Columns(5).Width = 100
     End Sub
     '4.dgv_OneOuPredmet обеспеченность по предметам 
     Private Sub DGVOneOuPredmtExt()

@@ -223,19 +223,53 @@ Partial Public Class FormOtchtObespechOtherOU
         End Select
     End Sub
 
+    ''' <summary>
+    ''' The summary of the schools selected in the card list (ArrCardID): their line reports of the
+    ''' period added up per textbook, and the subject percentages averaged over the schools that
+    ''' gave them (254 means no value).
+    ''' </summary>
     Private Sub BttOtchetAllOu_Click(sender As Object, e As EventArgs) Handles BttOtchetAllOu.Click
         Select Case BttOtchetAllOu.Text
             Case "СВОДНЫЙ   ОТЧЕТ   МО"
                 If DGV_BiblioCard.CurrentRow Is Nothing Then
                     Exit Sub
                 End If
+                AllOrOneOU = "AllOuOtchet"
                 PanBiblioCard.Enabled = False
                 PanBiblioCard.Visible = False
                 PanOtchetAllOU.Visible = True
                 PanOtchetAllOU.Enabled = True
+                TabCntrlAllOU.SelectedIndex = 0
+                TipOtcheta = "linebook"
                 LblNameForm.Text = "Отчеты по книгообеспеченности - сводный отчет со всех ОУ МО"
                 BttOtchetOneOU.Enabled = False
                 BttOtchetAllOu.Text = "НАЗАД"
+                Dim InCards As String = String.Join(",", ArrCardID.Select(Function(c, i) "@c" & i))
+                Dim Avg As String = String.Join(",", {"kls00", "kls01", "kls02", "kls03", "kls04", "itg0-4", "kls05", "kls06", "kls07", "kls08", "kls09", "itg5-9", "kls10", "kls11", "kls12", "itg10-12", "itgall"}.Select(Function(k) "ROUND(AVG(NULLIF(`OtchtObspPrdmt`.`" & k & "`,254))) AS `" & k & "`"))
+                Dim CmdAll As New MySqlCommand("SELECT `FpuServ`.`number`,`UchbPredm`.`nameprdmt`,`FpuServ`.`autor`,`FpuServ`.`klass`,SUM(`OtchtObspLine`.`kolvouchb`) AS `kolvouchb`,SUM(`OtchtObspLine`.`kolvouchn`) AS `kolvouchn` FROM ((`FpuServ` INNER JOIN `UchbPredm` ON `FpuServ`.`predmetid`=`UchbPredm`.`id`) INNER JOIN `OtchtObspLine` ON `OtchtObspLine`.`idprch`=`FpuServ`.`id`) " &
+                        "WHERE `OtchtObspLine`.`cardid` IN (" & InCards & ") And (`OtchtObspLine`.`datecreate` BETWEEN " & ReqTimeInterval & ") GROUP BY `FpuServ`.`id`,`FpuServ`.`number`,`UchbPredm`.`nameprdmt`,`FpuServ`.`autor`,`FpuServ`.`klass` ORDER BY `UchbPredm`.`nameprdmt`,`FpuServ`.`number`;" &
+                        "SELECT `UchbPredm`.`nameprdmt`," & Avg & " FROM (`UchbPredm` INNER JOIN `OtchtObspPrdmt` ON `OtchtObspPrdmt`.`idprdmt`=`UchbPredm`.`id`) " &
+                        "WHERE `OtchtObspPrdmt`.`cardid` IN (" & InCards & ") And (`OtchtObspPrdmt`.`datecreate` BETWEEN " & ReqTimeInterval & ") GROUP BY `UchbPredm`.`nameprdmt` ORDER BY `UchbPredm`.`nameprdmt`", VariablesKit.JobConStr)
+                For i As Integer = 0 To ArrCardID.Length - 1
+                    CmdAll.Parameters.AddWithValue("@c" & i, ArrCardID(i))
+                Next
+                Dim DS_All As New DataSet
+                Try
+                    Call New MySqlDataAdapter(CmdAll).Fill(DS_All)
+                    DT_ObespechLineAll = DS_All.Tables(0)
+                    DT_ObespechPredmtAll = DS_All.Tables(1)
+                    DGV_AllOuLine.DataSource = DT_ObespechLineAll
+                    DGV_AllOuPredmet.DataSource = DT_ObespechPredmtAll
+                    DGVAllOuLineExt()
+                Catch ex As Exception
+                    If VariablesKit.JobConStr.State = ConnectionState.Open Then VariablesKit.JobConStr.Close()
+                    If VariablesKit.LogEnabled Then
+                        Using sw As New StreamWriter(VariablesKit.LogFilePth, True, Encoding.UTF8)
+                            sw.WriteLine(TimeString & "  Не удалось получить данные сводного отчета (обеспеченность)..." & vbCrLf & Strings.Left(ex.ToString, 250))
+                        End Using
+                    End If
+                    Close()
+                End Try
             Case "НАЗАД"
                 PanBiblioCard.Enabled = True
                 PanBiblioCard.Visible = True
@@ -244,10 +278,23 @@ Partial Public Class FormOtchtObespechOtherOU
                 LblNameForm.Text = "Отчеты по книгообеспеченности - образовательные учреждения"
                 BttOtchetOneOU.Enabled = True
                 BttOtchetAllOu.Text = "СВОДНЫЙ   ОТЧЕТ   МО"
+                AllOrOneOU = ""
+                TipOtcheta = ""
                 ' The default interval is rebuilt when leaving the summary view, in the same way
                 ' as when leaving the single-school view.
                 TimeIntervalCreate()
         End Select
+    End Sub
+
+    ''' <summary>
+    ''' The subject summary sits on a tab page not yet shown, whose bound columns Mono makes again
+    ''' when the page is first shown; the titles are set whenever a binding completes.
+    ''' </summary>
+    Private Sub DGV_AllOuPredmet_DataBindingComplete(sender As Object, e As DataGridViewBindingCompleteEventArgs) Handles DGV_AllOuPredmet.DataBindingComplete
+        DGV_AllOuPredmet.Columns(0).AutoSizeMode = DataGridViewAutoSizeColumnMode.Fill
+        For k As Integer = 0 To DGV_AllOuPredmet.Columns.Count - 1
+            DGV_AllOuPredmet.Columns(k).HeaderText = {"Предмет", "Пр 00", "Пр 01", "Пр 02", "Пр 03", "Пр 04", "НОО", "Пр 05", "Пр 06", "Пр 07", "Пр 08", "Пр 09", "ООО", "Пр 10", "Пр 11", "Пр 12", "СОО", "Итого"}(k)
+        Next
     End Sub
 
     Private Sub BttDateSelectClose_Click(sender As Object, e As EventArgs) Handles BttDateSelectClose.Click

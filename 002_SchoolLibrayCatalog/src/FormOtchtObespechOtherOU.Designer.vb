@@ -284,6 +284,7 @@ Partial Class FormOtchtObespechOtherOU
             Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.DGV_BiblioCard.AutoSizeColumnsMode = System.Windows.Forms.DataGridViewAutoSizeColumnsMode.Fill
         Me.DGV_BiblioCard.BackgroundColor = System.Drawing.Color.White
+        Me.DGV_BiblioCard.ContextMenuStrip = Me.ContextMenuStripObespechnAlOU
         Me.DGV_BiblioCard.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         DataGridViewCellStyle1.Alignment = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
         DataGridViewCellStyle1.BackColor = System.Drawing.SystemColors.Window
@@ -409,6 +410,7 @@ Partial Class FormOtchtObespechOtherOU
             Or System.Windows.Forms.AnchorStyles.Left) _
             Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.DGV_OneOuLine.BackgroundColor = System.Drawing.Color.White
+        Me.DGV_OneOuLine.ContextMenuStrip = Me.ContextMenuStripObespechnAlOU
         DataGridViewCellStyle2.Alignment = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
         DataGridViewCellStyle2.BackColor = System.Drawing.SystemColors.Window
         DataGridViewCellStyle2.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(204, Byte))
@@ -448,6 +450,7 @@ Partial Class FormOtchtObespechOtherOU
             Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.DGV_OneOuPredmet.AutoSizeColumnsMode = System.Windows.Forms.DataGridViewAutoSizeColumnsMode.Fill
         Me.DGV_OneOuPredmet.BackgroundColor = System.Drawing.Color.White
+        Me.DGV_OneOuPredmet.ContextMenuStrip = Me.ContextMenuStripObespechnAlOU
         Me.DGV_OneOuPredmet.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         DataGridViewCellStyle3.Alignment = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
         DataGridViewCellStyle3.BackColor = System.Drawing.SystemColors.Window
@@ -537,6 +540,7 @@ Partial Class FormOtchtObespechOtherOU
             Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.DGV_AllOuLine.AutoSizeColumnsMode = System.Windows.Forms.DataGridViewAutoSizeColumnsMode.Fill
         Me.DGV_AllOuLine.BackgroundColor = System.Drawing.Color.White
+        Me.DGV_AllOuLine.ContextMenuStrip = Me.ContextMenuStripObespechnAlOU
         Me.DGV_AllOuLine.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         DataGridViewCellStyle4.Alignment = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
         DataGridViewCellStyle4.BackColor = System.Drawing.SystemColors.Window
@@ -576,6 +580,7 @@ Partial Class FormOtchtObespechOtherOU
             Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.DGV_AllOuPredmet.AutoSizeColumnsMode = System.Windows.Forms.DataGridViewAutoSizeColumnsMode.Fill
         Me.DGV_AllOuPredmet.BackgroundColor = System.Drawing.Color.White
+        Me.DGV_AllOuPredmet.ContextMenuStrip = Me.ContextMenuStripObespechnAlOU
         Me.DGV_AllOuPredmet.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         DataGridViewCellStyle5.Alignment = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
         DataGridViewCellStyle5.BackColor = System.Drawing.SystemColors.Window

@@ -91,6 +91,13 @@ Partial Public Class FormOtchtObespechOtherOU
     End Sub
 
     ''' <summary>
+    ''' The summary's tabs: 0 the lines, 1 the subjects, as copying and printing read TipOtcheta.
+    ''' </summary>
+    Private Sub TabCntrlAllOU_SelectedIndexChanged(sender As Object, e As EventArgs) Handles TabCntrlAllOU.SelectedIndexChanged
+        TipOtcheta = If(TabCntrlAllOU.SelectedIndex = 1, "predmety", "linebook")
+    End Sub
+
+    ''' <summary>
     ''' The grid of the view shown: the card list while no report is built, else the report's grid.
     ''' </summary>
     Private Function DgvShown() As DataGridView
@@ -102,7 +109,8 @@ Partial Public Class FormOtchtObespechOtherOU
     Private Sub CntxtMenuCopyRows_Click(sender As Object, e As System.EventArgs) Handles CntxtMenuCopyRows.Click
         Dim Dgv As DataGridView = DgvShown()
         Dgv.ClipboardCopyMode = DataGridViewClipboardCopyMode.EnableWithoutHeaderText
-        If (Dgv.GetCellCount(DataGridViewElementStates.Selected) > 0) Then
+        ' Mono leaves the Selected state off the cells of a selected row, so GetCellCount finds none.
+        If Dgv.SelectedCells.Count > 0 Then
             Try
                 Clipboard.SetDataObject(Dgv.GetClipboardContent())
             Catch ex As Exception
@@ -127,6 +135,7 @@ Partial Public Class FormOtchtObespechOtherOU
         End If
         FormOtchtObespechOtherOUPrint = True
         Me.Enabled = False
+        PaperAlbum = (Dgv IsNot DGV_OneOuLine)
         FormX_Print.Show()
         FormX_Print.Visible = False
         Threading.Thread.Sleep(500)
@@ -150,7 +159,6 @@ Partial Public Class FormOtchtObespechOtherOU
         Else
             DT_ObespechPredmtAllPrn = Prn
         End If
-        PaperAlbum = (Dgv IsNot DGV_OneOuLine)
         FmtPrepare = New Integer(Prn.Columns.Count - 1) {}
         FormX_Print.DGV_Print.DataSource = Nothing
         FormX_Print.DGV_Print.DataSource = Prn

@@ -398,8 +398,8 @@ Partial Public Class FormOtchtPostuplenie
             MsgBox("Сводная таблица учебников пуста.", MsgBoxStyle.Information, "Школьная БИБЛИОТЕКА") : Exit Sub
         End If
         FormOtchtPostupleniePrint = True : Enabled = False
-        FormX_Print.Show() : FormX_Print.Visible = False
         PaperAlbum = True
+        FormX_Print.Show() : FormX_Print.Visible = False
         System.Threading.Thread.Sleep(500) : System.Windows.Forms.Application.DoEvents()
         FormX_Print.LblFormHeader.Text = LblNameForm.Text
         FormX_Print.TxBoxColontitul.Text = LblNameForm.Text & ".  Библиотека  " & DT_InfoOu(0)(0) & "  Состояние на " & Date.Today

@@ -73,8 +73,8 @@ Partial Public Class FormOtchtSpisanie
 
             ' Show creates the print form's controls while Visible = False keeps it hidden. The
             ' pause and DoEvents let it finish loading before its controls are filled.
-            FormX_Print.Show() : FormX_Print.Visible = False
             PaperAlbum = True
+            FormX_Print.Show() : FormX_Print.Visible = False
             System.Threading.Thread.Sleep(500) : System.Windows.Forms.Application.DoEvents()
             FormX_Print.LblFormHeader.Text = LblNameForm.Text
             ' DT_InfoOu(0)(0) reads the first cell of the first row, so that table must hold at
@@ -146,9 +146,9 @@ Partial Public Class FormOtchtSpisanie
             End If
             FormOtchtStaryePrint = True : Enabled = False
 
+            PaperAlbum = True
             FormX_Print.Show() : FormX_Print.Visible = False
 
-            PaperAlbum = True
             System.Threading.Thread.Sleep(500) : System.Windows.Forms.Application.DoEvents()
             FormX_Print.LblFormHeader.Text = LblNameForm.Text
             ' The header names the selection basis chosen by the radio button: purchase date or

@@ -193,6 +193,29 @@ Public Class ProvisionTests
         Assert.Equal({"1.2.1 Математика Виленкин Н.Я. 5 40 45"}, lines())
     End Sub
 
+    ''' <summary>
+    ''' Both schools reported «Математика 5» this month; the summary of the two adds up its copies and
+    ''' pupils, and averages their subject percentages.
+    ''' </summary>
+    <Fact>
+    Public Sub SummaryOfTwoSchoolsAddsUpTheLineBothReported()
+        Dim general = CatalogEnv.Start()
+        SchoolData()
+        Connect(general)
+        CatalogEnv.Server("INSERT INTO `Clients` (`idclient`,`shortname`,`fullname`,`phone1`,`email`) VALUES (2,'Школа №2','Municipal school No. 2','333-33-33','school2@example.org');" &
+                          "INSERT INTO `BiblioCard` (`idcard`,`clientid`,`bibzavfio`,`bibzavphone`,`bibzavmail`) VALUES (2,2,'Сидорова С.С.','444-44-44','lib2@example.org');" &
+                          "INSERT INTO `OtchtObspLine` (`cardid`,`idprch`,`kolvouchb`,`parallel`,`kolvouchn`,`uchgod`) VALUES (1,1,40,'5',45,2024),(2,1,30,'5',25,2024),(2,2,60,'5-6',70,2024);" &
+                          "INSERT INTO `OtchtObspPrdmt` (`cardid`,`idprdmt`,`kls05`,`kls06`,`uchgod`) VALUES (1,18,89,254,2024),(2,18,100,254,2024)")
+        CentreMode(general)
+        CatalogEnv.Answering(Sub() general.mnuObespechOtherOU.PerformClick())
+        Dim form = F(Of FormOtchtObespechOtherOU)()
+        form.DGV_BiblioCard.SelectAll()
+        form.BttOtchetAllOu.PerformClick()
+        Assert.Equal({"1.2.2 История Вигасин А.А. 5-6 60 70", "1.2.1 Математика Виленкин Н.Я. 5 70 70"},
+                     form.DGV_AllOuLine.Rows.Cast(Of DataGridViewRow).Select(Function(r) String.Join(" ", r.Cells.Cast(Of DataGridViewCell).Select(Function(c) CStr(c.Value)))).ToArray())
+        Assert.Equal({"Математика", "95", ""}, {0, 7, 8}.Select(Function(k) form.DGV_AllOuPredmet.Rows(0).Cells(k).Value.ToString()).ToArray())
+    End Sub
+
     ''' <summary>Opened from mnuSeeServFileObspchnst; grade 7 has no books.</summary>
     <Fact>
     Public Sub GradeWithoutBooksGivesTheCodesMessage()

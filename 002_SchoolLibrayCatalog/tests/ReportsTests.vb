@@ -144,6 +144,22 @@ Public Class ReportsTests
     End Sub
 
     <Fact>
+    Public Sub SavedLedgerEndsWithTheCurrentBalance()
+        Dim general = School()
+        CatalogEnv.Answering(Sub() general.mnuKSU.PerformClick())
+        Dim f = Forms.FormKSU
+        Dim file = Path.Combine(VariablesKit.TmpFilePth, "ksu.xlsx")
+        CatalogEnv.Answering(Sub() f.BttFileSave.PerformClick(), dialog:=Sub(d) PickFile(d, file))
+        Dim back As New unvell.ReoGrid.ReoGridControl
+        back.Load(file, unvell.ReoGrid.IO.FileFormat.Excel2007)
+        ' The totals start at row 6 of «Итоги учета», in the tab's order.
+        Dim ws = back.Worksheets(2)
+        Dim last = 5 + f.DgvItg.Rows.Count
+        Assert.Equal({"Выбыло за 2020 год", "Состоит на 2020 год"}, {CStr(ws(last - 1, 0)), CStr(ws(last, 0))})
+        Assert.StartsWith("27 экземпляров,   на сумму 7850", CStr(ws(last, 1)))
+    End Sub
+
+    <Fact>
     Public Sub TheViewerRefusesAFileThatIsNotXlsx()
         Dim general = School()
         Dim file = Path.Combine(VariablesKit.TmpFilePth, "list.txt")
