@@ -747,6 +747,11 @@ Public Class FormX_Print
         ' PrintPreviewDialog1 is given a fixed size before each showing; the designer size is 400
         ' by 300.
         PrintPreviewDialog1.ClientSize = New System.Drawing.Size(1200, 700)
+        ' Mono's preview draws each page at the paper's portrait size whatever Landscape says, so
+        ' there a landscape page is given as the paper turned.
+        With PrintDocument1.DefaultPageSettings
+            If Type.GetType("Mono.Runtime") IsNot Nothing AndAlso .Landscape Then .PaperSize = New PaperSize(.PaperSize.PaperName, .PaperSize.Height, .PaperSize.Width) : .Landscape = False
+        End With
         PrintPreviewDialog1.Document = PrintDocument1
         PrintPreviewDialog1.ShowDialog(Me)
     End Sub

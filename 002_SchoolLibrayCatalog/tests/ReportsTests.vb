@@ -191,6 +191,8 @@ Public Class ReportsTests
                                                                             d.Close()
                                                                         End Sub)
         Assert.Equal(1, pages.Length)
+        ' The write-off table is printed on a landscape page (PaperAlbum).
+        Assert.True(page.Width > page.Height)
         ' The table's rules: its left border is the first tall dark column; a rule is a row of the
         ' page dark over the first 400 points from it: above and below the header and below each row.
         Using bmp = page
