@@ -231,6 +231,26 @@ Public Class BooksTests
     End Sub
 
     <Fact>
+    Public Sub SumsKeepTheirKopecksWhenAddedAndEdited()
+        general.mnuCreateCardBook.PerformClick()
+        CatalogEnv.Pump(200)
+        Dim fpu = Open(Of FormFPU)()
+        Choose(fpu.DGV, "Математика")
+        fpu.BttBooksAdd.PerformClick()
+        FillCard("8250,50", "25", "K-2")
+        Assert.Equal({8250.5D, 330.02D}, {CDec(Book("Математика")("summ")), CDec(Book("Математика")("rate"))})
+        CatalogEnv.CloseForms()
+        general.mnuBooksEdit.PerformClick()
+        CatalogEnv.Pump(200)
+        Dim edit = Open(Of FormBooksEdit)()
+        Choose(edit.DGVCenaKolvo, "Математика")
+        Type(edit.TxBoxSumm, "9000,75")
+        edit.BttOk.Focus()
+        CatalogEnv.Answering(Sub() edit.BttOk.PerformClick())
+        Assert.Equal(9000.75D, CDec(Book("Математика")("summ")))
+    End Sub
+
+    <Fact>
     Public Sub WriteOffAndItsReversal()
         Stock("Математика", 30)
         general.mnuWriteOff.PerformClick()

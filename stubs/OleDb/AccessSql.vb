@@ -43,7 +43,7 @@ Namespace Global.System.Data.OleDb
 
         Friend Shared Sub RegisterFunctions()
             If _registered Then Return
-            For Each t In {GetType(AccessNow), GetType(AccessDate), GetType(AccessCDate)}
+            For Each t In {GetType(AccessNow), GetType(AccessDate), GetType(AccessCDate), GetType(AccessCNum)}
                 SqliteFunction.RegisterFunction(t)
             Next
             _registered = True
@@ -81,6 +81,17 @@ Namespace Global.System.Data.OleDb
             Catch ex As FormatException
                 Return New FormatException("Data type mismatch in criteria expression.")
             End Try
+        End Function
+    End Class
+
+    ' CNUM: text in a number column, read as the current culture writes numbers ("8250,50"); other text stays.
+    <SqliteFunction(Name:="CNUM", Arguments:=1, FuncType:=FunctionType.Scalar)>
+    Friend Class AccessCNum
+        Inherits SqliteFunction
+        Public Overrides Function Invoke(args() As Object) As Object
+            Dim n As Double
+            If TypeOf args(0) Is String AndAlso Double.TryParse(CStr(args(0)), NumberStyles.Any, CultureInfo.CurrentCulture, n) Then Return n
+            Return args(0)
         End Function
     End Class
 
