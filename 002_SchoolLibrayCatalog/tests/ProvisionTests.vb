@@ -204,7 +204,7 @@ Public Class ProvisionTests
         Connect(general)
         CatalogEnv.Server("INSERT INTO `Clients` (`idclient`,`shortname`,`fullname`,`phone1`,`email`) VALUES (2,'Школа №2','Municipal school No. 2','333-33-33','school2@example.org');" &
                           "INSERT INTO `BiblioCard` (`idcard`,`clientid`,`bibzavfio`,`bibzavphone`,`bibzavmail`) VALUES (2,2,'Сидорова С.С.','444-44-44','lib2@example.org');" &
-                          "INSERT INTO `OtchtObspLine` (`cardid`,`idprch`,`kolvouchb`,`parallel`,`kolvouchn`,`uchgod`) VALUES (1,1,40,'5',45,2024),(2,1,30,'5',25,2024),(2,2,60,'5-6',70,2024);" &
+                          "INSERT INTO `OtchtObspLine` (`cardid`,`idprch`,`kolvouchb`,`parallel`,`kolvouchn`,`uchgod`) VALUES (1,101,40,'5',45,2024),(2,101,30,'5',25,2024),(2,102,60,'5-6',70,2024);" &
                           "INSERT INTO `OtchtObspPrdmt` (`cardid`,`idprdmt`,`kls05`,`kls06`,`uchgod`) VALUES (1,18,89,254,2024),(2,18,100,254,2024)")
         CentreMode(general)
         CatalogEnv.Answering(Sub() general.mnuObespechOtherOU.PerformClick())

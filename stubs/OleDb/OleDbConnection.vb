@@ -103,15 +103,15 @@ Namespace Global.System.Data.OleDb
                 Using cmd = db.CreateCommand()
                     cmd.CommandText = AccessSql.Translate(script)
                     cmd.ExecuteNonQuery()
-                    Dim dateCols As New List(Of KeyValuePair(Of String, String))
+                    Dim convertedCols As New List(Of KeyValuePair(Of String, String))
                     cmd.CommandText = "SELECT m.name, '['||p.name||']='||CASE WHEN upper(p.type) LIKE 'DATE%' OR upper(p.type) LIKE 'TIME%' THEN 'CDATE' ELSE 'CNUM' END||'(['||p.name||'])' FROM sqlite_master m, pragma_table_info(m.name) p " &
                         "WHERE m.type='table' AND (upper(p.type) LIKE 'DATE%' OR upper(p.type) LIKE 'TIME%' OR upper(p.type) IN ('CURRENCY','MONEY','DOUBLE','SINGLE','FLOAT','REAL','DECIMAL','NUMERIC'))"
                     Using r = cmd.ExecuteReader()
                         While r.Read()
-                            dateCols.Add(New KeyValuePair(Of String, String)(r.GetString(0), r.GetString(1)))
+                            convertedCols.Add(New KeyValuePair(Of String, String)(r.GetString(0), r.GetString(1)))
                         End While
                     End Using
-                    For Each t In dateCols.GroupBy(Function(p) p.Key)
+                    For Each t In convertedCols.GroupBy(Function(p) p.Key)
                         Dim upd = "UPDATE [" & t.Key & "] SET " & String.Join(",", t.Select(Function(p) p.Value))
                         cmd.CommandText = "CREATE TRIGGER [" & t.Key & "_dates_ins] AFTER INSERT ON [" & t.Key & "] BEGIN " & upd & " WHERE rowid=NEW.rowid; END;" &
                             "CREATE TRIGGER [" & t.Key & "_dates_upd] AFTER UPDATE ON [" & t.Key & "] BEGIN " & upd & " WHERE rowid=NEW.rowid; END;" & upd
