@@ -754,9 +754,9 @@ Public Class FormAbnmntPrep
         Me.Enabled = False 'делаем форму не активной на время работы модуля печати
         ' The print form is shown hidden, filled, and only made visible at the end. Sleep and
         ' DoEvents let it finish loading before its controls are set.
+        PaperAlbum = True
         FormX_Print.Show()
         FormX_Print.Visible = False
-        PaperAlbum = True
 
         Thread.Sleep(500)
         Application.DoEvents()

@@ -134,10 +134,10 @@ Partial Public Class FormAbnmntUchn
 
         ' Show creates the print form and its controls. Hiding it at once keeps it out of sight
         ' until it is filled and shown at the end.
+        PaperAlbum = True
         FormX_Print.Show()
         FormX_Print.Visible = False
 
-        PaperAlbum = True
         System.Threading.Thread.Sleep(500)
         Application.DoEvents()   ' таймер интервалом 500 не обеспечивает необходимую задержку - выполняем принудительный проход очереди обращения Windows
         FormX_Print.LblFormHeader.Text = LblFIO.Text

@@ -912,9 +912,9 @@ Public Class FormBooksCard
 				Me.Enabled = False
 				' The print form is created hidden and made visible only after every label and the
 				' grid are filled.
+				PaperAlbum = False
 				FormX_Print.Show()
 				FormX_Print.Visible = False
-				PaperAlbum = False
 				FormX_Print.LblFormHeader.Text = "Состояние партии учебника: хранение, выдача, списание."
 				FormX_Print.TxBoxColontitul.Text = DGVUchbnkSelect.CurrentRow.Cells(1).Value &
 									",   для " & DGVUchbnkSelect.CurrentRow.Cells(2).Value & " кл.,   " &

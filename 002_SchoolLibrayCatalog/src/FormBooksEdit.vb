@@ -538,9 +538,13 @@ Public Class FormBooksEdit
                     ' decimal point only where the culture uses a comma.
                     vSUMM = CDec(TxBoxSumm.Text)
                     vKOLVO = CInt(TxBoxKolvo.Text)
-                    ' The on-shelf count is set to the full new batch count. Tab 1 lists only
-                    ' batches not yet handed out to classes, so none of the copies are away.
-                    vSKLAD = vKOLVO
+                    ' The on-shelf count is the new batch count less the copies written off. Tab 1
+                    ' lists only batches not handed out to classes, so no other copies are away.
+                    Dim sql_cmd_Spisano As New OleDbCommand("SELECT [spisano] FROM [SchoolBook] WHERE [id]=?", LclConStr)
+                    sql_cmd_Spisano.Parameters.AddWithValue("@id", vID)
+                    LclConStr.Open()
+                    vSKLAD = vKOLVO - CInt(sql_cmd_Spisano.ExecuteScalar())
+                    LclConStr.Close()
                     ' Price per copy is the batch cost divided by the copy count; for example
                     ' 4500,00 / 30 = 150. TxBoxKolvo_LostFocus rejects 0, and Decimal division by
                     ' 0 would throw DivideByZeroException here.
@@ -572,7 +576,7 @@ Public Class FormBooksEdit
                             LclConStr.Close()
                             If LogEnabled = True Then
                                 Using sw As New System.IO.StreamWriter(LogFilePth, True, System.Text.Encoding.UTF8)
-                                    sw.WriteLine(TimeString & "  Сведения о выбранном учебнике (" & DGVCenaKolvo.CurrentRow.Cells(3).Value & ") успешно исправлены.")
+                                    sw.WriteLine(TimeString & "  Сведения о выбранном учебнике (" & DGVCenaKolvo.CurrentRow.Cells(2).Value & ") успешно исправлены.")
                                 End Using
                             End If
                             MsgBox("Сведения об учебнике:" & vbNewLine & DGVCenaKolvo.CurrentRow.Cells(2).Value & vbNewLine & DGVCenaKolvo.CurrentRow.Cells(3).Value & " кл." & vbNewLine & DGVCenaKolvo.CurrentRow.Cells(4).Value & vbNewLine & vbNewLine & "успешно изменены.", 64, "Школьная БИБЛИОТЕКА")

@@ -624,11 +624,11 @@ Public Class FormBooksObmenReturn
             Me.Enabled = False
             ' The print form is shown hidden and given time to load before its grid and header are
             ' filled.
+            PaperAlbum = True
             FormX_Print.Show()
             FormX_Print.Visible = False
             System.Threading.Thread.Sleep(500)
             Application.DoEvents()
-            PaperAlbum = True
             FormX_Print.LblFormHeader.Text = LblFormHeader.Text
             If PanImpReturn.Visible = True Then
                 ' On an empty list, the flags and this form's state are restored before leaving.

@@ -22,11 +22,11 @@ Partial Public Class FormDolghniki
         FormDolghnikiPrint = True ' печать из списка задолжников
         Enabled = False           ' блокируем визуально обрабатываемую форму
         ' открываем модуль для работы с печатью
+        PaperAlbum = True         ' альбомный лист бумаги для печати
         FormX_Print.Show()
         ' The print form is shown so it loads, then hidden at once. It becomes visible only after
         ' its grid is filled and formatted.
         FormX_Print.Visible = False
-        PaperAlbum = True         ' альбомный лист бумаги для печати
         ' The fixed 500 ms wait plus DoEvents lets the print form process its pending messages
         ' before its controls are written to.
         Threading.Thread.Sleep(500) ' ждем, чтобы форма успела показаться
@@ -339,7 +339,7 @@ Partial Public Class FormDolghniki
             DGVAbnmPrpd.ClipboardCopyMode = DataGridViewClipboardCopyMode.EnableWithoutHeaderText
             ' GetClipboardContent gives nothing to copy when no cell is selected, so the call is
             ' made only when the selection is not empty.
-            If DGVAbnmPrpd.GetCellCount(DataGridViewElementStates.Selected) > 0 Then
+            If DGVAbnmPrpd.SelectedCells.Count > 0 Then
                 ' Any clipboard failure is swallowed. The menu command then simply leaves the
                 ' clipboard as it was.
                 Try
@@ -352,7 +352,7 @@ Partial Public Class FormDolghniki
         If PanAbnmUchn.Visible Then
             ' карточка "A-Y"
             DGVAbnmUchn.ClipboardCopyMode = DataGridViewClipboardCopyMode.EnableWithoutHeaderText
-            If DGVAbnmUchn.GetCellCount(DataGridViewElementStates.Selected) > 0 Then
+            If DGVAbnmUchn.SelectedCells.Count > 0 Then
                 Try
                     Clipboard.SetDataObject(DGVAbnmUchn.GetClipboardContent())
                 Catch ex As Exception
@@ -363,7 +363,7 @@ Partial Public Class FormDolghniki
         If PanKlass.Visible Then
             ' карточка "Классные руков."
             DGVKlass.ClipboardCopyMode = DataGridViewClipboardCopyMode.EnableWithoutHeaderText
-            If DGVKlass.GetCellCount(DataGridViewElementStates.Selected) > 0 Then
+            If DGVKlass.SelectedCells.Count > 0 Then
                 Try
                     Clipboard.SetDataObject(DGVKlass.GetClipboardContent())
                 Catch ex As Exception
@@ -380,7 +380,7 @@ Partial Public Class FormDolghniki
         If PanAbnmPrpd.Visible Then
             ' карточка "@-П"
             DGVAbnmPrpd.ClipboardCopyMode = DataGridViewClipboardCopyMode.EnableAlwaysIncludeHeaderText
-            If DGVAbnmPrpd.GetCellCount(DataGridViewElementStates.Selected) > 0 Then
+            If DGVAbnmPrpd.SelectedCells.Count > 0 Then
                 Try
                     Clipboard.SetDataObject(DGVAbnmPrpd.GetClipboardContent())
                 Catch ex As Exception
@@ -391,7 +391,7 @@ Partial Public Class FormDolghniki
         If PanAbnmUchn.Visible Then
             ' карточка "A-Y"
             DGVAbnmUchn.ClipboardCopyMode = DataGridViewClipboardCopyMode.EnableAlwaysIncludeHeaderText
-            If DGVAbnmUchn.GetCellCount(DataGridViewElementStates.Selected) > 0 Then
+            If DGVAbnmUchn.SelectedCells.Count > 0 Then
                 Try
                     Clipboard.SetDataObject(DGVAbnmUchn.GetClipboardContent())
                 Catch ex As Exception
@@ -402,7 +402,7 @@ Partial Public Class FormDolghniki
         If PanKlass.Visible Then
             ' карточка "Классные руков."
             DGVKlass.ClipboardCopyMode = DataGridViewClipboardCopyMode.EnableAlwaysIncludeHeaderText
-            If DGVKlass.GetCellCount(DataGridViewElementStates.Selected) > 0 Then
+            If DGVKlass.SelectedCells.Count > 0 Then
                 Try
                     Clipboard.SetDataObject(DGVKlass.GetClipboardContent())
                 Catch ex As Exception

@@ -458,9 +458,9 @@ Public Class FormFPU
         Me.Enabled = False
         ' The print form is shown but kept hidden so its controls exist while they are filled. It
         ' becomes visible at the end.
+        PaperAlbum = True
         FormX_Print.Show()
         FormX_Print.Visible = False
-        PaperAlbum = True
         System.Threading.Thread.Sleep(500)
         Application.DoEvents()
         FormX_Print.LblFormHeader.Text = LblNameForm.Text

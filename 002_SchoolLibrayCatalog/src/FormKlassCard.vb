@@ -500,9 +500,9 @@ Public Class FormKlassCard
         Me.Enabled = False
         ' The print form is shown and then hidden so its controls exist while they are filled; it
         ' is made visible at the end.
+        PaperAlbum = False
         FormX_Print.Show()
         FormX_Print.Visible = False
-        PaperAlbum = False
 
         Threading.Thread.Sleep(500)
         Application.DoEvents()
@@ -590,7 +590,7 @@ Public Class FormKlassCard
         ' The copy mode is set on every click because both menu items share the grid's one
         ' setting.
         Me.DGV.ClipboardCopyMode = DataGridViewClipboardCopyMode.EnableWithoutHeaderText
-        If Me.DGV.GetCellCount(DataGridViewElementStates.Selected) > 0 Then
+        If Me.DGV.SelectedCells.Count > 0 Then
             Try
                 ' Clipboard failures, such as another process holding it, are ignored and nothing
                 ' is copied.
@@ -601,7 +601,7 @@ Public Class FormKlassCard
     End Sub
     Private Sub КопироватьСЗаголовкамиToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CntxtMenuCopyRowsAndHdr.Click
         Me.DGV.ClipboardCopyMode = DataGridViewClipboardCopyMode.EnableAlwaysIncludeHeaderText
-        If Me.DGV.GetCellCount(DataGridViewElementStates.Selected) > 0 Then
+        If Me.DGV.SelectedCells.Count > 0 Then
             Try
                 Clipboard.SetDataObject(Me.DGV.GetClipboardContent())
             Catch ex As Exception

@@ -14,7 +14,7 @@ Partial Public Class FormOtchtObespechOtherOU
             DGV_BiblioCard.ClipboardCopyMode = DataGridViewClipboardCopyMode.EnableAlwaysIncludeHeaderText
             ' With no selected cells, nothing is placed on the clipboard and the earlier clipboard
             ' contents stay.
-            If (DGV_BiblioCard.GetCellCount(DataGridViewElementStates.Selected) > 0) Then
+            If (DGV_BiblioCard.SelectedCells.Count > 0) Then
                 ' If the clipboard cannot be set, the exception is dropped and the copy does
                 ' nothing, with no message.
                 Try
@@ -26,7 +26,7 @@ Partial Public Class FormOtchtObespechOtherOU
 
         If (AllOrOneOU = "OneOuOtchet" And TipOtcheta = "linebook") Then
             DGV_OneOuLine.ClipboardCopyMode = DataGridViewClipboardCopyMode.EnableAlwaysIncludeHeaderText
-            If (DGV_OneOuLine.GetCellCount(DataGridViewElementStates.Selected) > 0) Then
+            If (DGV_OneOuLine.SelectedCells.Count > 0) Then
                 Try
                     Clipboard.SetDataObject(DGV_OneOuLine.GetClipboardContent())
                 Catch ex As Exception
@@ -36,7 +36,7 @@ Partial Public Class FormOtchtObespechOtherOU
 
         If (AllOrOneOU = "OneOuOtchet" And TipOtcheta = "predmety") Then
             DGV_OneOuPredmet.ClipboardCopyMode = DataGridViewClipboardCopyMode.EnableAlwaysIncludeHeaderText
-            If (DGV_OneOuPredmet.GetCellCount(DataGridViewElementStates.Selected) > 0) Then
+            If (DGV_OneOuPredmet.SelectedCells.Count > 0) Then
                 Try
                     Clipboard.SetDataObject(DGV_OneOuPredmet.GetClipboardContent())
                 Catch ex As Exception
@@ -46,7 +46,7 @@ Partial Public Class FormOtchtObespechOtherOU
 
         If (AllOrOneOU = "AllOuOtchet" And TipOtcheta = "linebook") Then
             DGV_AllOuLine.ClipboardCopyMode = DataGridViewClipboardCopyMode.EnableAlwaysIncludeHeaderText
-            If (DGV_AllOuLine.GetCellCount(DataGridViewElementStates.Selected) > 0) Then
+            If (DGV_AllOuLine.SelectedCells.Count > 0) Then
                 Try
                     Clipboard.SetDataObject(DGV_AllOuLine.GetClipboardContent())
                 Catch ex As Exception
@@ -56,7 +56,7 @@ Partial Public Class FormOtchtObespechOtherOU
 
         If (AllOrOneOU = "AllOuOtchet" And TipOtcheta = "predmety") Then
             DGV_AllOuPredmet.ClipboardCopyMode = DataGridViewClipboardCopyMode.EnableAlwaysIncludeHeaderText
-            If (DGV_AllOuPredmet.GetCellCount(DataGridViewElementStates.Selected) > 0) Then
+            If (DGV_AllOuPredmet.SelectedCells.Count > 0) Then
                 Try
                     Clipboard.SetDataObject(DGV_AllOuPredmet.GetClipboardContent())
                 Catch ex As Exception

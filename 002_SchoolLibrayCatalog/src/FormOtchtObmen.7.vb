@@ -395,10 +395,10 @@ Partial Public Class FormOtchtObmen
         End If
         FormOtchtObmenPrint = True
         Me.Enabled = False
+        PaperAlbum = True
         FormX_Print.Show()
         FormX_Print.Visible = False
         Application.DoEvents()
-        PaperAlbum = True
         FormX_Print.LblFormHeader.Text = LblNameForm.Text
         FormX_Print.TxBoxColontitul.Text = "Обменный фонд: сведения с коллективного сервера.  Библиотека  " & LblShrtNameOU.Text & vbCrLf & "  Состояние на " & Date.Today
         FormX_Print.DGV_Print.DataSource = CType(DGVsql20.DataSource, DataTable).DefaultView.ToTable(False, "title", "klass", "autor", "kitall", "orderkolvo", "shortname")

@@ -380,7 +380,7 @@ Partial Public Class FormOtchtPostuplenie
         If TabControl1.SelectedIndex = 2 Then Exit Sub
         Dim Dgv As DataGridView = If(TabControl1.SelectedIndex = 0, DGV_Postulenie, DGV_PostUchbnk)
         Dgv.ClipboardCopyMode = Mode
-        If Dgv.GetCellCount(DataGridViewElementStates.Selected) > 0 Then
+        If Dgv.SelectedCells.Count > 0 Then
             Try
                 Clipboard.SetDataObject(Dgv.GetClipboardContent())
             Catch ex As Exception

@@ -17,6 +17,8 @@ Partial Public Class FormOtchtPotrebnostOtherOU
         ' This form stays disabled while the print window is prepared. Every early exit below must
         ' re-enable it, or the form stays locked.
         Me.Enabled = False
+        ' The print window reads the paper in its Load: the parallels reports are portrait, the rest landscape.
+        PaperAlbum = (TipOtcheta <> "parallel")
         FormX_Print.Show()
         ' The print window is created hidden, so it is never seen half filled. It becomes visible
         ' only at the end, after every column is set.
@@ -49,7 +51,6 @@ Partial Public Class FormOtchtPotrebnostOtherOU
                 ' replaced with a plain title and date.
                 FormX_Print.TxBoxColontitul.Text = "Перечень образовательных учреждений" & vbCrLf & "Состояние на " & Date.Today
                 'шаблон универс.
-                PaperAlbum = True
                 Dim error1 As Integer
                 'делаем копии обж.данных приготовленных в DataTable DT_BiblioCard
                 DT_BiblioCardPrnt = New DataTable
@@ -134,7 +135,6 @@ Partial Public Class FormOtchtPotrebnostOtherOU
                 Exit Sub
             End If
             'шаблон скороч.
-            PaperAlbum = False
             'делаем копии обж.данных приготовленных в DataTable DT_PotrebParallelOne
             DT_PotrebParallelOnePrn = New DataTable
             DT_PotrebParallelOnePrn.Clear()
@@ -191,7 +191,6 @@ Partial Public Class FormOtchtPotrebnostOtherOU
                 Me.Activate()
                 Exit Sub
             End If
-            PaperAlbum = True
             'делаем копии обж.данных приготовленных в DataTable DT_PotrebPredmtOne
             DT_PotrebPredmtOnePrn = New DataTable
             DT_PotrebPredmtOnePrn.Clear()
@@ -296,7 +295,6 @@ Partial Public Class FormOtchtPotrebnostOtherOU
                 Exit Sub
             End If
             'шаблон скороч.
-            PaperAlbum = False
             'делаем копии обж.данных приготовленных в DataTable DT_PotrebParallelAll
             DT_PotrebParallelAllPrn = New DataTable
             DT_PotrebParallelAllPrn.Clear()
@@ -351,7 +349,6 @@ Partial Public Class FormOtchtPotrebnostOtherOU
                 Me.Activate()
                 Exit Sub
             End If
-            PaperAlbum = True
             'делаем копии обж.данных приготовленных в DataTable DT_PotrebPredmtAll
             DT_PotrebPredmtAllPrn = New DataTable
             DT_PotrebPredmtAllPrn.Clear()
@@ -459,7 +456,7 @@ Partial Public Class FormOtchtPotrebnostOtherOU
         If AllOrOneOU = "AllOuOtchet" And TipOtcheta = "parallel" Then DgvCopy = DGV_AllOuParallel
         If AllOrOneOU = "AllOuOtchet" And TipOtcheta = "predmety" Then DgvCopy = DGV_AllOuPredmet
         DgvCopy.ClipboardCopyMode = If(sender Is CntxtMenuCopyRowsAndHdr, DataGridViewClipboardCopyMode.EnableAlwaysIncludeHeaderText, DataGridViewClipboardCopyMode.EnableWithoutHeaderText)
-        If DgvCopy.GetCellCount(DataGridViewElementStates.Selected) > 0 Then
+        If DgvCopy.SelectedCells.Count > 0 Then
             Try
                 Clipboard.SetDataObject(DgvCopy.GetClipboardContent())
             Catch ex As Exception

@@ -226,7 +226,7 @@ Partial Public Class FormOtchtSpisanie
             ' the mode persists between calls.
             DGV_Spisany.ClipboardCopyMode = DataGridViewClipboardCopyMode.EnableWithoutHeaderText
             ' Without a selection there is nothing to copy, so the clipboard is left as it was.
-            If DGV_Spisany.GetCellCount(DataGridViewElementStates.Selected) > 0 Then
+            If DGV_Spisany.SelectedCells.Count > 0 Then
                 Try
                     ' A clipboard failure, such as the clipboard being held by another process, is
                     ' swallowed and nothing is copied.
@@ -238,7 +238,7 @@ Partial Public Class FormOtchtSpisanie
         ' Tab 2 has no handler, so copying there does nothing.
         If TabControl1.SelectedIndex = 1 Then
             DGV_Starye.ClipboardCopyMode = DataGridViewClipboardCopyMode.EnableWithoutHeaderText
-            If DGV_Starye.GetCellCount(DataGridViewElementStates.Selected) > 0 Then
+            If DGV_Starye.SelectedCells.Count > 0 Then
                 Try
                     Clipboard.SetDataObject(DGV_Starye.GetClipboardContent())
                 Catch ex As Exception
@@ -250,7 +250,7 @@ Partial Public Class FormOtchtSpisanie
         If TabControl1.SelectedIndex = 0 Then
             ' Same as the plain copy, but the column headers come first in the copied text.
             DGV_Spisany.ClipboardCopyMode = DataGridViewClipboardCopyMode.EnableAlwaysIncludeHeaderText
-            If DGV_Spisany.GetCellCount(DataGridViewElementStates.Selected) > 0 Then
+            If DGV_Spisany.SelectedCells.Count > 0 Then
                 Try
                     Clipboard.SetDataObject(DGV_Spisany.GetClipboardContent())
                 Catch ex As Exception
@@ -259,7 +259,7 @@ Partial Public Class FormOtchtSpisanie
         End If
         If TabControl1.SelectedIndex = 1 Then
             DGV_Starye.ClipboardCopyMode = DataGridViewClipboardCopyMode.EnableAlwaysIncludeHeaderText
-            If DGV_Starye.GetCellCount(DataGridViewElementStates.Selected) > 0 Then
+            If DGV_Starye.SelectedCells.Count > 0 Then
                 Try
                     Clipboard.SetDataObject(DGV_Starye.GetClipboardContent())
                 Catch ex As Exception

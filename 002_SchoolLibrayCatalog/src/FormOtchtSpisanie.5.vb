@@ -19,7 +19,7 @@ Partial Public Class FormOtchtSpisanie
 
         StarRowsIndexExcel += 1
 
-        StarDataRows(StarRowsIndexExcel, 0) = "Устаревшие учебники (с момента приобретения)"
+        StarDataRows(StarRowsIndexExcel, 0) = If(RBttDataIzdaniya.Checked, "Устаревшие учебники (с момента издания)", "Устаревшие учебники (с момента приобретения)")
         ' A Pool09 flag marks a section title. Columns 0–7 are merged, and from row 3 on the cell
         ' is grey and bold.
         StarRowsIndexPool09(StarRowsIndexExcel) = 1

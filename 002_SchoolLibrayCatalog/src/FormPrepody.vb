@@ -973,7 +973,7 @@ Public Class FormPrepody
         ' The designer sets ClipboardCopyMode to Disable, so the mode is switched on just before
         ' copying. Clipboard errors are ignored.
         DGV.ClipboardCopyMode = DataGridViewClipboardCopyMode.EnableWithoutHeaderText
-        If DGV.GetCellCount(DataGridViewElementStates.Selected) > 0 Then
+        If DGV.SelectedCells.Count > 0 Then
             Try
                 Clipboard.SetDataObject(DGV.GetClipboardContent())
             Catch ex As Exception
@@ -985,7 +985,7 @@ Public Class FormPrepody
         DGV.ClipboardCopyMode = DataGridViewClipboardCopyMode.EnableAlwaysIncludeHeaderText
 
         ' Call the method that copies cells to the Clipboard.
-        If DGV.GetCellCount(DataGridViewElementStates.Selected) > 0 Then
+        If DGV.SelectedCells.Count > 0 Then
             Try
                 Clipboard.SetDataObject(DGV.GetClipboardContent())
             Catch ex As Exception
