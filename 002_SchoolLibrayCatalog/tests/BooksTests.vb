@@ -300,4 +300,28 @@ Public Class BooksTests
         Assert.NotNull(Book("Русский язык"))
         Assert.Equal(1, del.DGVMTO.Rows.Count)
     End Sub
+
+    <Fact>
+    Public Sub EditOfAPartlyWrittenOffPartyKeepsTheWrittenOffCopiesOutOfStore()
+        Stock("Математика", 40)
+        general.mnuWriteOff.PerformClick()
+        Dim spis = Open(Of FormBooksSpisanie)()
+        Choose(Grid(spis), "Математика")
+        spis.NmUpDnKolvo.Value = 4
+        spis.TxBoxReason.Text = "Ветхость"
+        CatalogEnv.Answering(Sub() spis.BttOk.PerformClick())
+        spis.BttESC.PerformClick()
+        general.mnuBooksEdit.PerformClick()
+        CatalogEnv.Pump(200)
+        Dim edit = Open(Of FormBooksEdit)()
+        For Each change In {({"2400", "40", "36"}), ({"2700", "45", "41"})}
+            Choose(edit.DGVCenaKolvo, "Математика")
+            Type(edit.TxBoxSumm, change(0))
+            Type(edit.TxBoxKolvo, change(1))
+            edit.BttOk.Focus()
+            CatalogEnv.Answering(Sub() edit.BttOk.PerformClick(), "Yes")
+            Dim b = Book("Математика")
+            Assert.Equal({change(1), "4", change(2), change(0)}, {b("kolvo"), b("spisano"), b("sklad"), b("summ")}.Select(Function(x) CStr(x)))
+        Next
+    End Sub
 End Class
