@@ -203,4 +203,18 @@ Public Class ReportsTests
         p.Close()
         Assert.True(f.Enabled)
     End Sub
+
+    <Fact>
+    Public Sub OutdatedByEditionDateGoToTheSpreadsheetUnderTheEditionTitle()
+        Dim general = School()
+        CatalogEnv.Answering(Sub() general.mnuSpisanie.PerformClick())
+        Dim f = Forms.FormOtchtSpisanie
+        f.TabControl1.SelectedIndex = 1
+        f.RBttDataIzdaniya.Checked = True
+        f.BttStaryeGoToExcel.PerformClick()
+        Dim sheet = f.RGrid.CurrentWorksheet
+        Dim col0 = Enumerable.Range(0, 20).Select(Function(r) CStr(sheet(r, 0))).ToList()
+        Assert.Contains("Устаревшие учебники (с момента издания)", col0)
+        Assert.DoesNotContain("Устаревшие учебники (с момента приобретения)", col0)
+    End Sub
 End Class
