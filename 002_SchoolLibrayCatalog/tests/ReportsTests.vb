@@ -203,4 +203,34 @@ Public Class ReportsTests
         p.Close()
         Assert.True(f.Enabled)
     End Sub
+
+    <Fact>
+    Public Sub ALandscapeReportPrintedAfterAPortraitOneIsPreviewedLandscape()
+        Dim general = School()
+        ' The ledger is printed on a portrait page; the user closes its print window.
+        CatalogEnv.Answering(Sub() general.mnuKSU.PerformClick())
+        Forms.FormKSU.BttPrint.PerformClick()
+        Assert.False(Forms.FormX_Print.PrintDocument1.DefaultPageSettings.Landscape)
+        Forms.FormX_Print.BttClose.PerformClick()
+        Assert.False(VariablesKit.FormXPrintOpen)
+        ' The list of titles outside the federal list is printed on a landscape page (PaperAlbum).
+        general.mnuNoFPU.PerformClick()
+        CatalogEnv.Pump(200)
+        Dim fpu = Forms.FormFPU
+        fpu.RbttFPUTypeAll.Checked = True
+        fpu.BttPrint.PerformClick()
+        Dim p = Forms.FormX_Print
+        Assert.Equal(2, p.DGV_Print.RowCount)
+        Dim page As Size
+        CatalogEnv.Answering(Sub() p.BttPrintSee.PerformClick(), dialog:=Sub(d)
+                                                                            CatalogEnv.Pump(1000)
+                                                                            Dim ctl = p.PrintPreviewDialog1.PrintPreviewControl
+                                                                            page = ctl.GetType().GetFields(Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).
+                                                                                Where(Function(fi) fi.FieldType Is GetType(PreviewPageInfo())).Select(Function(fi) CType(fi.GetValue(ctl), PreviewPageInfo())(0).Image.Size).First()
+                                                                            d.Close()
+                                                                        End Sub)
+        Assert.True(page.Width > page.Height, "the page previewed is " & page.ToString())
+        p.Close()
+        Assert.True(fpu.Enabled)
+    End Sub
 End Class
