@@ -292,4 +292,20 @@ Public Class LendingTests
         Assert.Contains("Orlov Ivan|7А", abn.DGVUchenikSelect.Rows.Cast(Of DataGridViewRow)().Select(Function(r) CStr(r.Cells(1).Value & "|" & r.Cells(2).Value)))
         Assert.True(abn.DGVUchenikSelect.Enabled And abn.BttAddNewUchenik.Enabled And abn.BttEditUchenik.Enabled)
     End Sub
+
+    ''' <summary>A teacher's row clicked in the list is copied by «Копировать строки» (under Mono the clicked row's cells don't count as selected).</summary>
+    <Fact>
+    Public Sub ClickedTeacherRowIsCopied()
+        Dim general = School()
+        Teacher("Petrova Anna")
+        Dim id = Teacher("Sidorov Ivan")
+        general.mnuEditListPrepod.PerformClick()
+        Dim list = Forms.FormPrepody
+        Dim row = list.DGV.Rows.Cast(Of DataGridViewRow)().First(Function(r) CStr(r.Cells(1).Value) = "Sidorov Ivan")
+        Dim cell = list.DGV.GetCellDisplayRectangle(1, row.Index, False)
+        GetType(DataGridView).GetMethod("OnMouseDown", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(list.DGV, {New MouseEventArgs(MouseButtons.Left, 1, cell.X + 5, cell.Y + 5, 0)})
+        Clipboard.SetText("nothing copied")
+        list.CntxtMenuCopy.PerformClick()
+        Assert.Equal(id & vbTab & "Sidorov Ivan" & vbTab & "12" & vbTab & "no-image-prepod.png", Clipboard.GetText().TrimEnd())
+    End Sub
 End Class
