@@ -169,6 +169,23 @@ Public Class ReportsTests
         Assert.True(Forms.FormOtchtExcel.LblMssgNotFile.Visible)
     End Sub
 
+    ''' <summary>
+    ''' Opens the print window's preview and returns copies of the pages it rendered: its
+    ''' PrintPreviewControl keeps them only until the dialog closes.
+    ''' </summary>
+    Private Shared Function PreviewedPages(p As FormX_Print) As Bitmap()
+        Dim pages As Bitmap() = Nothing
+        CatalogEnv.Answering(Sub() p.BttPrintSee.PerformClick(), dialog:=Sub(d)
+                                                                            CatalogEnv.Pump(1000)
+                                                                            Dim ctl = p.PrintPreviewDialog1.PrintPreviewControl
+                                                                            pages = ctl.GetType().GetFields(Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).
+                                                                                Where(Function(fi) fi.FieldType Is GetType(PreviewPageInfo())).Select(Function(fi) CType(fi.GetValue(ctl), PreviewPageInfo())).First().
+                                                                                Select(Function(pg) New Bitmap(pg.Image)).ToArray()
+                                                                            d.Close()
+                                                                        End Sub)
+        Return pages
+    End Function
+
     <Fact>
     Public Sub PrintPreviewOfTheWriteOffTableRendersItsRows()
         Dim general = School()
@@ -179,17 +196,8 @@ Public Class ReportsTests
         Assert.True(p.Visible)
         Assert.False(f.Enabled)
         Assert.Equal(3, p.DGV_Print.RowCount)
-        ' The pages the preview dialog rendered are kept by its PrintPreviewControl until it closes.
-        Dim pages As PreviewPageInfo() = Nothing
-        Dim page As Bitmap = Nothing
-        CatalogEnv.Answering(Sub() p.BttPrintSee.PerformClick(), dialog:=Sub(d)
-                                                                            CatalogEnv.Pump(1000)
-                                                                            Dim ctl = p.PrintPreviewDialog1.PrintPreviewControl
-                                                                            pages = ctl.GetType().GetFields(Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).
-                                                                                Where(Function(fi) fi.FieldType Is GetType(PreviewPageInfo())).Select(Function(fi) CType(fi.GetValue(ctl), PreviewPageInfo())).First()
-                                                                            page = New Bitmap(pages(0).Image)
-                                                                            d.Close()
-                                                                        End Sub)
+        Dim pages = PreviewedPages(p)
+        Dim page = pages(0)
         Assert.Equal(1, pages.Length)
         ' The write-off table is printed on a landscape page (PaperAlbum).
         Assert.True(page.Width > page.Height)
@@ -235,14 +243,7 @@ Public Class ReportsTests
         fpu.BttPrint.PerformClick()
         Dim p = Forms.FormX_Print
         Assert.Equal(2, p.DGV_Print.RowCount)
-        Dim page As Size
-        CatalogEnv.Answering(Sub() p.BttPrintSee.PerformClick(), dialog:=Sub(d)
-                                                                            CatalogEnv.Pump(1000)
-                                                                            Dim ctl = p.PrintPreviewDialog1.PrintPreviewControl
-                                                                            page = ctl.GetType().GetFields(Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).
-                                                                                Where(Function(fi) fi.FieldType Is GetType(PreviewPageInfo())).Select(Function(fi) CType(fi.GetValue(ctl), PreviewPageInfo())(0).Image.Size).First()
-                                                                            d.Close()
-                                                                        End Sub)
+        Dim page = PreviewedPages(p)(0).Size
         Assert.True(page.Width > page.Height, "the page previewed is " & page.ToString())
         p.Close()
         Assert.True(fpu.Enabled)
