@@ -274,7 +274,7 @@ Partial Public Class FormChat
                 Exit Sub
             End Try
 
-            If kolvo.Rows.Count > 0 Then
+            If kolvo.Rows.Count > 0 AndAlso Not IsDBNull(kolvo(0)(0)) Then
                 MsgAllNewId = kolvo(0)(0)
             Else
                 MsgAllNewId = 0
@@ -309,7 +309,7 @@ Partial Public Class FormChat
                 Exit Sub
             End Try
 
-            If kolvo.Rows.Count > 0 Then
+            If kolvo.Rows.Count > 0 AndAlso Not IsDBNull(kolvo(0)(0)) Then
                 MsgPrvNewId = kolvo(0)(0)
             Else
                 MsgPrvNewId = 0
@@ -420,7 +420,7 @@ Partial Public Class FormChat
             Me.TimerBlinkIncoming.Enabled = False
         End If
         If TabCtrlMsgSystm.SelectedIndex = 1 Then
-            If ReadAllListOneChek = False Then
+            If ReadPrvListOneChek = False Then
                 StringLen = TxtBoxPrvDialogSrteam.Text.Length
                 TxtBoxPrvDialogSrteam.Select(StringLen - NewMsgPrvLenght, NewMsgPrvLenght)
                 TxtBoxPrvDialogSrteam.ScrollToCaret()
