@@ -32,13 +32,15 @@ Public Class FormAbnmntPrep
         End If
     End Sub
     ''' <summary>
-    ''' This runs on every MouseMove without checking which button is held. Capture is released
+    ''' This runs on MouseMove only while the left button is held. Capture is released
     ''' right after the message is passed to WndProc.
     ''' </summary>
     Private Sub Me_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles MyBase.MouseMove
         '//\\ передвижение формы при щелчке и перемещении мыши
-        Me.WndProc(Message.Create(Me.Handle, &HA1, CType(2, IntPtr), IntPtr.Zero))
-        Me.Capture = False
+        If e.Button = MouseButtons.Left Then
+            Me.WndProc(Message.Create(Me.Handle, &HA1, CType(2, IntPtr), IntPtr.Zero))
+            Me.Capture = False
+        End If
     End Sub
     Sub ProcDGVPersnlCard()
         '//\\ вывод  таблицы на форму персональная карточка педагога ПОЛЬЗОВАТЕЛЬ
@@ -327,11 +329,13 @@ Public Class FormAbnmntPrep
         ' The cover file is named after the FPU number with every "*" removed, e.g. number
         ' "1.2.3*" looks for "1.2.3.jpg" under FlPthCover. The "_noimg.png" fallback must exist,
         ' or Image.FromFile throws.
+        Dim OldCover As Image = PicBoxUchebGrant.Image
         If IO.File.Exists(FlPthCover & Replace(DGVUchebGrant.CurrentRow.Cells(1).Value.ToString, "*", "") & ".jpg") = True Then
             PicBoxUchebGrant.Image = Image.FromFile(FlPthCover + Replace(DGVUchebGrant.CurrentRow.Cells(1).Value.ToString, "*", "") & ".jpg")
         Else
             PicBoxUchebGrant.Image = Image.FromFile(FlPthCover + "_noimg.png")
         End If
+        If OldCover IsNot Nothing Then OldCover.Dispose()
     End Sub
 
     Private Sub BttESC_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles BttESC.Click
@@ -445,11 +449,13 @@ Public Class FormAbnmntPrep
         LblNameForm.Text = "Абонемент: преподаватели     (" & DGVPrepodSelect.CurrentRow.Cells(1).Value & " - " & DGVPrepodSelect.CurrentRow.Cells(4).Value & ")"
         ' A null photo leaves just the folder path, and File.Exists is false for a folder, so the
         ' fallback image is used.
+        Dim OldPhoto As Image = PicBoxPrepodSelect.Image
         If IO.File.Exists(FlPthPhoto & DGVPrepodSelect.CurrentRow.Cells(3).Value) = True Then
             PicBoxPrepodSelect.Image = Image.FromFile(FlPthPhoto & DGVPrepodSelect.CurrentRow.Cells(3).Value)
         Else
             PicBoxPrepodSelect.Image = Image.FromFile(FlPthPhoto & "no-image-prepod.png")
         End If
+        If OldPhoto IsNot Nothing Then OldPhoto.Dispose()
     End Sub
 
     Private Sub BttBack_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BttBack.Click
@@ -511,12 +517,13 @@ Public Class FormAbnmntPrep
                                    & DGVPrepodSelect.CurrentRow.Cells(1).Value & vbNewLine & "" & vbNewLine & "ПОДТВЕРЖДАЕТЕ ВЫДАЧУ?", _
                                    vbYesNo + vbInformation, "Школьная БИБЛИОТЕКА")
                         Case vbYes
-                            LclUpdateAbnmntPrps = New OleDbCommand("UPDATE [AbnmPrepd] SET [kolvo]=?" _
+                            LclUpdateAbnmntPrps = New OleDbCommand("UPDATE [AbnmPrepd] SET [kolvo]=?,[returndate]=?" _
                                                                    & " WHERE [AbnmPrepd].[uchbid]=? AND [AbnmPrepd].[prepodid]=?", LclConStr)
                             ' The new total is the kolvo already held plus the count issued now,
                             ' e.g. 3 held + 2 = 5. The ? placeholders are bound by position, so
                             ' parameters must be added in the order they appear in the SQL.
                             LclUpdateAbnmntPrps.Parameters.AddWithValue("@kolvo", CInt(LclCheckAbnmntPrpsTable(0)(0) + NUpDwnUchebGrant.Value))
+                            LclUpdateAbnmntPrps.Parameters.AddWithValue("@returndate", CStr(vDataReturn))
                             LclUpdateAbnmntPrps.Parameters.AddWithValue("@uchbid", vUchebID)
                             LclUpdateAbnmntPrps.Parameters.AddWithValue("@prepodid", DGVPrepodSelect.CurrentRow.Cells(0).Value)
                             ' The loan row is written before the stock row, as two separate
@@ -621,8 +628,8 @@ Public Class FormAbnmntPrep
 
     Private Sub BttKolvoYes_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BttKolvoYes.Click
         ' Each of the three writes in this handler has its own Try that only writes to the log
-        ' when LogEnabled. A failed step does not stop the later steps, and the success message
-        ' below is shown either way.
+        ' when LogEnabled. A failed step closes the connection, reports the failure and stops
+        ' the handler before the later steps and the success message.
         Try
             Dim LclUpdateSchoolBook As OleDbCommand
             LclUpdateSchoolBook = New OleDbCommand("UPDATE [SchoolBook] SET [sklad]=?" _
@@ -644,6 +651,9 @@ Public Class FormAbnmntPrep
                     sw.WriteLine(TimeString & "  Сбой при попытке повысить количество остатка учебников на складе." & Strings.Left(ex.ToString, 200))
                 End Using
             End If
+            If LclConStr.State = ConnectionState.Open Then LclConStr.Close()
+            MsgBox("Сбой при возврате учебника. Операция прервана.", vbExclamation, "Школьная БИБЛИОТЕКА")
+            Exit Sub
         End Try
 
         ' Whatever stays on loan is the borrowed count (col 11) minus the returned count. If any
@@ -666,6 +676,9 @@ Public Class FormAbnmntPrep
                         sw.WriteLine(TimeString & "  Сбой при попытке снизить количество учебников в таблице Абонемент - Преподаватели." & Strings.Left(ex.ToString, 200))
                     End Using
                 End If
+                If LclConStr.State = ConnectionState.Open Then LclConStr.Close()
+                MsgBox("Сбой при возврате учебника. Операция прервана.", vbExclamation, "Школьная БИБЛИОТЕКА")
+                Exit Sub
             End Try
         End If
         ' Example: 5 borrowed and 5 returned leaves 0, so the AbnmPrepd row is removed. Returning
@@ -686,6 +699,9 @@ Public Class FormAbnmntPrep
                         sw.WriteLine(TimeString & "  Сбой при попытке удалить запись из таблицы Абонемент - Преподаватели." & Strings.Left(ex.ToString, 200))
                     End Using
                 End If
+                If LclConStr.State = ConnectionState.Open Then LclConStr.Close()
+                MsgBox("Сбой при возврате учебника. Операция прервана.", vbExclamation, "Школьная БИБЛИОТЕКА")
+                Exit Sub
             End Try
             BttUchebReturn.Enabled = False
         End If
@@ -700,6 +716,7 @@ Public Class FormAbnmntPrep
 
         BttPersonalCardExit.Enabled = True
         DGVPersonalCard.Enabled = True
+        Me.CancelButton = BttPersonalCardExit
     End Sub
 
     Private Sub BttKolvoAll_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BttKolvoAll.Click
