@@ -4,9 +4,11 @@ Partial Public Class FormAbnmntUchn
     Private Sub Me_MouseMove(sender As Object, e As MouseEventArgs) Handles Me.MouseMove
         ' Sending WM_NCLBUTTONDOWN with HTCAPTION makes the form behave as if its title bar were
         ' grabbed, so the borderless window can be dragged from any point on its surface.
-        Dim msg As Message = Message.Create(Handle, 161, New IntPtr(2), IntPtr.Zero)
-        WndProc(msg)
-        Capture = False
+        If e.Button = MouseButtons.Left Then
+            Capture = False
+            Dim msg As Message = Message.Create(Handle, 161, New IntPtr(2), IntPtr.Zero)
+            WndProc(msg)
+        End If
     End Sub
 
     Private Sub ProcUchnikView()
@@ -303,10 +305,12 @@ Partial Public Class FormAbnmntUchn
         NumUpDownUchebGrant.Value = 1
         ' The cover file is FPU.number with "*" removed plus ".jpg". For example, "1.2.3*" becomes
         ' "1.2.3.jpg". FlPthCover is concatenated directly, so it must end with a path separator.
+        Dim oldImg As Image = PicBoxUchebGrant.Image
         If System.IO.File.Exists(FlPthCover & Replace(DGVUchebGrant.CurrentRow.Cells(1).Value.ToString, "*", "") & ".jpg") Then
             PicBoxUchebGrant.Image = Image.FromFile(FlPthCover & Replace(DGVUchebGrant.CurrentRow.Cells(1).Value.ToString, "*", "") & ".jpg")
         Else : PicBoxUchebGrant.Image = Image.FromFile(FlPthCover & "_noimg.png")
         End If
+        If oldImg IsNot Nothing Then oldImg.Dispose()
     End Sub
 
     Private Sub BttAddNewUchenik_Click(sender As Object, e As EventArgs) Handles BttAddNewUchenik.Click
