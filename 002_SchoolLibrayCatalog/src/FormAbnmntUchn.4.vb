@@ -4,8 +4,8 @@ Partial Public Class FormAbnmntUchn
     Inherits System.Windows.Forms.Form
 
     ''' <summary>
-    ''' Each of the three database steps has its own Try, so a failed step is only logged. The later
-    ''' steps, the success message and the reload still run.
+    ''' Each of the three database steps has its own Try, so a failed step is logged and ends the
+    ''' return. The later steps, the success message and the reload do not run.
     ''' </summary>
     Private Sub BttKolvoYes_Click(sender As System.Object, e As System.EventArgs) Handles BttKolvoYes.Click
         Try
@@ -26,6 +26,9 @@ Partial Public Class FormAbnmntUchn
             Using WriteLog As New StreamWriter(LogFilePth, True, System.Text.Encoding.UTF8)
                 WriteLog.WriteLine(TimeString & "  Сбой при попытке повысить количество остатка учебников на складе." & Strings.Left(ex.ToString, 200))
             End Using
+            Exit Sub
+        Finally
+            LclConStr.Close()
         End Try
 
         ' Remaining on loan is cell 11 minus the count returned. With 5 on loan, returning 2
@@ -44,6 +47,9 @@ Partial Public Class FormAbnmntUchn
                 Using WriteLog As New StreamWriter(LogFilePth, True, System.Text.Encoding.UTF8)
                     WriteLog.WriteLine(TimeString & "  Сбой при попытке снизить количество учебников в таблице Абонемент - Преподаватели." & Strings.Left(ex.ToString, 200))
                 End Using
+                Exit Sub
+            Finally
+                LclConStr.Close()
             End Try
         End If
 
@@ -58,6 +64,9 @@ Partial Public Class FormAbnmntUchn
                 Using WriteLog As New StreamWriter(LogFilePth, True, System.Text.Encoding.UTF8)
                     WriteLog.WriteLine(TimeString & "  Сбой при попытке удалить запись из таблицы Абонемент - Преподаватели." & Strings.Left(ex.ToString, 200))
                 End Using
+                Exit Sub
+            Finally
+                LclConStr.Close()
             End Try
 
             ' With the button disabled, a double-click in the grid can no longer start another
