@@ -25,6 +25,8 @@ Partial Public Class FormAbnmntUchn
                 End Using
                 Exit Sub
             End If
+        Else
+            Exit Sub
         End If
 
         If VariablesKit.LogEnabled Then
@@ -176,12 +178,13 @@ Partial Public Class FormAbnmntUchn
         ' One connection is opened for all inserts and closed after the loop, or in the Catch on
         ' the first failure.
         VariablesKit.LclConStr.Open()
+        Dim importTrn As OleDbTransaction = VariablesKit.LclConStr.BeginTransaction()
         For i = 0 To DGV.RowCount - 1
             ' OLE DB binds "?" placeholders by position, not by name, so the AddWithValue calls
             ' must stay in the fio, Klass, note order.
             Dim s As String = _
                   "INSERT INTO [Uchenik] ([fio],[Klass],[note]) VALUES (?, ?, ?)"
-            Dim CustomCMD As New OleDbCommand(s, VariablesKit.LclConStr)
+            Dim CustomCMD As New OleDbCommand(s, VariablesKit.LclConStr, importTrn)
             CustomCMD.Parameters.AddWithValue("@fio", Convert.ToString(DGV.Rows(i).Cells(0).Value))
             CustomCMD.Parameters.AddWithValue("@klass", sht_klass(i))
             ' The note column receives the import date as a short date string in the current
@@ -192,6 +195,7 @@ Partial Public Class FormAbnmntUchn
             Catch ex As Exception
                 ' The connection is closed before reporting, and the form then closes without
                 ' running the refresh below.
+                If VariablesKit.LclConStr.State = ConnectionState.Open Then importTrn.Rollback()
                 If VariablesKit.LclConStr.State = ConnectionState.Open Then VariablesKit.LclConStr.Close()
                 If VariablesKit.LogEnabled Then
                     Dim flLogWrtr As New IO.StreamWriter(VariablesKit.LogFilePth, True, System.Text.Encoding.UTF8)
@@ -204,6 +208,7 @@ Partial Public Class FormAbnmntUchn
                 Exit Sub
             End Try
         Next
+        importTrn.Commit()
         VariablesKit.LclConStr.Close()
 
         ' The pupil list is refreshed only after every row was inserted and the connection closed.

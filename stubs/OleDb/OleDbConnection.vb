@@ -164,14 +164,51 @@ Namespace Global.System.Data.OleDb
             Throw New NotSupportedException()
         End Sub
 
+        Public Shadows Function BeginTransaction() As OleDbTransaction
+            Return New OleDbTransaction(Me)
+        End Function
+
         Protected Overrides Function BeginDbTransaction(isolationLevel As IsolationLevel) As DbTransaction
-            Throw New NotSupportedException()
+            Return BeginTransaction()
         End Function
 
         Protected Overrides Function CreateDbCommand() As DbCommand
             Return New OleDbCommand("", Me)
         End Function
 
+    End Class
+
+    ' A transaction on the SQLite connection: every command run on that connection takes part in it.
+    Friend Class OleDbTransaction
+        Inherits DbTransaction
+
+        Private ReadOnly _connection As OleDbConnection
+        Private ReadOnly _sqlite As SqliteTransaction
+
+        Friend Sub New(connection As OleDbConnection)
+            _connection = connection
+            _sqlite = connection.Sqlite.BeginTransaction()
+        End Sub
+
+        Protected Overrides ReadOnly Property DbConnection As DbConnection
+            Get
+                Return _connection
+            End Get
+        End Property
+
+        Public Overrides ReadOnly Property IsolationLevel As IsolationLevel
+            Get
+                Return _sqlite.IsolationLevel
+            End Get
+        End Property
+
+        Public Overrides Sub Commit()
+            _sqlite.Commit()
+        End Sub
+
+        Public Overrides Sub Rollback()
+            _sqlite.Rollback()
+        End Sub
     End Class
 
 End Namespace
