@@ -3,8 +3,10 @@ Public Class FormAbout
         ' WM_NCLBUTTONDOWN (&HA1) with HTCAPTION (2) makes Windows treat the mouse as pressed on
         ' the title bar, so the form is dragged from any point of its client area. Releasing
         ' capture hands the mouse to that drag loop.
-        Me.WndProc(Message.Create(Me.Handle, &HA1, New IntPtr(2), IntPtr.Zero))
-        Me.Capture = False
+        If e.Button = MouseButtons.Left Then
+            Me.WndProc(Message.Create(Me.Handle, &HA1, New IntPtr(2), IntPtr.Zero))
+            Me.Capture = False
+        End If
     End Sub
 
     Private Sub FormAbout_FormClosed(sender As Object, e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
