@@ -5,8 +5,10 @@ Public Class FormAccsSyst
         Dim vWParam = New IntPtr(&H2)
         Dim vLParam = New IntPtr(0)
         Const vWMNCLButtonDown As Integer = &HA1
-        Me.WndProc(Message.Create(Me.Handle, vWMNCLButtonDown, vWParam, vLParam))
-        Me.Capture = False
+        If e.Button = MouseButtons.Left Then
+            Me.WndProc(Message.Create(Me.Handle, vWMNCLButtonDown, vWParam, vLParam))
+            Me.Capture = False
+        End If
     End Sub
 
     Private Sub FormAccsSyst_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
@@ -63,7 +65,7 @@ Public Class FormAccsSyst
             Select Case FrmOpnAcss
                 Case "SrvrConnect"
                     ProcSrvDBCnct()
-                    If InfoOu = False Then Exit Sub
+                    If InfoOu = False Then BttOk.Enabled = True : Exit Sub
                     FormGeneral.mnuSrvConct.Enabled = False
                     FormGeneral.mnuSrvDisConct.Enabled = True
                     FormGeneral.PicBoxSrvCnctOff.Visible = False
@@ -201,9 +203,13 @@ Public Class FormAccsSyst
                         Me.Enabled = False
                     Else
                         Dim unConnect As Microsoft.VisualBasic.MsgBoxResult = MsgBox("Отключиться от удаленной базы данных и переключиться в однопользовательский режим?", MsgBoxStyle.Question + MsgBoxStyle.YesNo, "Школьная БИБЛИОТЕКА")
-                        If unConnect = MsgBoxResult.Yes Then If File.Exists(SetFilePth & "slf34.slf") = True Then File.Delete(SetFilePth & "slf34.slf")
-                        LanDbRestrt = True
-                        FormGeneral.Close()
+                        If unConnect = MsgBoxResult.Yes Then
+                            If File.Exists(SetFilePth & "slf34.slf") = True Then File.Delete(SetFilePth & "slf34.slf")
+                            LanDbRestrt = True
+                            FormGeneral.Close()
+                        Else
+                            FormGeneral.Enabled = True
+                        End If
                     End If
             End Select
             NumbersTry = 0
