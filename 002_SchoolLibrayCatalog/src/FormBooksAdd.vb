@@ -11,8 +11,10 @@ Public Class FormBooksAdd
         ' &HA1 is WM_NCLBUTTONDOWN and 2 is HTCAPTION. The form reports a press on its caption, so
         ' Windows drags the window from any point of the client area. Capture is released so the
         ' system move loop gets the mouse.
-        Me.WndProc(Message.Create(Me.Handle, &HA1, 2, 0))
-        Me.Capture = False
+        If e.Button = MouseButtons.Left Then
+            Me.WndProc(Message.Create(Me.Handle, &HA1, 2, 0))
+            Me.Capture = False
+        End If
     End Sub
 
 
@@ -29,6 +31,12 @@ Public Class FormBooksAdd
     '
     '-----------------------------------
     Private Sub FormBooksAdd_FormClosed(sender As System.Object, e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
+        Dim Cover1 As Image = PicBoxCover1.Image
+        Dim Cover2 As Image = PicBoxCover2.Image
+        PicBoxCover1.Image = Nothing
+        PicBoxCover2.Image = Nothing
+        If Cover1 IsNot Nothing Then Cover1.Dispose()
+        If Cover2 IsNot Nothing Then Cover2.Dispose()
         ' ПРИ ВЫЗОВЕ ИЗ КАРТОЧКИ УЧЕБНИКА ОТКРЫВАЕМ ПРЕДЫДУЩЕЕ ОКНО И ЗАКРЫВАЕМ ТЕКУЩЕЕ
         If FormBooksCardOpen = True Then
             ' Callers are checked in the order card, FPU list, exchange form. Only the first flag
@@ -73,8 +81,7 @@ Public Class FormBooksAdd
                 End If
                 FormGeneral.Enabled = True
                 FormGeneral.Focus()
-            End If
-            If LogEnabled = True Then
+            ElseIf LogEnabled = True Then
                 Using LogFile = New StreamWriter(LogFilePth, True, System.Text.Encoding.UTF8)
                     LogFile.WriteLine(TimeString & "  FormBooksAdd unLoad - Ok.")
                 End Using
@@ -201,9 +208,10 @@ Public Class FormBooksAdd
         TxBoxIzdat.Text = FrmFpuIzdt
         TxBoxIzdat2.Text = FrmFpuIzdt
 
-        ' Setting the list here does not fill TxBoxIzdan2, which is copied only in
-        ' CmBoxYearPublish_LostFocus. BttOK refuses to continue while TxBoxIzdan2 is empty.
+        ' Setting the list here does not fill TxBoxIzdan2 by itself, so it is copied below as
+        ' well as in CmBoxYearPublish_LostFocus. BttOK refuses to continue while TxBoxIzdan2 is empty.
         CmBoxYearPublish.Text = CStr(Now.Year)
+        TxBoxIzdan2.Text = CmBoxYearPublish.Text
 
         ' Проверяем наличие обложки учебника и загружаем ее в интерфейс программы
         If File.Exists(FlPthCover & Replace(FrmFpuNumb, "*", "") & ".jpg") = True Then
@@ -358,8 +366,8 @@ Public Class FormBooksAdd
 
 
     Private Sub TxBoxKolvo_KeyPress(sender As Object, e As System.Windows.Forms.KeyPressEventArgs) Handles TxBoxKolvo.KeyPress
-        ' Digits only. With MaxLength 4 the count is at most 9999.
-        If Char.IsDigit(e.KeyChar) = False Then
+        ' Digits and Backspace only. With MaxLength 4 the count is at most 9999.
+        If Char.IsDigit(e.KeyChar) = False And Asc(e.KeyChar) <> 8 Then
             e.Handled = True
         End If
     End Sub
@@ -381,8 +389,8 @@ Public Class FormBooksAdd
 
 
     Private Sub TxBoxLifeTime_KeyPress(sender As Object, e As System.Windows.Forms.KeyPressEventArgs) Handles TxBoxLifeTime.KeyPress
-        ' Digits only and MaxLength 1, so the value is 0 to 9. BttOK refuses an empty value or 0.
-        If Char.IsDigit(e.KeyChar) = False Then
+        ' Digits and Backspace only and MaxLength 1, so the value is 0 to 9. BttOK refuses an empty value or 0.
+        If Char.IsDigit(e.KeyChar) = False And Asc(e.KeyChar) <> 8 Then
             e.Handled = True
         End If
     End Sub
@@ -585,6 +593,9 @@ Public Class FormBooksAdd
                             LogFile.WriteLine(TimeString & "  Не удалось добавить новую запись в базу данных." & Microsoft.VisualBasic.Left(ex.ToString, 200))
                         End Using
                     End If
+                    If ObmenState = True Then Exit Sub
+                Finally
+                    If LclConStr.State = ConnectionState.Open Then LclConStr.Close()
                 End Try
             Else
                 If LogEnabled = True Then
@@ -628,6 +639,9 @@ Public Class FormBooksAdd
                         LogFile.WriteLine(TimeString & "  Не удалось добавить новую запись в базу данных." & Microsoft.VisualBasic.Left(ex.ToString, 200))
                     End Using
                 End If
+                If ObmenState = True Then Exit Sub
+            Finally
+                If LclConStr.State = ConnectionState.Open Then LclConStr.Close()
             End Try
         End If
 
@@ -665,6 +679,7 @@ Public Class FormBooksAdd
                     End Using
                 End If
             Catch ex As Exception
+                MsgBox("Не удалось добавить новую запись в таблицу обменного фонда." & Microsoft.VisualBasic.Left(ex.ToString, 150), MsgBoxStyle.Information, "Школьная БИБЛИОТЕКА")
                 If LogEnabled = True Then
                     Using LogFile = New StreamWriter(LogFilePth, True, System.Text.Encoding.UTF8)
                         LogFile.WriteLine(TimeString & "  Не удалось добавить новую запись в таблицу обменного фонда." & Microsoft.VisualBasic.Left(ex.ToString, 200))
