@@ -59,6 +59,7 @@ Partial Public Class FormBooksAddHand
     End Sub
 
     Private Sub Me_MouseMove(sender As Object, e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseMove
+        If e.Button <> MouseButtons.Left Then Exit Sub
         ' Message &HA1 is WM_NCLBUTTONDOWN and wParam 2 is HTCAPTION, so Windows treats a press on
         ' the form body as a press on the title bar and moves the window. This is what lets the
         ' borderless form be dragged by its body.
