@@ -300,29 +300,35 @@ Partial Public Class FormBooksAddHand
         ' Cancelling the dialog leaves both pictures and CoverSelected unchanged.
         If OpenFileDialog1.ShowDialog() = Windows.Forms.DialogResult.OK Then
 
+            ' The extension test ignores case. Only names ending in ".jpg" pass,
+            ' so ".jpeg" triggers the message.
+            If Microsoft.VisualBasic.Right(OpenFileDialog1.FileName, 4).ToLowerInvariant() <> ".jpg" Then
+                MsgBox("Вы пытаетесь открыть файл недопустимого формата." & vbNewLine &
+                       "Возможно открытие только изображений (формат .jpg)", MsgBoxStyle.Information, ("Школьная БИБЛИОТЕКА"))
+                Exit Sub
+            End If
+
             Try
+                Dim oldCoverSelect As Image = PicBoxCoverSelect.Image
+                Dim oldCover2 As Image = PicBoxCover2.Image
                 PicBoxCoverSelect.Image = Image.FromFile(OpenFileDialog1.FileName)
                 ' The file is loaded separately for each PictureBox, so each control holds its own
                 ' Image object. Image.FromFile keeps the file open while that Image exists.
                 PicBoxCover2.Image = Image.FromFile(OpenFileDialog1.FileName)
                 CoverSelected = True
+                If oldCoverSelect IsNot Nothing Then oldCoverSelect.Dispose()
+                If oldCover2 IsNot Nothing Then oldCover2.Dispose()
             Catch ex As Exception
 
-                ' A message is shown only when the failing method is WinIOError. Any other load
-                ' error passes silently, and CoverSelected keeps its previous value.
+                ' A specific message is shown when the failing method is WinIOError. Any other load
+                ' error shows a general message, and CoverSelected keeps its previous value.
                 If ex.TargetSite.Name = "WinIOError" Then
                     MsgBox("Не удалось открыть данный файл. Возможно он занят другим приложением. Проверьте - не открыт ли выбранный файл в MsExcel.", MsgBoxStyle.Exclamation, "Школьная БИБЛИОТЕКА")
+                Else
+                    MsgBox("Не удалось загрузить выбранный файл как изображение. Обложка не изменена.", MsgBoxStyle.Exclamation, "Школьная БИБЛИОТЕКА")
                 End If
 
             End Try
-
-            ' The extension test is case-sensitive. Only names ending in lower-case ".jpg" pass,
-            ' so ".JPG" or ".jpeg" triggers the message.
-            If Microsoft.VisualBasic.Right(OpenFileDialog1.FileName, 4) <> ".jpg" Then
-                MsgBox("Вы пытаетесь открыть файл недопустимого формата." & vbNewLine &
-                       "Возможно открытие только изображений (формат .jpg)", MsgBoxStyle.Information, ("Школьная БИБЛИОТЕКА"))
-                Exit Sub
-            End If
         Else
         End If
 
@@ -441,6 +447,10 @@ Partial Public Class FormBooksAddHand
                     wrtr.WriteLine(TimeString & "  Не удалось определить наличие добавляемого учебника в рабочей базе данных. Сбой при подключении к БД." & vbNewLine & Microsoft.VisualBasic.Left(ex.ToString, 200))
                 End Using
             End If
+            PanSearchNote.Enabled = False
+            PanSearchNote.Visible = False
+            PanRecAdd.Enabled = True
+            PanBttClose.Enabled = True
             Exit Sub
         End Try
 
