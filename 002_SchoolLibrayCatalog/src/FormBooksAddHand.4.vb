@@ -25,7 +25,11 @@ Partial Public Class FormBooksAddHand
         Try
             ' Covers are looked up by the value in column 1 plus ".jpg". A missing or unreadable
             ' file keeps the previous picture.
-            PicBoxCoverSearch.Image = Image.FromFile(VariablesKit.FlPthCover + DGV_BD.CurrentRow.Cells(1).Value.ToString + ".jpg")
+            Dim oldImg As Image = PicBoxCoverSearch.Image
+            Using img As Image = Image.FromFile(VariablesKit.FlPthCover + DGV_BD.CurrentRow.Cells(1).Value.ToString + ".jpg")
+                PicBoxCoverSearch.Image = New Bitmap(img)
+            End Using
+            If oldImg IsNot Nothing Then oldImg.Dispose()
         Catch ex As Exception
         End Try
     End Sub
@@ -135,7 +139,11 @@ Partial Public Class FormBooksAddHand
                 ' The cover is copied only after the insert succeeds. It is named by the new ID so
                 ' the search preview can find it by that ID.
                 If CoverSelected = True Then
-                    System.IO.File.Copy(OpenFileDialog1.FileName, VariablesKit.FlPthCover + vNumFPU + ".jpg")
+                    Try
+                        System.IO.File.Copy(OpenFileDialog1.FileName, VariablesKit.FlPthCover + vNumFPU + ".jpg")
+                    Catch ex As Exception
+                        If VariablesKit.LogEnabled = True Then Using sw As New IO.StreamWriter(VariablesKit.LogFilePth, True, System.Text.Encoding.UTF8) : sw.WriteLine(TimeString & "  " & "Не удалось скопировать файл обложки." & vbCrLf & Strings.Left(ex.ToString, 200)) : End Using
+                    End Try
                 End If
                 MsgBox("В локальный перечень программы добавлена запись об учебнике:   " & LblNewBookInfoTitle.Text & " " & LblNewBookInfoKlass.Text, MsgBoxStyle.Information, "Школьная БИБЛИОТЕКА")
                 Me.Close()
