@@ -20,6 +20,10 @@ Public Class FormBooksCard
 	''' </summary>
 	Dim FPUOpen As Boolean
 	''' <summary>
+	''' Set only by BttNotifSet_Click and read in FormClosed to keep FormGeneral disabled.
+	''' </summary>
+	Dim PrefOpen As Boolean
+	''' <summary>
 	''' Window state toggled by BttWinState. It starts False in Load, matching the normal window.
 	''' </summary>
 	Dim MinMax As Boolean
@@ -29,8 +33,10 @@ Public Class FormBooksCard
 	''' PanBackGround.
 	''' </summary>
 	Private Sub Me_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseMove
-		Me.WndProc(Message.Create(Me.Handle, &HA1, CType(2, IntPtr), CType(0, IntPtr)))
-		Me.Capture = False
+		If e.Button = MouseButtons.Left Then
+			Me.WndProc(Message.Create(Me.Handle, &HA1, CType(2, IntPtr), CType(0, IntPtr)))
+			Me.Capture = False
+		End If
 	End Sub
 
 	''' <summary>
@@ -241,10 +247,13 @@ Public Class FormBooksCard
 					LogWriter.WriteLine(TimeString + "  Произошла ошибка при обращении к базе данных." + vbNewLine + Strings.Left(ex.ToString, 200))
 				End Using
 			End If
+			MsgBox("Произошла ошибка при обращении к базе данных" + Strings.Left(ex.ToString, 150))
+			BttDELBooks.Enabled = False
+			Exit Sub
 		End Try
 
-		' A failed query leaves DT_ListDB empty, so that case also ends here with the prompt to
-		' create a card.
+		' A failed query has already left the procedure above, so only an empty list ends here
+		' with the prompt to create a card.
 		If DT_ListDB.Rows.Count <= 0 Then
 			MsgBox("Для продолжения работы необходимо создать хотя бы одну карточку учебника! Используйте кнопку 'ДОБАВИТЬ УЧЕБНИК'.", vbInformation + vbOKOnly, "Школьная БИБЛИОТЕКА")
 			If LogEnabled Then
@@ -266,11 +275,11 @@ Public Class FormBooksCard
 	''' that form.
 	''' </summary>
 	Private Sub FormBooksCard_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
-		If FormBooksCardOpen = False And FPUOpen = False And FormBooksSpisanieOpen = False And FormBooksGrantOpen = False Then
+		If FormBooksCardOpen = False And FPUOpen = False And PrefOpen = False And FormBooksSpisanieOpen = False And FormBooksGrantOpen = False Then
 			FormGeneral.Enabled = True
 			FormGeneral.Activate()
 			FormGeneral.Focus()
-		ElseIf FormBooksSpisanieOpen Or FPUOpen Or FormBooksGrantOpen Then
+		ElseIf FormBooksSpisanieOpen Or FPUOpen Or PrefOpen Or FormBooksGrantOpen Then
 			FormGeneral.Enabled = False
 		End If
 		If LogEnabled Then
@@ -596,6 +605,7 @@ Public Class FormBooksCard
 				' The cover file name is column 7 with every "*" removed: "A12*" gives FlPthCover
 				' + "A12.jpg". ImgZoomCvr keeps this path even when the file does not exist.
 				ImgZoomCvr = PicPath
+				Dim OldImg As Image = PicBoxCOVERmin.Image
 				If Not System.IO.File.Exists(PicPath) Then
 					' _noimg.png must exist in the cover folder, because Image.FromFile throws if
 					' it does not.
@@ -603,12 +613,15 @@ Public Class FormBooksCard
 				ElseIf System.IO.File.Exists(PicPath) Then
 					' A FileStream that is closed afterwards does not leave the cover file locked,
 					' as Image.FromFile would.
-					Dim fs = New System.IO.FileStream(PicPath, IO.FileMode.Open, IO.FileAccess.Read)
-					PicBoxCOVERmin.Image = Image.FromStream(fs)
-					fs.Close()
+					Using fs As New System.IO.FileStream(PicPath, IO.FileMode.Open, IO.FileAccess.Read)
+						Using StreamImg As Image = Image.FromStream(fs)
+							PicBoxCOVERmin.Image = New Bitmap(StreamImg)
+						End Using
+					End Using
 				Else
 					PicBoxCOVERmin.Image = Image.FromFile(FlPthCover + "_noimg.png")
 				End If
+				If OldImg IsNot Nothing Then OldImg.Dispose()
 				'/===
 			End If
 		End If
@@ -798,6 +811,7 @@ Public Class FormBooksCard
 	Private Sub BttNotifSet_Click(sender As System.Object, e As System.EventArgs) Handles BttNotifSet.Click
 		ModeReminderEdit = True
 		FormGeneral.Enabled = False
+		PrefOpen = True
 		FormPreference.Show(FormGeneral)
 		Me.Close()
 	End Sub
