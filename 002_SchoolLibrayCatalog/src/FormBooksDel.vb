@@ -35,8 +35,10 @@ Public Class FormBooksDel
         ' Sends WM_NCLBUTTONDOWN (&HA1) with HTCAPTION (2) so the system treats the mouse as
         ' pressed on a title bar and moves the borderless window. Releasing Capture hands the
         ' mouse to that move loop.
-        Me.WndProc(Message.Create(Me.Handle, &HA1, New IntPtr(2), IntPtr.Zero))
-        Me.Capture = False
+        If e.Button = System.Windows.Forms.MouseButtons.Left Then
+            Me.WndProc(Message.Create(Me.Handle, &HA1, New IntPtr(2), IntPtr.Zero))
+            Me.Capture = False
+        End If
     End Sub
 
     ' Процедура заполняет DGV списком учебников Мат. Базы...
@@ -66,7 +68,7 @@ Public Class FormBooksDel
             ' The query keeps only rows with sklad > 0 and sklad = kolvo, filtered on obmen by the
             ' toggle state. If Fill throws, DT_SeeFond stays a new empty table, so the empty-table
             ' branch below hides the delete button. The grid keeps its previous DataSource,
-            ' because assignment is skipped.
+            ' and its rows are cleared in the Catch.
             DT_Adapt.Fill(DT_SeeFond)
             DGVMTO.DataSource = DT_SeeFond
             If LogEnabled = True Then
@@ -75,6 +77,7 @@ Public Class FormBooksDel
                 End Using
             End If
         Catch ex As Exception
+            If TypeOf DGVMTO.DataSource Is DataTable Then CType(DGVMTO.DataSource, DataTable).Rows.Clear()
             If LogEnabled = True Then
                 Using LogStr As New StreamWriter(LogFilePth, True, System.Text.Encoding.UTF8)
                     LogStr.WriteLine(TimeString & "  Произошла ошибка при обращении к базе данных." & vbCrLf _
@@ -120,8 +123,8 @@ Public Class FormBooksDel
         ' Вместе с каждым новым заполнением DT очищаем его...
         DT_SeeSps = New DataTable
         Try
-            ' Same rule as in ProcTabMTO: on a failed Fill the table is empty, the grid keeps its
-            ' old source, and deletion is disabled below.
+            ' Same rule as in ProcTabMTO: on a failed Fill the table is empty, the grid's old rows
+            ' are cleared in the Catch, and deletion is disabled below.
             DT_Adapt.Fill(DT_SeeSps)
             DGVSPS.DataSource = DT_SeeSps
             If LogEnabled = True Then
@@ -130,6 +133,7 @@ Public Class FormBooksDel
                 End Using
             End If
         Catch ex As Exception
+            If TypeOf DGVSPS.DataSource Is DataTable Then CType(DGVSPS.DataSource, DataTable).Rows.Clear()
             If LogEnabled = True Then
                 Using LogStr As New StreamWriter(LogFilePth, True, System.Text.Encoding.UTF8)
                     LogStr.WriteLine(TimeString & "  Произошла ошибка при обращении к базе данных." & vbCrLf _
@@ -158,6 +162,7 @@ Public Class FormBooksDel
 
     ' Процедура приводит в божеский вид DGV списанных учебников (Spisanie)...
     Private Sub ProcViewDGVSPS()
+        If DGVSPS.Columns.Count < 8 Then Exit Sub
         ' Column indices follow the order of the SELECT in ProcTabSPS. Reordering that query
         ' shifts every index here and in BttWinState_Click.
         DGVSPS.Columns(0).Visible = False  ' Делаем невидимым стоблец с Primary Key (id) - он нужен нам, чтобы отследить, какую запись нужно удалить
@@ -186,6 +191,7 @@ Public Class FormBooksDel
 
     ' Процедура приводит в божеский вид DGV учебников Мат-Базы (SchoolBook)...
     Private Sub ProcViewDGVMTO()
+        If DGVMTO.Columns.Count < 9 Then Exit Sub
 
 
         ' Indices follow the SELECT in ProcTabMTO. Column 8 (obmen) stays hidden but is still read
@@ -299,6 +305,11 @@ Public Class FormBooksDel
             End If
         End If
 
+        If ChkBoxFond.Checked = True Then
+            LblNameForm.Text = "Удаление сведений об учебниках: обменный фонд"
+        Else
+            LblNameForm.Text = "Удаление сведений об учебниках: собственный фонд"
+        End If
         LblNameForm.BackColor = Color.PaleGreen
         DGVSPS.Visible = False
         DGVSPS.Enabled = False
@@ -424,7 +435,7 @@ Public Class FormBooksDel
         ' Окно-предупреждение...
         Dim Mes_1 As MsgBoxResult = MsgBox("Производится удаление сведений о выбранном учебнике из базы данных." &
                                              vbCrLf & vbCrLf & "Подтверждаете удаление?" _
-                                             , MsgBoxStyle.Critical + MsgBoxStyle.YesNo + MsgBoxStyle.Question, _
+                                             , MsgBoxStyle.Critical + MsgBoxStyle.YesNo, _
                                              "Школьная БИБЛИОТЕКА")
 
         If LogEnabled = True Then
@@ -472,8 +483,12 @@ Public Class FormBooksDel
 
                         ' перезагружаем DGV
                         ProcTabMTO()
+                        ProcViewDGVMTO()
 
                     Catch ex As Exception
+                        LclConStr.Close() ' Закрыть соединение...
+                        MsgBox("Ошибка при удалении учебника из базы данных.", _
+                               MsgBoxStyle.OkOnly + MsgBoxStyle.Critical, "Школьная БИБЛИОТЕКА")
                         If LogEnabled = True Then
                             Using LogStr As New StreamWriter(LogFilePth, True, System.Text.Encoding.UTF8)
                                 LogStr.WriteLine(TimeString & _
@@ -490,13 +505,13 @@ Public Class FormBooksDel
                         AhtungMsg = 1 ' Окно-предупреждение выводится только при первом сеансе вкладки - чтоб не затешней.
                         Dim MesAhtung_1 As MsgBoxResult = MsgBox("ОБРАТИТЕ ВНИМАНИЕ!" & vbCrLf & vbCrLf & "После удаления списанных ранее учебников они не будут принимать участия в формировании КСУ!" & _
                                                          vbCrLf & vbCrLf & "Продолжить?", MsgBoxStyle.Critical + _
-                                                         MsgBoxStyle.YesNo + MsgBoxStyle.Question, "Школьная БИБЛИОТЕКА")
+                                                         MsgBoxStyle.YesNo, "Школьная БИБЛИОТЕКА")
                         ' Answering No to either warning ends the click without deleting, although
                         ' the first confirmation was already answered Yes.
                         If MesAhtung_1 = MsgBoxResult.No Then Exit Sub
                         Dim MesAhtung_2 As MsgBoxResult = MsgBox("ОБРАТИТЕ ВНИМАНИЕ!" & vbCrLf & vbCrLf & "После удаления списанных ранее учебников возможно возникновение ошибок в разлчных алгоритмах учета!" & _
                                                                  vbCrLf & vbCrLf & "Продолжить?", MsgBoxStyle.Critical + _
-                                                                 MsgBoxStyle.YesNo + MsgBoxStyle.Question, "Школьная БИБЛИОТЕКА")
+                                                                 MsgBoxStyle.YesNo, "Школьная БИБЛИОТЕКА")
                         If MesAhtung_2 = MsgBoxResult.No Then Exit Sub
                     End If
 
@@ -523,8 +538,12 @@ Public Class FormBooksDel
 
                         ' перезагружаем DGV
                         ProcTabSPS()
+                        ProcViewDGVSPS()
 
                     Catch ex As Exception
+                        LclConStr.Close() ' Закрыть соединение...
+                        MsgBox("Ошибка при удалении учебника из базы данных.", _
+                               MsgBoxStyle.OkOnly + MsgBoxStyle.Critical, "Школьная БИБЛИОТЕКА")
                         If LogEnabled = True Then
                             Using LogStr As New StreamWriter(LogFilePth, True, System.Text.Encoding.UTF8)
                                 LogStr.WriteLine(TimeString & _
