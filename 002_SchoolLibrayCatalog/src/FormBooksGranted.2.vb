@@ -8,8 +8,10 @@ Partial Public Class FormBooksGranted
         ' Sending a non-client left-button-down on the caption makes Windows start its own drag,
         ' so the form can be moved by its body. Releasing Capture first hands the mouse back to
         ' that drag.
-        Me.WndProc(Message.Create(Handle, &HA1, 2, 0))
-        Capture = False
+        If e.Button = MouseButtons.Left Then
+            Me.WndProc(Message.Create(Handle, &HA1, 2, 0))
+            Capture = False
+        End If
     End Sub
     Private Sub ProcViewDGVKlassSelect()
         ' Column indices follow the SELECT in Load: 0 id, 1 period, 2 klass, 3 uchnkolvo, 4 fio, 5
@@ -129,6 +131,8 @@ Partial Public Class FormBooksGranted
             End If
 
             MsgBox("Произошла ошибка при попытке получения сведений об учебниках." & Microsoft.VisualBasic.Left(ex.ToString, 150))
+            DGVGrantedBooks.DataSource = Nothing
+            BttGRANTED.Enabled = False
             Exit Sub
         End Try
         If DGVGrantedBooks.Rows.Count > 0 Then
@@ -176,6 +180,8 @@ Partial Public Class FormBooksGranted
 
 
             MsgBox("Произошла ошибка при попытке получения сведений об учебниках, принятых из обменного фонда." & Microsoft.VisualBasic.Left(ex.ToString, 150))
+            DGVGrantedObmen.DataSource = Nothing
+            BttGRANTEDObmen.Enabled = False
             Exit Sub
         End Try
         If DGVGrantedObmen.Rows.Count > 0 Then
