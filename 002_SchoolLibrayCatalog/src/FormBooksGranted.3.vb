@@ -55,6 +55,7 @@ Partial Public Class FormBooksGranted
 
         ProcFillDGVObmen(vKlassRequest)
         ProcViewDGVObmen()
+        vObmenStatus = False
 
         ' Enter issues from the own stock and Escape closes the form. The exchange toggle rebinds
         ' both keys to its own buttons.
@@ -166,11 +167,13 @@ Partial Public Class FormBooksGranted
 
             ' Cell 6 holds the photo file name under FlPthPhoto. A missing file falls back to the
             ' placeholder image. Image.FromFile keeps the file locked while the image is in use.
+            Dim oldPhoto As Image = PicBoxPrepodPhoto.Image
             If System.IO.File.Exists(FlPthPhoto & DGVKlassSelect.CurrentRow.Cells(6).Value) = True Then
                 PicBoxPrepodPhoto.Image = Image.FromFile(FlPthPhoto & DGVKlassSelect.CurrentRow.Cells(6).Value)
             Else
                 PicBoxPrepodPhoto.Image = Image.FromFile(FlPthPhoto & "no-image-prepod" & ".png")
             End If
+            If oldPhoto IsNot Nothing Then oldPhoto.Dispose()
         End If
     End Sub
 
@@ -186,6 +189,7 @@ Partial Public Class FormBooksGranted
             ' Cell 9 holds the cover key, and '*' is removed because it is not allowed in Windows
             ' file names. ImgZoomCvr gets the same path, so the zoom form shows the cover now in
             ' the thumbnail.
+            Dim oldCover As Image = PicBoxCOVERmin.Image
             If System.IO.File.Exists(FlPthCover & Replace(DGVGrantedBooks.CurrentRow.Cells(9).Value.ToString, "*", "") & ".jpg") = True Then
                 PicBoxCOVERmin.Image = Image.FromFile(FlPthCover & Replace(DGVGrantedBooks.CurrentRow.Cells(9).Value.ToString, "*", "") & ".jpg")
                 ImgZoomCvr = FlPthCover & Replace(DGVGrantedBooks.CurrentRow.Cells(9).Value.ToString, "*", "") & ".jpg"
@@ -193,6 +197,7 @@ Partial Public Class FormBooksGranted
                 PicBoxCOVERmin.Image = Image.FromFile(FlPthCover & "_noimg" & ".png")
                 ImgZoomCvr = FlPthCover & "_noimg" & ".png"
             End If
+            If oldCover IsNot Nothing Then oldCover.Dispose()
         End If
     End Sub
 
@@ -208,6 +213,7 @@ Partial Public Class FormBooksGranted
             LbllIzdatelObmen.Text = DGVGrantedObmen.CurrentRow.Cells(4).Value
             LblIzdanObmen.Text = DGVGrantedObmen.CurrentRow.Cells(5).Value
             LblSKLADObmen.Text = DGVGrantedObmen.CurrentRow.Cells(8).Value
+            Dim oldCoverObmen As Image = PicBoxCOVERminObmen.Image
 
             If System.IO.File.Exists(FlPthCover & Replace(DGVGrantedObmen.CurrentRow.Cells(9).Value.ToString, "*", "") & ".jpg") = True Then
                 PicBoxCOVERminObmen.Image = Image.FromFile(FlPthCover & Replace(DGVGrantedObmen.CurrentRow.Cells(9).Value.ToString, "*", "") & ".jpg")
@@ -216,6 +222,7 @@ Partial Public Class FormBooksGranted
                 PicBoxCOVERminObmen.Image = Image.FromFile(FlPthCover & "_noimg" & ".png")
                 ImgZoomCvr = FlPthCover & "_noimg" & ".png"
             End If
+            If oldCoverObmen IsNot Nothing Then oldCoverObmen.Dispose()
         End If
     End Sub
 
@@ -314,7 +321,7 @@ Partial Public Class FormBooksGranted
 
         ' The requested count is compared with the stock count shown from cell 8. Issuing more
         ' than that is refused.
-        If vKolvoGrand > LabelSKLAD.Text Then
+        If NumUpDwKolvo.Value > Convert.ToInt32(LabelSKLAD.Text) Then
             MsgBox("На библиотечном складе образовался дефицит учебника " & UchDefitsitPredmet & ", " & UchDefitsitKlass & "кл. " & _
                    "Возможно не все экземпляры данного учебника возвращены на подотчет библиотеки. " & _
                    "Проверьте наличие задолженностей." & vbNewLine & _
@@ -324,7 +331,7 @@ Partial Public Class FormBooksGranted
         Else
             Dim MsgBox01 = MsgBox("Необходимо подтвердить выдачу учебников в " & DGVKlassSelect.CurrentRow.Cells(2).Value & " класс" & vbNewLine & _
                     "ПРЕДМЕТ: " & DGVGrantedBooks.CurrentRow.Cells(1).Value & ".  " + _
-                    "КОЛИЧЕСТВО: " & NumUpDwKolvo.Value, vbCritical + vbYesNo + vbQuestion, "Школьная БИБЛИОТЕКА")
+                    "КОЛИЧЕСТВО: " & NumUpDwKolvo.Value, vbCritical + vbYesNo, "Школьная БИБЛИОТЕКА")
 
             'Запись данных по выдаче учебника
             If MsgBox01 = vbYes Then
@@ -352,8 +359,8 @@ Partial Public Class FormBooksGranted
                 LclConStr.Close()
 
                 ' With no earlier record a new [KlassCard] row is inserted; otherwise the new
-                ' copies are added to its [kolvo]. The update matches rows by textbook id and
-                ' teacher id only.
+                ' copies are added to its [kolvo]. The update matches rows by textbook id,
+                ' teacher id and class, as the lookup above does.
                 Select Case UchKolvoKlassCount
                     Case Is = 0
                         ' OLE DB binds the ? markers by position, so the two parameters must be
@@ -371,7 +378,8 @@ Partial Public Class FormBooksGranted
 
                     Case Is <> 0
                         Dim UchKolvoKlassUPD As Integer = vKolvoGrand + UchKolvoKlass
-                        Dim CmdKlassUpdate = New OleDbCommand("UPDATE [KlassCard] SET [kolvo]=" & UchKolvoKlassUPD & " WHERE [KlassCard].[uchbnid]=" & vIDuchebnikaGrand & " AND [KlassCard].[prepodid]=" & vIDprepodaGrand, LclConStr)
+                        Dim CmdKlassUpdate = New OleDbCommand("UPDATE [KlassCard] SET [kolvo]=" & UchKolvoKlassUPD & " WHERE [KlassCard].[uchbnid]=" & vIDuchebnikaGrand & " AND [KlassCard].[prepodid]=" & vIDprepodaGrand & " AND [KlassCard].[klass]=?", LclConStr)
+                        CmdKlassUpdate.Parameters.AddWithValue("@klass", Convert.ToString(vKlassGrand))
                         LclConStr.Open()
                         CmdKlassUpdate.ExecuteNonQuery()
                         LclConStr.Close()
