@@ -37,7 +37,7 @@ Partial Public Class FormBooksGranted
             ' No card yet, so the Select Case further down inserts one.
             UchKolvoKlassCount = 0
         End If
-        If vKolvoGrand > LblSKLADObmen.Text Then
+        If NumUpDwKolvoObmen.Value > Convert.ToInt32(LblSKLADObmen.Text) Then
             MsgBox("На библиотечном складе образовался дефицит учебника " & UchDefitsitPredmet & ", " & UchDefitsitKlass & "кл." & vbNewLine & "Возможно не все экземпляры данного учебника возвращены на подотчет библиотеки. Проверьте наличие задолженностей." & vbNewLine & "Не могу выдать экземпляров больше, чем имеется на складе.", vbInformation, "Школьная БИБЛИОТЕКА")
             Exit Sub
         Else
@@ -91,7 +91,8 @@ Partial Public Class FormBooksGranted
                 ' issued gives 35.
                 Case Is <> 0
                     Dim vSKLADKLASSNOV As Integer = vKolvoGrand + UchKolvoKlass
-                    Dim UPDATEsKLADKLASS As New OleDb.OleDbCommand("UPDATE [KlassCard] SET [kolvo]=" & vSKLADKLASSNOV & " WHERE [KlassCard].[uchbnid]=" & vIDuchebnikaGrand & " AND [KlassCard].[prepodid]=" & vIDprepodaGrand, LclConStr)
+                    Dim UPDATEsKLADKLASS As New OleDb.OleDbCommand("UPDATE [KlassCard] SET [kolvo]=" & vSKLADKLASSNOV & " WHERE [KlassCard].[uchbnid]=" & vIDuchebnikaGrand & " AND [KlassCard].[prepodid]=" & vIDprepodaGrand & " AND [KlassCard].[klass]=?", LclConStr)
+                    UPDATEsKLADKLASS.Parameters.AddWithValue("?", vKlassGrand)
                     LclConStr.Open()
                     UPDATEsKLADKLASS.ExecuteNonQuery()
                     LclConStr.Close()
