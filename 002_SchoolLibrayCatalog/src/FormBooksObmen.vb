@@ -21,8 +21,10 @@ Public Class FormBooksObmen
         ' Sending the non-client left-button-down message with the caption hit code (2) makes
         ' Windows treat the press as a click on the title bar. The form can then be dragged from
         ' anywhere in its client area. Releasing Capture hands the mouse over to that move loop.
-        Me.WndProc(Message.Create(Me.Handle, &HA1, New IntPtr(2), New IntPtr(0)))
-        Me.Capture = False
+        If e.Button = MouseButtons.Left Then
+            Me.WndProc(Message.Create(Me.Handle, &HA1, New IntPtr(2), New IntPtr(0)))
+            Me.Capture = False
+        End If
     End Sub
 
     Public Sub ProcFillCombobox()
@@ -368,7 +370,7 @@ Public Class FormBooksObmen
                 RemindObmImp = True
             End If
             '*** - 1. получаем ID учебника
-            vUchebID = Me.DGVPerechen.CurrentRow.Cells(6).Value
+            vUchebID = Me.DGVPerechen.CurrentRow.Cells(0).Value
             '*** - 2. получаем количество принятых в обменный фонд учебников
             vPrinyato = Me.NumUpDwnImport.Value
             '*** - 3. получаем наименование ОУ, от которого получили обменные учебники
@@ -453,9 +455,10 @@ Public Class FormBooksObmen
         Dim SqlDataTbl1 As New DataTable
         SqlDataAdptr1.Fill(SqlDataTbl1)
 
-        ' With no rows, the grid is not rebound, and the transfer button stays disabled.
+        ' With no rows, the grid is cleared, and the transfer button stays disabled.
         If SqlDataTbl1.Rows.Count = 0 Then
             MsgBox("В фонде библиотеки не числится ни одного лишнего учебника", MsgBoxStyle.Information, "Школьная БИБЛИОТЕКА")
+            DGVExport.DataSource = Nothing
             BttOtdat.Enabled = False
         Else
             BttOtdat.Enabled = True
@@ -550,17 +553,26 @@ Public Class FormBooksObmen
             ' stores sklad 7 and grantobm 5. vSklad, vOtdano and vUchebID must therefore belong to
             ' the row still selected.
             VariablesKit.LclConStr.Open()
-            SqlCmdObmenOt.ExecuteNonQuery()
-            VariablesKit.LclConStr.Close()
-            '================================================================================================
+            Dim vTrans As OleDbTransaction = Nothing
+            Try
+                vTrans = VariablesKit.LclConStr.BeginTransaction()
+                SqlCmdObmenOt.Transaction = vTrans
+                SqlCmdObmenOt.ExecuteNonQuery()
+                '================================================================================================
 
-            Dim SqlCmdObmenOtdan As New OleDbCommand("INSERT INTO [ObmenExport]([uchebid],[numfpu],[kolvo],[accept],[returndate],[reminder]) VALUES (" & vUchebID & ",'" & vNumFpu & "'," & NumUpDownExportKolvo.Value &
-                                                     ",?,'" & vDateReminder & "'," & True & ")", VariablesKit.LclConStr)
-            ' The text records the receiving school and today's date in the current culture.
-            SqlCmdObmenOtdan.Parameters.AddWithValue("@accept", "Передан в " & TxtBoxExportOU.Text & ". " & Today.Date)
-            VariablesKit.LclConStr.Open()
-            SqlCmdObmenOtdan.ExecuteNonQuery()
-            VariablesKit.LclConStr.Close()
+                Dim SqlCmdObmenOtdan As New OleDbCommand("INSERT INTO [ObmenExport]([uchebid],[numfpu],[kolvo],[accept],[returndate],[reminder]) VALUES (" & vUchebID & ",'" & vNumFpu & "'," & NumUpDownExportKolvo.Value &
+                                                         ",?,'" & vDateReminder & "'," & True & ")", VariablesKit.LclConStr)
+                ' The text records the receiving school and today's date in the current culture.
+                SqlCmdObmenOtdan.Parameters.AddWithValue("@accept", "Передан в " & TxtBoxExportOU.Text & ". " & Today.Date)
+                SqlCmdObmenOtdan.Transaction = vTrans
+                SqlCmdObmenOtdan.ExecuteNonQuery()
+                vTrans.Commit()
+            Catch
+                If vTrans IsNot Nothing Then vTrans.Rollback()
+                Throw
+            Finally
+                VariablesKit.LclConStr.Close()
+            End Try
 
 
             MsgBox("Учебнику " & vTitle & " для " & vKlass & "-го класса поставлена отметка о передаче " & NumUpDownExportKolvo.Value &
@@ -570,12 +582,12 @@ Public Class FormBooksObmen
             PanelExportExtSetShadow.Visible = False
             PanelExportExtSet.Enabled = False
             PanelExportExtSet.Visible = False
-            ' Reloading shows the reduced stock; rows whose sklad reached 0 drop out of the list.
-            ProcDGVExportFill()
             DGVExport.Enabled = True
             BttESC2.Enabled = True
             BttMeClose.Enabled = True
             BttOtdat.Enabled = True
+            ' Reloading shows the reduced stock; rows whose sklad reached 0 drop out of the list.
+            ProcDGVExportFill()
             BttOperationSelectImport.Enabled = True
         End If
     End Sub
