@@ -96,9 +96,11 @@ Public Class FormBooksObmenPublicClose
         If MinMax = False Then
             Me.WindowState = FormWindowState.Maximized
             DGV.AutoSizeColumnsMode = DataGridViewAutoSizeColumnsMode.Fill
-            DGV.Columns(5).Width = 150
-            DGV.Columns(6).Width = 150
-            DGV.Columns(7).Width = 150
+            If DGV.Columns.Count > 7 Then
+                DGV.Columns(5).Width = 150
+                DGV.Columns(6).Width = 150
+                DGV.Columns(7).Width = 150
+            End If
             MinMax = True
         Else
             Me.WindowState = FormWindowState.Normal
@@ -134,6 +136,7 @@ Public Class FormBooksObmenPublicClose
     End Sub
     'Обеспечение перетаскивания формы
     Private Sub FormBooksObmenPublicClose_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseMove
+        If e.Button <> MouseButtons.Left Then Exit Sub
         ' Sends the window a non-client left-button-down on the caption, so the system drags this
         ' borderless window as if its title bar were pressed.
         Me.WndProc(System.Windows.Forms.Message.Create(Me.Handle, &HA1, 2, 0))
