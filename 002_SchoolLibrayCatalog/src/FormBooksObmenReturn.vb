@@ -89,6 +89,7 @@ Public Class FormBooksObmenReturn
         ' &HA1 is WM_NCLBUTTONDOWN and 2 is HTCAPTION. Passing them to WndProc starts a window
         ' drag as if the caption were grabbed, which is how this captionless tool window can be
         ' moved.
+        If e.Button <> MouseButtons.Left Then Exit Sub
         Dim Message As System.Windows.Forms.Message = System.Windows.Forms.Message.Create(Handle, &HA1, CType(2, IntPtr), IntPtr.Zero)
         WndProc(Message)
         Capture = False
@@ -306,12 +307,11 @@ Public Class FormBooksObmenReturn
         evKlass = CStr(DGVSeeExport.Rows(DGVSeeExport.CurrentRow.Index).Cells(4).Value)
         evKolvo = CInt(DGVSeeExport.Rows(DGVSeeExport.CurrentRow.Index).Cells(5).Value)
         Try
-            ' The accept text is split by position. The acceptor keeps everything after the first
-            ' 10 characters, and the date is the last 10 characters. For a 25-character value, the
-            ' acceptor is the last 15 characters and the date text is the last 10. If the text is
-            ' shorter than 10, Right gets a negative length and throws, and the whole text is kept
-            ' as the acceptor.
-            evAcceptor = Strings.Right(CStr(DGVSeeExport.Rows(DGVSeeExport.CurrentRow.Index).Cells(6).Value), Len(DGVSeeExport.Rows(DGVSeeExport.CurrentRow.Index).Cells(6).Value) - 10)
+            ' The accept text is split by position: "Передан в " (10 characters), the acceptor,
+            ' ". " and the date (the last 10 characters). For "Передан в School B. 01.09.2024" the
+            ' acceptor is "School B". If the text is shorter than 22, Mid gets a negative length
+            ' and throws, and the whole text is kept as the acceptor.
+            evAcceptor = Strings.Mid(CStr(DGVSeeExport.Rows(DGVSeeExport.CurrentRow.Index).Cells(6).Value), 11, Len(DGVSeeExport.Rows(DGVSeeExport.CurrentRow.Index).Cells(6).Value) - 22)
         Catch
             evAcceptor = CStr(DGVSeeExport.Rows(DGVSeeExport.CurrentRow.Index).Cells(6).Value)
         End Try
@@ -352,8 +352,9 @@ Public Class FormBooksObmenReturn
     Private Sub BttReturn_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BttReturn.Click
 
         ' Each branch does three writes in order: adjust or delete SchoolBook, delete the exchange
-        ' record, and insert into the history database. They are not in one transaction, so an
-        ' exit on failure leaves the earlier writes in place.
+        ' record, and insert into the history database. In the "exp" branches the first two share one
+        ' transaction that is committed only after the history insert; in the "imp" branches they
+        ' are not in one transaction, so an exit on failure leaves the earlier writes in place.
         Select Case RetrnState
             Case "allexp"
                 If DGVSeeExport.Rows.Count < 1 Then Exit Sub
@@ -379,22 +380,25 @@ Public Class FormBooksObmenReturn
                     Cmd_61.Parameters.AddWithValue("@kolvo1", evKolvo)
                     Cmd_61.Parameters.AddWithValue("@kolvo2", evKolvo)
                     Cmd_61.Parameters.AddWithValue("@id", evUchbId)
+                    Dim Trn As OleDb.OleDbTransaction = Nothing
                     Try
                         LclConStr.Open()
+                        Trn = LclConStr.BeginTransaction()
+                        Cmd_61.Transaction = Trn
                         Cmd_61.ExecuteNonQuery()
-                        LclConStr.Close()
                     Catch ex As Exception
+                        LclConStr.Close()
                         MsgBox(vbCrLf & "Не удалось поднять остаток учебника на складе библиотеки." & vbCrLf & Strings.Left(ex.ToString, 150), MsgBoxStyle.Information, "Школьная БИБЛИОТЕКА")
                         Exit Sub
                     End Try
 
                     Dim Cmd_62 As New OleDb.OleDbCommand("DELETE FROM [ObmenExport] WHERE [id]=?", LclConStr)
                     Cmd_62.Parameters.AddWithValue("@id", eCurUchbId)
+                    Cmd_62.Transaction = Trn
                     Try
-                        LclConStr.Open()
                         Cmd_62.ExecuteNonQuery()
-                        LclConStr.Close()
                     Catch ex As Exception
+                        LclConStr.Close()
                         MsgBox(vbCrLf & "Не удалось удалить запись из базы данных о выбранном учебнике." & vbCrLf & Strings.Left(ex.ToString, 150), MsgBoxStyle.Information, "Школьная БИБЛИОТЕКА")
                         Exit Sub
                     End Try
@@ -414,7 +418,11 @@ Public Class FormBooksObmenReturn
                         HisConStr.Open()
                         Cmd_3.ExecuteNonQuery()
                         HisConStr.Close()
+                        Trn.Commit()
+                        LclConStr.Close()
                     Catch ex As Exception
+                        HisConStr.Close()
+                        LclConStr.Close()
                         MsgBox(vbCrLf & "Не удалось добавить запись в базу данных о возврате учебника." & vbCrLf & Strings.Left(ex.ToString, 150), MsgBoxStyle.Information, "Школьная БИБЛИОТЕКА")
                         Exit Sub
                     End Try
@@ -447,22 +455,25 @@ Public Class FormBooksObmenReturn
                 Cmd_61.Parameters.AddWithValue("@kolvo1", evKolvo)
                 Cmd_61.Parameters.AddWithValue("@kolvo2", evKolvo)
                 Cmd_61.Parameters.AddWithValue("@id", evUchbId)
+                Dim Trn As OleDb.OleDbTransaction = Nothing
                 Try
                     LclConStr.Open()
+                    Trn = LclConStr.BeginTransaction()
+                    Cmd_61.Transaction = Trn
                     Cmd_61.ExecuteNonQuery()
-                    LclConStr.Close()
                 Catch ex As Exception
+                    LclConStr.Close()
                     MsgBox(vbCrLf & "Не удалось поднять остаток учебника на складе библиотеки." & vbCrLf & Strings.Left(ex.ToString, 150), MsgBoxStyle.Information, "Школьная БИБЛИОТЕКА")
                     Exit Sub
                 End Try
 
                 Dim Cmd_62 As New OleDb.OleDbCommand("DELETE FROM [ObmenExport] WHERE [id]=?", LclConStr)
                 Cmd_62.Parameters.AddWithValue("@id", eCurUchbId)
+                Cmd_62.Transaction = Trn
                 Try
-                    LclConStr.Open()
                     Cmd_62.ExecuteNonQuery()
-                    LclConStr.Close()
                 Catch ex As Exception
+                    LclConStr.Close()
                     MsgBox(vbCrLf & "Не удалось удалить запись из базы данных о выбранном учебнике." & vbCrLf & Strings.Left(ex.ToString, 150), MsgBoxStyle.Information, "Школьная БИБЛИОТЕКА")
                     Exit Sub
                 End Try
@@ -480,7 +491,11 @@ Public Class FormBooksObmenReturn
                     HisConStr.Open()
                     Cmd_3.ExecuteNonQuery()
                     HisConStr.Close()
+                    Trn.Commit()
+                    LclConStr.Close()
                 Catch ex As Exception
+                    HisConStr.Close()
+                    LclConStr.Close()
                     MsgBox(vbCrLf & "Не удалось добавить запись в базу данных о возврате учебника." & vbCrLf & Strings.Left(ex.ToString, 150), MsgBoxStyle.Information, "Школьная БИБЛИОТЕКА")
                     Exit Sub
                 End Try
@@ -510,6 +525,7 @@ Public Class FormBooksObmenReturn
                         Cmd_61.ExecuteNonQuery()
                         LclConStr.Close()
                     Catch ex As Exception
+                        LclConStr.Close()
                         MsgBox(vbCrLf & "Не удалось удалить запись из базы данных о выбранном учебнике." & vbCrLf & Strings.Left(ex.ToString, 150), MsgBoxStyle.Information, "Школьная БИБЛИОТЕКА")
                         Exit Sub
                     End Try
@@ -522,6 +538,7 @@ Public Class FormBooksObmenReturn
                         Cmd_62.ExecuteNonQuery()
                         LclConStr.Close()
                     Catch ex As Exception
+                        LclConStr.Close()
                         MsgBox(vbCrLf & "Не удалось удалить из базы данных запись о выбранном учебнике." & vbCrLf & Strings.Left(ex.ToString, 150), MsgBoxStyle.Information, "Школьная БИБЛИОТЕКА")
                         Exit Sub
                     End Try
@@ -542,6 +559,7 @@ Public Class FormBooksObmenReturn
                         Cmd_3.ExecuteNonQuery()
                         HisConStr.Close()
                     Catch ex As Exception
+                        HisConStr.Close()
                         MsgBox(vbCrLf & "Не удалось добавить запись в базу данных о возврате учебника." & vbCrLf & Strings.Left(ex.ToString, 150), MsgBoxStyle.Information, "Школьная БИБЛИОТЕКА")
                         Exit Sub
                     End Try
@@ -569,6 +587,7 @@ Public Class FormBooksObmenReturn
                     Cmd_61.ExecuteNonQuery()
                     LclConStr.Close()
                 Catch ex As Exception
+                    LclConStr.Close()
                     MsgBox(vbCrLf & "Не удалось удалить запись из базы данных о выбранном учебнике." & vbCrLf & Strings.Left(ex.ToString, 150), MsgBoxStyle.Information, "Школьная БИБЛИОТЕКА")
                     Exit Sub
                 End Try
@@ -581,6 +600,7 @@ Public Class FormBooksObmenReturn
                     Cmd_62.ExecuteNonQuery()
                     LclConStr.Close()
                 Catch ex As Exception
+                    LclConStr.Close()
                     MsgBox(vbCrLf & "Не удалось удалить запись из базы данных о выбранном учебнике." & vbCrLf & Strings.Left(ex.ToString, 150), MsgBoxStyle.Information, "Школьная БИБЛИОТЕКА")
                     Exit Sub
                 End Try
@@ -599,6 +619,7 @@ Public Class FormBooksObmenReturn
                     Cmd_3.ExecuteNonQuery()
                     HisConStr.Close()
                 Catch ex As Exception
+                    HisConStr.Close()
                     MsgBox(vbCrLf & "Не удалось добавить запись в базу данных о возврате учебника." & vbCrLf & Strings.Left(ex.ToString, 150), MsgBoxStyle.Information, "Школьная БИБЛИОТЕКА")
                     Exit Sub
                 End Try
