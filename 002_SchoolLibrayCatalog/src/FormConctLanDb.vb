@@ -18,8 +18,10 @@ Public Class FormConctLanDb
     Private Sub FormConctLanDb_MouseMove(sender As Object, e As MouseEventArgs) Handles Me.MouseMove
         ' Runs only for mouse moves over the form's border strip, since the panels cover the rest;
         ' releasing Capture afterwards lets the window take over the drag.
-        Me.WndProc(Message.Create(Me.Handle, &HA1, CType(2, IntPtr), IntPtr.Zero))
-        Me.Capture = False
+        If e.Button = MouseButtons.Left Then
+            Me.WndProc(Message.Create(Me.Handle, &HA1, CType(2, IntPtr), IntPtr.Zero))
+            Me.Capture = False
+        End If
     End Sub
 
     Private Sub FormConctLanDb_Load(sender As Object, e As EventArgs) Handles MyBase.Load
@@ -137,11 +139,13 @@ Public Class FormConctLanDb
                 System.IO.File.WriteAllText(SetFilePth + "slf34.slf", txt, System.Text.Encoding.UTF8)
                 ' The old run database is saved under the old backup folder before it is deleted;
                 ' ":", " " and "." in the timestamp are replaced so the name stays valid.
-                System.IO.File.Copy(old34Dbrun, old34DbBkp + "mono-" + Now.ToString.Replace(":", "-").Replace(" ", "-").Replace("#", "").Replace(".", "-") + ".slfr")
+                System.IO.File.Copy(old34Dbrun, old34DbBkp + "mono-" + Now.ToString.Replace(":", "-").Replace("/", "-").Replace(" ", "-").Replace("#", "").Replace(".", "-") + ".slfr")
 
                 ' After these deletes the timestamped backup is the only local copy left.
-                System.IO.File.Delete(old34Dbrun)
-                System.IO.File.Delete(old34Dbwrk)
+                If Not String.Equals(old34Dbrun, upto34Dbrun, StringComparison.OrdinalIgnoreCase) Then
+                    System.IO.File.Delete(old34Dbrun)
+                    System.IO.File.Delete(old34Dbwrk)
+                End If
 
                 ' The flags are set before the closes so they already hold when FormGeneral
                 ' closes.
@@ -182,6 +186,8 @@ Public Class FormConctLanDb
             MsgBox("Не выбрана директория размещения общей базы данных...", vbExclamation, "Школьная БИБЛИОТЕКА")
         ElseIf Not System.IO.Directory.Exists(TxBoxDbPathCreate.Text) Then
             MsgBox("Такой директории не сществует." & vbNewLine & "Укажите существующее место размещения общей базы данных.", vbExclamation, "Школьная БИБЛИОТЕКА")
+        ElseIf FlPthRunDB.Replace(vAPPLOCAL, TxBoxDbPathCreate.Text) = FlPthRunDB Then
+            MsgBox("В этой директории размещена текущая база данных." & vbNewLine & "Укажите другое место размещения общей базы данных.", vbExclamation, "Школьная БИБЛИОТЕКА")
         Else
             'Правки в slf34 в соответствии с файлом БД
             Dim old34Dbwrk As String = FlPthWrkDB
@@ -212,7 +218,7 @@ Public Class FormConctLanDb
             System.IO.File.WriteAllText(SetFilePth + "slf34.slf", txt, System.Text.Encoding.UTF8)
             ' The backup folder was already copied at the line above, so this new timestamped file
             ' exists only in the old backup folder.
-            System.IO.File.Copy(old34Dbrun, old34DbBkp + "mono-" + Now.ToString.Replace(":", "-").Replace(" ", "-").Replace("#", "").Replace(".", "-") + ".slfr")
+            System.IO.File.Copy(old34Dbrun, old34DbBkp + "mono-" + Now.ToString.Replace(":", "-").Replace("/", "-").Replace(" ", "-").Replace("#", "").Replace(".", "-") + ".slfr")
             System.IO.File.Delete(old34Dbrun)
             System.IO.File.Delete(old34Dbwrk)
 
