@@ -30,6 +30,7 @@ Public Class FormCreateDB
 
     Private Sub Me_MouseMove(sender As Object, e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseMove
         'Обеспечивает перетаскивание формы мышью
+        If e.Button <> MouseButtons.Left Then Exit Sub
         Dim msg As Message = Message.Create(Me.Handle, &HA1, New IntPtr(2), New IntPtr(0))
         Me.WndProc(msg)
         Me.Capture = False
@@ -186,6 +187,26 @@ Public Class FormCreateDB
         OkCreateFPU = True           'Устанавливаем окончание работ по созданию ФПУ
     End Sub
 
+    Private Sub FinishRetryFPU()
+        If exCreateFPU = "ok" Then
+            LblInfo4.Visible = True
+            LblInfo3.Text = "Заполнение таблиц ФПУ успешно завершено"
+            If LogEnabled Then
+                Using LogWriter As New IO.StreamWriter(LogFilePth, True, System.Text.Encoding.UTF8)
+                    LogWriter.WriteLine(TimeString & "  Заполнение таблиц локальной версии ФПУ успешно завершено.")
+                End Using
+            End If
+            File.Copy(FlPthRunDB, FlPthWrkDB, True)
+            PanStart.Enabled = False
+            PanStart.Visible = False
+            PanFinish.Visible = True
+            PanFinish.Enabled = True
+            BttMeClose.BackColor = Color.Silver
+        End If
+        PanBttClose.Enabled = True
+        BttMeClose.Enabled = True
+    End Sub
+
     Private Sub FormCreateDB_FormClosed(sender As Object, e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
         If LogEnabled Then
             Using LogWriter As New StreamWriter(LogFilePth, True, Encoding.UTF8)
@@ -248,6 +269,8 @@ Public Class FormCreateDB
                 Exit Sub
             End If
         End If
+
+        If exCreateFPU = "AccessDbError" Then Exit Sub
 
         'Выполняем копирование файла ФПУ в папку программы
         My.Computer.FileSystem.WriteAllBytes(FlPthRunDB, My.Resources.Resource1.TMPLNEWDB, False)
@@ -387,6 +410,7 @@ Public Class FormCreateDB
                 ' The read failure happened before any insert, so the same template file can be
                 ' filled again without cleanup.
                 Call CreateLocalFPU()
+                Call FinishRetryFPU()
             Else
                 ' On this path the work file was never created, so only the run file is deleted.
                 File.Delete(FlPthRunDB)
@@ -430,6 +454,7 @@ Public Class FormCreateDB
                 Threading.Thread.Sleep(1000)          'Для увеличения заметности происходящего))
                 Application.DoEvents()
                 Call CreateLocalFPU()
+                Call FinishRetryFPU()
             Else
                 'Подчищаем хвосты
                 Try
