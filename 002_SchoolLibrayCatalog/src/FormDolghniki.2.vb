@@ -297,8 +297,10 @@ Partial Public Class FormDolghniki
     Private Sub FormDolghniki_MouseMove(sender As System.Object, e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseMove
         ' Sends WM_NCLBUTTONDOWN with HTCAPTION, so the window handles the mouse as a press on its
         ' title bar and dragging the client area moves the form.
-        Me.WndProc(Message.Create(Handle, &HA1, CType(2, System.IntPtr), CType(0, System.IntPtr)))
-        Capture = False
+        If e.Button = MouseButtons.Left Then
+            Me.WndProc(Message.Create(Handle, &HA1, CType(2, System.IntPtr), CType(0, System.IntPtr)))
+            Capture = False
+        End If
     End Sub
     Private Sub FormDolghniki_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
         MinMax = False
