@@ -174,20 +174,20 @@ Partial Public Class FormDolghniki
         ' other value does nothing.
         Select Case DolgSeePan
             Case "PanUchnk"
-                If DGVAbnmUchn.Rows.Count = 0 Then Exit Sub
-                ' The student and teacher panes always use row 0, not the selected row. Cell 0 is
+                If DGVAbnmUchn.Rows.Count = 0 OrElse DGVAbnmUchn.CurrentRow Is Nothing Then Exit Sub
+                ' The student and teacher panes use the selected row. Cell 0 is
                 ' the textbook id and cell 3 is the student or teacher id.
-                TrUchbnId = CInt(DGVAbnmUchn.Rows(0).Cells(0).Value)
-                TrUchnkId = CInt(DGVAbnmUchn.Rows(0).Cells(3).Value)
+                TrUchbnId = CInt(DGVAbnmUchn.CurrentRow.Cells(0).Value)
+                TrUchnkId = CInt(DGVAbnmUchn.CurrentRow.Cells(3).Value)
                 ' The ids are stored in TrUchbnId, TrUchnkId and TrPrepdId before this form
                 ' closes. The account form is then shown with FormGeneral as its owner.
                 Me.Close()
                 FormAbnmntUchn.Show(FormGeneral)
 
             Case "PanPrpd"
-                If DGVAbnmPrpd.Rows.Count = 0 Then Exit Sub
-                TrUchbnId = CInt(DGVAbnmPrpd.Rows(0).Cells(0).Value)
-                TrPrepdId = CInt(DGVAbnmPrpd.Rows(0).Cells(3).Value)
+                If DGVAbnmPrpd.Rows.Count = 0 OrElse DGVAbnmPrpd.CurrentRow Is Nothing Then Exit Sub
+                TrUchbnId = CInt(DGVAbnmPrpd.CurrentRow.Cells(0).Value)
+                TrPrepdId = CInt(DGVAbnmPrpd.CurrentRow.Cells(3).Value)
                 Me.Close()
                 FormAbnmntPrep.Show(FormGeneral)
 
@@ -359,13 +359,11 @@ Partial Public Class FormDolghniki
             SqlCmdInsertSklad.ExecuteNonQuery()
             LclConStr.Close()
             '****** ЕСЛИ ВЕРНУЛИСЬ ВСЕ, ТО НАХОДЯЩУЮСЯ В ТАБЛИЦЕ ЗАДОЛЖНИКОВ ЗАПИСЬ УДАЛЯЕМ *******************************************
-            If RBttKlssRetrnAll.Checked = True Then
-                Dim SqlCmdDeleteDolgi As OleDbCommand = New OleDbCommand("DELETE * FROM [Dolgi] WHERE [id]=?", LclConStr)
-                SqlCmdDeleteDolgi.Parameters.AddWithValue("@id", DGVKlass.Rows(n).Cells(10).Value)
-                LclConStr.Open()
-                SqlCmdDeleteDolgi.ExecuteNonQuery()
-                LclConStr.Close()
-            End If
+            Dim SqlCmdDeleteDolgi As OleDbCommand = New OleDbCommand("DELETE * FROM [Dolgi] WHERE [id]=?", LclConStr)
+            SqlCmdDeleteDolgi.Parameters.AddWithValue("@id", DGVKlass.Rows(n).Cells(10).Value)
+            LclConStr.Open()
+            SqlCmdDeleteDolgi.ExecuteNonQuery()
+            LclConStr.Close()
             '***********************************************************************************************************************
             Me.ProgBarReturn.Value += 1
             Application.DoEvents()
