@@ -46,6 +46,7 @@ Partial Public Class FormDolghniki
                        MsgBoxStyle.Information, Title:="Школьная БИБЛИОТЕКА")
                 ' This branch leaves after the print form was opened, so it undoes the flags and
                 ' the Enabled state set above.
+                FormX_Print.Close()       ' закрываем скрытый модуль печати
                 FormXPrintOpen = False    ' сбрасываем признак открытого модуля печати
                 FormDolghnikiPrint = False ' отменяем печать из списка задолжников
                 Enabled = True            ' разблокируем визуально обрабатываемую форму
@@ -146,6 +147,7 @@ Partial Public Class FormDolghniki
                            MsgBoxStyle.Information, Title:="Школьная БИБЛИОТЕКА")
                     ' This is the same cleanup as for the empty homeroom-teacher list. Without it
                     ' the form would stay disabled.
+                    FormX_Print.Close()       ' закрываем скрытый модуль печати
                     FormXPrintOpen = False    ' сбрасываем признак открытого модуля печати
                     FormDolghnikiPrint = False ' отменяем печать из списка задолжников
                     Enabled = True            ' разблокируем визуально обрабатываемую форму
@@ -166,7 +168,7 @@ Partial Public Class FormDolghniki
                     ' Column 9 is read before any removal, which needs at least one row and 10
                     ' columns. If the read fails, both removals are skipped and only the fallback
                     ' text is stored.
-                    TkNameMonth = DT_PrpPrnt(0).Item(9)
+                    TkNameMonth = DT_PrpPrnt(0).Item(9).ToString
                     ' Index 3 goes before index 0. Removing 0 first would shift every column left
                     ' and make index 3 hit a different column.
                     DT_PrpPrnt.Columns.RemoveAt(3)
@@ -237,6 +239,7 @@ Partial Public Class FormDolghniki
                                MsgBoxStyle.Information, Title:="Школьная БИБЛИОТЕКА")
                         ' This is the same cleanup as for the other empty lists. Without it the
                         ' form would stay disabled.
+                        FormX_Print.Close()       ' закрываем скрытый модуль печати
                         FormXPrintOpen = False    ' сбрасываем признак открытого модуля печати
                         FormDolghnikiPrint = False ' отменяем печать из списка задолжников
                         Enabled = True            ' разблокируем визуально обрабатываемую форму
@@ -257,7 +260,7 @@ Partial Public Class FormDolghniki
                         ' Column 9 is read before any removal, so it needs at least one row and 10
                         ' columns. On failure the removals are skipped and the fallback text is
                         ' stored.
-                        TkNameAvtr = DT_UchPrnt(0).Item(9)
+                        TkNameAvtr = DT_UchPrnt(0).Item(9).ToString
                         ' Index 3 goes before index 0 so that the second removal still targets the
                         ' original first column.
                         DT_UchPrnt.Columns.RemoveAt(3)
