@@ -210,6 +210,9 @@ Public Class FormFPU
         Else
             DGV_Oblast.Enabled = False
             FPUOblst = ""
+            PanSearchSet.Enabled = False
+            LblHeaderResult.ForeColor = Color.LightSalmon
+            Call ProcedureFillGrid()
         End If
     End Sub
     ''' <summary>
@@ -241,6 +244,9 @@ Public Class FormFPU
         Else
             DGV_Predmet.Enabled = False
             FPUPrdmt = ""
+            PanSearchSet.Enabled = False
+            LblHeaderResult.ForeColor = Color.LightSalmon
+            Call ProcedureFillGrid()
         End If
     End Sub
     Private Sub DGV_Predmet_SelectionChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DGV_Predmet.SelectionChanged
@@ -270,6 +276,7 @@ Public Class FormFPU
     Private Sub Me_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseMove
         ' &HA1 with 2 sends WM_NCLBUTTONDOWN on the caption. Windows then treats the press as a
         ' title-bar drag, so the window moves with the mouse.
+        If e.Button <> MouseButtons.Left Then Exit Sub
         Dim MsgMove As Message = Message.Create(Me.Handle, &HA1, New IntPtr(2), IntPtr.Zero)
         Me.WndProc(MsgMove)
         Me.Capture = False
@@ -470,12 +477,12 @@ Public Class FormFPU
         DT_ListFPUPrnt = New DataTable
         DT_ListFPUPrnt.Clear()
         ' Works on a copy, so removing columns for print leaves the displayed table intact.
-        DT_ListFPUPrnt = DT_ListFPU.Copy
+        DT_ListFPUPrnt = DT_ListFPU.DefaultView.ToTable()
         Dim typeF As String
         Try
             ' Column 13 is read before any removal. The row count check above guarantees row 0
             ' exists.
-            typeF = DT_ListFPUPrnt(0)(13)
+            typeF = DT_ListFPUPrnt(0)(13).ToString
             ' Removes from the highest index down, so earlier removals do not shift the ones still
             ' to come. Original columns 1 to 5 remain: number, author, title, class, publisher.
             DT_ListFPUPrnt.Columns.RemoveAt(13)
