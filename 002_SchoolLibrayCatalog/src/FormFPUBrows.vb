@@ -6,14 +6,15 @@ Public Class FormFPUBrows
     ''' </summary>
     Private MinMax As Boolean
     ''' <summary>
-    ''' Holds a single address, copied from TxBoxAddress when a navigation starts and again when a
-    ''' document completes.
+    ''' Holds a single address, copied from TxBoxAddress when a navigation starts.
     ''' </summary>
     Private BackStep As String
 
     Private Sub Me_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseMove
-        WndProc(Message.Create(Handle, 161, 2, 0))
-        Capture = False
+        If e.Button = MouseButtons.Left Then
+            WndProc(Message.Create(Handle, 161, 2, 0))
+            Capture = False
+        End If
     End Sub
 
     Private Sub FormFPUBrows_FormClosed(sender As Object, e As FormClosedEventArgs) Handles Me.FormClosed
@@ -70,7 +71,7 @@ Public Class FormFPUBrows
     End Sub
 
     Private Sub WebBrowser_DocumentCompleted(sender As Object, e As WebBrowserDocumentCompletedEventArgs) Handles WebBrowser.DocumentCompleted
-        BackStep = TxBoxAddress.Text
+        TxBoxAddress.Text = WebBrowser.Url.ToString
     End Sub
 
     Private Sub WebBrowser_Navigated(sender As Object, e As WebBrowserNavigatedEventArgs) Handles WebBrowser.Navigated
