@@ -19,8 +19,10 @@ Public Class FormFPUHelp
     End Sub
     Private Sub Me_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseMove
         ' Sends a caption mouse-down so the window can be dragged by any point of its client area.
-        Me.WndProc(Message.Create(Me.Handle, &HA1, CType(2, IntPtr), CType(0, IntPtr)))
-        Me.Capture = False
+        If e.Button = System.Windows.Forms.MouseButtons.Left Then
+            Me.WndProc(Message.Create(Me.Handle, &HA1, CType(2, IntPtr), CType(0, IntPtr)))
+            Me.Capture = False
+        End If
     End Sub
     Private Sub BttClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BttClose.Click
         Me.Close()
