@@ -551,7 +551,7 @@ Partial Public Class FormGeneral
         "резервную копию, если она есть." & vbNewLine & vbNewLine &
         "Для продолжения нажмите - Ok," & vbNewLine &
         "Для выхода нажмите - ОТМЕНА",
-        vbOKCancel + vbCritical + vbQuestion, "Школьная БИБЛИОТЕКА")
+        vbOKCancel + vbCritical, "Школьная БИБЛИОТЕКА")
 
         ' The confirmation comes before the lock check, so a locked user still sees the warning
         ' first and is then refused.
@@ -585,6 +585,7 @@ Partial Public Class FormGeneral
             FormAccsSyst.Show(Me)
             FormAccsSyst.Activate()
             Me.Enabled = False
+            Exit Sub
         End If
 
         If LogEnabled = True Then
