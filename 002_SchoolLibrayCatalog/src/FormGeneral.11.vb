@@ -685,9 +685,10 @@ Partial Public Class FormGeneral
             ' here by hand.
             LclMsgStr.Open()
             cdmp.ExecuteNonQuery()
-            LclMsgStr.Close()
         Catch ex As Exception
             MsgBox("Не удалось удалить выбранную запись из книги:" & vbNewLine & vbNewLine & Strings.Left(ex.ToString, 150), vbInformation, "Школьная БИБЛИОТЕКА")
+        Finally
+            LclMsgStr.Close()
         End Try
 
         ' HtmlPageCreate runs whether or not the delete succeeded.
