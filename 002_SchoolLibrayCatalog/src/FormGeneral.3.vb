@@ -319,10 +319,9 @@ Partial Public Class FormGeneral
         ' В разделе FEATURE_BROWSER_EMULATION мы смотрим нужную нам программу (если ее вдруг нет — добавляем). Cюда записываем имя файла без пути: например Firefox.exe:
 
         Try
-            ' The key is opened for writing. If it does not exist, OpenSubKey returns Nothing, and
-            ' the GetValue call below then throws and ends the method through its Catch.
-            Regkey = Microsoft.Win32.Registry.CurrentUser.OpenSubKey _
-                       ("SOFTWARE\\Microsoft\\Internet Explorer\\Main\\FeatureControl\\FEATURE_BROWSER_EMULATION", True)
+            ' The key is opened for writing, and created first if it does not exist yet.
+            Regkey = Microsoft.Win32.Registry.CurrentUser.CreateSubKey _
+                       ("SOFTWARE\\Microsoft\\Internet Explorer\\Main\\FeatureControl\\FEATURE_BROWSER_EMULATION")
         Catch ex As Exception
 
             If LogEnabled = True Then
@@ -379,9 +378,7 @@ Partial Public Class FormGeneral
                 ' written and no restart is requested. A non-numeric value makes CInt throw, which
                 ' ends the method through the Catch below.
                 If CInt(FindAppkey) < LvLWbBrwsr Then
-                    Microsoft.Win32.Registry.CurrentUser.OpenSubKey _
-                       ("SOFTWARE\\Microsoft\\Internet Explorer\\Main\\FeatureControl\\FEATURE_BROWSER_EMULATION",
-                        Microsoft.Win32.RegistryKeyPermissionCheck.ReadWriteSubTree).DeleteValue(MySlcAappName)
+                    Regkey.DeleteValue(MySlcAappName)
                     Regkey.SetValue(MySlcAappName, LvLWbBrwsr, Microsoft.Win32.RegistryValueKind.DWord)
                     WbBrRestrt = True
                 End If
@@ -397,6 +394,8 @@ Partial Public Class FormGeneral
             End If
 
             Exit Sub
+        Finally
+            Regkey.Close()
         End Try
 
         ' The emulation mode applies only to a newly started process, so the form is closed after
