@@ -117,12 +117,12 @@ Partial Public Class FormGeneral
                 Me.Enabled = False
             ElseIf VariablesKit.PinsUseYes = True And VariablesKit.SetEditAll = False Then
                 VariablesKit.FrmOpnAcss = "FormPreference"
-                ' ShowDialog blocks, so Activate and Enabled = False run only after FormAccsSet
-                ' has closed, unlike the other branches, which use Show and disable the main
-                ' window at once.
+                ' ShowDialog blocks, so Activate and the Enabled update run only after FormAccsSet
+                ' has closed, and the main window stays disabled only if FormPreference was
+                ' opened, unlike the other branches, which use Show and disable it at once.
                 FormAccsSet.ShowDialog(Me)
                 FormAccsSet.Activate()
-                Me.Enabled = False
+                Me.Enabled = Not FormPreference.Visible
             ElseIf VariablesKit.PinsUseYes = True And VariablesKit.SetEditAll = True Then
                 FormPreference.Show(Me)
                 FormPreference.Activate()
