@@ -230,6 +230,7 @@ Partial Public Class FormGeneral
                     System.IO.File.Delete(VariablesKit.SetFilePth & "slf34.slf")
                     VariablesKit.ErrRestart = True
                     Me.Close()
+                    Exit Sub
                 End If
                 ' Only the working and running paths must end in the 16-character name
                 ' "SchLibDBWrk.sldb", for example "...\SchLibDBWrk.sldb". The backup path is not
@@ -239,6 +240,7 @@ Partial Public Class FormGeneral
                     System.IO.File.Delete(VariablesKit.SetFilePth & "slf34.slf")
                     VariablesKit.ErrRestart = True
                     Me.Close()
+                    Exit Sub
                 End If
                 ' The connection string points at the running copy, not the working file.
                 VariablesKit.LclConStr = New OleDbConnection("Provider=Microsoft.ACE.OLEDB.12.0;Data Source=" & VariablesKit.FlPthRunDB)
@@ -289,6 +291,7 @@ Partial Public Class FormGeneral
                             Dim Create_Date As Date = Date.Today
                             Dim dtBkp01 As String = Create_Date.ToString
                             dtBkp01 = Replace(dtBkp01, ":", "-")
+                            dtBkp01 = Replace(dtBkp01, "/", "-")
                             If System.IO.File.Exists(VariablesKit.FlPthWrkDB) Then
                                 ' Answering Yes keeps the running copy as the working data and
                                 ' only backs up the working file. Date.Today.ToString uses the
@@ -349,6 +352,7 @@ Partial Public Class FormGeneral
                         VariablesKit.UsngLanDB = False
                         VariablesKit.ErrRestart = True
                         Me.Close()
+                        Exit Sub
                     End If
                 End If
             End If
