@@ -869,7 +869,7 @@ Partial Class FormGeneral
         '
         Me.LineShape2.BorderColor = System.Drawing.SystemColors.ControlDark
         Me.LineShape2.Cursor = System.Windows.Forms.Cursors.Default
-        Me.LineShape2.Name = "LineShape1"
+        Me.LineShape2.Name = "LineShape2"
         Me.LineShape2.X1 = 80
         Me.LineShape2.X2 = 80
         Me.LineShape2.Y1 = 3
