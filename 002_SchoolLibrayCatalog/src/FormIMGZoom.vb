@@ -6,8 +6,9 @@ Public Class FormIMGZoom
     'При помощи этой программной формы Администратор может изменять изображения обложек (на "свои").
     ''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''
     Private Sub Me_MouseMove(sender As Object, e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseMove
-        ' Runs on every mouse move over the form and passes this message to the form's own
+        ' Runs on mouse moves over the form with the left button held and passes this message to the form's own
         ' WndProc, then releases mouse capture.
+        If e.Button <> System.Windows.Forms.MouseButtons.Left Then Exit Sub
         Dim msg As System.Windows.Forms.Message = System.Windows.Forms.Message.Create(Me.Handle, 161, New IntPtr(2), IntPtr.Zero)
         Me.WndProc(msg)
         Me.Capture = False
@@ -51,12 +52,16 @@ Public Class FormIMGZoom
         ' keep the cover file open, and it can be deleted and replaced below.
         If File.Exists(ImgZoomCvr) Then
             Dim fs As FileStream = New FileStream(ImgZoomCvr, FileMode.Open, FileAccess.Read)
-            PicBoxCOVER.Image = Image.FromStream(fs)
+            Using StreamImg As Image = Image.FromStream(fs)
+                PicBoxCOVER.Image = New Bitmap(StreamImg)
+            End Using
             fs.Close()
         Else
             ' With no cover file, a placeholder from the covers folder is shown instead.
             Dim fs As FileStream = New FileStream(FlPthCover & "_noimg.png", FileMode.Open, FileAccess.Read)
-            PicBoxCOVER.Image = Image.FromStream(fs)
+            Using StreamImg As Image = Image.FromStream(fs)
+                PicBoxCOVER.Image = New Bitmap(StreamImg)
+            End Using
             fs.Close()
         End If
         ' Replacing the cover is offered only while the book edit window is open, because the new
@@ -85,12 +90,12 @@ Public Class FormIMGZoom
         End If
         If OpnFileDlg.ShowDialog() = System.Windows.Forms.DialogResult.OK Then
             Dim FlPth As String = OpnFileDlg.FileName
-            Dim bmpFilez As System.Drawing.Bitmap
-            bmpFilez = New System.Drawing.Bitmap(OpnFileDlg.FileName)
+            Dim bmpFilez As System.Drawing.Bitmap = Nothing
             ' Stays False unless the size check passes, so the check at the end of this block
             ' exits both on an oversized image and on an exception.
             Dim b As Boolean
             Try
+                bmpFilez = New System.Drawing.Bitmap(OpnFileDlg.FileName)
                 ' Limits are 400 px wide by 500 px high. For example, 400x500 passes, while
                 ' 401x500 or 400x501 is rejected.
                 If bmpFilez.Height > 500 Or bmpFilez.Width > 400 Then
@@ -111,6 +116,10 @@ Public Class FormIMGZoom
                     Using Writer As StreamWriter = New StreamWriter(LogFilePth, True, System.Text.Encoding.UTF8)
                         Writer.WriteLine(vbCrLf & TimeString & "  Не удалось открыть выбранный файл изображения..." & vbCrLf & Strings.Left(ex.ToString, 250))
                     End Using
+                End If
+            Finally
+                If bmpFilez IsNot Nothing Then
+                    bmpFilez.Dispose()
                 End If
             End Try
             If b = False Then
@@ -141,7 +150,9 @@ Public Class FormIMGZoom
                 PicBoxCOVER.Image = Nothing
                 PicBoxCOVER.Visible = False
                 Dim fs As FileStream = New FileStream(FlPth, FileMode.Open, FileAccess.Read)
-                PicBoxCOVERNew.Image = Image.FromStream(fs)
+                Using StreamImg As Image = Image.FromStream(fs)
+                    PicBoxCOVERNew.Image = New Bitmap(StreamImg)
+                End Using
                 fs.Close()
                 PicBoxCOVERNew.Visible = True
                 ' Lets the new preview paint and stay on screen for half a second before the
@@ -158,7 +169,9 @@ Public Class FormIMGZoom
                 Dim fb As FileStream = New FileStream(FlPth, FileMode.Open, FileAccess.Read)
                 ' Read from the chosen file, not the copied one, because the copy is made only
                 ' after this block.
-                FormBooksEdit.PicBoxCoversCenaKolvo.Image = Image.FromStream(fb)
+                Using StreamImg As Image = Image.FromStream(fb)
+                    FormBooksEdit.PicBoxCoversCenaKolvo.Image = New Bitmap(StreamImg)
+                End Using
                 fb.Close()
                 If LogEnabled = True Then
                     Using Writer As StreamWriter = New StreamWriter(LogFilePth, True, System.Text.Encoding.UTF8)
