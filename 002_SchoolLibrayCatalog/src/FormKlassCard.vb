@@ -43,6 +43,7 @@ Public Class FormKlassCard
 
         ' &HA1 is the Windows non-client left-button-down message and 2 is the caption hit-test
         ' code. Together they let the title-less form be dragged by its body.
+        If e.Button <> MouseButtons.Left Then Exit Sub
         Me.WndProc(Message.Create(Me.Handle, &HA1, CType(2, IntPtr), CType(0, IntPtr)))
         Me.Capture = False
 
@@ -96,7 +97,9 @@ Public Class FormKlassCard
         End If
         If File.Exists(FlPthPhoto & DGV_KlassSelect.CurrentRow.Cells(3).Value) = True Then
             Dim fsPhoto As New IO.FileStream(FlPthPhoto & DGV_KlassSelect.CurrentRow.Cells(3).Value, IO.FileMode.Open, IO.FileAccess.Read)
-            PicBoxPrepodPhoto.Image = Drawing.Image.FromStream(fsPhoto)
+            Using imgPhoto As Drawing.Image = Drawing.Image.FromStream(fsPhoto)
+                PicBoxPrepodPhoto.Image = New Bitmap(imgPhoto)
+            End Using
             fsPhoto.Close()
         Else
             PicBoxPrepodPhoto.Image = Nothing
@@ -129,7 +132,9 @@ Public Class FormKlassCard
         ' This is the same photo loading as in Load; a missing file clears the picture.
         If File.Exists(FlPthPhoto & DGV_KlassSelect.CurrentRow.Cells(3).Value) = True Then
             Dim fsPhoto As New IO.FileStream(FlPthPhoto & DGV_KlassSelect.CurrentRow.Cells(3).Value, IO.FileMode.Open, IO.FileAccess.Read)
-            PicBoxPrepodPhoto.Image = Drawing.Image.FromStream(fsPhoto)
+            Using imgPhoto As Drawing.Image = Drawing.Image.FromStream(fsPhoto)
+                PicBoxPrepodPhoto.Image = New Bitmap(imgPhoto)
+            End Using
             fsPhoto.Close()
         Else
             PicBoxPrepodPhoto.Image = Nothing
@@ -153,6 +158,9 @@ Public Class FormKlassCard
 
 
     Private Sub BttKlassSelect_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BttKlassSelect.Click
+        If CType(DGV_KlassSelect.CurrentRow, DataGridViewRow) Is Nothing Then
+            Exit Sub
+        End If
         PicBoxCOVERmin.Image = Nothing
         GrBoxKlassSelect.Enabled = False
         GrBoxKlassSelect.Visible = False
@@ -277,11 +285,13 @@ Public Class FormKlassCard
         End If
         ' The cover file is named after the FPU number with every "*" stripped. For example,
         ' "1.2.3*" gives "1.2.3.jpg", and a missing file shows _noimg.png instead.
+        Dim OldCover As Drawing.Image = PicBoxCOVERmin.Image
         If File.Exists(FlPthCover & Replace(DGV.CurrentRow.Cells(3).Value.ToString, "*", "") & ".jpg") = True Then
             PicBoxCOVERmin.Image = Drawing.Image.FromFile(FlPthCover & Replace(DGV.CurrentRow.Cells(3).Value.ToString, "*", "") & ".jpg")
         Else
             PicBoxCOVERmin.Image = Drawing.Image.FromFile(FlPthCover & "_noimg.png")
         End If
+        If OldCover IsNot Nothing Then OldCover.Dispose()
 
         ProcRTFInfo()
     End Sub
@@ -293,7 +303,7 @@ Public Class FormKlassCard
         ' The single-row path only confirms and opens the quantity panel here; the database is
         ' changed in BttBooksReturnAccept.
         If ChkBoxReturnAll.Checked = False Then
-            MsgReult = MsgBox("Перевести учебник     " & UchebName & " для " & UchebKlass & "-х классов." & vbCrLf & "АВТОР:  " & UchebAvtor & "," & vbCrLf & "ИЗДАТЕЛЬСТВО:  " & UchebIzdat & ",      ГОД ИЗДАНИЯ:  " & UchebIzdan & vbCrLf & "с подотчета преподавателя - " & DGV_KlassSelect.CurrentRow.Cells(2).Value & vbCrLf & "на подотчет библиотеки?", vbYesNo + MsgBoxStyle.Question + MsgBoxStyle.Critical, "Школьная БИБЛИОТЕКА")
+            MsgReult = MsgBox("Перевести учебник     " & UchebName & " для " & UchebKlass & "-х классов." & vbCrLf & "АВТОР:  " & UchebAvtor & "," & vbCrLf & "ИЗДАТЕЛЬСТВО:  " & UchebIzdat & ",      ГОД ИЗДАНИЯ:  " & UchebIzdan & vbCrLf & "с подотчета преподавателя - " & DGV_KlassSelect.CurrentRow.Cells(2).Value & vbCrLf & "на подотчет библиотеки?", vbYesNo + MsgBoxStyle.Question, "Школьная БИБЛИОТЕКА")
             If MsgReult = MsgBoxResult.Yes Then
                 GrBoxBooksReturnShadow.BringToFront()
                 GrBoxBooksReturn.BringToFront()
@@ -323,7 +333,7 @@ Public Class FormKlassCard
             End If
         ElseIf ChkBoxReturnAll.Checked = True Then
             Dim I As Integer
-            MsgReult = MsgBox("Перевести все учебники с подотчета преподавателя - " & vbCrLf & DGV_KlassSelect.CurrentRow.Cells(2).Value & vbCrLf & "на подотчет библиотеки?", vbYesNo + MsgBoxStyle.Question + MsgBoxStyle.Critical, "Школьная БИБЛИОТЕКА")
+            MsgReult = MsgBox("Перевести все учебники с подотчета преподавателя - " & vbCrLf & DGV_KlassSelect.CurrentRow.Cells(2).Value & vbCrLf & "на подотчет библиотеки?", vbYesNo + MsgBoxStyle.Question, "Школьная БИБЛИОТЕКА")
             If MsgReult = MsgBoxResult.Yes Then
                 ' The loop runs from the last row down, so RemoveAt(I) never shifts a row the loop
                 ' has yet to visit.
@@ -341,14 +351,20 @@ Public Class FormKlassCard
                     ' Each statement opens and closes the connection itself, so the stock update
                     ' and the card delete commit separately.
                     LclConStr.Open()
-                    CmdUpdtSB.ExecuteNonQuery()
-                    LclConStr.Close()
+                    Try
+                        CmdUpdtSB.ExecuteNonQuery()
+                    Finally
+                        LclConStr.Close()
+                    End Try
                     Application.DoEvents()
                     CmdSBData = New OleDbCommand("DELETE FROM [KlassCard] WHERE [KlassCard].[id]=?", LclConStr)
                     CmdSBData.Parameters.AddWithValue("@id", DGV.CurrentRow.Cells(2).Value)
                     LclConStr.Open()
-                    CmdSBData.ExecuteNonQuery()
-                    LclConStr.Close()
+                    Try
+                        CmdSBData.ExecuteNonQuery()
+                    Finally
+                        LclConStr.Close()
+                    End Try
                     Application.DoEvents()
                     DGV.Rows.RemoveAt(I)
                     Application.DoEvents()
@@ -425,8 +441,11 @@ Public Class FormKlassCard
         CmdUpdate2.Parameters.AddWithValue("@grantou", VsegoVydanoKolvo)
         CmdUpdate2.Parameters.AddWithValue("@id", Ucheb_ID)
         LclConStr.Open()
-        CmdUpdate2.ExecuteNonQuery()
-        LclConStr.Close()
+        Try
+            CmdUpdate2.ExecuteNonQuery()
+        Finally
+            LclConStr.Close()
+        End Try
 
         ' KlassKolvo cannot go below zero here, because Maximum was set to it. Returning 0 copies
         ' leaves the count unchanged and rewrites it as is. Reaching exactly 0 deletes the
@@ -438,14 +457,20 @@ Public Class FormKlassCard
                 CmdUpdate.Parameters.AddWithValue("@kolvo", KlassKolvo)
                 CmdUpdate.Parameters.AddWithValue("@id", KlsCrdRecID)
                 LclConStr.Open()
-                CmdUpdate.ExecuteNonQuery()
-                LclConStr.Close()
+                Try
+                    CmdUpdate.ExecuteNonQuery()
+                Finally
+                    LclConStr.Close()
+                End Try
             Case 0
                 Dim CmdDelette As New OleDbCommand("DELETE FROM [KlassCard] WHERE [KlassCard].[id] = ?", LclConStr)
                 CmdDelette.Parameters.AddWithValue("@id", KlsCrdRecID)
                 LclConStr.Open()
-                CmdDelette.ExecuteNonQuery()
-                LclConStr.Close()
+                Try
+                    CmdDelette.ExecuteNonQuery()
+                Finally
+                    LclConStr.Close()
+                End Try
         End Select
 
         ' Disposing the default form instance makes the next reference create a new one, so Show
