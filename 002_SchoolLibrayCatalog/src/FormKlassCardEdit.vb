@@ -37,7 +37,9 @@ Public Class FormKlassCardEdit
             ' missing, the picture is cleared rather than keeping the previous teacher's photo.
             If (IO.File.Exists(FlPthPhoto & DGV_Klassy.CurrentRow.Cells(3).Value)) Then
                 Dim FileOpener As New IO.FileStream(FlPthPhoto & DGV_Klassy.CurrentRow.Cells(3).Value, IO.FileMode.Open, IO.FileAccess.Read)
-                PicBoxPrepodPhoto.Image = Image.FromStream(FileOpener)
+                Using TmpImg As Image = Image.FromStream(FileOpener)
+                    PicBoxPrepodPhoto.Image = New Bitmap(TmpImg)
+                End Using
                 FileOpener.Close()
             Else
                 PicBoxPrepodPhoto.Image = Nothing
@@ -64,6 +66,7 @@ Public Class FormKlassCardEdit
     Private Sub Me_MouseMove(sender As Object, e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseMove
         ' This sends WM_NCLBUTTONDOWN with HTCAPTION, so dragging anywhere on the form moves the
         ' window.
+        If e.Button <> MouseButtons.Left Then Exit Sub
         Me.WndProc(Message.Create(Me.Handle, &HA1, 2, 0))
         Me.Capture = False
     End Sub
@@ -145,6 +148,7 @@ Public Class FormKlassCardEdit
     ''' panel.
     ''' </summary>
     Private Sub BttKlassSelect_Click(sender As Object, e As EventArgs) Handles BttKlassSelect.Click
+        If Nothing Is DGV_Klassy.CurrentRow Then Exit Sub
         PanKlassSelect.Enabled = False
         PanKlassSelect.Visible = False
         Me.CancelButton = BttESC2
@@ -267,7 +271,9 @@ Public Class FormKlassCardEdit
         Else
             If (IO.File.Exists(FlPthPhoto & DGV_Klassy.CurrentRow.Cells(3).Value)) Then
                 Dim FileOpener As New IO.FileStream(FlPthPhoto & DGV_Klassy.CurrentRow.Cells(3).Value, IO.FileMode.Open, IO.FileAccess.Read)
-                PicBoxPrepodPhoto.Image = Image.FromStream(FileOpener)
+                Using TmpImg As Image = Image.FromStream(FileOpener)
+                    PicBoxPrepodPhoto.Image = New Bitmap(TmpImg)
+                End Using
                 FileOpener.Close()
             Else
                 PicBoxPrepodPhoto.Image = Nothing
@@ -285,7 +291,9 @@ Public Class FormKlassCardEdit
         Else
             If (IO.File.Exists(FlPthPhoto & DGV_NewPrepod.CurrentRow.Cells(3).Value)) Then
                 Dim FileOpener As New IO.FileStream(FlPthPhoto & DGV_NewPrepod.CurrentRow.Cells(3).Value, IO.FileMode.Open, IO.FileAccess.Read)
-                PictureBoxNewPrepodPhoto.Image = Image.FromStream(FileOpener)
+                Using TmpImg As Image = Image.FromStream(FileOpener)
+                    PictureBoxNewPrepodPhoto.Image = New Bitmap(TmpImg)
+                End Using
                 FileOpener.Close()
             Else
                 PictureBoxNewPrepodPhoto.Image = Nothing
