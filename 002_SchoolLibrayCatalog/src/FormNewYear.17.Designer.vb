@@ -175,7 +175,7 @@ Partial Class FormNewYear
         Me.CmBxUchnKlv11s05.Location = New System.Drawing.Point(725, 140)
         Me.CmBxUchnKlv11s05.Name = "CmBxUchnKlv11s05"
         Me.CmBxUchnKlv11s05.Size = New System.Drawing.Size(170, 23)
-        Me.CmBxUchnKlv11s05.TabIndex = 331
+        Me.CmBxUchnKlv11s05.TabIndex = 31
         '
         'LblUchnKlv11s04
         '
