@@ -9,8 +9,10 @@ Partial Public Class FormNewYear
     Private Sub Me_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseMove
         ' 0xA1 is WM_NCLBUTTONDOWN and 2 is HTCAPTION, which together hand the move over to the
         ' system's title-bar drag.
-        Me.WndProc(Message.Create(Me.Handle, &HA1, CType(2, IntPtr), CType(0, IntPtr)))
-        Capture = False
+        If e.Button = System.Windows.Forms.MouseButtons.Left Then
+            Me.WndProc(Message.Create(Me.Handle, &HA1, CType(2, IntPtr), CType(0, IntPtr)))
+            Capture = False
+        End If
     End Sub
 
     ''' <summary>
