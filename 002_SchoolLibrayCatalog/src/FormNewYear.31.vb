@@ -25,9 +25,9 @@ Partial Public Class FormNewYear
             End Using
         End If
         If OpenFileDialog.ShowDialog() = Windows.Forms.DialogResult.OK Then
-            ' Only file names whose last five characters are ".xlsx" pass this check. The message
-            ' points the user to that format.
-            If Strings.Right(OpenFileDialog.FileName, 5) <> ".xlsx" Then
+            ' Only file names whose last five characters are ".xlsx", in any letter case, pass this
+            ' check. The message points the user to that format.
+            If LCase(Strings.Right(OpenFileDialog.FileName, 5)) <> ".xlsx" Then
                 MsgBox("Вы пытаетесь открыть файл недопустимого формата." & vbNewLine &
                     "Возможно открытие только таблиц MicroSoft Officce Excel не старше 2007 года (формат .xlsx)", MsgBoxStyle.Information, Title:="Школьная БИБЛИОТЕКА")
                 If VariablesKit.LogEnabled = True Then
@@ -38,6 +38,8 @@ Partial Public Class FormNewYear
                 End If
                 Exit Sub
             End If
+        Else
+            Exit Sub
         End If
 
         If VariablesKit.LogEnabled = True Then
@@ -88,9 +90,8 @@ Partial Public Class FormNewYear
             End Try
         Next
 
-        ' Needs at least one row to survive the sweep; with none left, the index is -1 and this
-        ' line throws.
-        DGV.CurrentCell = DGV.Rows(DGV.RowCount - 1).Cells(0)
+        ' Moves to the last row only when at least one row survived the sweep.
+        If DGV.RowCount > 0 Then DGV.CurrentCell = DGV.Rows(DGV.RowCount - 1).Cells(0)
 
         ' The three arrays are indexed like the grid rows left after the sweep, so the class,
         ' teacher and count of row i share index i.
@@ -167,13 +168,13 @@ Partial Public Class FormNewYear
                 ShDtSt.Clear()
                 Exit Sub
             End If
-            ' Any text that is not numeric is accepted as a teacher name, including a cell of only
-            ' spaces, which trims to an empty string. Whether the name belongs to a registered
+            ' Any non-empty text that is not numeric is accepted as a teacher name; an empty cell or
+            ' one of only spaces is rejected. Whether the name belongs to a registered
             ' teacher is decided only later, by the combo box lookup.
-            rwclas = DGV.Rows(row).Cells(1).Value.trim
+            rwclas = Convert.ToString(DGV.Rows(row).Cells(1).Value).Trim
             ' Rejects teacher names that read as numbers, such as a pupil count typed in the wrong
             ' column.
-            If IsNumeric(rwclas) = False Then
+            If IsNumeric(rwclas) = False AndAlso rwclas <> "" Then
                 massClTutor(row) = rwclas
             Else
                 If VariablesKit.LogEnabled = True Then
@@ -195,7 +196,7 @@ Partial Public Class FormNewYear
                 Exit Sub
             End If
             ' Spaces are removed before the numeric test, so "2 5" reads as 25.
-            rwclas = Replace(DGV.Rows(row).Cells(2).Value, " ", "")
+            rwclas = Replace(Convert.ToString(DGV.Rows(row).Cells(2).Value), " ", "")
             ' AndAlso keeps CDbl from running on text that is not numeric. The only bound checked
             ' is the upper one, at most 40 pupils.
             If IsNumeric(rwclas) = True AndAlso CDbl(rwclas) <= 40 Then
