@@ -64,6 +64,7 @@ Partial Public Class FormNewYear
             MsgBox("Целостность программы нарушена. Модуль формирования учебного года будет закрыт." & vbNewLine & _
                    "Код ошибки: 0х105", MsgBoxStyle.Critical, "Школьная БИБЛИОТЕКА")
             Me.Close()
+            Exit Sub
         End If
 
         ' An empty slf12.slf gives Nothing from ReadLine, which VB treats as equal to "". It is
@@ -86,6 +87,7 @@ Partial Public Class FormNewYear
         Else
             MsgBox("Целостность программы нарушена. Модуль формирования учебного года будет закрыт." & vbNewLine & "Код ошибки: 0х106", MsgBoxStyle.Critical, "Школьная БИБЛИОТЕКА")
             Me.Close()
+            Exit Sub
         End If
 
         If File.Exists(SetFilePth & "\slf13.slf") = True Then
@@ -98,6 +100,7 @@ Partial Public Class FormNewYear
                    "Целостность программы нарушена. Модуль формирования учебного года будет закрыт.", _
                    MsgBoxStyle.Critical, "Школьная БИБЛИОТЕКА")
             Me.Close()
+            Exit Sub
         End If
 
         ' This is the same default-and-persist rule as for slf12.slf, applied to slf13.slf and
@@ -118,6 +121,7 @@ Partial Public Class FormNewYear
         Else
             MsgBox("Код ошибки: 0х103" & vbNewLine & "Целостность программы нарушена. Модуль формирования учебного года будет закрыт.", MsgBoxStyle.Critical, "Школьная БИБЛИОТЕКА")
             Me.Close()
+            Exit Sub
         End If
 
         ' Teacher names are staged through SysFilePth before they reach ListBoxItemsPrepare.
@@ -175,6 +179,7 @@ Partial Public Class FormNewYear
             End If
             MsgBox("Не удалось определить был ли сформирован учебный год ранее. Форма будет закрыта.", MsgBoxStyle.Exclamation, "Школьная БИБЛИОТЕКА")
             Me.Close()
+            Exit Sub
         End Try
 
         ' All four lists bind to the same TableLd. They therefore share one binding position, and
