@@ -47,6 +47,7 @@ Public Class FormNoteCreate
     Private Sub FormNoteCreate_MouseMove(sender As Object, e As MouseEventArgs) Handles Me.MouseMove
         ' Passes a non-client left-button-down on the caption (hit-test 2) to the window
         ' procedure, so dragging anywhere on the client area moves the borderless window.
+        If e.Button <> MouseButtons.Left Then Return
         Call Me.WndProc(Message.Create(Handle, &HA1, New IntPtr(2), IntPtr.Zero))
         Capture = False
     End Sub
@@ -144,9 +145,10 @@ Public Class FormNoteCreate
             ' The connection must be closed here, because opening an already open connection
             ' throws on the next save.
             If LclMsgStr.State = ConnectionState.Open Then LclMsgStr.Close()
+            Return
         End Try
 
-        ' Runs after both a successful and a failed insert.
+        ' Runs only after a successful insert.
         FormGeneral.HtmlPageCreate()
         Close()
 
