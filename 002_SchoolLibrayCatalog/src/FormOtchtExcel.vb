@@ -7,6 +7,7 @@ Public Class FormOtchtExcel
     'ПЕРЕМЕЩЕНИЕ ОКНА С ПОМОЩЬЮ МЫШКИ:
 
     Private Sub Me_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseMove
+        If e.Button <> MouseButtons.Left Then Exit Sub
         Const WM_NCLBUTTONDOWN As Integer = &HA1
         Const HTCAPTION As Integer = 2
         ' The form has no title bar, so this makes Windows treat the mouse press as a press on a
@@ -96,27 +97,30 @@ Public Class FormOtchtExcel
 
             ExelFlPthSelected = OpenFileDialog.FileName
 
-            Try
-
-                RGrid.Load(ExelFlPthSelected, unvell.ReoGrid.IO.FileFormat.Excel2007, System.Text.Encoding.UTF8)
-
-            Catch ex As Exception
-                ' Only file-access errors, such as a file held open by Excel, get a message; other
-                ' load errors pass without one.
-                If ex.TargetSite.Name = "WinIOError" Then
-                    MsgBox("Не удалось открыть данный файл. Возможно он занят другим приложением. Проверьте - не открыт ли выбранный файл в MsExcel.", MsgBoxStyle.Exclamation, "Школьная БИБЛИОТЕКА")
-
-                End If
-            End Try
-
-
-            ' The extension check is case-sensitive, so "report.XLSX" is refused.
-            If Microsoft.VisualBasic.Right(ExelFlPthSelected, 5) <> ".xlsx" Then
+            ' The extension check ignores case, so "report.XLSX" is accepted.
+            If LCase(Microsoft.VisualBasic.Right(ExelFlPthSelected, 5)) <> ".xlsx" Then
                 Dim msg As String = "Вы пытаетесь открыть файл недопустимого формата." + vbNewLine + "Возможно открытие только таблиц MicroSoft Officce Excel не старше 2007 года (формат .xlsx)"
                 MsgBox(msg, MsgBoxStyle.Information, "Школьная БИБЛИОТЕКА")
+                OpenFile = False
                 Exit Sub
 
             Else
+
+                Try
+
+                    RGrid.Load(ExelFlPthSelected, unvell.ReoGrid.IO.FileFormat.Excel2007, System.Text.Encoding.UTF8)
+
+                Catch ex As Exception
+                    ' File-access errors, such as a file held open by Excel, get their own message;
+                    ' other load errors show the error text.
+                    If ex.TargetSite IsNot Nothing AndAlso ex.TargetSite.Name = "WinIOError" Then
+                        MsgBox("Не удалось открыть данный файл. Возможно он занят другим приложением. Проверьте - не открыт ли выбранный файл в MsExcel.", MsgBoxStyle.Exclamation, "Школьная БИБЛИОТЕКА")
+                    Else
+                        MsgBox(ex.Message, MsgBoxStyle.Exclamation, "Школьная БИБЛИОТЕКА")
+                    End If
+                    OpenFile = False
+                    Exit Sub
+                End Try
 
                 LblMssgNotFile.Visible = False
 
@@ -143,12 +147,14 @@ Public Class FormOtchtExcel
     End Sub
 
     Private Sub ButtonClearSheetExcel_Click(sender As System.Object, e As System.EventArgs) Handles ButtonClearSheetExcel.Click
-        ' Only the current sheet is cleared, yet the book is still marked as having no file open.
+        ' Only the current sheet is cleared; the book is marked as having no file open only when it has one sheet.
         RGrid.CurrentWorksheet.Reset()
-        LblMssgNotFile.Visible = True
-        VariablesKit.vOpenFileExcel = False
-        FormGeneral.mnuCloseFileExcel.Enabled = False
-        FormGeneral.mnuSaveFileExcel.Enabled = False
+        If RGrid.Worksheets.Count = 1 Then
+            LblMssgNotFile.Visible = True
+            VariablesKit.vOpenFileExcel = False
+            FormGeneral.mnuCloseFileExcel.Enabled = False
+            FormGeneral.mnuSaveFileExcel.Enabled = False
+        End If
     End Sub
 
     Private Sub ButtonClearBookExcel_Click(sender As System.Object, e As System.EventArgs) Handles ButtonClearBookExcel.Click
@@ -212,10 +218,16 @@ Public Class FormOtchtExcel
 
         Else
             ' A sheet added from the new-sheet tab is named by count, e.g. a third sheet becomes
-            ' "Лист3"; the name goes to the last sheet in the list.
+            ' "Лист3"; the name goes to the new sheet.
             Dim cnt As Integer = RGrid.Worksheets.Count
             Dim NameSht As String = "Лист" + CStr(cnt)
-            RGrid.Worksheets(cnt - 1).Name = NameSht
+            ' A loaded book may already hold that name (e.g. "Лист2" and "Лист3" of a file whose
+            ' first sheet was deleted), so the count steps on past the names in use.
+            Do While RGrid.GetWorksheetByName(NameSht) IsNot Nothing AndAlso RGrid.GetWorksheetByName(NameSht) IsNot e.Worksheet
+                cnt = cnt + 1
+                NameSht = "Лист" + CStr(cnt)
+            Loop
+            e.Worksheet.Name = NameSht
         End If
 
     End Sub

@@ -83,8 +83,12 @@ Namespace unvell.ReoGrid
             sheet.Owner = Me
             sheets.Add(sheet)
             If _current Is Nothing Then CurrentWorksheet = sheet Else Invalidate()
-            RaiseEvent WorksheetInserted(Me, New WorksheetInsertedEventArgs())
+            RaiseEvent WorksheetInserted(Me, New WorksheetInsertedEventArgs() With {.Worksheet = sheet})
         End Sub
+
+        Public Function GetWorksheetByName(name As String) As Worksheet
+            Return sheets.Find(Function(s) String.Equals(s.Name, name, StringComparison.OrdinalIgnoreCase))
+        End Function
 
         Public Function RemoveWorksheet(index As Integer) As Boolean
             Dim sheet = sheets(index)
@@ -458,6 +462,7 @@ Namespace unvell.ReoGrid.Events
 
     Public Class WorksheetInsertedEventArgs
         Inherits EventArgs
+        Public Property Worksheet As Worksheet
     End Class
 
 End Namespace
