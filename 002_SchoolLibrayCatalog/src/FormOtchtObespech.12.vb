@@ -130,11 +130,11 @@ Partial Public Class FormOtchtObespech
                         PredmNumerator = PredmtArryInt(Strok, 1)
                         PredmDenominator = PredmtArryInt(Strok, 2)
                         PredmName = TablePredm(qq)(1)
-                        ' A zero denominator is replaced by the numerator, so a nonzero count
-                        ' against a zero requirement reads as a ratio of 1 (100%) instead of
-                        ' dividing by zero.
+                        ' A zero denominator gives a ratio of 1 (100%), so a zero requirement
+                        ' reads as fully supplied instead of dividing by zero.
                         If PredmDenominator = 0 Then
-                            PredmDenominator = PredmNumerator
+                            PredmNumerator = 1
+                            PredmDenominator = 1
                         End If
                         PredmNumer = PredmNumerator / PredmDenominator
                         ' The ratio is capped at 1 so that oversupply never shows above 100%. For
@@ -153,15 +153,16 @@ Partial Public Class FormOtchtObespech
                         ' StrExlInfo2 in the subtotal layout and is never written to the sheet.
                         DGVEndData.Rows(i).Cells(14).Value = PredmIndx
                         For zz = Strok + 1 To Iteration - 1
-                            ' Later rows of the same subject fill their own grade cell when the
-                            ' grade differs. When the grade is the same, the new ratio is averaged
-                            ' with the value currently held in PredmNumer: 0.8 then 0.6 gives 0.7,
+                            ' Later rows of the same subject fill their own grade cell when that
+                            ' cell still holds "-". When it already holds a value, the new ratio is
+                            ' averaged with that value: 0.8 then 0.6 gives 0.7,
                             ' and a third entry of 0.9 then gives (0.7 + 0.9) / 2 = 0.8.
-                            If PredmtArryInt(zz, 3) = PredmIndx And PredmtArryInt(zz, 0) <> PredmtArryInt(Strok, 0) Then
+                            If PredmtArryInt(zz, 3) = PredmIndx AndAlso DGVEndData.Rows(i).Cells(PredmtArryInt(zz, 0) + 1).Value.ToString = "-" Then
                                 PredmNumerator = PredmtArryInt(zz, 1)
                                 PredmDenominator = PredmtArryInt(zz, 2)
                                 If PredmDenominator = 0 Then
-                                    PredmDenominator = PredmNumerator
+                                    PredmNumerator = 1
+                                    PredmDenominator = 1
                                 End If
                                 PredmNumer = PredmNumerator / PredmDenominator
                                 If PredmNumer > 1 Then PredmNumer = 1
@@ -174,13 +175,14 @@ Partial Public Class FormOtchtObespech
                                 PredmtArryInt(zz, 2) = 999
                                 PredmtArryInt(zz, 3) = 999
                                 Strok = Strok + 1
-                            ElseIf PredmtArryInt(zz, 3) = PredmIndx And PredmtArryInt(zz, 0) = PredmtArryInt(Strok, 0) Then
+                            ElseIf PredmtArryInt(zz, 3) = PredmIndx Then
                                 PredmNumerator = PredmtArryInt(zz, 1)
                                 PredmDenominator = PredmtArryInt(zz, 2)
                                 If PredmDenominator = 0 Then
-                                    PredmDenominator = PredmNumerator
+                                    PredmNumerator = 1
+                                    PredmDenominator = 1
                                 End If
-                                Dim PredmNumerPoPool As Decimal = PredmNumer
+                                Dim PredmNumerPoPool As Decimal = CDec(DGVEndData.Rows(i).Cells(PredmtArryInt(zz, 0) + 1).Value)
                                 PredmNumer = (PredmNumerPoPool + (PredmNumerator / PredmDenominator)) / 2
                                 If PredmNumer > 1 Then PredmNumer = 1
                                 DGVEndData.Rows(i).Cells(PredmtArryInt(zz, 0) + 1).Value = PredmNumer
@@ -839,8 +841,7 @@ Partial Public Class FormOtchtObespech
                 End If
                 If IsNumeric(DGVEndData.Rows(i).Cells(4).Value.ToString) Then
                     ChisloIntermed1 = DGVEndData.Rows(i).Cells(4).Value
-                    ChisloIntermed1 = ChisloIntermed1 * 100
-                    StrExlInfo2(StrExlIndx2, 4) = Math.Round(ChisloIntermed1, 2)
+                    StrExlInfo2(StrExlIndx2, 4) = Math.Round(ChisloIntermed1, 2) * 100
                 End If
                 If IsNumeric(DGVEndData.Rows(i).Cells(5).Value.ToString) Then
                     ChisloIntermed1 = DGVEndData.Rows(i).Cells(5).Value
@@ -1106,7 +1107,7 @@ Partial Public Class FormOtchtObespech
         For IndxStr = 8 To StrExlIndx2
             ' From row 8 on, each row is switched to General so that the percent strings can
             ' display as numbers.
-            RGrd.CurrentWorksheet.SetRangeDataFormat(RangePosition.FromCellPosition(IndxStr, 0, 1, 16), DataFormat.CellDataFormatFlag.General)
+            RGrd.CurrentWorksheet.SetRangeDataFormat(New RangePosition(IndxStr, 0, 1, 18), DataFormat.CellDataFormatFlag.General)
             RGrd.CurrentWorksheet(IndxStr, 0) = StrExlInfo2(IndxStr, 0)
             RGrd.CurrentWorksheet(IndxStr, 1) = StrExlInfo2(IndxStr, 1)
             RGrd.CurrentWorksheet(IndxStr, 2) = StrExlInfo2(IndxStr, 2)
