@@ -35,6 +35,7 @@ Partial Public Class FormOtchtObespech
         '*****************************************
         'кол-во учебников PanUchbSelectIZO по кабинетам
         If PanUchbSelectIZO.Visible = True Then
+            DGVIZO.Rows.Clear()
             ' Lists every title for this subject id, whether or not the library holds copies, so
             ' titles with no stock still get a grid row.
             Dim vCmd = New OleDbCommand("SELECT [FPU].[id],[FPU].[title],[FPU].[autor],[FPU].[klass] FROM [FPU] WHERE [FPU].[predmetid]=10 ORDER BY [FPU].[autor],[FPU].[klass]", LclConStr)
@@ -75,6 +76,7 @@ Partial Public Class FormOtchtObespech
         '*****************************************
         'кол-во учебников PanUchbSelectMusic по кабинетам
         If PanUchbSelectMusic.Visible = True Then
+            DGVMUSIC.Rows.Clear()
             Dim vCmd = New OleDbCommand("SELECT [FPU].[id],[FPU].[title],[FPU].[autor],[FPU].[klass] FROM [FPU] WHERE [FPU].[predmetid]=21 ORDER BY [FPU].[autor],[FPU].[klass]", LclConStr)
             Dim vDtap = New OleDbDataAdapter(vCmd)
             Dim vDtt = New DataTable
@@ -107,6 +109,7 @@ Partial Public Class FormOtchtObespech
         '*****************************************
         'кол-во учебников PanUchbSelectTechno по кабинетам
         If PanUchbSelectTechno.Visible = True Then
+            DGVTECHNO.Rows.Clear()
             Dim vCmd = New OleDbCommand("SELECT [FPU].[id],[FPU].[title],[FPU].[autor],[FPU].[klass] FROM [FPU] WHERE [FPU].[predmetid]=34 ORDER BY [FPU].[autor],[FPU].[klass]", LclConStr)
             Dim vDtap = New OleDbDataAdapter(vCmd)
             Dim vDtt = New DataTable
@@ -139,6 +142,7 @@ Partial Public Class FormOtchtObespech
         '*****************************************
         'кол-во учебников PanUchbSelectFizra по кабинетам
         If PanUchbSelectFizra.Visible = True Then
+            DGVFIZRA.Rows.Clear()
             Dim vCmd = New OleDbCommand("SELECT [FPU].[id],[FPU].[title],[FPU].[autor],[FPU].[klass] FROM [FPU] WHERE [FPU].[predmetid]=36 ORDER BY [FPU].[autor],[FPU].[klass]", LclConStr)
             Dim vDtap = New OleDbDataAdapter(vCmd)
             Dim vDtt = New DataTable
