@@ -449,7 +449,7 @@ Partial Public Class FormOtchtObespech
             "[FPU].[predmetid] " &
             "FROM ([SchoolBook] " &
             "INNER JOIN [FPU] ON [FPU].[id]=[SchoolBook].[fpuid]) " &
-            WhereKlass & ChkUchb_spis_old_obmen & ChkUchb_obmen &
+            If(WhereKlass = "WHERE " AndAlso ChkUchb_spis_old_obmen = "" AndAlso ChkUchb_obmen = "", "", WhereKlass) & ChkUchb_spis_old_obmen & ChkUchb_obmen &
             "ORDER BY [FPU].[title],[FPU].[klass]"
 
             Dim clss As New OleDbCommand(clsstrng, LclConStr)
@@ -470,6 +470,7 @@ Partial Public Class FormOtchtObespech
                     LogWriter.WriteLine(TimeString + "  Не удалось получить список учебников состоящих на подотчете ОУ." & vbNewLine & Strings.Left(ex.ToString, 300))
                 End Using
             End If
+            Exit Sub
         End Try
 
         '< Форматирование DGVUchbSchool >==============================================================
