@@ -100,6 +100,12 @@ Partial Public Class FormOtchtObespech
     '== Ручной выбор школьных учебников. '==================================================================================================== 
     '== Таблица DGVKlassy ====================================================================================================================
     Private Sub DGVKlassy_CurrentCellDirtyStateChanged(ByVal sender As Object, ByVal e As EventArgs) Handles DGVKlassy.CurrentCellDirtyStateChanged
+        ' The edit is committed first. The commit clears the dirty state, which raises this event
+        ' again, and that pass checks and sums the committed value.
+        If DGVKlassy.IsCurrentCellDirty Then
+            DGVKlassy.CommitEdit(DataGridViewDataErrorContexts.Commit)
+            Exit Sub
+        End If
         '== Проверка вводимых данных '======================================================================= 
         If Not (IsNumeric(DGVKlassy.Rows(DGVKlassy.CurrentRow.Index).Cells(DGVKlassy.CurrentCell.ColumnIndex).Value)) Then 'Если не число, то
             MsgBox("Введены не подходящие данные. Используйте только цифры.", MsgBoxStyle.Information, "Школьная БИБЛИОТЕКА")
@@ -391,68 +397,92 @@ Partial Public Class FormOtchtObespech
 
     'Быстрая вырорка учебников в таблицу DGVUchbFPU123
     Private Sub RBttFpuSelct01_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RBttFpuSelct01.CheckedChanged
-        ' This handler has no Checked test, so it runs on every change of state, including when
-        ' the button is being unchecked, and reloads the grid with this grade's filter each time.
-        WhereKlass = "WHERE ([FPU].[klass]='1' Or [FPU].[klass]='1-2' Or [FPU].[klass]='1-2-3-4') "
-        ProcDGVMode14_15()
+        ' The Checked test reloads the grid only for the grade that was just chosen, not for the
+        ' button that is being unchecked.
+        If RBttFpuSelct01.Checked Then
+            WhereKlass = "WHERE ([FPU].[klass]='1' Or [FPU].[klass]='1-2' Or [FPU].[klass]='1-2-3-4') "
+            ProcDGVMode14_15()
+        End If
     End Sub
 
     Private Sub RBttFpuSelct02_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RBttFpuSelct02.CheckedChanged
-        WhereKlass = "WHERE ([FPU].[klass]='2' Or [FPU].[klass]='1-2' Or [FPU].[klass]='1-2-3-4') "
-        ProcDGVMode14_15()
+        If RBttFpuSelct02.Checked Then
+            WhereKlass = "WHERE ([FPU].[klass]='2' Or [FPU].[klass]='1-2' Or [FPU].[klass]='1-2-3-4') "
+            ProcDGVMode14_15()
+        End If
     End Sub
 
     Private Sub RBttFpuSelct03_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RBttFpuSelct03.CheckedChanged
-        WhereKlass = "WHERE ([FPU].[klass]='3' Or [FPU].[klass]='3-4' Or [FPU].[klass]='1-2-3-4') "
-        ProcDGVMode14_15()
+        If RBttFpuSelct03.Checked Then
+            WhereKlass = "WHERE ([FPU].[klass]='3' Or [FPU].[klass]='3-4' Or [FPU].[klass]='1-2-3-4') "
+            ProcDGVMode14_15()
+        End If
     End Sub
 
     Private Sub RBttFpuSelct04_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RBttFpuSelct04.CheckedChanged
-        WhereKlass = "WHERE ([FPU].[klass]='4' Or [FPU].[klass]='3-4' Or [FPU].[klass]='4-5' Or [FPU].[klass]='1-2-3-4') "
-        ProcDGVMode14_15()
+        If RBttFpuSelct04.Checked Then
+            WhereKlass = "WHERE ([FPU].[klass]='4' Or [FPU].[klass]='3-4' Or [FPU].[klass]='4-5' Or [FPU].[klass]='1-2-3-4') "
+            ProcDGVMode14_15()
+        End If
     End Sub
 
     Private Sub RBttFpuSelct05_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RBttFpuSelct05.CheckedChanged
-        WhereKlass = "WHERE ([FPU].[klass]='5' Or [FPU].[klass]='4-5' Or [FPU].[klass]='5-6' Or [FPU].[klass]='5-6-7' Or [FPU].[klass]='5-6-7-8-9') "
-        ProcDGVMode14_15()
+        If RBttFpuSelct05.Checked Then
+            WhereKlass = "WHERE ([FPU].[klass]='5' Or [FPU].[klass]='4-5' Or [FPU].[klass]='5-6' Or [FPU].[klass]='5-6-7' Or [FPU].[klass]='5-6-7-8-9') "
+            ProcDGVMode14_15()
+        End If
     End Sub
 
     Private Sub RBttFpuSelct06_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RBttFpuSelct06.CheckedChanged
-        WhereKlass = "WHERE ([FPU].[klass]='6' Or [FPU].[klass]='5-6' Or [FPU].[klass]='5-6-7' Or [FPU].[klass]='5-6-7-8-9' Or [FPU].[klass]='6-7') "
-        ProcDGVMode14_15()
+        If RBttFpuSelct06.Checked Then
+            WhereKlass = "WHERE ([FPU].[klass]='6' Or [FPU].[klass]='5-6' Or [FPU].[klass]='5-6-7' Or [FPU].[klass]='5-6-7-8-9' Or [FPU].[klass]='6-7') "
+            ProcDGVMode14_15()
+        End If
     End Sub
 
     Private Sub RBttFpuSelct07_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RBttFpuSelct07.CheckedChanged
         ' Grade 7 lies inside the most ranges, six values from '7' to '7-8-9'. A missing value
         ' here would hide those books from the grade 7 list.
-        WhereKlass = "WHERE ([FPU].[klass]='7' Or [FPU].[klass]='5-6-7' Or [FPU].[klass]='5-6-7-8-9' Or [FPU].[klass]='6-7' Or [FPU].[klass]='7-8' Or [FPU].[klass]='7-8-9') "
-        ProcDGVMode14_15()
+        If RBttFpuSelct07.Checked Then
+            WhereKlass = "WHERE ([FPU].[klass]='7' Or [FPU].[klass]='5-6-7' Or [FPU].[klass]='5-6-7-8-9' Or [FPU].[klass]='6-7' Or [FPU].[klass]='7-8' Or [FPU].[klass]='7-8-9') "
+            ProcDGVMode14_15()
+        End If
     End Sub
 
     Private Sub RBttFpuSelct08_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RBttFpuSelct08.CheckedChanged
-        WhereKlass = "WHERE ([FPU].[klass]='8' Or [FPU].[klass]='5-6-7-8-9' Or [FPU].[klass]='7-8' Or [FPU].[klass]='7-8-9' Or [FPU].[klass]='8-9') "
-        ProcDGVMode14_15()
+        If RBttFpuSelct08.Checked Then
+            WhereKlass = "WHERE ([FPU].[klass]='8' Or [FPU].[klass]='5-6-7-8-9' Or [FPU].[klass]='7-8' Or [FPU].[klass]='7-8-9' Or [FPU].[klass]='8-9') "
+            ProcDGVMode14_15()
+        End If
     End Sub
 
     Private Sub RBttFpuSelct09_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RBttFpuSelct09.CheckedChanged
-        WhereKlass = "WHERE ([FPU].[klass]='9' Or [FPU].[klass]='5-6-7-8-9' Or [FPU].[klass]='7-8-9' Or [FPU].[klass]='8-9') "
-        ProcDGVMode14_15()
+        If RBttFpuSelct09.Checked Then
+            WhereKlass = "WHERE ([FPU].[klass]='9' Or [FPU].[klass]='5-6-7-8-9' Or [FPU].[klass]='7-8-9' Or [FPU].[klass]='8-9') "
+            ProcDGVMode14_15()
+        End If
     End Sub
 
     Private Sub RBttFpuSelct10_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RBttFpuSelct10.CheckedChanged
-        WhereKlass = "WHERE ([FPU].[klass]='10' Or [FPU].[klass]='10-11') "
-        ProcDGVMode14_15()
+        If RBttFpuSelct10.Checked Then
+            WhereKlass = "WHERE ([FPU].[klass]='10' Or [FPU].[klass]='10-11') "
+            ProcDGVMode14_15()
+        End If
     End Sub
 
     Private Sub RBttFpuSelct11_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RBttFpuSelct11.CheckedChanged
-        WhereKlass = "WHERE ([FPU].[klass]='11' Or [FPU].[klass]='10-11') "
-        ProcDGVMode14_15()
+        If RBttFpuSelct11.Checked Then
+            WhereKlass = "WHERE ([FPU].[klass]='11' Or [FPU].[klass]='10-11') "
+            ProcDGVMode14_15()
+        End If
     End Sub
 
     Private Sub RBttFpuSelctAll_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RBttFpuSelctAll.CheckedChanged
         ' An empty filter lists the whole FPU table.
-        WhereKlass = ""
-        ProcDGVMode14_15()
+        If RBttFpuSelctAll.Checked Then
+            WhereKlass = ""
+            ProcDGVMode14_15()
+        End If
     End Sub
 
     '== Процедуры управляющих кнопов DGVUchbFPU12 и DGVUchbFPU23.
