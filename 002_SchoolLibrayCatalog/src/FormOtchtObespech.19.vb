@@ -89,6 +89,7 @@ Partial Public Class FormOtchtObespech
                                 sw.WriteLine(TimeString & "  Не удалось удалить старую версию данного отчета (РЕЖИМ-2, ВИД-12,13,14,15) с коллективного сервера..." & ControlChars.NewLine & Strings.Left(ex.ToString, 250))
                             End Using
                         End If
+                        Exit Sub
                     End Try
                     MsgBox("Старая версия данного отчета успешно удалена с коллективного сервера." & ControlChars.NewLine & ControlChars.NewLine, MsgBoxStyle.Information, "Школьная БИБЛИОТЕКА")
                 End If
@@ -174,6 +175,7 @@ Partial Public Class FormOtchtObespech
                                 sw.WriteLine(TimeString & "  Не удалось удалить старую версию данного отчета (РЕЖИМ-2, ВИД-65,86) с коллективного сервера..." & ControlChars.NewLine & Strings.Left(ex.ToString, 250))
                             End Using
                         End If
+                        Exit Sub
                     End Try
                     MsgBox("Старая версия данного отчета успешно удалена с коллективного сервера." & ControlChars.NewLine & ControlChars.NewLine, MsgBoxStyle.Information, "Школьная БИБЛИОТЕКА")
                 End If
