@@ -15,9 +15,11 @@ Partial Public Class FormOtchtObespech
         ' Passes the move to the window as a left-button press on the caption (WM_NCLBUTTONDOWN,
         ' HTCAPTION), so the borderless form is dragged from any point of its surface. Mouse
         ' capture is then released.
-        Dim tMsg As Message = Message.Create(Me.Handle, &HA1S, New IntPtr(2), New IntPtr(0))
-        Me.WndProc(tMsg)
-        Capture = False
+        If e.Button = System.Windows.Forms.MouseButtons.Left Then
+            Dim tMsg As Message = Message.Create(Me.Handle, &HA1S, New IntPtr(2), New IntPtr(0))
+            Me.WndProc(tMsg)
+            Capture = False
+        End If
     End Sub
     Private Sub FormOtchtObespech_FormClosing(sender As Object, e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         FormClossed = True
@@ -190,14 +192,16 @@ Partial Public Class FormOtchtObespech
         Next
         Dim kls As Integer
         ' A class name is a grade number followed by one letter. For example, "5А" gives grade 5
-        ' and "10Б" gives grade 10. A name of any other length keeps kls from the previous row,
-        ' and a non-numeric prefix makes CInt throw.
+        ' and "10Б" gives grade 10. A name of any other length gives -1 and is not counted, and a
+        ' non-numeric prefix makes CInt throw.
         For j = 0 To DT_UchKolvo.Rows.Count - 1
             Dim klasss As String = DT_UchKolvo(j).Item(0)
             If Len(klasss) = 2 Then
                 kls = CInt(Strings.Left(klasss, 1))
             ElseIf Len(klasss) = 3 Then
                 kls = CInt(Strings.Left(klasss, 2))
+            Else
+                kls = -1
             End If
             ' Grades outside 0 to 12 match no case and are not counted.
             Select Case kls
