@@ -94,6 +94,8 @@ Partial Public Class FormOtchtObespech
                     rVippadkaAdapter.Fill(SduT)
                     If SduT.Rows.Count = 0 Then
                         MsgBox("Нет учебников на параллели 3-х классов." & vbCrLf & "Обеспеченность параллели - 0%.", vbOKOnly + vbInformation, "Школьная БИБЛИОТЕКА")
+                        DGV_Klass03.DataSource = Nothing
+                        PicBoxWite.Visible = False
                         Exit Sub
                     End If
                     ' Case 0 copies every selected row to Tr_03 one for one, with no merging and
@@ -156,7 +158,15 @@ Partial Public Class FormOtchtObespech
 
                     If SduT.Rows.Count = 0 Then
                         MsgBox("Нет учебников на параллели 3-х классов." & vbCrLf & "Обеспеченность параллели - 0%.", vbOKOnly + vbInformation, "Школьная БИБЛИОТЕКА")
+                        DGV_Klass03.DataSource = Nothing
+                        PicBoxWite.Visible = False
                         Exit Sub
+                    End If
+                    If SduT.Rows.Count - 1 > UBound(ID_3x4) Then
+                        ReDim Preserve ID_3x4(SduT.Rows.Count - 1)
+                        ReDim Preserve Kolvo_3x4(SduT.Rows.Count - 1)
+                        ReDim Preserve ObmenKolvo_3x4(SduT.Rows.Count - 1)
+                        ReDim Preserve ObmenUse_3x4(SduT.Rows.Count - 1)
                     End If
                     Dim vKolvo As Integer
                     ' These arrays run in parallel and are indexed by source row. Obnm_03 holds
