@@ -75,9 +75,11 @@ Partial Public Class FormOtchtObespech
 					Dim OleDbDaAdap_SB = New OleDbDataAdapter(OleDbCommand_SB)
 					Dim OleDbDaTable_SB = New DataTable
 					OleDbDaAdap_SB.Fill(OleDbDaTable_SB)
-					' Leaving here skips the lines that hide PicBoxWite and disable
-					' BttDataNewReading. Tr_12 is already emptied and the grid is not rebound.
+					' Leaving here skips the line that disables BttDataNewReading. Tr_12 is
+					' already emptied, so the grid is cleared.
 					If OleDbDaTable_SB.Rows.Count = 0 Then
+						DGV_Klass12.DataSource = Nothing
+						PicBoxWite.Visible = False
 						Call MsgBox("Нет учебников на параллели 12-х классов." + vbNewLine + "Обеспеченность параллели - 0%.", vbInformation, "Школьная БИБЛИОТЕКА")
 						Exit Sub
 					End If
@@ -130,6 +132,8 @@ Partial Public Class FormOtchtObespech
 					OleDbDaAdap_SB.Fill(OleDbDaTable_SB)
 					Call Application.DoEvents()
 					If OleDbDaTable_SB.Rows.Count = 0 Then
+						DGV_Klass12.DataSource = Nothing
+						PicBoxWite.Visible = False
 						Call MsgBox("Нет учебников на параллели 12-х классов." + vbNewLine + "Обеспеченность параллели - 0%.", vbInformation, "Школьная БИБЛИОТЕКА")
 						Exit Sub
 					End If
