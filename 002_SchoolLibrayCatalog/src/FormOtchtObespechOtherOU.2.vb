@@ -260,8 +260,8 @@ Partial Public Class FormOtchtObespechOtherOU
     Private Sub SearchDateOldOtchet()
         Dim OtchetList As New MySqlDataAdapter(SearchOld)
         Dim OtchetTable As New DataTable
-        ' A failed query is only logged, with the exception text cut to 250 characters. The table
-        ' stays empty, so the user sees the same message as when no reports exist.
+        ' A failed query is logged, with the exception text cut to 250 characters. The user is
+        ' told that the reports could not be loaded, and the procedure stops.
         Try
             OtchetList.Fill(OtchetTable)
         Catch ex As Exception
@@ -270,6 +270,8 @@ Partial Public Class FormOtchtObespechOtherOU
                     SDateOldOtchet.WriteLine(TimeString + "  Не удалось получить сведения о наличии отчетов учреждения (обеспеченность/линейный по книгам)..." + vbNewLine + Microsoft.VisualBasic.Left(ex.ToString, 250))
                 End Using
             End If
+            MsgBox("Не удалось получить сведения о наличии отчетов учреждения.", vbOKOnly + vbExclamation, "Школьная БИБЛИОТЕКА")
+            Exit Sub
         End Try
 
         If OtchetTable.Rows.Count = 0 Then
