@@ -6,9 +6,10 @@ Partial Public Class FormOtchtObespechOtherOU
     Inherits System.Windows.Forms.Form
 
     Private Sub FormOtchtObespechOtherOU_MouseMove(sender As Object, e As MouseEventArgs) Handles Me.MouseMove
-        ' The form has no title bar of its own, so every mouse move is forwarded to the form's own
-        ' WndProc as a synthetic message. Capture is then released so the form does not keep
-        ' holding the mouse.
+        ' The form has no title bar of its own, so a mouse move with the left button held is
+        ' forwarded to the form's own WndProc as a synthetic message. Capture is then released so
+        ' the form does not keep holding the mouse.
+        If e.Button <> MouseButtons.Left Then Exit Sub
         Dim msg As Message = Message.Create(Me.Handle, 161, New IntPtr(2), New IntPtr(0))
         Me.WndProc(msg)
         Me.Capture = False
@@ -70,10 +71,11 @@ Partial Public Class FormOtchtObespechOtherOU
                     sw.WriteLine(TimeString & "  Не удалось получить данные библиотекарей..." & vbCrLf & Strings.Left(ex.ToString, 250))
                 End Using
             End If
-            ' Close() does not leave this method. TimeIntervalCreate and the open flag below still
-            ' run after a failed load.
+            ' Close() does not leave this method, so it is left explicitly. TimeIntervalCreate and
+            ' the open flag below do not run after a failed load.
             If VariablesKit.JobConStr.State = ConnectionState.Open Then VariablesKit.JobConStr.Close()
             Close()
+            Exit Sub
         End Try
         TimeIntervalCreate()
         ' This flag marks the form as open for the rest of the program.
@@ -103,7 +105,7 @@ Partial Public Class FormOtchtObespechOtherOU
             If DGV_BiblioCard.SelectedRows.Count = 1 Then
                 ' Column 0 is BiblioCard.idcard and column 2 is Clients.shortname, following the
                 ' column order of the load query.
-                vCardID = CInt(DGV_BiblioCard.Rows(DGV_BiblioCard.CurrentRow.Index).Cells(0).Value)
+                vCardID = CInt(DGV_BiblioCard.SelectedRows(0).Cells(0).Value)
                 ' A single selected row allows only the single-school report. The summary button
                 ' is enabled only when more than one row is selected.
                 BttOtchetAllOu.Enabled = False
@@ -202,7 +204,7 @@ Partial Public Class FormOtchtObespechOtherOU
             ' and BttDateSelectOk then re-enable neither report button.
             Case "НАЗАД"
                 DGV_OneOuLine.Visible = False
-                LblNameForm.Text = "Отчеты по текущей потребности - образовательные учреждения"
+                LblNameForm.Text = "Отчеты по книгообеспеченности - образовательные учреждения"
                 PanBiblioCard.Enabled = True
                 PanBiblioCard.Visible = True
                 PanOtchetOneOu.Enabled = False
