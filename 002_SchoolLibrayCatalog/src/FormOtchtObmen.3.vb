@@ -75,6 +75,8 @@ Partial Public Class FormOtchtObmen
                 ParallIValue = CInt(Microsoft.VisualBasic.Left(ParallStrVal, 1))
             ElseIf Len(ParallStrVal) = 3 Then
                 ParallIValue = CInt(Microsoft.VisualBasic.Left(ParallStrVal, 2))
+            Else
+                ParallIValue = -1
             End If
 
             Select Case ParallIValue
@@ -223,12 +225,14 @@ Partial Public Class FormOtchtObmen
 
         ' Sends the window a non-client left-button-down on the caption (WM_NCLBUTTONDOWN,
         ' HTCAPTION), so dragging anywhere on the form moves it like the title bar does.
-        Dim WinMsg As Message = Message.Create(Me.Handle, &HA1, New IntPtr(2), New IntPtr(0))
-        Me.WndProc(WinMsg)
+        If e.Button = MouseButtons.Left Then
+            Dim WinMsg As Message = Message.Create(Me.Handle, &HA1, New IntPtr(2), New IntPtr(0))
+            Me.WndProc(WinMsg)
 
-        ' Releases mouse capture so the drag message is not followed by captured mouse events on
-        ' the form.
-        Me.Capture = False
+            ' Releases mouse capture so the drag message is not followed by captured mouse events on
+            ' the form.
+            Me.Capture = False
+        End If
 
     End Sub
 
