@@ -18,7 +18,7 @@ Partial Public Class FormOtchtObmen
         If LVwObFondAll.Items.Count > 0 Then
             Dim MsgQustanObm1 As MsgBoxResult = MsgBox("В сводном списке обменного фонда уже присутствуют данные по некоторым параллелям." _
             & vbNewLine & "Если продолжить - эти данные будут расформированы, и сформируется полная выборка сведений по всем параллелям." _
-            & vbNewLine & vbNewLine & "Продолжить автоматическое формирование отчета?", vbYesNo + vbQuestion + vbCritical, "Школьная БИБЛИОТЕКА")
+            & vbNewLine & vbNewLine & "Продолжить автоматическое формирование отчета?", vbYesNo + vbQuestion, "Школьная БИБЛИОТЕКА")
             If MsgQustanObm1 = vbNo Then
                 Exit Sub
             ElseIf MsgQustanObm1 = vbYes Then
@@ -297,10 +297,13 @@ Partial Public Class FormOtchtObmen
     Private Sub RGrid_WorksheetInserted(ByVal sender As Object, ByVal e As unvell.ReoGrid.Events.WorksheetInsertedEventArgs) Handles RGrid.WorksheetInserted
         ' Присвоение листу наименования при его создании
         Dim vWorksheetsCountS = RGrid.Worksheets.Count
-        ' The new sheet is taken to be the last one and is named after the sheet count, so a third
-        ' sheet becomes "Лист3".
+        ' The new sheet is named after the sheet count, stepping past names already in use, so a
+        ' third sheet becomes "Лист3".
         Dim vWorksheetsNameS As String = "Лист" & vWorksheetsCountS
-        RGrid.Worksheets.Item(vWorksheetsCountS - 1).Name = vWorksheetsNameS
+        Do While RGrid.GetWorksheetByName(vWorksheetsNameS) IsNot Nothing AndAlso RGrid.GetWorksheetByName(vWorksheetsNameS) IsNot e.Worksheet
+            vWorksheetsCountS += 1 : vWorksheetsNameS = "Лист" & vWorksheetsCountS
+        Loop
+        e.Worksheet.Name = vWorksheetsNameS
     End Sub
     Private Sub BttOtchetSaveAs_Click(ByVal sender As Object, ByVal e As EventArgs) Handles BttOtchetSaveAs.Click
         If SaveFileDialog.ShowDialog() = Windows.Forms.DialogResult.OK Then
