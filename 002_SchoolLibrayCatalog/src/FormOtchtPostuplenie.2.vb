@@ -92,7 +92,7 @@ Partial Public Class FormOtchtPostuplenie
         StringExcelIndex = 2
         ' The default label text is replaced with a prompt to fill in the school data in the
         ' settings.
-        If LblHdrNameOU.Text = "НАИМЕНОВАНИЕ ОУ" Then
+        If LblHdrNameOU.Text = "Наименование ОУ не указано в настройках" Then
             StringExcelInfo(StringExcelIndex, 0) = "НАИМЕНОВАНИЕ ОУ НЕ УКАЗАНО. ВОСПОЛЬЗУЙТЕСЬ НАСТРОЙКАМИ ПРОГРАММЫ ДЛЯ УКАЗАНИЯ ДАННЫХ О ВАШЕМ ОУ"
             PostRowsIndexPool8(StringExcelIndex) = 1
         Else
@@ -155,7 +155,7 @@ Partial Public Class FormOtchtPostuplenie
         ' reached them.
         If RealTimeGod = 2022 Then
             RBttPost2022.Enabled = True
-        ElseIf RealTimeGod = 2023 Then
+        ElseIf RealTimeGod >= 2023 Then
             RBttPost2022.Enabled = True
             RBttPost2023.Enabled = True
         ElseIf RealTimeGod = 2024 Then
@@ -196,12 +196,14 @@ Partial Public Class FormOtchtPostuplenie
     End Sub
 
     Private Sub Me_MouseMove(sender As Object, e As MouseEventArgs) Handles Me.MouseMove
-        ' &HA1 is WM_NCLBUTTONDOWN and wParam 2 is HTCAPTION, so a mouse move over the client area
-        ' makes Windows treat it as a press on the title bar and drag the form.
-        Dim msg As Message = Message.Create(Handle, &HA1, New IntPtr(2), IntPtr.Zero)
-        Me.WndProc(msg)
-        ' Release the mouse capture the form took, so the next click still reaches its controls.
-        Capture = False
+        ' &HA1 is WM_NCLBUTTONDOWN and wParam 2 is HTCAPTION, so a mouse move with the left button
+        ' held over the client area makes Windows treat it as a press on the title bar and drag the form.
+        If e.Button = MouseButtons.Left Then
+            ' Release the mouse capture the form took first, so Windows can start the drag.
+            Capture = False
+            Dim msg As Message = Message.Create(Handle, &HA1, New IntPtr(2), IntPtr.Zero)
+            Me.WndProc(msg)
+        End If
     End Sub
 
     Private Sub FormOtchtPostuplenie_Resize(sender As Object, e As EventArgs) Handles Me.Resize
