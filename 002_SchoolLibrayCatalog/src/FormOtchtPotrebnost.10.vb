@@ -80,6 +80,8 @@ Partial Public Class FormOtchtPotrebnost
                     If BaseDataTable.Rows.Count = 0 Then
                         MsgBox("Нет учебников на параллели подготовительных классов." & vbNewLine & _
                                "Выявить дефицит, либо профицит невозможно.", MsgBoxStyle.Information, "Школьная БИБЛИОТЕКА")
+                        DGV_Klass00.DataSource = Nothing
+                        PicBoxWait.Visible = False
                         Exit Sub
                     End If
 
@@ -291,6 +293,8 @@ Partial Public Class FormOtchtPotrebnost
                     If DgDt0102UchPrd0102.Rows.Count = 0 Then
                         MsgBox("Нет учебников на параллели подготовительных классов." & vbNewLine & _
                                "Выявить дефицит, либо профицит невозможно.", MsgBoxStyle.Information, "Школьная БИБЛИОТЕКА")
+                        DGV_Klass00.DataSource = Nothing
+                        PicBoxWait.Visible = False
                         Exit Sub
                     End If
                     Dim Ttl01NmUch(DgDt0102UchPrd0102.Rows.Count - 1) As String
