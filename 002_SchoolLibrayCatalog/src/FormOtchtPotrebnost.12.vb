@@ -114,6 +114,8 @@ Partial Public Class FormOtchtPotrebnost
                     ' sorted, and Tr_02 has already been emptied.
                     If Klss02DtTble.Rows.Count = 0 Then
                         MsgBox("Нет учебников на параллели 2-х классов." & Chr(13) & Chr(10) & "Выявить дефицит, либо профицит невозможно.", MsgBoxStyle.Information, "Школьная БИБЛИОТЕКА")
+                        DGV_Klass02.DataSource = Nothing
+                        PicBoxWait.Visible = False
                         Exit Sub
                     End If
                     For H = 0 To Klss02DtTble.Rows.Count - 1
@@ -331,6 +333,8 @@ Partial Public Class FormOtchtPotrebnost
 
                     If Klss02DtTble.Rows.Count = 0 Then
                         MsgBox("Нет учебников на параллели 2-х классов." & Chr(13) & Chr(10) & "Выявить дефицит, либо профицит невозможно.", MsgBoxStyle.Information, "Школьная БИБЛИОТЕКА")
+                        DGV_Klass02.DataSource = Nothing
+                        PicBoxWait.Visible = False
                         Exit Sub
                     End If
 
