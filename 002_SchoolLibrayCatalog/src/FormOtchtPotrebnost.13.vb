@@ -92,10 +92,11 @@ Partial Public Class FormOtchtPotrebnost
                     Dim DTTbl03 As New DataTable
                     DtAdapt3.Fill(DTTbl03)
                     ' Tr_03 has already been emptied, so an early exit here leaves it empty. It
-                    ' also skips the steps at the end that hide PicBoxWait and disable
-                    ' BttDataNewReading.
+                    ' also skips the step at the end that disables BttDataNewReading.
                     If DTTbl03.Rows.Count = 0 Then
                         MsgBox("Нет учебников на параллели 3-х классов." & Chr(13) & Chr(10) & "Выявить дефицит, либо профицит невозможно.", MsgBoxStyle.Information, "Школьная БИБЛИОТЕКА")
+                        DGV_Klass03.DataSource = Nothing
+                        PicBoxWait.Visible = False
                         Exit Sub
                     End If
                     ' Full-name mode copies every matching row unmerged, so the same book can
@@ -372,12 +373,15 @@ Partial Public Class FormOtchtPotrebnost
                     Application.DoEvents()
                     If DTTbl03_1.Rows.Count = 0 Then
                         MsgBox("Нет учебников на параллели 3-х классов." & Chr(13) & Chr(10) & "Выявить дефицит, либо профицит невозможно.", MsgBoxStyle.Information, "Школьная БИБЛИОТЕКА")
+                        DGV_Klass03.DataSource = Nothing
+                        PicBoxWait.Visible = False
                         Exit Sub
                     End If
                     'Вставка на одном уровне учебников
                     Dim CountBook As Integer
                     ' The arrays are sized to the result set, so every index below Rows.Count is
                     ' valid.
+                    ReDim Preserve ID_3x4(Math.Max(10, DTTbl03_1.Rows.Count - 1)), Kolvo_3x4(Math.Max(10, DTTbl03_1.Rows.Count - 1)), ObmenKolvo_3x4(Math.Max(10, DTTbl03_1.Rows.Count - 1)), ObmenUse_3x4(Math.Max(10, DTTbl03_1.Rows.Count - 1))
                     Dim NameBook() As String = New String(DTTbl03_1.Rows.Count - 1) {}
                     Dim PredmtBook() As String = New String(DTTbl03_1.Rows.Count - 1) {}
                     Dim AvtorBook() As String = New String(DTTbl03_1.Rows.Count - 1) {}
