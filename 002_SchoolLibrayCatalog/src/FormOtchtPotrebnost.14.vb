@@ -55,8 +55,8 @@ Partial Public Class FormOtchtPotrebnost
             Indx_3x4 = 0
             Indx_4x5 = 0
             ID_4x5 = Nothing
-            ' Each array has 11 slots (0 to 10) and is recreated on every selection. No more than
-            ' 11 shared "4-5" titles fit before Indx_4x5 runs past the end.
+            ' Each array has 11 slots (0 to 10) and is recreated on every selection. The report
+            ' grows them when more shared "4-5" titles can be found.
             ID_4x5 = New Integer(10) {}
             Kolvo_4x5 = Nothing
             Kolvo_4x5 = New String(10) {}
@@ -89,6 +89,9 @@ Partial Public Class FormOtchtPotrebnost
                     DataAdptr1.Fill(DataTbl1)
                     If DataTbl1.Rows.Count = 0 Then
                         MsgBox("Нет учебников на параллели 4-х классов." & vbNewLine & "Выявить дефицит, либо профицит невозможно.", MsgBoxStyle.Information, "Школьная БИБЛИОТЕКА")
+                        BttDataNewReading.Enabled = False
+                        DGV_Klass04.DataSource = Nothing
+                        PicBoxWait.Visible = False
                         Exit Sub
                     End If
                     For index As Integer = 0 To DataTbl1.Rows.Count - 1
@@ -273,8 +276,15 @@ Partial Public Class FormOtchtPotrebnost
                     Application.DoEvents()
                     If DataTbl12.Rows.Count = 0 Then
                         MsgBox("Нет учебников на параллели 4-х классов." & vbNewLine & "Выявить дефицит, либо профицит невозможно.", MsgBoxStyle.Information, "Школьная БИБЛИОТЕКА")
+                        BttDataNewReading.Enabled = False
+                        DGV_Klass04.DataSource = Nothing
+                        PicBoxWait.Visible = False
                         Exit Sub
                     End If
+                    ReDim Preserve ID_4x5(Math.Max(10, DataTbl12.Rows.Count - 1))
+                    ReDim Preserve Kolvo_4x5(Math.Max(10, DataTbl12.Rows.Count - 1))
+                    ReDim Preserve ObmenKolvo_4x5(Math.Max(10, DataTbl12.Rows.Count - 1))
+                    ReDim Preserve ObmenUse_4x5(Math.Max(10, DataTbl12.Rows.Count - 1))
                     ' The arrays are sized to the query's row count, so index i lines up with row
                     ' i of DataTbl12.
                     Dim IDUch(DataTbl12.Rows.Count - 1) As String
