@@ -101,9 +101,9 @@ Partial Public Class FormOtchtPotrebnost
                     Dim DtblBook_05 As New DataTable
                     AdapRead_05.Fill(DtblBook_05)
 
-                    ' With no books found, the user is told and the handler leaves before the grid
-                    ' is rebound, so the grid keeps what it showed before.
-                    If DtblBook_05.Rows.Count = 0 Then MsgBox("Нет учебников на параллели 5-х классов." & vbCrLf & "Выявить дефицит, либо профицит невозможно.", vbInformation, "Школьная БИБЛИОТЕКА") : Exit Sub
+                    ' With no books found, the user is told, the grid is cleared and the handler
+                    ' leaves.
+                    If DtblBook_05.Rows.Count = 0 Then MsgBox("Нет учебников на параллели 5-х классов." & vbCrLf & "Выявить дефицит, либо профицит невозможно.", vbInformation, "Школьная БИБЛИОТЕКА") : DGV_Klass05.DataSource = Nothing : PicBoxWait.Visible = False : Exit Sub
                     For i As Integer = 0 To DtblBook_05.Rows.Count - 1
                         ' Copies positions 1 to 7 of each query row into Tr_05 in this column
                         ' order; position 0 is not copied. The select list built from WhereSpisn
@@ -440,10 +440,13 @@ Partial Public Class FormOtchtPotrebnost
                     Dim DtblBook_05 As New DataTable
                     AdapRead_05.Fill(DtblBook_05)
                     Application.DoEvents()
-                    If DtblBook_05.Rows.Count = 0 Then MsgBox("Нет учебников на параллели 5-х классов." & vbCrLf & "Выявить дефицит, либо профицит невозможно.", vbInformation, "Школьная БИБЛИОТЕКА") : Exit Sub
+                    If DtblBook_05.Rows.Count = 0 Then MsgBox("Нет учебников на параллели 5-х классов." & vbCrLf & "Выявить дефицит, либо профицит невозможно.", vbInformation, "Школьная БИБЛИОТЕКА") : DGV_Klass05.DataSource = Nothing : PicBoxWait.Visible = False : Exit Sub
 
                     Dim AllUchbStrg_05 As String
                     Dim AllUchbKolvo_05 As Integer
+                    ReDim Preserve ID_5x6(Math.Max(20, DtblBook_05.Rows.Count - 1)), Kolvo_5x6(Math.Max(20, DtblBook_05.Rows.Count - 1)), ObmenKolvo_5x6(Math.Max(20, DtblBook_05.Rows.Count - 1)), ObmenUse_5x6(Math.Max(20, DtblBook_05.Rows.Count - 1))
+                    ReDim Preserve ID_5x6x7(Math.Max(5, DtblBook_05.Rows.Count - 1)), Kolvo_5x6x7(Math.Max(5, DtblBook_05.Rows.Count - 1)), ObmenKolvo_5x6x7(Math.Max(5, DtblBook_05.Rows.Count - 1)), ObmenUse_5x6x7(Math.Max(5, DtblBook_05.Rows.Count - 1))
+                    ReDim Preserve ID_5x6x7x8x9(Math.Max(5, DtblBook_05.Rows.Count - 1)), Kolvo_5x6x7x8x9(Math.Max(5, DtblBook_05.Rows.Count - 1)), ObmenKolvo_5x6x7x8x9(Math.Max(5, DtblBook_05.Rows.Count - 1)), ObmenUse_5x6x7x8x9(Math.Max(5, DtblBook_05.Rows.Count - 1))
                     Dim AllUchbId_05(DtblBook_05.Rows.Count - 1) As Integer
 
                     Dim AllUchbSpisan_05(DtblBook_05.Rows.Count - 1) As String
@@ -500,9 +503,8 @@ Partial Public Class FormOtchtPotrebnost
                             If AutoCreateFill = True Then
                                 ' Indx_5x6 advances exactly once per merged "5-6" title, whichever
                                 ' branch runs. This keeps ID_5x6, Kolvo_5x6, ObmenKolvo_5x6 and
-                                ' ObmenUse_5x6 aligned entry by entry. A 22nd such title in one
-                                ' run raises IndexOutOfRangeException; for "5-6-7" and "5-6-7-8-9"
-                                ' the 7th does.
+                                ' ObmenUse_5x6 aligned entry by entry. The arrays were grown to the
+                                ' row count, so every such title has a slot.
                                 If AllUchbKlss_05 = "5-6" Then
                                     Klv = AllUchbKolvo_05
                                     ' With at least as many copies as grade-5 pupils, exactly the
