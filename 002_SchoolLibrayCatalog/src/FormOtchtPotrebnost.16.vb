@@ -60,7 +60,8 @@ Partial Public Class FormOtchtPotrebnost
 
             ID_6x7 = Nothing
             ' Each array gets six fresh, zeroed slots (indices 0 to 5), one per shared 6-7
-            ' title, so values from a previous run do not carry over.
+            ' title (grown later when more titles appear), so values from a previous run do
+            ' not carry over.
             ID_6x7 = New Integer(5) {}
             Kolvo_6x7 = Nothing
             Kolvo_6x7 = New String(5) {}
@@ -96,6 +97,8 @@ Partial Public Class FormOtchtPotrebnost
                     DA06.Fill(DT06)
                     If DT06.Rows.Count = 0 Then
                         MsgBox("Нет учебников на параллели 6-х классов." & vbNewLine & "Выявить дефицит, либо профицит невозможно.", MsgBoxStyle.Information, "Школьная БИБЛИОТЕКА")
+                        DGV_Klass06.DataSource = Nothing
+                        PicBoxWait.Visible = False
                         Exit Sub
                     End If
                     ' One INSERT per source row, opening and closing the connection each time.
@@ -345,6 +348,8 @@ Partial Public Class FormOtchtPotrebnost
                     ' already cleared.
                     If DT06.Rows.Count = 0 Then
                         MsgBox("Нет учебников на параллели 6-х классов." & vbNewLine & "Выявить дефицит, либо профицит невозможно.", MsgBoxStyle.Information, "Школьная БИБЛИОТЕКА")
+                        DGV_Klass06.DataSource = Nothing
+                        PicBoxWait.Visible = False
                         Exit Sub
                     End If
 
@@ -403,6 +408,12 @@ Partial Public Class FormOtchtPotrebnost
                             ' unchanged.
                             If AutoCreateFill = True Then
                                 If Klass = "6-7" Then
+                                    If Indx_6x7 > UBound(ID_6x7) Then
+                                        ReDim Preserve ID_6x7(Indx_6x7)
+                                        ReDim Preserve Kolvo_6x7(Indx_6x7)
+                                        ReDim Preserve ObmenKolvo_6x7(Indx_6x7)
+                                        ReDim Preserve ObmenUse_6x7(Indx_6x7)
+                                    End If
                                     Select Case Klva
                                         ' Any surplus above the grade-6 pupil count is stored
                                         ' in Kolvo_6x7 for this slot, and this row is capped.
