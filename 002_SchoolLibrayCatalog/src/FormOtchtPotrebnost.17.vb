@@ -90,10 +90,12 @@ Partial Class FormOtchtPotrebnost
                     Dim SqlDatAdapt07 As New OleDb.OleDbDataAdapter(SqlCommand07)
                     Dim SqlDatTabl07 As New DataTable
                     SqlDatAdapt07.Fill(SqlDatTabl07)
-                    ' Exit Sub skips the sort and the final lines, so PicBoxWait stays visible and
-                    ' BttDataNewReading keeps its state.
+                    ' Exit Sub skips the sort and the final lines, so the grid is cleared and the
+                    ' wait picture hidden first; BttDataNewReading keeps its state.
                     If SqlDatTabl07.Rows.Count = 0 Then
                         MsgBox("Нет учебников на параллели 7-х классов." & vbNewLine & "Выявить дефицит, либо профицит невозможно.", MsgBoxStyle.Information, "Школьная БИБЛИОТЕКА")
+                        DGV_Klass07.DataSource = Nothing
+                        PicBoxWait.Visible = False
                         Exit Sub
                     Else
                         For indx = 0 To SqlDatTabl07.Rows.Count - 1
@@ -337,6 +339,8 @@ Partial Class FormOtchtPotrebnost
                     Application.DoEvents()
                     If SqlDatTabl07.Rows.Count = 0 Then
                         MsgBox("Нет учебников на параллели 7-х классов." & vbNewLine & "Выявить дефицит, либо профицит невозможно.", MsgBoxStyle.Information, "Школьная БИБЛИОТЕКА")
+                        DGV_Klass07.DataSource = Nothing
+                        PicBoxWait.Visible = False
                         Exit Sub
                     Else
                         Dim MtrxAvtor07(SqlDatTabl07.Rows.Count - 1) As String
@@ -347,6 +351,10 @@ Partial Class FormOtchtPotrebnost
                         Dim ArrayOver07 As Integer = 0
                         Dim SqlDtRow07(SqlDatTabl07.Rows.Count - 1) As DataRow
                         Dim MtrxVidKniga07(SqlDatTabl07.Rows.Count - 1) As String
+                        Dim Ub78 As Integer = Math.Max(10, SqlDatTabl07.Rows.Count - 1)
+                        Dim Ub789 As Integer = Math.Max(5, SqlDatTabl07.Rows.Count - 1)
+                        ReDim Preserve ID_7x8(Ub78), Kolvo_7x8(Ub78), ObmenKolvo_7x8(Ub78), ObmenUse_7x8(Ub78)
+                        ReDim Preserve ID_7x8x9(Ub789), Kolvo_7x8x9(Ub789), ObmenKolvo_7x8x9(Ub789), ObmenUse_7x8x9(Ub789)
                         For indx As Integer = 0 To SqlDatTabl07.Rows.Count - 1
                             ArrayOver07 += 1
                             MtrxID07(indx) = SqlDatTabl07(indx).Item(0)
