@@ -86,7 +86,7 @@ Partial Public Class FormOtchtPotrebnost
                     If DtTbl2.Rows.Count = 0 Then
                         MsgBox("Нет учебников на параллели 8-х классов." & vbNewLine _
                         & "Выявить дефицит, либо профицит невозможно.",
-                           MsgBoxStyle.Information, "Школьная БИБЛИОТЕКА") : Exit Sub
+                           MsgBoxStyle.Information, "Школьная БИБЛИОТЕКА") : DGV_Klass08.DataSource = Nothing : PicBoxWait.Visible = 0 : Exit Sub
                     End If
 
                     ' One INSERT is issued per source row, each on a freshly opened connection.
@@ -317,7 +317,14 @@ Partial Public Class FormOtchtPotrebnost
                     If DtTbl2.Rows.Count = 0 Then
                         MsgBox("Нет учебников на параллели 8-х классов." & vbNewLine _
                         & "Выявить дефицит, либо профицит невозможно.",
-                           MsgBoxStyle.Information, "Школьная БИБЛИОТЕКА") : Exit Sub
+                           MsgBoxStyle.Information, "Школьная БИБЛИОТЕКА") : DGV_Klass08.DataSource = Nothing : PicBoxWait.Visible = 0 : Exit Sub
+                    End If
+                    ' The "8-9" slots are grown so that every source row can have one.
+                    If DtTbl2.Rows.Count > ID_8x9.Length Then
+                        ReDim Preserve ID_8x9(DtTbl2.Rows.Count - 1)
+                        ReDim Preserve Kolvo_8x9(DtTbl2.Rows.Count - 1)
+                        ReDim Preserve ObmenKolvo_8x9(DtTbl2.Rows.Count - 1)
+                        ReDim Preserve ObmenUse_8x9(DtTbl2.Rows.Count - 1)
                     End If
 
                     ' X1 holds the title, X2 the klass, X3 the author, X4 kolvo, X5 id and X8
