@@ -94,10 +94,13 @@ Partial Public Class FormOtchtPotrebnost
                     DtTblTr = New DataTable                                'Таблица          
                     SqlAdapTr.Fill(DtTblTr)                                'Заполнили
 
-                    ' With nothing found, the handler leaves here, skipping the sort and the
-                    ' control updates at the end.
+                    ' With nothing found, the grid is cleared and the handler leaves here,
+                    ' skipping the sort.
                     If DtTblTr.Rows.Count = 0 Then
                         MsgBox("Нет учебников на параллели 9-х классов." & vbCrLf & "Выявить дефицит, либо профицит невозможно.", MsgBoxStyle.Information + MsgBoxStyle.OkOnly, "Школьная БИБЛИОТЕКА")
+                        DGV_Klass09.DataSource = Nothing
+                        BttDataNewReading.Enabled = False
+                        PicBoxWait.Visible = False
                         Exit Sub
                     Else
                         For I = 0 To (DtTblTr.Rows.Count - 1)
@@ -333,6 +336,9 @@ Partial Public Class FormOtchtPotrebnost
 
                     If DtTblTr.Rows.Count = 0 Then
                         MsgBox("Нет учебников на параллели 9-х классов." & vbCrLf & "Выявить дефицит, либо профицит невозможно.", MsgBoxStyle.Information + MsgBoxStyle.OkOnly, "Школьная БИБЛИОТЕКА")
+                        DGV_Klass09.DataSource = Nothing
+                        BttDataNewReading.Enabled = False
+                        PicBoxWait.Visible = False
                         Exit Sub
                     End If
 
