@@ -80,6 +80,8 @@ Partial Public Class FormOtchtPotrebnost
                     ' grid is filled.
                     If TblLcl.Rows.Count = 0 Then
                         MsgBox("Нет учебников на параллели 10-х классов." + vbNewLine + "Выявить дефицит, либо профицит невозможно.", MsgBoxStyle.Information, "Школьная БИБЛИОТЕКА")
+                        DGV_Klass10.DataSource = Nothing
+                        PicBoxWait.Visible = False
                         Exit Sub
                     End If
                     For I As Integer = 0 To TblLcl.Rows.Count - 1
@@ -324,10 +326,13 @@ Partial Public Class FormOtchtPotrebnost
                     Application.DoEvents()
                     If TblLcl.Rows.Count = 0 Then
                         MsgBox("Нет учебников на параллели 10-х классов." + vbNewLine + "Выявить дефицит, либо профицит невозможно.", MsgBoxStyle.Information, "Школьная БИБЛИОТЕКА")
+                        DGV_Klass10.DataSource = Nothing
+                        PicBoxWait.Visible = False
                         Exit Sub
                     End If
                     ' Each array has one slot per source row, so index Mfx matches row Mfx of
                     ' TblLcl.
+                    ReDim Preserve ID_10x11(Math.Max(40, TblLcl.Rows.Count - 1)), Kolvo_10x11(Math.Max(40, TblLcl.Rows.Count - 1)), ObmenKolvo_10x11(Math.Max(40, TblLcl.Rows.Count - 1)), ObmenUse_10x11(Math.Max(40, TblLcl.Rows.Count - 1))
                     Dim IDBook(TblLcl.Rows.Count - 1) As String
                     Dim Nazvani(TblLcl.Rows.Count - 1) As String
                     Dim Avtor(TblLcl.Rows.Count - 1) As String
@@ -380,8 +385,7 @@ Partial Public Class FormOtchtPotrebnost
                                     ' 50 here and store 20.
                                     If OldKolvoLcl >= PrlUchnkKlv(10) Then
                                         ' Every shared row takes one slot, and the arrays hold 41
-                                        ' slots (indexes 0 to 40). More than 41 such rows in one
-                                        ' run would pass the upper bound.
+                                        ' slots (indexes 0 to 40) or one a row, whichever is more.
                                         ID_10x11(Indx_10x11) = TblLcl(i)(0)
                                         ' Kolvo_10x11 is a String array, so the difference is
                                         ' stored as text.
