@@ -89,6 +89,8 @@ Partial Public Class FormOtchtPotrebnost
                     If DTviborka.Rows.Count = 0 Then
                         MsgBox("Нет учебников на параллели 11-х классов." & vbCrLf _
                                & "Выявить дефицит, либо профицит невозможно.", MsgBoxStyle.Information + vbOKOnly, "Школьная БИБЛИОТЕКА")
+                        DGV_Klass11.DataSource = Nothing
+                        PicBoxWait.Visible = False
                         Exit Sub
                     Else
                     End If
@@ -338,6 +340,8 @@ Partial Public Class FormOtchtPotrebnost
                     If DTviborka.Rows.Count = 0 Then
                         MsgBox("Нет учебников на параллели 11-х классов." & vbCrLf _
                                & "Выявить дефицит, либо профицит невозможно.", MsgBoxStyle.Information + vbOKOnly, "Школьная БИБЛИОТЕКА")
+                        DGV_Klass11.DataSource = Nothing
+                        PicBoxWait.Visible = False
                         Exit Sub
                     Else
                     End If
