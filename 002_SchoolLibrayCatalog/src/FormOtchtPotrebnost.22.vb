@@ -82,6 +82,8 @@ Partial Public Class FormOtchtPotrebnost
                     If DataTableKlass12All17.Rows.Count = 0 Then
                         MsgBox("Нет учебников на параллели 12-х классов." + vbCrLf + _
                                "Выявить дефицит, либо профицит невозможно.", MsgBoxStyle.Information, "Школьная БИБЛИОТЕКА")
+                        DGV_Klass12.DataSource = Nothing
+                        PicBoxWait.Visible = False
                         Exit Sub
                     End If
                     ' Rows are read through LclConStr and written through TmpConStr, so they are
@@ -227,6 +229,8 @@ Partial Public Class FormOtchtPotrebnost
                     If DataTableKlass12All17.Rows.Count = 0 Then
                         MsgBox("Нет учебников на параллели 12-х классов." + vbCrLf + _
                                "Выявить дефицит, либо профицит невозможно.", MsgBoxStyle.Information, "Школьная БИБЛИОТЕКА")
+                        DGV_Klass12.DataSource = Nothing
+                        PicBoxWait.Visible = False
                         Exit Sub
                     End If
                     ' All arrays hold one slot per source row, and Kolvo ends equal to that row
