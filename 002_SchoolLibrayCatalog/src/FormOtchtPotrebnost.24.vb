@@ -116,11 +116,11 @@ Partial Public Class FormOtchtPotrebnost
                         ' appended kept and the grade left unlocked.
                         LVwParllAll.Items(i).SubItems.Add(LVwParallel0.Items(j - StrIdParll).SubItems(3))
                         StrExlInfoParll(StrExlIdParll, 5) = LVwParallel0.Items(j - StrIdParll).SubItems(3).Text
-                        LVwParllAll.Items(i).SubItems.Add(CStr(PrlUchnkKlv(1)))
-                        StrExlInfoParll(StrExlIdParll, 6) = CStr(PrlUchnkKlv(1))
+                        LVwParllAll.Items(i).SubItems.Add(CStr(PrlUchnkKlv(0)))
+                        StrExlInfoParll(StrExlIdParll, 6) = CStr(PrlUchnkKlv(0))
                         ' Shortfall is the column 6 figure minus stock. The Double result is
                         ' narrowed to Integer on assignment. Example: 25 - 18 = 7.
-                        Dim UchnkKlv As Integer = PrlUchnkKlv(1) - CDbl(LVwParallel0.Items(j - StrIdParll).SubItems(3).Text)
+                        Dim UchnkKlv As Integer = PrlUchnkKlv(0) - CDbl(LVwParallel0.Items(j - StrIdParll).SubItems(3).Text)
                         ' When stock exceeds the figure, the difference is negative and is clamped
                         ' to 0, so a surplus never lowers the need or SumRP_Utc. Example: 25 - 30
                         ' gives 0, not -5.
@@ -130,10 +130,10 @@ Partial Public Class FormOtchtPotrebnost
                         ' Reserve is stock times the percent from UpDwnNewPercent divided by 100,
                         ' rounded up. It is read when the grade is added, so a later change to the
                         ' percent does not touch rows already added. Examples: stock 18 at 10
-                        ' percent gives 1.8, so 2; stock 0 gives 0. The division happens first in
-                        ' Double, so a whole result can land just above an integer: stock 7 at 100
-                        ' percent gives 7.000000000000001, which rounds up to 8.
-                        Dim KolOtddtsPrcnt As Integer = Math.Ceiling(CDbl(LVwParallel0.Items(j - StrIdParll).SubItems(3).Text) / 100 * UpDwnNewPercent.Value)
+                        ' percent gives 1.8, so 2; stock 0 gives 0. The product is taken in
+                        ' Decimal before dividing, so a whole result stays whole: stock 7 at 100
+                        ' percent gives exactly 7.
+                        Dim KolOtddtsPrcnt As Integer = Math.Ceiling(CDec(LVwParallel0.Items(j - StrIdParll).SubItems(3).Text) * UpDwnNewPercent.Value / 100)
                         LVwParllAll.Items(i).SubItems.Add(CStr(KolOtddtsPrcnt)) 'Выделение класто с последующим выдаванием
                         StrExlInfoParll(StrExlIdParll, 8) = CStr(KolOtddtsPrcnt)
                         Dim NeedOnPrnt As Integer
@@ -301,7 +301,7 @@ Partial Public Class FormOtchtPotrebnost
                         StrExlInfoParll(StrExlIdParll, 7) = CStr(UchnkKlv)
                         ' Stock times percent divided by 100, rounded up. Example: 24 at 15
                         ' percent gives 3.6, so 4.
-                        Dim KolOtddtsPrcnt As Integer = Math.Ceiling(CDbl(LVwParallel1.Items(j - StrIdParll).SubItems(3).Text) / 100 * UpDwnNewPercent.Value)
+                        Dim KolOtddtsPrcnt As Integer = Math.Ceiling(CDec(LVwParallel1.Items(j - StrIdParll).SubItems(3).Text) * UpDwnNewPercent.Value / 100)
                         LVwParllAll.Items(i).SubItems.Add(CStr(KolOtddtsPrcnt)) 'Выделение класто с последующим выдаванием
                         StrExlInfoParll(StrExlIdParll, 8) = CStr(KolOtddtsPrcnt)
                         Dim NeedOnPrnt As Integer
@@ -439,7 +439,7 @@ Partial Public Class FormOtchtPotrebnost
                         StrExlInfoParll(StrExlIdParll, 7) = CStr(UchnkKlv)
                         ' Stock times percent divided by 100, rounded up. The percent is read now
                         ' and not recomputed later.
-                        Dim KolOtddtsPrcnt As Integer = Math.Ceiling(CDbl(LVwParallel2.Items(j - StrIdParll).SubItems(3).Text) / 100 * UpDwnNewPercent.Value)
+                        Dim KolOtddtsPrcnt As Integer = Math.Ceiling(CDec(LVwParallel2.Items(j - StrIdParll).SubItems(3).Text) * UpDwnNewPercent.Value / 100)
                         LVwParllAll.Items(i).SubItems.Add(CStr(KolOtddtsPrcnt)) 'Выделение класто с последующим выдаванием
                         StrExlInfoParll(StrExlIdParll, 8) = CStr(KolOtddtsPrcnt)
                         Dim NeedOnPrnt As Integer
@@ -568,7 +568,7 @@ Partial Public Class FormOtchtPotrebnost
                         LVwParllAll.Items(i).SubItems.Add(CStr(UchnkKlv))
                         StrExlInfoParll(StrExlIdParll, 7) = CStr(UchnkKlv)
                         ' Stock times percent divided by 100, rounded up.
-                        Dim KolOtddtsPrcnt As Integer = Math.Ceiling(CDbl(LVwParallel3.Items(j - StrIdParll).SubItems(3).Text) / 100 * UpDwnNewPercent.Value)
+                        Dim KolOtddtsPrcnt As Integer = Math.Ceiling(CDec(LVwParallel3.Items(j - StrIdParll).SubItems(3).Text) * UpDwnNewPercent.Value / 100)
                         LVwParllAll.Items(i).SubItems.Add(CStr(KolOtddtsPrcnt)) 'Выделение класто с последующим выдаванием
                         StrExlInfoParll(StrExlIdParll, 8) = CStr(KolOtddtsPrcnt)
                         Dim NeedOnPrnt As Integer
@@ -697,7 +697,7 @@ Partial Public Class FormOtchtPotrebnost
                         LVwParllAll.Items(i).SubItems.Add(CStr(UchnkKlv))
                         StrExlInfoParll(StrExlIdParll, 7) = CStr(UchnkKlv)
                         ' Stock times percent divided by 100, rounded up.
-                        Dim KolOtddtsPrcnt As Integer = Math.Ceiling(CDbl(LVwParallel4.Items(j - StrIdParll).SubItems(3).Text) / 100 * UpDwnNewPercent.Value)
+                        Dim KolOtddtsPrcnt As Integer = Math.Ceiling(CDec(LVwParallel4.Items(j - StrIdParll).SubItems(3).Text) * UpDwnNewPercent.Value / 100)
                         LVwParllAll.Items(i).SubItems.Add(CStr(KolOtddtsPrcnt)) 'Выделение класто с последующим выдаванием
                         StrExlInfoParll(StrExlIdParll, 8) = CStr(KolOtddtsPrcnt)
                         Dim NeedOnPrnt As Integer
@@ -826,7 +826,7 @@ Partial Public Class FormOtchtPotrebnost
                         LVwParllAll.Items(i).SubItems.Add(CStr(UchnkKlv))
                         StrExlInfoParll(StrExlIdParll, 7) = CStr(UchnkKlv)
                         ' Stock times percent divided by 100, rounded up.
-                        Dim KolOtddtsPrcnt As Integer = Math.Ceiling(CDbl(LVwParallel5.Items(j - StrIdParll).SubItems(3).Text) / 100 * UpDwnNewPercent.Value)
+                        Dim KolOtddtsPrcnt As Integer = Math.Ceiling(CDec(LVwParallel5.Items(j - StrIdParll).SubItems(3).Text) * UpDwnNewPercent.Value / 100)
                         LVwParllAll.Items(i).SubItems.Add(CStr(KolOtddtsPrcnt)) 'Выделение класто с последующим выдаванием
                         StrExlInfoParll(StrExlIdParll, 8) = CStr(KolOtddtsPrcnt)
                         Dim NeedOnPrnt As Integer
@@ -954,7 +954,7 @@ Partial Public Class FormOtchtPotrebnost
                         LVwParllAll.Items(i).SubItems.Add(CStr(UchnkKlv))
                         StrExlInfoParll(StrExlIdParll, 7) = CStr(UchnkKlv)
                         ' Stock times percent divided by 100, rounded up.
-                        Dim KolOtddtsPrcnt As Integer = Math.Ceiling(CDbl(LVwParallel6.Items(j - StrIdParll).SubItems(3).Text) / 100 * UpDwnNewPercent.Value)
+                        Dim KolOtddtsPrcnt As Integer = Math.Ceiling(CDec(LVwParallel6.Items(j - StrIdParll).SubItems(3).Text) * UpDwnNewPercent.Value / 100)
                         LVwParllAll.Items(i).SubItems.Add(CStr(KolOtddtsPrcnt)) 'Выделение класто с последующим выдаванием
                         StrExlInfoParll(StrExlIdParll, 8) = CStr(KolOtddtsPrcnt)
                         Dim NeedOnPrnt As Integer
@@ -1082,7 +1082,7 @@ Partial Public Class FormOtchtPotrebnost
                         LVwParllAll.Items(i).SubItems.Add(CStr(UchnkKlv))
                         StrExlInfoParll(StrExlIdParll, 7) = CStr(UchnkKlv)
                         ' Stock times percent divided by 100, rounded up.
-                        Dim KolOtddtsPrcnt As Integer = Math.Ceiling(CDbl(LVwParallel7.Items(j - StrIdParll).SubItems(3).Text) / 100 * UpDwnNewPercent.Value)
+                        Dim KolOtddtsPrcnt As Integer = Math.Ceiling(CDec(LVwParallel7.Items(j - StrIdParll).SubItems(3).Text) * UpDwnNewPercent.Value / 100)
                         LVwParllAll.Items(i).SubItems.Add(CStr(KolOtddtsPrcnt)) 'Выделение класто с последующим выдаванием
                         StrExlInfoParll(StrExlIdParll, 8) = CStr(KolOtddtsPrcnt)
                         Dim NeedOnPrnt As Integer
@@ -1210,7 +1210,7 @@ Partial Public Class FormOtchtPotrebnost
                         LVwParllAll.Items(i).SubItems.Add(CStr(UchnkKlv))
                         StrExlInfoParll(StrExlIdParll, 7) = CStr(UchnkKlv)
                         ' Stock times percent divided by 100, rounded up.
-                        Dim KolOtddtsPrcnt As Integer = Math.Ceiling(CDbl(LVwParallel8.Items(j - StrIdParll).SubItems(3).Text) / 100 * UpDwnNewPercent.Value)
+                        Dim KolOtddtsPrcnt As Integer = Math.Ceiling(CDec(LVwParallel8.Items(j - StrIdParll).SubItems(3).Text) * UpDwnNewPercent.Value / 100)
                         LVwParllAll.Items(i).SubItems.Add(CStr(KolOtddtsPrcnt)) 'Выделение класто с последующим выдаванием
                         StrExlInfoParll(StrExlIdParll, 8) = CStr(KolOtddtsPrcnt)
                         Dim NeedOnPrnt As Integer
@@ -1338,7 +1338,7 @@ Partial Public Class FormOtchtPotrebnost
                         LVwParllAll.Items(i).SubItems.Add(CStr(UchnkKlv))
                         StrExlInfoParll(StrExlIdParll, 7) = CStr(UchnkKlv)
                         ' Stock times percent divided by 100, rounded up.
-                        Dim KolOtddtsPrcnt As Integer = Math.Ceiling(CDbl(LVwParallel9.Items(j - StrIdParll).SubItems(3).Text) / 100 * UpDwnNewPercent.Value)
+                        Dim KolOtddtsPrcnt As Integer = Math.Ceiling(CDec(LVwParallel9.Items(j - StrIdParll).SubItems(3).Text) * UpDwnNewPercent.Value / 100)
                         LVwParllAll.Items(i).SubItems.Add(CStr(KolOtddtsPrcnt)) 'Выделение класто с последующим выдаванием
                         StrExlInfoParll(StrExlIdParll, 8) = CStr(KolOtddtsPrcnt)
                         Dim NeedOnPrnt As Integer
@@ -1466,7 +1466,7 @@ Partial Public Class FormOtchtPotrebnost
                         LVwParllAll.Items(i).SubItems.Add(CStr(UchnkKlv))
                         StrExlInfoParll(StrExlIdParll, 7) = CStr(UchnkKlv)
                         ' Stock times percent divided by 100, rounded up.
-                        Dim KolOtddtsPrcnt As Integer = Math.Ceiling(CDbl(LVwParallel10.Items(j - StrIdParll).SubItems(3).Text) / 100 * UpDwnNewPercent.Value)
+                        Dim KolOtddtsPrcnt As Integer = Math.Ceiling(CDec(LVwParallel10.Items(j - StrIdParll).SubItems(3).Text) * UpDwnNewPercent.Value / 100)
                         LVwParllAll.Items(i).SubItems.Add(CStr(KolOtddtsPrcnt)) 'Выделение класто с последующим выдаванием
                         StrExlInfoParll(StrExlIdParll, 8) = CStr(KolOtddtsPrcnt)
                         Dim NeedOnPrnt As Integer
@@ -1594,7 +1594,7 @@ Partial Public Class FormOtchtPotrebnost
                         LVwParllAll.Items(i).SubItems.Add(CStr(UchnkKlv))
                         StrExlInfoParll(StrExlIdParll, 7) = CStr(UchnkKlv)
                         ' Stock times percent divided by 100, rounded up.
-                        Dim KolOtddtsPrcnt As Integer = Math.Ceiling(CDbl(LVwParallel11.Items(j - StrIdParll).SubItems(3).Text) / 100 * UpDwnNewPercent.Value)
+                        Dim KolOtddtsPrcnt As Integer = Math.Ceiling(CDec(LVwParallel11.Items(j - StrIdParll).SubItems(3).Text) * UpDwnNewPercent.Value / 100)
                         LVwParllAll.Items(i).SubItems.Add(CStr(KolOtddtsPrcnt)) 'Выделение класто с последующим выдаванием
                         StrExlInfoParll(StrExlIdParll, 8) = CStr(KolOtddtsPrcnt)
                         Dim NeedOnPrnt As Integer
@@ -1723,7 +1723,7 @@ Partial Public Class FormOtchtPotrebnost
                         LVwParllAll.Items(i).SubItems.Add(CStr(UchnkKlv))
                         StrExlInfoParll(StrExlIdParll, 7) = CStr(UchnkKlv)
                         ' Stock times percent divided by 100, rounded up.
-                        Dim KolOtddtsPrcnt As Integer = Math.Ceiling(CDbl(LVwParallel12.Items(j - StrIdParll).SubItems(3).Text) / 100 * UpDwnNewPercent.Value)
+                        Dim KolOtddtsPrcnt As Integer = Math.Ceiling(CDec(LVwParallel12.Items(j - StrIdParll).SubItems(3).Text) * UpDwnNewPercent.Value / 100)
                         LVwParllAll.Items(i).SubItems.Add(CStr(KolOtddtsPrcnt)) 'Выделение класто с последующим выдаванием
                         StrExlInfoParll(StrExlIdParll, 8) = CStr(KolOtddtsPrcnt)
                         Dim NeedOnPrnt As Integer
