@@ -289,6 +289,8 @@ Partial Public Class FormOtchtPotrebnost
                 RzltClss = Strings.Left(StringClass, 1)
             ElseIf Len(StringClass) = 3 Then
                 RzltClss = Strings.Left(StringClass, 2)
+            Else
+                RzltClss = -1
             End If
             ' Grades outside 0–12 match no case and are counted nowhere.
             Select Case RzltClss
@@ -343,6 +345,7 @@ Partial Public Class FormOtchtPotrebnost
 
     Private Sub FormOtchtPotrebnost_MouseMove(sender As Object, e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseMove
         'Перемещение формы вызывается нажатиемм левой кнопки мыши
+        If e.Button <> MouseButtons.Left Then Exit Sub
         Me.WndProc(Message.Create(Me.Handle, &HA1, New IntPtr(2), New IntPtr(0)))
         ' Mouse capture is released after the message so the form does not keep holding the mouse.
         Me.Capture = False
