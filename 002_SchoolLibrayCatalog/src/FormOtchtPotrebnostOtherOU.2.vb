@@ -217,21 +217,23 @@ Partial Public Class FormOtchtPotrebnostOtherOU
                     sw.WriteLine(TimeString & "  " & "Не удалось получить сведения о наличии отчетов учреждения (потребность/параллели)..." & vbNewLine & Strings.Left(ex.ToString, 250))
                 End Using
             End If
+            MsgBox("Не удалось получить сведения о наличии отчетов учреждения.", vbCritical, "Школьная БИБЛИОТЕКА")
+            Exit Sub
         End Try
-        ' If Fill failed above, dt is still empty, so the user sees the "no reports found" message
-        ' rather than an error.
+        ' If Fill failed above, the user has already seen an error message and the method has
+        ' exited.
         If dt.Rows.Count = 0 Then
             MsgBox("Отчетов данной организации по потребности не найдено.", vbInformation, "Школьная БИБЛИОТЕКА")
             Exit Sub
         End If
         For RowCountA = 0 To (dt.Rows.Count - 1) Step 1
+            If RowCountA >= dt.Rows.Count Then Exit For
             CellContentSearch = Strings.Left((dt(RowCountA)(0)).ToString, 10)
-            For RowCountB = (dt.Rows.Count - 1) To 0 Step -1
+            For RowCountB = (dt.Rows.Count - 1) To (RowCountA + 1) Step -1
                 ' The Count > 1 check means the last remaining row is never removed, so the grid
                 ' always gets at least one row.
                 If Strings.Left(dt(RowCountB)(0).ToString, 10) = CellContentSearch And dt.Rows.Count > 1 Then
                     dt.Rows.RemoveAt(RowCountB)
-                    RowCountA += 1
                 End If
             Next
         Next
@@ -315,8 +317,10 @@ Partial Public Class FormOtchtPotrebnostOtherOU
         ' Sends WM_NCLBUTTONDOWN (161) with HTCAPTION (2), so Windows treats a mouse press on the
         ' form body as a press on the title bar. Releasing Capture lets the system's window drag
         ' take over.
-        Me.WndProc(Message.Create(Me.Handle, 161, CType(2, IntPtr), CType(0, IntPtr)))
-        Me.Capture = False
+        If e.Button = MouseButtons.Left Then
+            Me.WndProc(Message.Create(Me.Handle, 161, CType(2, IntPtr), CType(0, IntPtr)))
+            Me.Capture = False
+        End If
     End Sub
 
     Private Sub FormOtchtPotrebnostOtherOU_Resize(sender As Object, e As EventArgs) Handles Me.Resize
