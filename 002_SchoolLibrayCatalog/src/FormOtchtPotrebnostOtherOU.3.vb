@@ -38,6 +38,8 @@ Partial Public Class FormOtchtPotrebnostOtherOU
         LblPeriodSelected.Text = "Период выборки отчетов:  с " & DateDZerOne & "." & DateMZero & "." & DateYZero &
                                  " 00:00:00" & "  по  " & DateDZerOne & "." & DateMZero & "." & DateYZero & " 23:59:59"
 
+        ' The other tab still holds data for the previous period, so its next visit must reload it.
+        FirstSearch = True
         ' TipOtcheta is set by the tab handlers, so only the table of the tab in view is reloaded
         ' for the chosen date.
         Select Case TipOtcheta
