@@ -131,7 +131,7 @@ Partial Public Class FormOtchtSpisanie
             SpisRowsIndexExcel = 2
             ' When the label still holds the placeholder caption, the sheet gets a prompt to fill
             ' in the school details instead of a name.
-            If LblHdrNameOU.Text = "НАИМЕНОВАНИЕ ОУ" Then
+            If LblHdrNameOU.Text = "Наименование ОУ не указано в настройках" Then
                 SpisDataRows(SpisRowsIndexExcel, 0) = "НАИМЕНОВАНИЕ ОУ НЕ УКАЗАНО. ВОСПОЛЬЗУЙТЕСЬ НАСТРОЙКАМИ ПРОГРАММЫ ДЛЯ УКАЗАНИЯ ДАННЫХ О ВАШЕМ ОУ"
                 SpisRowsIndexPool10(SpisRowsIndexExcel) = 1
             Else
@@ -168,7 +168,7 @@ Partial Public Class FormOtchtSpisanie
             StarDataRows(StarRowsIndexExcel, 0) = "Устаревшие учебники (отсчет с момента приобретения)"
             StarRowsIndexPool09(StarRowsIndexExcel) = 1
             StarRowsIndexExcel = 2
-            If LblHdrNameOU.Text = "НАИМЕНОВАНИЕ ОУ" Then
+            If LblHdrNameOU.Text = "Наименование ОУ не указано в настройках" Then
                 StarDataRows(StarRowsIndexExcel, 0) = "НАИМЕНОВАНИЕ ОУ НЕ УКАЗАНО. ВОСПОЛЬЗУЙТЕСЬ НАСТРОЙКАМИ ПРОГРАММЫ ДЛЯ УКАЗАНИЯ ДАННЫХ О ВАШЕМ ОУ"
                 StarRowsIndexPool09(StarRowsIndexExcel) = 1
             Else
@@ -201,7 +201,7 @@ Partial Public Class FormOtchtSpisanie
             StarDataRows(StarRowsIndexExcel, 0) = "Устаревшие учебники (отсчет с момента издания)"
             StarRowsIndexPool09(StarRowsIndexExcel) = 1
             StarRowsIndexExcel = 2
-            If LblHdrNameOU.Text = "НАИМЕНОВАНИЕ ОУ" Then
+            If LblHdrNameOU.Text = "Наименование ОУ не указано в настройках" Then
                 StarDataRows(StarRowsIndexExcel, 0) = "НАИМЕНОВАНИЕ ОУ НЕ УКАЗАНО. ВОСПОЛЬЗУЙТЕСЬ НАСТРОЙКАМИ ПРОГРАММЫ ДЛЯ УКАЗАНИЯ ДАННЫХ О ВАШЕМ ОУ"
                 StarRowsIndexPool09(StarRowsIndexExcel) = 1
             Else
@@ -301,9 +301,11 @@ Partial Public Class FormOtchtSpisanie
         ' Win32 message 161 is WM_NCLBUTTONDOWN and wParam 2 is HTCAPTION, so the form handles a
         ' press on its client area as a press on the title bar and the system starts a window
         ' drag. Clearing Capture afterwards gives the mouse back to the system.
-        Dim msg As Message = Message.Create(Me.Handle, 161, New IntPtr(2), IntPtr.Zero)
-        Me.WndProc(msg)
-        Me.Capture = False
+        If e.Button = MouseButtons.Left Then
+            Dim msg As Message = Message.Create(Me.Handle, 161, New IntPtr(2), IntPtr.Zero)
+            Me.WndProc(msg)
+            Me.Capture = False
+        End If
     End Sub
 
     ''' <summary>Загрузка формы</summary>
@@ -391,6 +393,9 @@ Partial Public Class FormOtchtSpisanie
                 DGV_Spisany.Columns(2).Width = 250
                 DGV_Spisany.Columns(9).Width = 200
             End If
+            If DGV_Starye.RowCount > 0 Then
+                DGV_Starye.AutoSizeColumnsMode = DataGridViewAutoSizeColumnsMode.Fill
+            End If
 
         ElseIf Me.WindowState = FormWindowState.Normal Then
             ' MinMax must be False before ProcDGVResizeSpisany runs, because that procedure exits
@@ -401,6 +406,10 @@ Partial Public Class FormOtchtSpisanie
                 ' widths and the fixed values from ProcDGVResizeSpisany would not hold.
                 DGV_Spisany.AutoSizeColumnsMode = DataGridViewAutoSizeColumnsMode.None
                 ProcDGVResizeSpisany()
+            End If
+            If DGV_Starye.RowCount > 0 Then
+                DGV_Starye.AutoSizeColumnsMode = DataGridViewAutoSizeColumnsMode.None
+                ProcDGVResizeStarye()
             End If
 
         End If
