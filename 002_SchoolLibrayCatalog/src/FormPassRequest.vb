@@ -20,8 +20,8 @@ Public Class FormPassRequest
     End Sub
 
     Private Sub FormPassRequest_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
-        For k As Integer = 7 To 0 Step 0
-            Me.Opacity = k
+        For k As Integer = 7 To 0 Step -1
+            Me.Opacity = k / 7
         Next k
     End Sub
 
