@@ -74,7 +74,7 @@ Partial Public Class FormPreference
             ' here.
             RBttPinUseNo.Checked = True
             TextBoxPIN.Text = ""
-            RBttUserPinShow.Checked = True
+            RBttUserPinShow.Checked = False
             RBttPrefEditAll.Checked = True
             ChkBoxReminderStartProg.Checked = False : ChkBoxReminderStartProg.Checked = True
             ChkBoxMsgPrgrm.Checked = False : ChkBoxMsgPrgrm.Checked = True
