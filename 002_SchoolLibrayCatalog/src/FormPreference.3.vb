@@ -152,13 +152,17 @@ Partial Public Class FormPreference
             RBttWeklyDaySB.Checked = True
         End If
 
-        ' A missing file is created with four default names, one per line. Only an existing file
-        ' fills the text boxes.
+        ' A missing file is created with four default names, one per line, and the text boxes
+        ' show those defaults.
         If Not File.Exists(SetFilePth & "slf37.slf") Then
             Hrnl01Name = "Корп1"
             Hrnl02Name = "Корп2"
             Hrnl03Name = "Корп3"
             Hrnl04Name = "Корп4"
+            TxBoxKorpKlv01.Text = Hrnl01Name
+            TxBoxKorpKlv02.Text = Hrnl02Name
+            TxBoxKorpKlv03.Text = Hrnl03Name
+            TxBoxKorpKlv04.Text = Hrnl04Name
             Using UsInfoF37Write As New StreamWriter(SetFilePth & "slf37.slf", False, System.Text.Encoding.UTF8)
                 UsInfoF37Write.WriteLine("Корп1")
                 UsInfoF37Write.WriteLine("Корп2")
