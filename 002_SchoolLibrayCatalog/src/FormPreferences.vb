@@ -394,7 +394,10 @@ Partial Public Class FormPreference
         ' The connection is open only around the single ExecuteNonQuery call and is closed
         ' straight after it.
         LclConStr.Open()
-        cmd.ExecuteNonQuery()
-        LclConStr.Close()
+        Try
+            cmd.ExecuteNonQuery()
+        Finally
+            LclConStr.Close()
+        End Try
     End Sub
 End Class
