@@ -5,8 +5,10 @@ Public Class FormPrepodDel
         Dim Msg As System.Windows.Forms.Message
         ' &HA1 is WM_NCLBUTTONDOWN and 2 is HTCAPTION. The window treats the mouse as pressed on
         ' its title bar, so the form without a control box can be moved by its body.
-        Me.WndProc(Msg.Create(Me.Handle, &HA1, 2, 0))
-        Me.Capture() = False
+        If e.Button = MouseButtons.Left Then
+            Me.WndProc(Msg.Create(Me.Handle, &HA1, 2, 0))
+            Me.Capture() = False
+        End If
     End Sub
     Private Sub FormPrepodDel_Closed(sender As Object, e As FormClosedEventArgs) Handles Me.FormClosed
         '======= ЗАПИСЬ В ЖУРНАЛ =========
@@ -148,8 +150,11 @@ Public Class FormPrepodDel
             ' Fill opens and closes a closed connection by itself, but ExecuteNonQuery does not,
             ' so the connection is opened here by hand.
             VariablesKit.LclConStr.Open()
-            coMMand.ExecuteNonQuery()
-            VariablesKit.LclConStr.Close()
+            Try
+                coMMand.ExecuteNonQuery()
+            Finally
+                VariablesKit.LclConStr.Close()
+            End Try
 
             ' The placeholder file is shared by every teacher without a photo, so it is never
             ' deleted.
@@ -198,12 +203,20 @@ Public Class FormPrepodDel
             'если фото есть, ставим, если нет - no-image-prepod.png
             If IO.File.Exists(VariablesKit.FlPthPhoto & DGVPrepodDel.CurrentRow.Cells(3).Value) Then
                 Dim FS As New IO.FileStream(VariablesKit.FlPthPhoto & DGVPrepodDel.CurrentRow.Cells(3).Value, IO.FileMode.Open, IO.FileAccess.Read)
-                PictureBoxPrepodDel.Image = Image.FromStream(FS)
+                Dim OldImg As Image = PictureBoxPrepodDel.Image
+                Using Img As Image = Image.FromStream(FS)
+                    PictureBoxPrepodDel.Image = New Bitmap(Img)
+                End Using
                 FS.Close()
+                If OldImg IsNot Nothing Then OldImg.Dispose()
             Else
                 Dim FS As New IO.FileStream(VariablesKit.FlPthPhoto & "no-image-prepod.png", IO.FileMode.Open, IO.FileAccess.Read)
-                PictureBoxPrepodDel.Image = Image.FromStream(FS)
+                Dim OldImg As Image = PictureBoxPrepodDel.Image
+                Using Img As Image = Image.FromStream(FS)
+                    PictureBoxPrepodDel.Image = New Bitmap(Img)
+                End Using
                 FS.Close()
+                If OldImg IsNot Nothing Then OldImg.Dispose()
             End If
         End If
     End Sub
