@@ -17,8 +17,10 @@ Public Class FormPrepody
     ''' This runs only for mouse moves over the form's own surface, not over its child controls.
     ''' </summary>
     Private Sub Me_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles MyBase.MouseMove
-        Me.WndProc(Message.Create(Me.Handle, 161, CType(2, IntPtr), CType(0, IntPtr)))
-        Me.Capture = False
+        If e.Button = MouseButtons.Left Then
+            Me.WndProc(Message.Create(Me.Handle, 161, CType(2, IntPtr), CType(0, IntPtr)))
+            Me.Capture = False
+        End If
     End Sub
 
     ''' <summary>
@@ -35,6 +37,9 @@ Public Class FormPrepody
         TxBoxFIO.Text = ""
         TxBoxPHOTO.Text = ""
         TxBoxKabinet.Text = "- - -"
+        FileNameDop = False
+        OFDSelectPortret.FileName = ""
+        vOldPhoto = ""
         ' The panel moves 175 one-pixel steps, from 490 up to 315, with its shadow 4 pixels
         ' higher. DoEvents lets each position repaint, and other events can run during the slide.
         For n = 490 To 315 Step -1
@@ -204,6 +209,7 @@ Public Class FormPrepody
     ''' </summary>
     Private Sub TxBoxPHOTO_TextChanged(sender As System.Object, e As System.EventArgs) Handles TxBoxPHOTO.TextChanged
         Dim fs As System.IO.FileStream
+        Dim OldImg As System.Drawing.Image = PicBoxPrepodPhoto.Image
         Application.DoEvents()
         LblPhotoNo.Visible = False
         If FileNameSelect = True Then
@@ -220,7 +226,9 @@ Public Class FormPrepody
                 ' Reading through a stream rather than Image.FromFile keeps the photo file from
                 ' staying locked, so it can later be deleted or replaced.
                 fs = New System.IO.FileStream(FlPthPhoto & TxBoxPHOTO.Text, System.IO.FileMode.Open, System.IO.FileAccess.Read)
-                PicBoxPrepodPhoto.Image = System.Drawing.Image.FromStream(fs)
+                Using Img As System.Drawing.Image = System.Drawing.Image.FromStream(fs)
+                    PicBoxPrepodPhoto.Image = New System.Drawing.Bitmap(Img)
+                End Using
                 fs.Close()
                 Application.DoEvents()
             Else
@@ -228,11 +236,14 @@ Public Class FormPrepody
         Else
             If TxBoxPHOTO.Text <> "" And OFDSelectPortret.FileName <> "" Then
                 Dim fsSelected As New System.IO.FileStream(OFDSelectPortret.FileName, System.IO.FileMode.Open, System.IO.FileAccess.Read)
-                PicBoxPrepodPhoto.Image = System.Drawing.Image.FromStream(fsSelected)
+                Using Img As System.Drawing.Image = System.Drawing.Image.FromStream(fsSelected)
+                    PicBoxPrepodPhoto.Image = New System.Drawing.Bitmap(Img)
+                End Using
                 fsSelected.Close()
                 Application.DoEvents()
             End If
         End If
+        If OldImg IsNot Nothing AndAlso OldImg IsNot PicBoxPrepodPhoto.Image Then OldImg.Dispose()
     End Sub
 
     ''' <summary>
@@ -264,6 +275,10 @@ Public Class FormPrepody
                     GrBoxPrepodAdd.Enabled = False
                     TxBoxNewNamePhoto.Focus()
                 ElseIf MgBx = MsgBoxResult.Cancel Then
+                    FileNameDop = False
+                    OFDSelectPortret.FileName = ""
+                    FileNameSelect = True
+                    TxBoxPHOTO.Text = vOldPhoto
                     Exit Sub
                 End If
             End If
@@ -297,6 +312,10 @@ Public Class FormPrepody
     ''' Closing the prefix panel returns to the editor with the photo name as chosen in the dialog.
     ''' </summary>
     Private Sub BttNewNamePhotoFileCancel_Click(sender As System.Object, e As System.EventArgs) Handles BttNewNamePhotoFileCancel.Click
+        FileNameDop = False
+        OFDSelectPortret.FileName = ""
+        FileNameSelect = True
+        TxBoxPHOTO.Text = vOldPhoto
         PanelNewNamePhoto.Visible = False
         PanelNewNamePhoto.Enabled = False
         PanelNewNamePhotoShadow.Visible = False
@@ -411,7 +430,7 @@ Public Class FormPrepody
                 End Using
             End If
             If TxBoxPHOTO.Text = "" Then TxBoxPHOTO.Text = "no-image-prepod.png" 'Проверяем наличие введённого имени для фото. Если есть - то, нужно обновить запись.
-            If System.IO.File.Exists(FlPthPhoto & vOldPhoto) = True Then 'Запишем картинку до удаления старой (иначе обнуляется TxBoxPhoto.Text...)
+            If vOldPhoto <> TxBoxPHOTO.Text And System.IO.File.Exists(FlPthPhoto & vOldPhoto) = True Then 'Запишем картинку до удаления старой (иначе обнуляется TxBoxPhoto.Text...)
                 ' The picture box is switched to the placeholder first so it no longer shows the
                 ' old photo before that file is deleted.
                 PicBoxPrepodPhoto.Image = System.Drawing.Image.FromFile(FlPthPhoto & "no-image-prepod.png") 'Освобождаем текущую фотографию преподавателя
@@ -531,7 +550,7 @@ Public Class FormPrepody
                 PrepodListRead()
                 TxBoxFIO.Text = ""
                 Application.DoEvents()
-                TxBoxKabinet.Text = DGV.CurrentRow.Cells(3).Value
+                TxBoxKabinet.Text = DGV.CurrentRow.Cells(2).Value
                 BttListLoad.Enabled = False
                 BttListLoad.Visible = False
                 BttDelPrepod.Visible = True
@@ -758,6 +777,8 @@ Public Class FormPrepody
                     End Using
                 End If
             End If
+        Else
+            Exit Sub
         End If
         'НАЧАЛО ОСНОВНОЙ ЧАСТИ:      
         Dim connSTR As OleDb.OleDbConnection
@@ -899,8 +920,8 @@ Public Class FormPrepody
             ' the editor.
             strSql = "INSERT INTO [Prepody] ([fio],[kabinet],[photo]) VALUES (?,?,'no-image-prepod.png')"
             strCom = New OleDb.OleDbCommand(strSql, LclConStr)
-            strCom.Parameters.AddWithValue("@fio", DGVListLoad.Rows(i).Cells(0).Value)
-            strCom.Parameters.AddWithValue("@kabinet", DGVListLoad.Rows(i).Cells(1).Value)
+            strCom.Parameters.AddWithValue("@fio", kFIO(i))
+            strCom.Parameters.AddWithValue("@kabinet", kKB(i))
             Try
                 ' There is no transaction. Rows inserted before a failing row stay in the table,
                 ' and the form then closes.
