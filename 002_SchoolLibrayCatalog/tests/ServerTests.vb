@@ -259,6 +259,23 @@ Public Class ServerTests
         Next
     End Sub
 
+    ''' <summary>Handing over the last copies on the shelf empties the list, and no second transfer can be made from the old row.</summary>
+    <Fact>
+    Public Sub HandingOverTheLastCopiesLeavesNothingToHandOver()
+        Dim a = School(SchoolA)
+        CatalogEnv.Local("INSERT INTO [SchoolBook]([fpuid],[numlocal],[izdan],[kolvo],[sklad],[grantobm]) VALUES (1,'A1',2020,6,6,0)")
+        CatalogEnv.Answering(Sub() a.mnuObmenOutLocal.PerformClick())
+        Dim local = Frm.FormBooksObmen
+        local.BttOtdat.PerformClick()
+        local.TxtBoxExportOU.Text = "School B"
+        local.NumUpDownExportKolvo.Value = 6
+        Dim seen = CatalogEnv.Answering(Sub() local.BttExportYES.PerformClick())
+        Assert.Contains("В фонде библиотеки не числится ни одного лишнего учебника", seen)
+        Assert.Equal("0|6", String.Join("|", CatalogEnv.Local("SELECT [sklad],[grantobm] FROM [SchoolBook]").Rows(0).ItemArray))
+        Assert.Equal(0, local.DGVExport.Rows.Count)
+        Assert.False(local.BttOtdat.Enabled)
+    End Sub
+
     ''' <summary>B cancels its booking of A's offer: the booked count of the offer goes back.</summary>
     <Fact>
     Public Sub BookingIsCancelledByItsSchool()
