@@ -94,6 +94,38 @@ Public Class NewYearTests
                      UchGod().Rows.Cast(Of DataRow).Select(Function(r) String.Join("|", r.ItemArray)).ToArray())
     End Sub
 
+    ''' <summary>A class list whose teacher cell is left empty stops the import with the teacher column's message.</summary>
+    <Fact>
+    Public Sub AClassListWithAnEmptyTeacherCellIsRefused()
+        Dim list = Path.Combine(VariablesKit.TmpFilePth, "klassy.xlsx")
+        Using wb As New ClosedXML.Excel.XLWorkbook()
+            Dim ws = wb.AddWorksheet("Лист1")
+            Dim rows = {({"Класс", "ФИО", "Учеников"}), ({"5А", Teachers(0), "25"}), ({"5Б", "", "24"})}
+            For r = 0 To rows.Length - 1
+                For c = 0 To 2
+                    If rows(r)(c) <> "" Then ws.Cell(r + 1, c + 1).SetValue(rows(r)(c))
+                Next
+            Next
+            wb.SaveAs(list)
+        End Using
+        Dim f = OpenClasses()
+        Dim seen = CatalogEnv.Answering(Sub() f.BttListLoad.PerformClick(), dialog:=
+            Sub(d)
+                Dim all As New List(Of Control)
+                Dim walk As Action(Of Control) = Sub(c)
+                                                     all.Add(c)
+                                                     For Each k As Control In c.Controls
+                                                         walk(k)
+                                                     Next
+                                                 End Sub
+                walk(d)
+                all.OfType(Of ComboBox)().First(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown).Text = list
+                all.OfType(Of Button)().First(Function(b) b.Text.Replace("&", "") = "Open").PerformClick()
+            End Sub)
+        Assert.Contains(seen, Function(t) t.Contains("колонка «ФИО» содержит неподходящие данные"))
+        Assert.False(f.RBtt5s02.Checked)
+    End Sub
+
     <Fact>
     Public Sub ClearingTheYearRemovesItsClasses()
         For i = 0 To 1
