@@ -136,6 +136,14 @@ Public Class SettingsTests
     End Sub
 
     <Fact>
+    Public Sub ClosingThePinWindowOfTheSettingsLeavesTheMainWindowUsable()
+        Dim general = CatalogEnv.Start()
+        SetPin(general, "A12")
+        CatalogEnv.Answering(Sub() general.mnuSetEdit.PerformClick())
+        Assert.True(general.Enabled)
+    End Sub
+
+    <Fact>
     Public Sub DeletingTheDatabaseCreatesANewOneFromTheServer()
         Dim general = CatalogEnv.Start()
         CatalogEnv.Local("INSERT INTO [Prepody] ([fio],[kabinet]) VALUES (?,?)", "Сидорова А.А.", "12")
