@@ -167,6 +167,17 @@ Public Class SettingsTests
     End Sub
 
     <Fact>
+    Public Sub WithTheServerUnreachableNoNewDatabaseIsMade()
+        Dim general = CatalogEnv.Start()
+        VariablesKit.JobConStr = New MySql.Data.MySqlClient.MySqlConnection("server=127.0.0.1;port=1;User Id=" & CatalogEnv.DbName & ";password=schlib;database=" & CatalogEnv.DbName)
+        Dim seen = CatalogEnv.Answering(Sub() general.mnuDelBD.PerformClick(), "Yes")
+        CatalogEnv.Pump(3000)
+        Assert.Contains(seen, Function(t) t.StartsWith("Не удалось подключиться к удалённой базе данных"))
+        Assert.DoesNotContain(seen, Function(t) t.StartsWith("Не удалось выяснить версию ФПУ"))
+        Assert.True(Frm.FormCreateDB.BttMeClose.Enabled)
+    End Sub
+
+    <Fact>
     Public Sub ABackUpIsSavedAndRestored()
         Dim general = CatalogEnv.Start()
         CatalogEnv.Local("INSERT INTO [Prepody] ([fio],[kabinet]) VALUES (?,?)", "Сидорова А.А.", "12")
