@@ -372,6 +372,32 @@ Public Class SettingsTests
     End Sub
 
     <Fact>
+    Public Sub ConnectingToTheDatabaseInUseKeepsIt()
+        Dim general = CatalogEnv.Start()
+        CatalogEnv.Local("UPDATE [Version] SET [fpu]=?", "202105")
+        ProcKit.VersionPerechen(VariablesKit.LclVersFPU, VariablesKit.DateUpdFPU)
+        CatalogEnv.Local("INSERT INTO [Prepody] ([fio],[kabinet]) VALUES (?,?)", "Сидорова А.А.", "12")
+        CatalogEnv.Answering(Sub() general.mnuConnctLanBD.PerformClick(), "No")
+        Dim lan = Frm.FormConctLanDb
+        lan.TxBoxDbPathCnnct.Text = VariablesKit.FlPthRunDB
+        CatalogEnv.Answering(Sub() lan.BttCnnctOk.PerformClick())
+        Assert.Equal("Сидорова А.А.", CatalogEnv.Local("SELECT [fio] FROM [Prepody]").Rows(0)(0))
+    End Sub
+
+    <Fact>
+    Public Sub ASharedDatabaseIsNotCreatedInTheProgramsOwnFolder()
+        Dim general = CatalogEnv.Start()
+        CatalogEnv.Local("INSERT INTO [Prepody] ([fio],[kabinet]) VALUES (?,?)", "Сидорова А.А.", "12")
+        CatalogEnv.Answering(Sub() general.mnuConnctLanBD.PerformClick(), "Yes")
+        Dim lan = Frm.FormConctLanDb
+        lan.TxBoxDbPathCreate.Text = VariablesKit.vAPPLOCAL
+        Dim seen = CatalogEnv.Answering(Sub() lan.BttCreateOk.PerformClick())
+        Assert.Contains(seen, Function(t) t.StartsWith("В этой директории размещена текущая база данных"))
+        Assert.False(File.Exists(VariablesKit.SetFilePth & "slf34.slf"))
+        Assert.Equal("Сидорова А.А.", CatalogEnv.Local("SELECT [fio] FROM [Prepody]").Rows(0)(0))
+    End Sub
+
+    <Fact>
     Public Sub AFullResetWithThePinKeepsACopyAndStartsAnEmptyDatabase()
         Dim general = CatalogEnv.Start()
         SetPin(general, "A12")
