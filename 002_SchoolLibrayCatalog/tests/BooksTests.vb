@@ -324,4 +324,30 @@ Public Class BooksTests
             Assert.Equal({change(1), "4", change(2), change(0)}, {b("kolvo"), b("spisano"), b("sklad"), b("summ")}.Select(Function(x) CStr(x)))
         Next
     End Sub
+
+    <Fact>
+    Public Sub FederalListShowsEveryTitleAgainWhenTheAreaFilterIsTurnedOff()
+        general.mnuCreateCardBook.PerformClick()
+        CatalogEnv.Pump(200)
+        Dim fpu = Open(Of FormFPU)()
+        fpu.ChkBoxOblast.Checked = True
+        Choose(fpu.DGV_Oblast, "Математика и информатика")
+        Assert.Equal({"Математика"}, fpu.DGV.Rows.Cast(Of DataGridViewRow).Select(Function(r) CStr(r.Cells(3).Value)))
+        fpu.ChkBoxOblast.Checked = False
+        Assert.Equal(2, fpu.DGV.Rows.Count)
+    End Sub
+
+    <Fact>
+    Public Sub DeleteFormNamesTheFundItShowsAndKeepsTheIdHiddenAfterADelete()
+        Stock("Русский язык", 25)
+        Stock("Математика", 30)
+        general.mnuBooksDel.PerformClick()
+        Dim del = Open(Of FormBooksDel)()
+        Assert.Equal("Удаление сведений об учебниках: собственный фонд", del.LblNameForm.Text)
+        Choose(del.DGVMTO, "Математика")
+        CatalogEnv.Answering(Sub() del.BttDelUch.PerformClick())
+        Assert.Null(Book("Математика"))
+        Assert.False(del.DGVMTO.Columns(0).Visible)
+        Assert.Equal("Учебник", del.DGVMTO.Columns(2).HeaderText)
+    End Sub
 End Class
