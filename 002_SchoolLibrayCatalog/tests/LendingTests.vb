@@ -224,6 +224,46 @@ Public Class LendingTests
     End Sub
 
     <Fact>
+    Public Sub MoreCopiesForOneClassLeaveTheOtherClassOfItsTeacherAlone()
+        Dim general = School()
+        Book("Matematika", "5", 40)
+        Dim prepod = Teacher("Petrova Anna")
+        Klass("5А", prepod)
+        Klass("5Б", prepod)
+        general.mnuGrantBook.PerformClick()
+        Dim grant = Forms.FormBooksGranted
+        For Each issue In {Tuple.Create("5А", 10), Tuple.Create("5Б", 8), Tuple.Create("5А", 5)}
+            SelectRow(grant.DGVKlassSelect, 2, issue.Item1)
+            grant.BttYES1.PerformClick()
+            grant.NumUpDwKolvo.Value = issue.Item2
+            CatalogEnv.Answering(Sub() grant.BttGRANTED.PerformClick(), "Yes")
+            grant.BttBack.PerformClick()
+        Next
+        Dim cards = CatalogEnv.Local("SELECT [klass],[kolvo] FROM [KlassCard] ORDER BY [klass]")
+        Assert.Equal({"5А 15", "5Б 8"}, cards.Rows.Cast(Of DataRow)().Select(Function(r) r(0) & " " & r(1)))
+        grant.Close()
+    End Sub
+
+    <Fact>
+    Public Sub SetIsRefusedWhenTheClassNeedsMoreThanTheStoreHoldsAfterALookAtTheExchangeFund()
+        Dim general = School()
+        Dim id = Book("Fizika", "5", 12)
+        Klass("5А", Teacher("Petrova Anna"))
+        general.mnuGrantBook.PerformClick()
+        Dim grant = Forms.FormBooksGranted
+        grant.BttYES1.PerformClick()
+        grant.BttObmennikON.PerformClick()
+        grant.NumUpDwKolvoObmen.Value = 5
+        grant.BttObmennikOFF.PerformClick()
+        Assert.Equal(25D, grant.NumUpDwKolvo.Value)
+        Dim seen = CatalogEnv.Answering(Sub() grant.BttGRANTED.PerformClick(), "Yes")
+        Assert.Equal(12, Sklad(id))
+        Assert.StartsWith("На библиотечном складе образовался дефицит учебника", seen.Single())
+        Assert.Equal(0, CatalogEnv.Local("SELECT [id] FROM [KlassCard]").Rows.Count)
+        grant.Close()
+    End Sub
+
+    <Fact>
     Public Sub ClassCardEditorHandsTheClassAndItsBooksToAnotherTeacher()
         Dim general = School()
         Dim id = Book("Biologiya", "5", 30)
