@@ -5,7 +5,8 @@
 Public Class FormBackUp
 
     Private Sub Me_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseMove
-        ' On every mouse move over the form, this builds a message from the listed codes and
+        If e.Button <> MouseButtons.Left Then Exit Sub
+        ' On a mouse move with the left button held, this builds a message from the listed codes and
         ' passes it straight to the form's own WndProc.
         Me.WndProc(System.Windows.Forms.Message.Create(Me.Handle, &HA1, New IntPtr(&H2), IntPtr.Zero))
         ' The capture is released after handing the message to WndProc, so the window system

@@ -2,6 +2,7 @@ Imports System.IO
 Imports System.Data.OleDb
 Public Class FormBooksDelInfo
     Private Sub Me_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseMove
+        If e.Button <> MouseButtons.Left Then Exit Sub
         ' &HA1 is WM_NCLBUTTONDOWN and 2 is HTCAPTION, so a mouse move on the client area drags
         ' the window like a title bar. Releasing capture afterwards returns the mouse to normal
         ' handling.

@@ -20,6 +20,7 @@ Public Class FormBooksEdit
     Private vNumFpu01, vNumFpu02 As String
 
     Private Sub Me_MouseMove(sender As Object, e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseMove
+        If e.Button <> MouseButtons.Left Then Exit Sub
         ' 161 and 2 are the Win32 WM_NCLBUTTONDOWN and HTCAPTION values. Passing them makes
         ' Windows treat the press as a grab on the title bar, so the window follows the mouse.
         Me.WndProc(Message.Create(Me.Handle, 161, 2, 0))

@@ -124,6 +124,7 @@ Public Class FormBooksObmenOrders
 #Region "/*=== Перетаскивание ===*/"
     '/* Перетаскивание */
     Private Sub FormBooksObmenOrders_MouseMove(sender As System.Object, e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseMove
+        If e.Button <> MouseButtons.Left Then Exit Sub
         ' Sends the form a non-client left-button-down on its caption area (WM_NCLBUTTONDOWN with
         ' HTCAPTION = 2), so Windows drags the borderless window. Mouse capture is released on the
         ' next line so that drag can take over.

@@ -184,6 +184,7 @@ Public Class FormKSU
         BttWinState.PerformClick()
     End Sub
     Private Sub FormKSU_MouseMove(sender As Object, e As MouseEventArgs) Handles MyBase.MouseMove
+        If e.Button <> MouseButtons.Left Then Exit Sub
         ' &HA1 with wParam 2 is the Windows non-client left-button-down on the caption. Passing it
         ' to WndProc starts a window move, so this form, which shows no title bar, can be dragged
         ' by its body. Releasing Capture hands the mouse to that move.

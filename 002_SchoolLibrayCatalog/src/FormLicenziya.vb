@@ -110,11 +110,12 @@ Public Class FormLicenziya
 
     End Sub
     ''' <summary>
-    ''' With no title bar, this lets the form be dragged by its body. Each mouse move is passed to
-    ''' WndProc as a non-client button press on the caption, and releasing Capture lets the window
-    ''' move loop take the mouse.
+    ''' With no title bar, this lets the form be dragged by its body. Each move with the left
+    ''' button held is passed to WndProc as a non-client button press on the caption, and
+    ''' releasing Capture lets the window move loop take the mouse.
     ''' </summary>
     Private Sub FormLicenziya_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseMove
+        If e.Button <> MouseButtons.Left Then Exit Sub
         Const WM_NCLBUTTONDOWN As Integer = &HA1
         Const HTCAPTION As Integer = 2
 

@@ -3,6 +3,7 @@ Imports System.IO
 Public Class FormOtchtObmenSetEditor
 
     Private Sub Me_MouseMove(ByVal sender As Object, ByVal e As MouseEventArgs) Handles Me.MouseMove
+        If e.Button <> MouseButtons.Left Then Exit Sub
         ' Sends WM_NCLBUTTONDOWN with HTCAPTION (2), so a press anywhere on the form drags the
         ' window like its title bar.
         Call Me.WndProc(Message.Create(Me.Handle, &HA1, CType(New IntPtr(2), IntPtr), IntPtr.Zero))
@@ -53,6 +54,7 @@ Public Class FormOtchtObmenSetEditor
         Me.Close()
     End Sub
     Private Sub FormOtchtObmenSetEditor_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseMove
+        If e.Button <> MouseButtons.Left Then Exit Sub
         Call Me.WndProc(Message.Create(Me.Handle, &HA1, CType(New IntPtr(2), IntPtr), IntPtr.Zero))
         Me.Capture = False
     End Sub

@@ -12,6 +12,7 @@ Public Class FormPrepodAdd
     '
     'Dragable from any point!
     Private Sub Me_MouseMove(sender As Object, e As MouseEventArgs) Handles Me.MouseMove
+        If e.Button <> MouseButtons.Left Then Exit Sub
         ' Sends WM_NCLBUTTONDOWN with HTCAPTION (2), so Windows treats a press anywhere on the
         ' form as a press on the title bar and drags the window.
         Dim Msg As Message = Message.Create(Me.Handle, &HA1, CType(2, IntPtr), CType(0, IntPtr))

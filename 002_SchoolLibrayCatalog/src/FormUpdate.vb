@@ -23,6 +23,7 @@ Public Class FormUpdate
     '        - Нет ли проблем с результатами обновления (пропало значение в БД, пропала таблица??? и т.п.)?
 
     Private Sub Me_MouseMove(sender As Object, e As MouseEventArgs) Handles Me.MouseMove
+        If e.Button <> MouseButtons.Left Then Exit Sub
         Dim Msg As Message = Message.Create(Me.Handle, 161, New IntPtr(2), IntPtr.Zero)
         Me.WndProc(Msg)
         Me.Capture = False

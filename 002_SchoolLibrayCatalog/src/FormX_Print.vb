@@ -287,6 +287,7 @@ Public Class FormX_Print
     '-------------------------------------------------------------------------------------------------------
 
     Private Sub FormX_Print_MouseMove(sender As Object, e As System.Windows.Forms.MouseEventArgs) Handles MyBase.MouseMove
+        If e.Button <> MouseButtons.Left Then Exit Sub
         ' Sends WM_NCLBUTTONDOWN (&HA1) with HTCAPTION (2), so a drag on the client area moves the
         ' window like a title bar. The form has no control box and is a tool window.
         Me.WndProc(Message.Create(Me.Handle, &HA1, New IntPtr(2), IntPtr.Zero))
