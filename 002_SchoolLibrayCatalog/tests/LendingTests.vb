@@ -348,4 +348,74 @@ Public Class LendingTests
         list.CntxtMenuCopy.PerformClick()
         Assert.Equal(id & vbTab & "Sidorov Ivan" & vbTab & "12" & vbTab & "no-image-prepod.png", Clipboard.GetText().TrimEnd())
     End Sub
+
+    ''' <summary>Choosing the pupil list again and cancelling the dialog imports nothing more.</summary>
+    <Fact>
+    Public Sub CancelledSecondPupilImportAddsNobody()
+        Dim general = School()
+        general.mnuAbonementUchenik.PerformClick()
+        Dim abn = Forms.FormAbnmntUchn
+        Dim file = Workbook({"ФИО", "КЛАСС"}, {"Kotov Pavel", "5А"}, {"Lisina Olga", "5А"})
+        CatalogEnv.Answering(Sub() abn.BttListExport.PerformClick(), dialog:=Choose(file))
+        CatalogEnv.Answering(Sub() abn.BttListExport.PerformClick())
+        Assert.Equal(2, CatalogEnv.Local("SELECT [id] FROM [Uchenik]").Rows.Count)
+    End Sub
+
+    ''' <summary>A teacher who takes more of a book he holds gets the new return date the prompt announces.</summary>
+    <Fact>
+    Public Sub MoreOfAHeldBookMovesTheTeachersReturnDate()
+        Dim general = School()
+        Book("Fizika", "7", 10)
+        Teacher("Petrova Anna")
+        general.mnuAbonemetPrepod.PerformClick()
+        Dim abn = Forms.FormAbnmntPrep
+        abn.BttPrepodSelect.PerformClick()
+        abn.NUpDwnUchebGrant.Value = 3
+        CatalogEnv.Answering(Sub() abn.BttUchebGrant.PerformClick(), "Yes")
+        abn.DtTimPickUchebReturn.Value = Today.AddDays(20)
+        abn.NUpDwnUchebGrant.Value = 2
+        Dim seen = CatalogEnv.Answering(Sub() abn.BttUchebGrant.PerformClick(), "Yes")
+        Assert.Contains(seen, Function(s) s.Contains("Начальная дата напоминаний сместится на"))
+        Dim loan = CatalogEnv.Local("SELECT [kolvo],[returndate] FROM [AbnmPrepd]")
+        Assert.Equal(5, CInt(loan.Rows(0)(0)))
+        Assert.Equal(Today.AddDays(20), CDate(loan.Rows(0)(1)).Date)
+    End Sub
+
+    ''' <summary>Opening the photo dialog and cancelling it, then saving, keeps the teacher's photo file.</summary>
+    <Fact>
+    Public Sub CancelledPhotoChoiceKeepsTheTeachersPhoto()
+        Dim general = School()
+        Dim id = Teacher("Petrova Anna")
+        File.Copy(VariablesKit.FlPthPhoto & "no-image-prepod.png", VariablesKit.FlPthPhoto & "petrova.png")
+        CatalogEnv.Local("UPDATE [Prepody] SET [photo]=? WHERE [id]=?", "petrova.png", id)
+        general.mnuEditPhotoPrepod.PerformClick()
+        Dim list = Forms.FormPrepody
+        list.BttEditPrepod.PerformClick()
+        CatalogEnv.Answering(Sub() list.BttPhotoSelect.PerformClick())
+        list.TxBoxKabinet.Text = "31"
+        Dim seen = CatalogEnv.Answering(Sub() list.BttAcceptChangeListPrepod.PerformClick())
+        Assert.Contains("Исправленные сведения успешно внесены в базу данных.", seen)
+        Assert.Equal({"31", "petrova.png"}, CatalogEnv.Local("SELECT [kabinet],[photo] FROM [Prepody]").Rows(0).ItemArray.Select(Function(x) CStr(x)))
+        Assert.True(File.Exists(VariablesKit.FlPthPhoto & "petrova.png"))
+    End Sub
+
+    ''' <summary>After one book of a disbanded class is partly returned, «return all» clears every debt and stocks the rest once.</summary>
+    <Fact>
+    Public Sub ClassDebtsAreAllReturnedAfterAPartialReturn()
+        Dim general = School()
+        Dim id = Book("Geografiya", "9", 30)
+        Dim prepod = Teacher("Petrova Anna")
+        CatalogEnv.Local("UPDATE [SchoolBook] SET [sklad]=?,[grantou]=? WHERE [id]=?", 5, 25, id)
+        CatalogEnv.Local("INSERT INTO [Dolgi] ([uchgod],[prepodid],[uchbnid],[kolvo],[grantdate]) VALUES (?,?,?,?,?)", "2023-2024", prepod, id, 25, Today.AddYears(-1))
+        general.mnuDolghniki.PerformClick()
+        Dim dolg = Forms.FormDolghniki
+        CatalogEnv.Answering(Sub() dolg.BttDolgClear.PerformClick(), "Yes")
+        dolg.RBttKlssRetrnSelect.Checked = True
+        dolg.NmUpDnKlssRetrn.Value = 5
+        dolg.BttKlssRetrnAccpt.PerformClick()
+        Assert.Equal(10, Sklad(id))
+        CatalogEnv.Answering(Sub() dolg.BttDolgClearAll.PerformClick(), "Yes")
+        Assert.Equal(0, CatalogEnv.Local("SELECT [id] FROM [Dolgi]").Rows.Count)
+        Assert.Equal(30, Sklad(id))
+    End Sub
 End Class
