@@ -116,4 +116,16 @@ Public Class ChatTests
         Assert.Equal(colour, again.TxtBoxAllDialogSrteam.BackColor.ToArgb())
         Assert.DoesNotContain("Anna Petrova", again.TxtBoxAllDialogSrteam.Text)
     End Sub
+
+    ''' <summary>The minute's poll of a server with no messages yet leaves the chat running.</summary>
+    <Fact>
+    Public Sub PollOfAServerWithoutMessagesDoesNotFail()
+        Dim chat = Start("School 7", "Anna Petrova")
+        Dim flags = Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance
+        chat.GetType().GetField("AutoReadAllMsg", flags).SetValue(chat, 59)
+        chat.GetType().GetField("AutoReadPrvMsg", flags).SetValue(chat, 59)
+        chat.GetType().GetMethod("TimerReadDialogs_Tick", flags).Invoke(chat, {chat.TimerReadDialogs, EventArgs.Empty})
+        Assert.Equal(0, CInt(chat.GetType().GetField("AutoReadAllMsg", flags).GetValue(chat)))
+        Assert.Equal(0, CInt(chat.GetType().GetField("AutoReadPrvMsg", flags).GetValue(chat)))
+    End Sub
 End Class
