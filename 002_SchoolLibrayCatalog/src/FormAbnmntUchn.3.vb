@@ -250,7 +250,7 @@ Partial Public Class FormAbnmntUchn
                              vbNewLine &
                              "Для удаления ученика из абонемента необходимо осуществить возврат учебников на склад." & vbNewLine &
                              vbNewLine &
-                             "'ДА' - Возврат учебников.       'НЕТ' - Выход.", vbYesNo + vbCritical + vbQuestion, "Школьная БИБЛИОТЕКА")
+                             "'ДА' - Возврат учебников.       'НЕТ' - Выход.", vbYesNo + vbQuestion, "Школьная БИБЛИОТЕКА")
             Select Case ASK
                 Case vbNo
                     PanUchenikSelect.Enabled = True
@@ -271,7 +271,7 @@ Partial Public Class FormAbnmntUchn
                              vbNewLine &
                              "Подтверждаете удаление?" & vbNewLine &
                              vbNewLine &
-                             "'ДА' - Удалить.      'НЕТ' - Выход.", vbYesNo + vbCritical + vbQuestion, "Школьная БИБЛИОТЕКА")
+                             "'ДА' - Удалить.      'НЕТ' - Выход.", vbYesNo + vbCritical, "Школьная БИБЛИОТЕКА")
             If ASK = vbYes Then
                 Dim DeleteUchanik As String = "DELETE FROM [Uchenik] WHERE ([id]=" & DGVUchenikSelect.CurrentRow.Cells(0).Value & ")"
                 Dim DeleteUchanikComp As New OleDbCommand(DeleteUchanik, LclConStr)

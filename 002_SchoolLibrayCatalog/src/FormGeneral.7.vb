@@ -500,7 +500,7 @@ Partial Public Class FormGeneral
                         LogFileProg.WriteLine(TimeString & "  При проверке целостности рабочей базы данных произошел сбой." & vbNewLine & Strings.Left(ex.ToString, 150))
                     End Using
                 End If
-                Dim msbxBD_Nrml_Wrk_00 As MsgBoxResult = MsgBox("Похоже файл базы данных поврежден." & vbNewLine & "Можно попробовать продолжить запуск программы и убедится в наличии / отсутствии проблем." & vbNewLine & "Также Вы можете попробовать восстановить резервную копию или создать чистую базу данных" & vbNewLine & vbNewLine & "Восстановить базу из резерва - Ok" & vbNewLine & "Продолжить штатный запуск - ОТМЕНА", MsgBoxStyle.Critical + vbOKCancel + vbQuestion, "Школьная БИБЛИОТЕКА")
+                Dim msbxBD_Nrml_Wrk_00 As MsgBoxResult = MsgBox("Похоже файл базы данных поврежден." & vbNewLine & "Можно попробовать продолжить запуск программы и убедится в наличии / отсутствии проблем." & vbNewLine & "Также Вы можете попробовать восстановить резервную копию или создать чистую базу данных" & vbNewLine & vbNewLine & "Восстановить базу из резерва - Ok" & vbNewLine & "Продолжить штатный запуск - ОТМЕНА", MsgBoxStyle.Critical + vbOKCancel, "Школьная БИБЛИОТЕКА")
                 ' OK hands off to the mnuDelBD handler for restore or recreation. Cancel continues
                 ' the start on the current file.
                 If msbxBD_Nrml_Wrk_00 = vbOK Then

@@ -60,7 +60,7 @@ Partial Public Class FormGeneral
                                 " - Настройки программы будут сброшены к дефолтным." & vbNewLine & vbNewLine &
                                 "Однако нынешний файл Базы данных будет зарезервирован и останется доступным для последующего подключения к оболочке." & vbNewLine & vbNewLine &
                                 "Продолжить?",
-                                MsgBoxStyle.Critical + MsgBoxStyle.YesNo + MsgBoxStyle.Question, "Школьная БИБЛИОТЕКА")
+                                MsgBoxStyle.Critical + MsgBoxStyle.YesNo, "Школьная БИБЛИОТЕКА")
         If ProgResSnBxAns = MsgBoxResult.Yes Then
             ' This is set before either branch, so it already holds when FormAccsSet opens.
             vProgFullReset = True

@@ -692,7 +692,7 @@ Public Class FormPrepody
 
                 Else 'Если все три проверки успешно пройдены можно удалять запись с данным преподавателем.
                     MgBox = MsgBox("Из базы данных удаляются сведения о преподавателе:" & vbCrLf & DGV.CurrentRow.Cells(1).Value & vbCrLf & vbCrLf & "ПОДТВЕРЖДАЕТЕ УДАЛЕНИЕ?",
-                            vbQuestion + vbYesNo + vbCritical, "Школьная БИБЛИОТЕКА")
+                            vbYesNo + vbCritical, "Школьная БИБЛИОТЕКА")
                     If MgBox = MsgBoxResult.No Then Exit Sub
                     'Сначала освобождаем нашу фотографию выбранного преподавателя, потом удаляем образ (если он имеется):
                     PicBoxPrepodPhoto.Image = System.Drawing.Image.FromFile(FlPthPhoto & "no-image-prepod.png") 'Освобождаем текущую фотографию преподавателя
