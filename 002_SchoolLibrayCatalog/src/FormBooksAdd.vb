@@ -679,6 +679,7 @@ Public Class FormBooksAdd
                     End Using
                 End If
             Catch ex As Exception
+                LclConStr.Close()
                 MsgBox("Не удалось добавить новую запись в таблицу обменного фонда." & Microsoft.VisualBasic.Left(ex.ToString, 150), MsgBoxStyle.Information, "Школьная БИБЛИОТЕКА")
                 If LogEnabled = True Then
                     Using LogFile = New StreamWriter(LogFilePth, True, System.Text.Encoding.UTF8)

@@ -235,6 +235,7 @@ Public Class FormPrepodAdd
                 MySqlCmdInsertNewElement.ExecuteNonQuery()
                 LclConStr.Close()
             Catch ex As Exception
+                LclConStr.Close()
                 MsgBox("Не удалось добавить запись о новом преподавателе в базу данных." & vbCrLf & vbCrLf & ex.ToString, MsgBoxStyle.Information, "Школьная БИБЛИОТЕКА")
                 Exit Sub
             End Try
