@@ -381,7 +381,7 @@ Partial Public Class FormGeneral
         Dim bckpTmm As Date = TimeOfDay
         Dim FlToMch As String = Replace(bckpTmm.ToString, ":", "-", 1)
         Dim bckpTmm2 As String = Strings.Right(FlToMch, 8)
-        File.Copy(FlPthRunDB, FlPthBkpDB & "FullResetBckpDB_" & Today & "_" & bckpTmm2 & ".slfr")
+        File.Copy(FlPthRunDB, FlPthBkpDB & "FullResetBckpDB_" & Replace(CStr(Today), "/", "-") & "_" & bckpTmm2 & ".slfr")
         File.Delete(FlPthWrkDB)
         File.Delete(FlPthRunDB)
         File.WriteAllBytes(FlPthWrkDB, My.Resources.Resource1.TMPLNEWDB)
