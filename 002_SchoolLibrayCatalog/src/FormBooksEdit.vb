@@ -147,7 +147,9 @@ Public Class FormBooksEdit
             Else
                 If System.IO.File.Exists(imgPath) = True Then
                     Dim fs As New System.IO.FileStream(imgPath, IO.FileMode.Open, IO.FileAccess.Read)
-                    PicBoxCoversCenaKolvo.Image = System.Drawing.Image.FromStream(fs)
+                    Using StreamImg As System.Drawing.Image = System.Drawing.Image.FromStream(fs)
+                        PicBoxCoversCenaKolvo.Image = New System.Drawing.Bitmap(StreamImg)
+                    End Using
                     fs.Close()
                 Else
                     PicBoxCoversCenaKolvo.Image = System.Drawing.Image.FromFile(FlPthCover & "_noimg.png")
@@ -293,7 +295,9 @@ Public Class FormBooksEdit
             Else
                 If System.IO.File.Exists(imgPath) = True Then
                     Dim fs As New System.IO.FileStream(imgPath, IO.FileMode.Open, IO.FileAccess.Read)
-                    PicBoxCoversProchee.Image = System.Drawing.Image.FromStream(fs)
+                    Using StreamImg As System.Drawing.Image = System.Drawing.Image.FromStream(fs)
+                        PicBoxCoversProchee.Image = New System.Drawing.Bitmap(StreamImg)
+                    End Using
                     fs.Close()
                 Else
                     PicBoxCoversProchee.Image = System.Drawing.Image.FromFile(FlPthCover & "_noimg.png")
