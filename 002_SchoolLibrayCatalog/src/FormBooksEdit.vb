@@ -142,6 +142,7 @@ Public Class FormBooksEdit
             ' For example "1.2.3*" becomes "1.2.3.jpg". A missing file falls back to "_noimg.png"
             ' in the same folder.
             Dim imgPath As String = Replace(FlPthCover & DGVCenaKolvo.CurrentRow.Cells(8).Value.ToString, "*", "") & ".jpg"
+            Dim OldCover As System.Drawing.Image = PicBoxCoversCenaKolvo.Image
             If Not System.IO.File.Exists(imgPath) = True Then
                 PicBoxCoversCenaKolvo.Image = System.Drawing.Image.FromFile(FlPthCover & "_noimg.png")
             Else
@@ -155,6 +156,7 @@ Public Class FormBooksEdit
                     PicBoxCoversCenaKolvo.Image = System.Drawing.Image.FromFile(FlPthCover & "_noimg.png")
                 End If
             End If
+            If OldCover IsNot Nothing Then OldCover.Dispose()
         End If
     End Sub
     ''' <summary>
@@ -290,6 +292,7 @@ Public Class FormBooksEdit
 
             ' Same cover lookup as on tab 1, keyed on cell 12 (number).
             Dim imgPath As String = Replace(FlPthCover & DGVProchee.CurrentRow.Cells(12).Value.ToString, "*", "") & ".jpg"
+            Dim OldCover As System.Drawing.Image = PicBoxCoversProchee.Image
             If Not System.IO.File.Exists(imgPath) = True Then
                 PicBoxCoversProchee.Image = System.Drawing.Image.FromFile(FlPthCover & "_noimg.png")
             Else
@@ -303,6 +306,7 @@ Public Class FormBooksEdit
                     PicBoxCoversProchee.Image = System.Drawing.Image.FromFile(FlPthCover & "_noimg.png")
                 End If
             End If
+            If OldCover IsNot Nothing Then OldCover.Dispose()
         End If
     End Sub
     Private Sub DGVCenaKolvo_MouseMove(sender As Object, e As System.Windows.Forms.MouseEventArgs) Handles DGVCenaKolvo.MouseMove

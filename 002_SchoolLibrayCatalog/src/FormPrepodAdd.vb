@@ -167,7 +167,9 @@ Public Class FormPrepodAdd
                     End If
                 Else 'Нет таких файлов на диске.
                     Me.TxBoxPHOTO.Text = Me.OFDPhotoSelect.SafeFileName
+                    Dim OldPhoto As Image = PicBoxPrepodPhoto.Image
                     PicBoxPrepodPhoto.Image = Image.FromFile(Me.OFDPhotoSelect.FileName)
+                    If OldPhoto IsNot Nothing Then OldPhoto.Dispose()
                     Application.DoEvents()
                 End If
             End If
@@ -191,7 +193,9 @@ Public Class FormPrepodAdd
             Me.TxBoxPHOTO.Text = Me.TxBoxNewNamePhoto.Text & "_" & Me.TxBoxPHOTO.Text
             '
             GrBoxPrepodAdd.Enabled = True
+            Dim OldPhoto As Image = PicBoxPrepodPhoto.Image
             PicBoxPrepodPhoto.Image = Image.FromFile(Me.OFDPhotoSelect.FileName)
+            If OldPhoto IsNot Nothing Then OldPhoto.Dispose()
             Application.DoEvents()
         End If
     End Sub
