@@ -160,6 +160,37 @@ Public Class ReportsTests
     End Sub
 
     <Fact>
+    Public Sub ASheetAddedToAWorkbookFromExcelGetsAFreeNameAndTheBookSaves()
+        Dim general = School()
+        ' A workbook whose first sheet was deleted in Excel: its sheets are «Лист2» and «Лист3».
+        Dim book As New unvell.ReoGrid.ReoGridControl
+        book.CurrentWorksheet.Name = "Лист2"
+        book.CurrentWorksheet(0, 0) = "Алгебра"
+        book.AddWorksheet(book.CreateWorksheet("Лист3"))
+        Dim file = Path.Combine(VariablesKit.TmpFilePth, "kniga.xlsx")
+        book.Save(file, unvell.ReoGrid.IO.FileFormat.Excel2007)
+        CatalogEnv.Answering(Sub() general.mnuSeeExcellFile.PerformClick(), dialog:=Sub(d) PickFile(d, file))
+        Dim x = Forms.FormOtchtExcel
+        ' The user adds a sheet with the new-sheet tab and saves the book under another name.
+        x.RGrid.AddWorksheet(x.RGrid.CreateWorksheet())
+        Dim saved = Path.Combine(VariablesKit.TmpFilePth, "kniga2.xlsx")
+        CatalogEnv.Answering(Sub() x.ButtonOtchetSaveAs.PerformClick(), dialog:=Sub(d) PickFile(d, saved))
+        Dim back As New unvell.ReoGrid.ReoGridControl
+        back.Load(saved, unvell.ReoGrid.IO.FileFormat.Excel2007)
+        Assert.Equal({"Лист2", "Лист3", "Лист4"}, Enumerable.Range(0, back.Worksheets.Count).Select(Function(i) back.Worksheets(i).Name).ToArray())
+        Assert.Equal("Алгебра", CStr(back.Worksheets(0)(0, 0)))
+    End Sub
+
+    <Fact>
+    Public Sub ArrivalsOf2022And2023CanBeChosenInLaterYears()
+        Dim general = School()
+        CatalogEnv.Answering(Sub() general.mnuPostuplenie.PerformClick())
+        Dim f = Forms.FormOtchtPostuplenie
+        Assert.True(f.RBttPost2022.Enabled, "2022")
+        Assert.True(f.RBttPost2023.Enabled, "2023")
+    End Sub
+
+    <Fact>
     Public Sub TheViewerRefusesAFileThatIsNotXlsx()
         Dim general = School()
         Dim file = Path.Combine(VariablesKit.TmpFilePth, "list.txt")
