@@ -134,6 +134,36 @@ Public Class ProvisionTests
         Assert.Equal({"История 100 17", "Математика 89 ", "Русский язык  50"}, rows)
     End Sub
 
+    ''' <summary>
+    ''' Grade 3 (3А, 30 pupils) has 25 copies of «Литературное чтение 3» (subject 16); grades 5 and
+    ''' 6 are as above. With subtotals, every grade shows its share as a whole percent.
+    ''' </summary>
+    <Fact>
+    Public Sub AGradeThreeShareIsAWholePercentLikeTheOthers()
+        Dim general = CatalogEnv.Start()
+        SchoolData()
+        CatalogEnv.Local("INSERT INTO [UchGod] ([period],[klass],[prepodid],[uchnkolvo]) VALUES ('2024-2025','3А',1,30)")
+        CatalogEnv.Local("INSERT INTO [FPU]([id],[number],[autor],[title],[klass],[izdatel],[oblastid],[predmetid],[uchstupen],[type],[inoutfpu],[www1],[isbn],[note]) VALUES (104,'1.1.4','Климанова Л.Ф.','Литературное чтение 3','3','Просвещение',1,16,'НОО',2,False,'','','')")
+        CatalogEnv.Local("INSERT INTO [SchoolBook] ([fpuid],[numlocal],[izdan],[kuplen],[actual],[rate],[summ],[kolvo],[grantou],[grantobm],[spisano],[sklad],[moreparty],[registration],[obmen]) VALUES (104,'',2023,?,5,100,0,25,0,0,0,25,0,'',False)", Today.AddMonths(-2))
+        CatalogEnv.Local("INSERT INTO [KlassCard] ([uchgod],[klass],[prepodid],[uchbnid],[kolvo],[grantdate],[obmen]) VALUES ('2024-2025','3А',1,5,1,?,False)", Today)
+        Dim form = OpenReport(general)
+        form.ChkBoxSelectMode02.Checked = True
+        form.ChkBoxSelectMode23.Checked = True
+        form.BttModeAccept.PerformClick()
+        For Each g In {({form.RBttKlassSelect3, form.DGV_Klass03}), ({form.RBttKlassSelect5, form.DGV_Klass05})}
+            CType(g(0), RadioButton).Checked = True
+            Dim dgv = CType(g(1), DataGridView)
+            Press(dgv)
+            dgv.SelectAll()
+            form.BttAddBookSelected.PerformClick()
+        Next
+        CatalogEnv.Answering(Sub() form.BttSelectedKlass.PerformClick(), "Yes")
+        Dim ws = form.RGrd.Worksheets(0)
+        ' Grade 3 (25 copies for 30 pupils) and grade 5 (mathematics 40 for 45) in the subtotal layout.
+        Dim rows = Enumerable.Range(7, 3).Select(Function(r) CStr(ws(r, 0)) & " " & CStr(ws(r, 4)) & " " & CStr(ws(r, 7))).ToArray()
+        Assert.Equal({"История  100", "Литературное чтение 83 ", "Математика  89"}, rows)
+    End Sub
+
     ''' <summary>MnuModeProgCenter with the centre's PIN typed into FormPinInput.</summary>
     Private Shared Sub CentreMode(general As FormGeneral)
         Dim t As New Timer With {.Interval = 50}
