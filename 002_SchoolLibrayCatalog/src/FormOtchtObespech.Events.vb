@@ -101,6 +101,8 @@ Partial Public Class FormOtchtObespech
             Call New OleDbDataAdapter(New OleDbCommand("SELECT " & RequestSpisn & "FROM ([SchoolBook] INNER JOIN [FPU] ON [FPU].[id]=[SchoolBook].[fpuid]) WHERE " & WhereKlass & WhereObmen & WhereOlded & WhereSpisn, LclConStr)).Fill(SduT)
             If SduT.Rows.Count = 0 Then
                 MsgBox("Нет учебников на параллели " & vPrllName & "." & vbCrLf & "Обеспеченность параллели - 0%.", vbOKOnly + vbInformation, "Школьная БИБЛИОТЕКА")
+                Dgv(vKls).DataSource = Nothing
+                PicBoxWite.Visible = False
                 Exit Sub
             End If
             ' ReqType 0 copies every row as it is; ReqType 1 adds the copies of later rows with the
