@@ -70,8 +70,8 @@ Partial Public Class FormOtchtPotrebnost
             Dim kw As Integer
             Dim kp As Integer
             ' These are per-run surplus stores: eleven slots (0 to 10) for "1-2" titles and six (0
-            ' to 5) for "1-2-3-4" titles. All are reset to zero and filled from index 0 by ReqType
-            ' 1.
+            ' to 5) for "1-2-3-4" titles, grown by ReqType 1 to its row count. All are reset to zero
+            ' and filled from index 0 by ReqType 1.
             Indx_1x2 = 0
             Indx_1x2x3x4 = 0
             ID_1x2 = Nothing
@@ -137,6 +137,7 @@ Partial Public Class FormOtchtPotrebnost
                     ' sorted.
                     If DTSelectSpisok.Rows.Count = 0 Then
                         MsgBox("Нет учебников на параллели 1-х классов." & vbCrLf & "Выявить дефицит, либо профицит невозможно.", MsgBoxStyle.Information, "Школьная БИБЛИОТЕКА")
+                        DGV_Klass01.DataSource = Nothing
                         PicBoxWait.Visible = False
                         Exit Sub
                     Else
@@ -577,9 +578,12 @@ Partial Public Class FormOtchtPotrebnost
 
                     If DTSelectSpisok.Rows.Count = 0 Then
                         MsgBox("Нет учебников на параллели 1-х классов." & vbCrLf & "Выявить дефицит, либо профицит невозможно.", MsgBoxStyle.Information, "Школьная БИБЛИОТЕКА")
+                        DGV_Klass01.DataSource = Nothing
                         PicBoxWait.Visible = False
                         Exit Sub
                     Else
+                        ReDim Preserve ID_1x2(Math.Max(10, DTSelectSpisok.Rows.Count - 1)), Kolvo_1x2(Math.Max(10, DTSelectSpisok.Rows.Count - 1)), ObmenKolvo_1x2(Math.Max(10, DTSelectSpisok.Rows.Count - 1)), ObmenUse_1x2(Math.Max(10, DTSelectSpisok.Rows.Count - 1))
+                        ReDim Preserve ID_1x2x3x4(Math.Max(5, DTSelectSpisok.Rows.Count - 1)), Kolvo_1x2x3x4(Math.Max(5, DTSelectSpisok.Rows.Count - 1)), ObmenKolvo_1x2x3x4(Math.Max(5, DTSelectSpisok.Rows.Count - 1)), ObmenUse_1x2x3x4(Math.Max(5, DTSelectSpisok.Rows.Count - 1))
                         Dim IDStrArr0x As Integer
                         Dim TitleStrArr0x As String()
                         Dim AutorStrArr0x As String()
@@ -649,8 +653,8 @@ Partial Public Class FormOtchtPotrebnost
                                         Select Case KolvoStr01
 
                                             ' The two Case Is clauses cover every value, so each
-                                            ' "1-2" title takes one slot. At most eleven such
-                                            ' titles fit in the arrays sized at the top.
+                                            ' "1-2" title takes one slot. The arrays were grown
+                                            ' to the row count, so every such title fits.
                                             Case Is >= PrlUchnkKlv(1)
                                                 ID_1x2(Indx_1x2) = DTSelectSpisok(i1x1).Item(0)
                                                 Kolvo_1x2(Indx_1x2) = KolvoStr01 - PrlUchnkKlv(1)
