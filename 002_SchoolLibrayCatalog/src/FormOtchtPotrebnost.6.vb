@@ -55,8 +55,8 @@ Partial Public Class FormOtchtPotrebnost
                 Dim NewNeedVal As Integer = PrlUchnkKlv(3) - DGV_Klass03.Rows(RowGridSelect).Cells(4).Value
                 If NewNeedVal < 0 Then NewNeedVal = 0
                 ' Округляем вычисленное значение процентов в большую сторону
-                Dim NewValueInPercent As Integer = Math.Ceiling(DGV_Klass03.Rows(RowGridSelect).Cells(4).Value / 100 *
-                                                                UpDwnNewPercent.Value)
+                Dim NewValueInPercent As Integer = Math.Ceiling(CDec(DGV_Klass03.Rows(RowGridSelect).Cells(4).Value) *
+                                                                UpDwnNewPercent.Value / 100)
                 ' Continuing the example, 5 short plus 2 reserve stores 7 copies.
                 PrdmData(StrExlIdPrdmt, 1) = NewNeedVal + NewValueInPercent
                 ' Запись суммы списания предмета в массив PrdmData - заглавие, список состоит с одного адреса (заглавие ТМ)
@@ -135,8 +135,8 @@ Partial Public Class FormOtchtPotrebnost
                 Dim NewNeedVal As Integer = PrlUchnkKlv(4) - DGV_Klass04.Rows(RowGridSelect).Cells(4).Value
                 If NewNeedVal < 0 Then NewNeedVal = 0
                 ' Округляем вычисленное значение процентов в большую сторону
-                Dim NewValueInPercent As Integer = Math.Ceiling(DGV_Klass04.Rows(RowGridSelect).Cells(4).Value / 100 *
-                                                                UpDwnNewPercent.Value)
+                Dim NewValueInPercent As Integer = Math.Ceiling(CDec(DGV_Klass04.Rows(RowGridSelect).Cells(4).Value) *
+                                                                UpDwnNewPercent.Value / 100)
                 PrdmData(StrExlIdPrdmt, 1) = NewNeedVal + NewValueInPercent
                 ' Запись суммы списания предмета в массив PrdmData - заглавие, список состоит с одного адреса (заглавие ТМ)
                 PrdmData(StrExlIdPrdmt, 2) = DGV_Klass04.Rows(RowGridSelect).Cells(7).Value
@@ -216,8 +216,8 @@ Partial Public Class FormOtchtPotrebnost
                 Dim NewNeedVal As Integer = PrlUchnkKlv(5) - DGV_Klass05.Rows(RowGridSelect).Cells(4).Value
                 If NewNeedVal < 0 Then NewNeedVal = 0
                 ' Округляем вычисленное значение процентов в большую сторону
-                Dim NewValueInPercent As Integer = Math.Ceiling(DGV_Klass05.Rows(RowGridSelect).Cells(4).Value / 100 *
-                                                                UpDwnNewPercent.Value)
+                Dim NewValueInPercent As Integer = Math.Ceiling(CDec(DGV_Klass05.Rows(RowGridSelect).Cells(4).Value) *
+                                                                UpDwnNewPercent.Value / 100)
                 PrdmData(StrExlIdPrdmt, 1) = NewNeedVal + NewValueInPercent
                 ' Запись суммы списания предмета в массив PrdmData - заглавие, список состоит с одного адреса (заглавие ТМ)
                 PrdmData(StrExlIdPrdmt, 2) = DGV_Klass05.Rows(RowGridSelect).Cells(7).Value
@@ -297,8 +297,8 @@ Partial Public Class FormOtchtPotrebnost
                 Dim NewNeedVal As Integer = PrlUchnkKlv(6) - DGV_Klass06.Rows(RowGridSelect).Cells(4).Value
                 If NewNeedVal < 0 Then NewNeedVal = 0
                 ' Округляем вычисленное значение процентов в большую сторону
-                Dim NewValueInPercent As Integer = Math.Ceiling(DGV_Klass06.Rows(RowGridSelect).Cells(4).Value / 100 *
-                                                                UpDwnNewPercent.Value)
+                Dim NewValueInPercent As Integer = Math.Ceiling(CDec(DGV_Klass06.Rows(RowGridSelect).Cells(4).Value) *
+                                                                UpDwnNewPercent.Value / 100)
                 PrdmData(StrExlIdPrdmt, 1) = NewNeedVal + NewValueInPercent
                 ' Запись суммы списания предмета в массив PrdmData - заглавие, список состоит с одного адреса (заглавие ТМ)
                 PrdmData(StrExlIdPrdmt, 2) = DGV_Klass06.Rows(RowGridSelect).Cells(7).Value

@@ -72,7 +72,7 @@ Partial Public Class FormOtchtPotrebnost
                 If OstaltsCount7 < 0 Then OstaltsCount7 = 0
                 ' The renewal share of column 4, rounded up so any fraction counts as a whole
                 ' copy. Example: 47 at 15 percent is 7.05, which gives 8.
-                Dim NewCount7 As Integer = Math.Ceiling((DGV_Klass07.Rows(RowGridSelect).Cells(4).Value / 100) * UpDwnNewPercent.Value)
+                Dim NewCount7 As Integer = Math.Ceiling(CDec(DGV_Klass07.Rows(RowGridSelect).Cells(4).Value) * UpDwnNewPercent.Value / 100)
                 ' Need is the shortfall plus the renewal share. Example: 60 pupils, 50 in column 4
                 ' and 20 percent give 10 + 10 = 20.
                 PrdmData(StrExlIdPrdmt, 1) = OstaltsCount7 + NewCount7
@@ -149,7 +149,7 @@ Partial Public Class FormOtchtPotrebnost
                 ' at PrlUchnkKlv(8) and recording 8 as the grade.
                 Dim OstaltsCount8 As Integer = CInt(PrlUchnkKlv(8) - DGV_Klass08.Rows(RowGridSelect).Cells(4).Value)
                 If OstaltsCount8 < 0 Then OstaltsCount8 = 0
-                Dim NewCount8 As Integer = Math.Ceiling((DGV_Klass08.Rows(RowGridSelect).Cells(4).Value / 100) * UpDwnNewPercent.Value)
+                Dim NewCount8 As Integer = Math.Ceiling(CDec(DGV_Klass08.Rows(RowGridSelect).Cells(4).Value) * UpDwnNewPercent.Value / 100)
                 PrdmData(StrExlIdPrdmt, 1) = OstaltsCount8 + NewCount8
                 PrdmData(StrExlIdPrdmt, 2) = DGV_Klass08.Rows(RowGridSelect).Cells(7).Value
                 StrExlIdPrdmt += 1
@@ -218,7 +218,7 @@ Partial Public Class FormOtchtPotrebnost
                 ' at PrlUchnkKlv(9) and recording 9 as the grade.
                 Dim OstaltsCount9 As Integer = CInt(PrlUchnkKlv(9) - DGV_Klass09.Rows(RowGridSelect).Cells(4).Value)
                 If OstaltsCount9 < 0 Then OstaltsCount9 = 0
-                Dim NewCount9 As Integer = Math.Ceiling((DGV_Klass09.Rows(RowGridSelect).Cells(4).Value / 100) * UpDwnNewPercent.Value)
+                Dim NewCount9 As Integer = Math.Ceiling(CDec(DGV_Klass09.Rows(RowGridSelect).Cells(4).Value) * UpDwnNewPercent.Value / 100)
                 PrdmData(StrExlIdPrdmt, 1) = OstaltsCount9 + NewCount9
                 PrdmData(StrExlIdPrdmt, 2) = DGV_Klass09.Rows(RowGridSelect).Cells(7).Value
                 StrExlIdPrdmt += 1
@@ -288,7 +288,7 @@ Partial Public Class FormOtchtPotrebnost
                 ' from PrlUchnkKlv.
                 Dim OstaltsCount10 As Integer = CInt(PrlUchnkKlv(10) - DGV_Klass10.Rows(RowGridSelect).Cells(4).Value)
                 If OstaltsCount10 < 0 Then OstaltsCount10 = 0
-                Dim NewCount10 As Integer = Math.Ceiling((DGV_Klass10.Rows(RowGridSelect).Cells(4).Value / 100) * UpDwnNewPercent.Value)
+                Dim NewCount10 As Integer = Math.Ceiling(CDec(DGV_Klass10.Rows(RowGridSelect).Cells(4).Value) * UpDwnNewPercent.Value / 100)
                 PrdmData(StrExlIdPrdmt, 1) = OstaltsCount10 + NewCount10
                 PrdmData(StrExlIdPrdmt, 2) = DGV_Klass10.Rows(RowGridSelect).Cells(7).Value
                 StrExlIdPrdmt += 1

@@ -65,7 +65,7 @@ Partial Public Class FormOtchtPotrebnost
                 ' Reserve copies are a percentage of the column 4 value, always rounded up.
                 ' Example: column 4 = 45 and 5 percent gives 2.25, stored as 3; with 52 students
                 ' the shortfall is 7, so 10 is written to PrdmData.
-                bufIntQuntTora = Math.Ceiling((DGV_Klass11.Rows(RowGridSelect).Cells(4).Value / 100) * UpDwnNewPercent.Value)
+                bufIntQuntTora = Math.Ceiling(CDec(DGV_Klass11.Rows(RowGridSelect).Cells(4).Value) * UpDwnNewPercent.Value / 100)
                 PrdmData(StrExlIdPrdmt, 1) = bufIntQuntAll + bufIntQuntTora
                 PrdmData(StrExlIdPrdmt, 2) = DGV_Klass11.Rows(RowGridSelect).Cells(7).Value
                 StrExlIdPrdmt = StrExlIdPrdmt + 1
@@ -138,7 +138,7 @@ Partial Public Class FormOtchtPotrebnost
                 If bufIntQuntAll < 0 Then bufIntQuntAll = 0
                 ' This uses the same rounded-up reserve rule as grade 11, based on the grade 12
                 ' column 4 value.
-                bufIntQuntTora = Math.Ceiling((DGV_Klass12.Rows(RowGridSelect).Cells(4).Value / 100) * UpDwnNewPercent.Value)
+                bufIntQuntTora = Math.Ceiling(CDec(DGV_Klass12.Rows(RowGridSelect).Cells(4).Value) * UpDwnNewPercent.Value / 100)
                 PrdmData(StrExlIdPrdmt, 1) = bufIntQuntAll + bufIntQuntTora
                 PrdmData(StrExlIdPrdmt, 2) = DGV_Klass12.Rows(RowGridSelect).Cells(7).Value
                 StrExlIdPrdmt = StrExlIdPrdmt + 1
