@@ -64,7 +64,7 @@ Public Class LendingTests
     End Function
 
     ''' <summary>Types the file's path into the open-file dialog and presses its Open button, as a user would.</summary>
-    Private Shared Function Choose(file As String) As Action(Of Form)
+    Friend Shared Function Choose(file As String) As Action(Of Form)
         Return Sub(dialog)
                    Dim all = New List(Of Control)
                    Dim walk As Action(Of Control) = Sub(c)

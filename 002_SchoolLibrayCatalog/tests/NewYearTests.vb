@@ -109,19 +109,7 @@ Public Class NewYearTests
             wb.SaveAs(list)
         End Using
         Dim f = OpenClasses()
-        Dim seen = CatalogEnv.Answering(Sub() f.BttListLoad.PerformClick(), dialog:=
-            Sub(d)
-                Dim all As New List(Of Control)
-                Dim walk As Action(Of Control) = Sub(c)
-                                                     all.Add(c)
-                                                     For Each k As Control In c.Controls
-                                                         walk(k)
-                                                     Next
-                                                 End Sub
-                walk(d)
-                all.OfType(Of ComboBox)().First(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown).Text = list
-                all.OfType(Of Button)().First(Function(b) b.Text.Replace("&", "") = "Open").PerformClick()
-            End Sub)
+        Dim seen = CatalogEnv.Answering(Sub() f.BttListLoad.PerformClick(), dialog:=LendingTests.Choose(list))
         Assert.Contains(seen, Function(t) t.Contains("колонка «ФИО» содержит неподходящие данные"))
         Assert.False(f.RBtt5s02.Checked)
     End Sub
