@@ -340,6 +340,7 @@ Public Class FormX_Print
         ' Restores the font saved when the panel opened. The live preview from the radio buttons
         ' and font list is undone here.
         DGV_Print.Font = New System.Drawing.Font(FontNameOld, FontSizeOld, System.Drawing.FontStyle.Regular)
+        NumUpDwnHeightRowDGV.Value = RowHeightOld
         PanFontSetBack.Enabled = False
         PanFontSetBack.Visible = False
         PanPrintData.Enabled = True
@@ -672,9 +673,8 @@ Public Class FormX_Print
                 If vopros = MsgBoxResult.No Then
                     Exit Sub
                 Else
-                    ' Removes the current row. Under FullRowSelect, clicking a row makes it both
-                    ' current and selected.
-                    DGV_Print.Rows.RemoveAt(DGV_Print.CurrentRow.Index)
+                    ' Removes the selected row, which may differ from the current row.
+                    DGV_Print.Rows.RemoveAt(DGV_Print.SelectedRows(0).Index)
                     Exit Sub
                 End If
             Else
