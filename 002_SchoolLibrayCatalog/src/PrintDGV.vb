@@ -191,10 +191,11 @@ Public Class PrintDGV
 
             ' This predicts whether one more row of the same height fits. For example, with yB
             ' 1000, yy 980 and hgt 30, 1010 > 1000, so the page ends.
-            If yy + hgt > yB Then
+            If yy + hgt > yB AndAlso mRow < DGV.RowCount Then
                 If _isPagesNumShow Then
-                    ' Centered in the bottom margin. A page height of 1100 with yB 1000 gives y
-                    ' 1050.
+                    ' Ends at the right margin, centered in the bottom margin. A page height of
+                    ' 1100 with yB 1000 gives y 1050.
+                    fmt.Alignment = StringAlignment.Far
                     e.Graphics.DrawString("-" + curPage.ToString + "-", DGV.DefaultCellStyle.Font, Brushes.Black,
                                           e.MarginBounds.Right, yB + (e.PageBounds.Height - yB) / 2, fmt)
                 End If
@@ -212,6 +213,7 @@ Public Class PrintDGV
         End While
 
         If _isPagesNumShow Then
+            fmt.Alignment = StringAlignment.Far
             e.Graphics.DrawString("-" + curPage.ToString + "-", DGV.DefaultCellStyle.Font, Brushes.Black,
                                   e.MarginBounds.Right, yB + (e.PageBounds.Height - yB) / 2, fmt)
         End If
