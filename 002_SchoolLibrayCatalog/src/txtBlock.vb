@@ -42,6 +42,7 @@ Public Class txtBlock
         Dim rF As New RectangleF(xL, startY, xR - xL, tszF.Height)
         gr.FillRectangle(_rectBrush, rF)
         gr.DrawString(_text, _txtFont, _txtBrush, rF, fmtTxt)
+        fmtTxt.Dispose()
         ' The result includes a 5-unit gap. With startY 100 and a measured height of 38, it
         ' returns 143.
         Return startY + tszF.Height + 5
