@@ -244,6 +244,44 @@ Public Class ReportsTests
     End Sub
 
     <Fact>
+    Public Sub EscOfTheFontPanelRestoresTheRowHeightAndDeleteRemovesTheSelectedRow()
+        Dim general = School()
+        CatalogEnv.Answering(Sub() general.mnuKSU.PerformClick())
+        Forms.FormKSU.BttPrint.PerformClick()
+        Dim p = Forms.FormX_Print
+        Dim height = p.DGV_Print.Rows(0).Height
+        p.BttFontSet.PerformClick()
+        p.NumUpDwnHeightRowDGV.Value = height + 10
+        p.BttFontSetEsc.PerformClick()
+        Assert.All(p.DGV_Print.Rows.Cast(Of DataGridViewRow), Sub(r) Assert.Equal(height, r.Height))
+        ' The first row stays current while the user selects the last one alone (ctrl-click).
+        Dim rows = p.DGV_Print.Rows.Cast(Of DataGridViewRow).Select(Function(r) String.Join("|", r.Cells.Cast(Of DataGridViewCell).Select(Function(c) c.FormattedValue))).ToList()
+        p.DGV_Print.CurrentCell = p.DGV_Print.Rows(0).Cells(0)
+        p.DGV_Print.Rows(0).Selected = False
+        p.DGV_Print.Rows(2).Selected = True
+        Assert.Contains("Удалить выбранную строку?", CatalogEnv.Answering(Sub() p.BttDelRow.PerformClick(), "Yes"))
+        rows.RemoveAt(2)
+        Assert.Equal(rows, p.DGV_Print.Rows.Cast(Of DataGridViewRow).Select(Function(r) String.Join("|", r.Cells.Cast(Of DataGridViewCell).Select(Function(c) c.FormattedValue))))
+        p.Close()
+    End Sub
+
+    ''' <summary>A table whose last row fills the page to its bottom margin prints on that one page.</summary>
+    <Fact>
+    Public Sub ATableThatFillsThePageNeedsNoSecondPage()
+        Dim grid As New DataGridView With {.ColumnCount = 1, .AllowUserToAddRows = False}
+        grid.Rows.Add(3)
+        ReDim FmtPrepare(0)
+        FmtPrepare(0) = 1
+        Dim h = grid.Rows(0).Height
+        ' The first page starts 5 below the top margin: the header and three rows end at its bottom.
+        Using bmp As New Bitmap(400, 400), g = Graphics.FromImage(bmp), doc As New PrintDocument
+            Dim e As New PrintPageEventArgs(g, New Rectangle(0, 0, 300, 5 + 4 * h), New Rectangle(0, 0, 400, 400), doc.DefaultPageSettings)
+            Call New PrintDGV().printDoc(doc, grid, e)
+            Assert.False(e.HasMorePages)
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub OutdatedByEditionDateGoToTheSpreadsheetUnderTheEditionTitle()
         Dim general = School()
         CatalogEnv.Answering(Sub() general.mnuSpisanie.PerformClick())
