@@ -255,13 +255,14 @@ Public Class ReportsTests
         p.BttFontSetEsc.PerformClick()
         Assert.All(p.DGV_Print.Rows.Cast(Of DataGridViewRow), Sub(r) Assert.Equal(height, r.Height))
         ' The first row stays current while the user selects the last one alone (ctrl-click).
-        Dim rows = p.DGV_Print.Rows.Cast(Of DataGridViewRow).Select(Function(r) String.Join("|", r.Cells.Cast(Of DataGridViewCell).Select(Function(c) c.FormattedValue))).ToList()
+        Dim texts = Function() p.DGV_Print.Rows.Cast(Of DataGridViewRow).Select(Function(r) String.Join("|", r.Cells.Cast(Of DataGridViewCell).Select(Function(c) c.FormattedValue))).ToList()
+        Dim rows = texts()
         p.DGV_Print.CurrentCell = p.DGV_Print.Rows(0).Cells(0)
         p.DGV_Print.Rows(0).Selected = False
         p.DGV_Print.Rows(2).Selected = True
         Assert.Contains("Удалить выбранную строку?", CatalogEnv.Answering(Sub() p.BttDelRow.PerformClick(), "Yes"))
         rows.RemoveAt(2)
-        Assert.Equal(rows, p.DGV_Print.Rows.Cast(Of DataGridViewRow).Select(Function(r) String.Join("|", r.Cells.Cast(Of DataGridViewCell).Select(Function(c) c.FormattedValue))))
+        Assert.Equal(rows, texts())
         p.Close()
     End Sub
 
