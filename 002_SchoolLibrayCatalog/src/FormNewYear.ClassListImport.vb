@@ -84,7 +84,7 @@ Partial Public Class FormNewYear
         ' first column is empty. A cell holding Nothing converts without error and is kept.
         For rw As Integer = DGV.RowCount - 1 To 0 Step -1
             Try
-                Dim aaa As String = DGV.Rows(rw).Cells(0).Value
+                Dim KlassCell As String = DGV.Rows(rw).Cells(0).Value
             Catch ex As Exception
                 DGV.Rows.RemoveAt(rw)
             End Try

@@ -125,9 +125,9 @@ Partial Public Class FormNewYear
         End If
 
         ' Teacher names are staged through SysFilePth before they reach ListBoxItemsPrepare.
-        Dim connection As New OleDbCommand("SELECT [fio] FROM [Prepody]", LclConStr)
+        Dim CommandPrepody As New OleDbCommand("SELECT [fio] FROM [Prepody]", LclConStr)
         Dim pers_table As New DataTable()
-        Dim datad As New OleDbDataAdapter(connection)
+        Dim datad As New OleDbDataAdapter(CommandPrepody)
         datad.Fill(pers_table)
 
         ' Appends one name per row. Each row opens and closes its own writer.
