@@ -233,15 +233,13 @@ Partial Public Class FormNewYear
         End If
 
         ' countIsZ counts the classes whose teacher name found no item in its combo box.
-        Dim rs As String = ""
         Dim countIsZ As Integer = 0
 
         ' Every entry here already passed the whitelist above, so exactly one Case matches each
         ' row. A class listed twice is applied twice: the second row's teacher and count replace
         ' the first's, and each row can add to countIsZ on its own.
         For i As Integer = 0 To massClName.Length - 1
-            rs = massClName(i)
-            Select Case rs
+            Select Case massClName(i)
                 ' Control names follow the pattern prefix + grade + "s" + slot. Slots 01 to 10
                 ' follow the letters А, Б, В, Г, Д, Е, Ж, З, И, К in that order, so "7Г" uses
                 ' RBtt7s04, CmBxPrepod7s04 and CmBxUchnKlv7s04. A new class needs both a Case here

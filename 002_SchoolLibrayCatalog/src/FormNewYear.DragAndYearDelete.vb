@@ -22,8 +22,7 @@ Partial Public Class FormNewYear
     Private Sub ProcUchGodDestroy(ByVal TolkoUchGod As Boolean)
         If TolkoUchGod = False Then
             Dim UdalenieKlassesDB As OleDbCommand
-            Dim SqlCudwdlenieKlassesDB As String = "DELETE * FROM [KlassCard]"
-            UdalenieKlassesDB = New OleDbCommand(SqlCudwdlenieKlassesDB, LclConStr)
+            UdalenieKlassesDB = New OleDbCommand("DELETE * FROM [KlassCard]", LclConStr)
             ' The shared connection is opened just for this command and closed right after, so the
             ' next Open below does not find it already open.
             LclConStr.Open()
@@ -32,8 +31,7 @@ Partial Public Class FormNewYear
         End If
         ' The UchGod table is emptied on every call, whatever the flag.
         Dim UdalenieUchGodDB As OleDbCommand
-        Dim SqlUdalenieUchGodDB As String = "DELETE * FROM [UchGod]"
-        UdalenieUchGodDB = New OleDbCommand(SqlUdalenieUchGodDB, LclConStr)
+        UdalenieUchGodDB = New OleDbCommand("DELETE * FROM [UchGod]", LclConStr)
         LclConStr.Open()
         UdalenieUchGodDB.ExecuteNonQuery()
         LclConStr.Close()

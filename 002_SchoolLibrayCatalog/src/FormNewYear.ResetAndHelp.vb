@@ -163,11 +163,9 @@ Partial Public Class FormNewYear
 
                             ' OLE DB binds "?" parameters by position, not by name. The five
                             ' AddWithValue calls must stay in the same order as the column list.
-                            Dim SqlCommand = "INSERT INTO [Dolgi]([uchgod],[prepodid],[uchbnid],[kolvo],[grantdate]) VALUES (" &
+                            Dim Command2 = New OleDb.OleDbCommand("INSERT INTO [Dolgi]([uchgod],[prepodid],[uchbnid],[kolvo],[grantdate]) VALUES (" &
                                                "?," &
-                                               "?,?,?,?)"
-
-                            Dim Command2 = New OleDb.OleDbCommand(SqlCommand, LclConStr)
+                                               "?,?,?,?)", LclConStr)
                             Command2.Parameters.AddWithValue("?", Uch)
                             Command2.Parameters.AddWithValue("?", Prep)
                             Command2.Parameters.AddWithValue("?", Bn)
