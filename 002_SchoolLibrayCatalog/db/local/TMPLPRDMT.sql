@@ -1,4 +1,4 @@
--- TMPLPRDMT: subject list ObsphPrdDB (TmpPrdStr), with the primer counted apart from Russian (id 0, set in FormOtchtObespech.11).
+-- TMPLPRDMT: subject list ObsphPrdDB (TmpPrdStr), with the primer counted apart from Russian (id 0, set in FormOtchtObespech.NextTextbook).
 CREATE TABLE UchPredmet (id INTEGER PRIMARY KEY AUTOINCREMENT, predmet TEXT);
 INSERT INTO UchPredmet (id,predmet) VALUES (0,'Азбука');
 INSERT INTO UchPredmet (id,predmet) VALUES
