@@ -140,7 +140,7 @@ Partial Public Class FormOtchtObespech
 					' Every array is sized to the row count. vArrCnt ends equal to Rows.Count.
 					Dim vArr_Title(OleDbDaTable_SB.Rows.Count - 1) As String
 					Dim vArr_Klass(OleDbDaTable_SB.Rows.Count - 1) As String
-					Dim vArr_Predmet(OleDbDaTable_SB.Rows.Count - 1) As String
+					Dim vArr_Autor(OleDbDaTable_SB.Rows.Count - 1) As String
 					Dim vArr_Kolvo(OleDbDaTable_SB.Rows.Count - 1) As Integer
 					Dim vArr_FpuId(OleDbDaTable_SB.Rows.Count - 1) As Integer
 					Dim vArr_PredmetId(OleDbDaTable_SB.Rows.Count - 1) As Integer
@@ -150,7 +150,7 @@ Partial Public Class FormOtchtObespech
 						vArrCnt = vArrCnt + 1
 						vArr_FpuId(Ixt) = CInt(OleDbDaTable_SB(Ixt).Item(0))
 						vArr_Title(Ixt) = CStr(OleDbDaTable_SB(Ixt).Item(1))
-						vArr_Predmet(Ixt) = CStr(OleDbDaTable_SB(Ixt).Item(2))
+						vArr_Autor(Ixt) = CStr(OleDbDaTable_SB(Ixt).Item(2))
 						vArr_Klass(Ixt) = CStr(OleDbDaTable_SB(Ixt).Item(3))
 						vArr_Kolvo(Ixt) = CInt(OleDbDaTable_SB(Ixt).Item(4))
 						' Assigned without conversion, so predmetid must be convertible to
@@ -162,7 +162,7 @@ Partial Public Class FormOtchtObespech
 					Dim NewArg As String
 					Dim STitle As String
 					Dim SKlass As String
-					Dim SPredmet As String
+					Dim SAutor As String
 					Dim PredmetId As Integer
 					' Merges rows that share title, klass and the Item(2) text, and sums their
 					' kolvo into the first one. A later match gets an empty title so this loop
@@ -171,13 +171,13 @@ Partial Public Class FormOtchtObespech
 					For IxtKolvo = 0 To vArrCnt - 1
 						If vArr_Title(IxtKolvo) <> "" Then
 							Kolvo = CInt(OleDbDaTable_SB(IxtKolvo).Item(4))
-							OldArg = vArr_Title(IxtKolvo) + vArr_Klass(IxtKolvo) + vArr_Predmet(IxtKolvo)
+							OldArg = vArr_Title(IxtKolvo) + vArr_Klass(IxtKolvo) + vArr_Autor(IxtKolvo)
 							STitle = vArr_Title(IxtKolvo)
 							SKlass = vArr_Klass(IxtKolvo)
-							SPredmet = vArr_Predmet(IxtKolvo)
+							SAutor = vArr_Autor(IxtKolvo)
 							PredmetId = vArr_PredmetId(IxtKolvo)
 							For IxtKolvPlus = IxtKolvo + 1 To vArrCnt - 1
-								NewArg = vArr_Title(IxtKolvPlus) + vArr_Klass(IxtKolvPlus) + vArr_Predmet(IxtKolvPlus)
+								NewArg = vArr_Title(IxtKolvPlus) + vArr_Klass(IxtKolvPlus) + vArr_Autor(IxtKolvPlus)
 								If OldArg = NewArg Then
 									Kolvo = Kolvo + vArr_Kolvo(IxtKolvPlus)
 									vArr_Title(IxtKolvPlus) = ""
@@ -187,7 +187,7 @@ Partial Public Class FormOtchtObespech
 							' goes into the autor column.
 							Dim oLdbCmnd_UPD_TR12 = New OleDbCommand("INSERT INTO [Tr_12] ([title],[autor],[klass],[kolvo],[obmnexp],[spisano],[predmet]) VALUES (?,?,?,?,0,0,?)", TmpConStr)
 							oLdbCmnd_UPD_TR12.Parameters.AddWithValue("@title", STitle)
-							oLdbCmnd_UPD_TR12.Parameters.AddWithValue("@autor", SPredmet)
+							oLdbCmnd_UPD_TR12.Parameters.AddWithValue("@autor", SAutor)
 							oLdbCmnd_UPD_TR12.Parameters.AddWithValue("@klass", SKlass)
 							oLdbCmnd_UPD_TR12.Parameters.AddWithValue("@kolvo", Kolvo)
 							oLdbCmnd_UPD_TR12.Parameters.AddWithValue("@predmet", PredmetId)
