@@ -100,7 +100,7 @@ Partial Public Class FormOtchtObespech
                 If vbResult = vbNo Then Exit Sub
 
                 'Process: передача информации на коллективный сервер.
-                Dim vYear1, vQntHoods As String
+                Dim vInsertRow, vQntHoods As String
                 vQntHoods = ""
                 Dim sPrms As New List(Of MySqlParameter)
                 ' Data rows start at index 7. Rows marked 1 or 2 in IndxRowPool7 are not sent.
@@ -108,7 +108,7 @@ Partial Public Class FormOtchtObespech
                     If IndxRowPool7(iRow) <> 1 And IndxRowPool7(iRow) <> 2 Then
                         ' Each parameter name carries the row index, for example @idprch9, so
                         ' names stay unique across the whole batch.
-                        vYear1 = "INSERT INTO `OtchtObspLine`(`cardid`,`idprch`,`kolvouchb`,`parallel`,`kolvouchn`,`uchgod`) " & _
+                        vInsertRow = "INSERT INTO `OtchtObspLine`(`cardid`,`idprch`,`kolvouchb`,`parallel`,`kolvouchn`,`uchgod`) " & _
                                                 "values(" & vMyCardID & ",@idprch" & iRow & ",@kolvouchb" & iRow & ",@parallel" & iRow & ",@kolvouchn" & iRow & "," & vUchYear & ")"
                         ' Column mapping: 7 to idprch, 4 to kolvouchb, 2 to parallel, 3 to
                         ' kolvouchn.
@@ -116,7 +116,7 @@ Partial Public Class FormOtchtObespech
                         sPrms.Add(New MySqlParameter("@kolvouchb" & iRow, StrExlInfo1(iRow, 4)))
                         sPrms.Add(New MySqlParameter("@parallel" & iRow, StrExlInfo1(iRow, 2)))
                         sPrms.Add(New MySqlParameter("@kolvouchn" & iRow, StrExlInfo1(iRow, 3)))
-                        vQntHoods = vQntHoods & vYear1
+                        vQntHoods = vQntHoods & vInsertRow
                         ' Statements are joined with semicolons and run as one batch in a single
                         ' ExecuteNonQuery.
                         If iRow < StrExlIndx1 - 1 Then vQntHoods = vQntHoods & ";" & ControlChars.NewLine
@@ -181,7 +181,7 @@ Partial Public Class FormOtchtObespech
                 End If
 
                 'Process: передача информации на коллективный сервер.
-                Dim vYear2, vQntHoods As String
+                Dim vInsertRow, vQntHoods As String
                 vQntHoods = "" : Dim idprdmt As Integer
                 ' Cells 1 to 17 go in order to kls00..kls04, itg0-4, kls05..kls09, itg5-9,
                 ' kls10..kls12, itg10-12 and itgall. Cell 18 holds idprdmt.
@@ -218,9 +218,9 @@ Partial Public Class FormOtchtObespech
                     If IndxRowPool18(iRow) <> 1 And IndxRowPool18(iRow) <> 2 Then
                         ' Every value here is already an Integer, so the statement is built by
                         ' concatenation and takes no parameters.
-                        vYear2 = "INSERT INTO `OtchtObspPrdmt`(`cardid`,`idprdmt`,`kls00`,`kls01`,`kls02`,`kls03`,`kls04`,`itg0-4`,`kls05`,`kls06`,`kls07`,`kls08`,`kls09`,`itg5-9`,`kls10`,`kls11`,`kls12`,`itg10-12`,`itgall`,`uchgod`) " & _
+                        vInsertRow = "INSERT INTO `OtchtObspPrdmt`(`cardid`,`idprdmt`,`kls00`,`kls01`,`kls02`,`kls03`,`kls04`,`itg0-4`,`kls05`,`kls06`,`kls07`,`kls08`,`kls09`,`itg5-9`,`kls10`,`kls11`,`kls12`,`itg10-12`,`itgall`,`uchgod`) " & _
                         "values(" & vMyCardID & "," & idprdmt & "," & v00 & "," & v01 & "," & v02 & "," & v03 & "," & v04 & "," & vItg1 & "," & v05 & "," & v06 & "," & v07 & "," & v08 & "," & v09 & "," & vItg2 & "," & v10 & "," & v11 & "," & v12 & "," & vItg3 & "," & vItg4 & "," & vUchYear & ")"
-                        vQntHoods = vQntHoods & vYear2
+                        vQntHoods = vQntHoods & vInsertRow
                         If iRow < StrExlIndx2 - 1 Then vQntHoods = vQntHoods & ";" & ControlChars.NewLine
                     End If
                 Next iRow
