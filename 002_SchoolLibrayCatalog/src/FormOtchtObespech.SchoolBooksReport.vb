@@ -73,11 +73,11 @@ Partial Public Class FormOtchtObespech
 
         Dim i As Integer
         Dim i1 As Integer
-        Dim s02 As String
-        Dim s03 As Integer
-        Dim s04 As Integer
+        Dim txLclUchbAuthor As String
+        Dim intFpuId As Integer
+        Dim intKolvoUchb As Integer
         Dim i2 As Integer
-        Dim s05 As String
+        Dim txLclUchbName As String
         ' Each pass reads row 0 because the previous pass removed it. CountSumDGV is fixed at the
         ' start, and i counts rows consumed rather than passes: Next adds one for the row itself
         ' and the inner loop adds one per merged duplicate. The loop stops once every original row
@@ -87,24 +87,24 @@ Partial Public Class FormOtchtObespech
             ' values.
             i1 = DGVUchbSchoolProm.Rows(0).Cells(0).Value
             ' Column 1 is the merge key: rows with an equal value are treated as one title.
-            s03 = DGVUchbSchoolProm.Rows(0).Cells(1).Value
-            s05 = DGVUchbSchoolProm.Rows(0).Cells(2).Value
-            s02 = DGVUchbSchoolProm.Rows(0).Cells(3).Value
+            intFpuId = DGVUchbSchoolProm.Rows(0).Cells(1).Value
+            txLclUchbName = DGVUchbSchoolProm.Rows(0).Cells(2).Value
+            txLclUchbAuthor = DGVUchbSchoolProm.Rows(0).Cells(3).Value
             vParllUchb = DGVUchbSchoolProm.Rows(0).Cells(4).Value
-            s04 = DGVUchbSchoolProm.Rows(0).Cells(5).Value
+            intKolvoUchb = DGVUchbSchoolProm.Rows(0).Cells(5).Value
             i2 = DGVUchbSchoolProm.Rows(0).Cells(6).Value
 
             ' vKolvoUchn is zeroed before ProcUchnKlvParll so the previous title's pupil count
             ' cannot carry over.
-            vKolvoUchn = 0 : Dim s06 As Integer = 1
+            vKolvoUchn = 0 : Dim intProcentObespch As Integer = 1
 
             ' Walks from the bottom up so removing a row does not shift the rows still to be
             ' checked. Row 0 is the current title and is skipped. The copies (column 5) of every
-            ' duplicate are added to s04, while title, authors, grade and column 6 come from the
+            ' duplicate are added to intKolvoUchb, while title, authors, grade and column 6 come from the
             ' first row only.
             For r As Integer = DGVUchbSchoolProm.Rows.Count - 1 To 1 Step -1
-                If DGVUchbSchoolProm.Rows(r).Cells(1).Value = s03 Then
-                    s04 = s04 + DGVUchbSchoolProm.Rows(r).Cells(5).Value
+                If DGVUchbSchoolProm.Rows(r).Cells(1).Value = intFpuId Then
+                    intKolvoUchb = intKolvoUchb + DGVUchbSchoolProm.Rows(r).Cells(5).Value
                     DGVUchbSchoolProm.Rows.RemoveAt(r)
                     ' Keeps i in step with the rows removed, as the outer loop relies on.
                     i = i + 1
@@ -115,23 +115,23 @@ Partial Public Class FormOtchtObespech
             ' A grade range with no pupils counted is reported as full coverage instead of
             ' dividing by zero.
             If vKolvoUchn = 0 Then
-                s06 = 100
+                intProcentObespch = 100
             Else
                 ' The division is floating point, and the result is rounded when stored in the
-                ' Integer s06, then capped at 100. Example: 45 copies for 60 pupils give 75, 2 for
+                ' Integer intProcentObespch, then capped at 100. Example: 45 copies for 60 pupils give 75, 2 for
                 ' 3 give 66.67 stored as 67, and 70 for 60 give 116.67 shown as 100.
-                s06 = (s04 / vKolvoUchn) * 100
-                If s06 > 100 Then : s06 = 100 : End If
+                intProcentObespch = (intKolvoUchb / vKolvoUchn) * 100
+                If intProcentObespch > 100 Then : intProcentObespch = 100 : End If
             End If
 
-            StrExlInfo1(StrExlIndx1, 0) = s05
-            StrExlInfo1(StrExlIndx1, 1) = s02
+            StrExlInfo1(StrExlIndx1, 0) = txLclUchbName
+            StrExlInfo1(StrExlIndx1, 1) = txLclUchbAuthor
             StrExlInfo1(StrExlIndx1, 2) = vParllUchb
             StrExlInfo1(StrExlIndx1, 3) = vKolvoUchn
-            StrExlInfo1(StrExlIndx1, 4) = s04
-            StrExlInfo1(StrExlIndx1, 5) = s06
+            StrExlInfo1(StrExlIndx1, 4) = intKolvoUchb
+            StrExlInfo1(StrExlIndx1, 5) = intProcentObespch
             StrExlInfo1(StrExlIndx1, 6) = i2
-            StrExlInfo1(StrExlIndx1, 7) = s03
+            StrExlInfo1(StrExlIndx1, 7) = intFpuId
 
             StrExlIndx1 = StrExlIndx1 + 1
             DGVUchbSchoolProm.Rows.RemoveAt(0)
@@ -154,7 +154,7 @@ Partial Public Class FormOtchtObespech
         PrBarAutoJob.Value = 24 : Application.DoEvents()
 
         'Сначала 0, потом 1, потом 1-2,1-2-3-4,2,3,3-4,4,4-5,5,5-6,5-6-7,5-6-7-8-9,с 6 25, 6-7,7,7-8,7-8-9,8,8-9,9,10,10-11,11,12
-        Dim erBc As Integer = 7
+        Dim indxCurRow As Integer = 7
         ' Each of these passes copies only the rows whose grade range equals one string exactly,
         ' so the sheet is grouped in the order of the passes. The scan ends at StrExlIndx1, an
         ' unused row that matches none of the strings. A new grade range needs its own pass here.
@@ -164,277 +164,277 @@ Partial Public Class FormOtchtObespech
                 ' columns 0 to 4 to General, then sets columns 2 and 3 back to Text so grade
                 ' ranges like "5-6" stay as written. Column 5 keeps the Text format given to the
                 ' whole sheet.
-                RGrd.Worksheets(0).SetRangeDataFormat(RangePosition.FromCellPosition(erBc, 0, 1, 5), CellDataFormatFlag.General)
-                RGrd.Worksheets(0).SetRangeDataFormat(RangePosition.FromCellPosition(erBc, 2, 1, 2), CellDataFormatFlag.Text)
-                For cellN As Integer = 0 To 5 : RGrd.Worksheets(0)(erBc, cellN) = StrExlInfo1(irxcd, cellN) : Next cellN
-                erBc += 1
-                ' Once erBc passes 199, one row is appended per written row, keeping the sheet's
+                RGrd.Worksheets(0).SetRangeDataFormat(RangePosition.FromCellPosition(indxCurRow, 0, 1, 5), CellDataFormatFlag.General)
+                RGrd.Worksheets(0).SetRangeDataFormat(RangePosition.FromCellPosition(indxCurRow, 2, 1, 2), CellDataFormatFlag.Text)
+                For cellN As Integer = 0 To 5 : RGrd.Worksheets(0)(indxCurRow, cellN) = StrExlInfo1(irxcd, cellN) : Next cellN
+                indxCurRow += 1
+                ' Once indxCurRow passes 199, one row is appended per written row, keeping the sheet's
                 ' row count ahead of the next write position.
-                If erBc > 199 Then : RGrd.CurrentWorksheet.AppendRows(1) : End If
+                If indxCurRow > 199 Then : RGrd.CurrentWorksheet.AppendRows(1) : End If
             End If
         Next irxcd
 
         PrBarAutoJob.Value = 28 : Application.DoEvents()
         For irxcd As Integer = 7 To StrExlIndx1
             If StrExlInfo1(irxcd, 2) = "1" Then
-                RGrd.Worksheets(0).SetRangeDataFormat(RangePosition.FromCellPosition(erBc, 0, 1, 5), CellDataFormatFlag.General)
-                RGrd.Worksheets(0).SetRangeDataFormat(RangePosition.FromCellPosition(erBc, 2, 1, 2), CellDataFormatFlag.Text)
-                For cellN As Integer = 0 To 5 : RGrd.Worksheets(0)(erBc, cellN) = StrExlInfo1(irxcd, cellN) : Next cellN
-                erBc += 1
-                If erBc > 199 Then : RGrd.CurrentWorksheet.AppendRows(1) : End If
+                RGrd.Worksheets(0).SetRangeDataFormat(RangePosition.FromCellPosition(indxCurRow, 0, 1, 5), CellDataFormatFlag.General)
+                RGrd.Worksheets(0).SetRangeDataFormat(RangePosition.FromCellPosition(indxCurRow, 2, 1, 2), CellDataFormatFlag.Text)
+                For cellN As Integer = 0 To 5 : RGrd.Worksheets(0)(indxCurRow, cellN) = StrExlInfo1(irxcd, cellN) : Next cellN
+                indxCurRow += 1
+                If indxCurRow > 199 Then : RGrd.CurrentWorksheet.AppendRows(1) : End If
             End If
         Next irxcd
 
         PrBarAutoJob.Value = 32 : Application.DoEvents()
         For irxcd As Integer = 7 To StrExlIndx1
             If StrExlInfo1(irxcd, 2) = "1-2" Then
-                RGrd.Worksheets(0).SetRangeDataFormat(RangePosition.FromCellPosition(erBc, 0, 1, 5), CellDataFormatFlag.General)
-                RGrd.Worksheets(0).SetRangeDataFormat(RangePosition.FromCellPosition(erBc, 2, 1, 2), CellDataFormatFlag.Text)
-                For cellN As Integer = 0 To 5 : RGrd.Worksheets(0)(erBc, cellN) = StrExlInfo1(irxcd, cellN) : Next cellN
-                erBc += 1
-                If erBc > 199 Then : RGrd.CurrentWorksheet.AppendRows(1) : End If
+                RGrd.Worksheets(0).SetRangeDataFormat(RangePosition.FromCellPosition(indxCurRow, 0, 1, 5), CellDataFormatFlag.General)
+                RGrd.Worksheets(0).SetRangeDataFormat(RangePosition.FromCellPosition(indxCurRow, 2, 1, 2), CellDataFormatFlag.Text)
+                For cellN As Integer = 0 To 5 : RGrd.Worksheets(0)(indxCurRow, cellN) = StrExlInfo1(irxcd, cellN) : Next cellN
+                indxCurRow += 1
+                If indxCurRow > 199 Then : RGrd.CurrentWorksheet.AppendRows(1) : End If
             End If
         Next irxcd
 
         PrBarAutoJob.Value = 36 : Application.DoEvents()
         For irxcd As Integer = 7 To StrExlIndx1
             If StrExlInfo1(irxcd, 2) = "1-2-3-4" Then
-                RGrd.Worksheets(0).SetRangeDataFormat(RangePosition.FromCellPosition(erBc, 0, 1, 5), CellDataFormatFlag.General)
-                RGrd.Worksheets(0).SetRangeDataFormat(RangePosition.FromCellPosition(erBc, 2, 1, 2), CellDataFormatFlag.Text)
-                For cellN As Integer = 0 To 5 : RGrd.Worksheets(0)(erBc, cellN) = StrExlInfo1(irxcd, cellN) : Next cellN
-                erBc += 1
-                If erBc > 199 Then : RGrd.CurrentWorksheet.AppendRows(1) : End If
+                RGrd.Worksheets(0).SetRangeDataFormat(RangePosition.FromCellPosition(indxCurRow, 0, 1, 5), CellDataFormatFlag.General)
+                RGrd.Worksheets(0).SetRangeDataFormat(RangePosition.FromCellPosition(indxCurRow, 2, 1, 2), CellDataFormatFlag.Text)
+                For cellN As Integer = 0 To 5 : RGrd.Worksheets(0)(indxCurRow, cellN) = StrExlInfo1(irxcd, cellN) : Next cellN
+                indxCurRow += 1
+                If indxCurRow > 199 Then : RGrd.CurrentWorksheet.AppendRows(1) : End If
             End If
         Next irxcd
 
         PrBarAutoJob.Value = 40 : Application.DoEvents()
         For irxcd As Integer = 7 To StrExlIndx1
             If StrExlInfo1(irxcd, 2) = "2" Then
-                RGrd.Worksheets(0).SetRangeDataFormat(RangePosition.FromCellPosition(erBc, 0, 1, 5), CellDataFormatFlag.General)
-                RGrd.Worksheets(0).SetRangeDataFormat(RangePosition.FromCellPosition(erBc, 2, 1, 2), CellDataFormatFlag.Text)
-                For cellN As Integer = 0 To 5 : RGrd.Worksheets(0)(erBc, cellN) = StrExlInfo1(irxcd, cellN) : Next cellN
-                erBc += 1
-                If erBc > 199 Then : RGrd.CurrentWorksheet.AppendRows(1) : End If
+                RGrd.Worksheets(0).SetRangeDataFormat(RangePosition.FromCellPosition(indxCurRow, 0, 1, 5), CellDataFormatFlag.General)
+                RGrd.Worksheets(0).SetRangeDataFormat(RangePosition.FromCellPosition(indxCurRow, 2, 1, 2), CellDataFormatFlag.Text)
+                For cellN As Integer = 0 To 5 : RGrd.Worksheets(0)(indxCurRow, cellN) = StrExlInfo1(irxcd, cellN) : Next cellN
+                indxCurRow += 1
+                If indxCurRow > 199 Then : RGrd.CurrentWorksheet.AppendRows(1) : End If
             End If
         Next irxcd
 
         PrBarAutoJob.Value = 44 : Application.DoEvents()
         For irxcd As Integer = 7 To StrExlIndx1
             If StrExlInfo1(irxcd, 2) = "3" Then
-                RGrd.Worksheets(0).SetRangeDataFormat(RangePosition.FromCellPosition(erBc, 0, 1, 5), CellDataFormatFlag.General)
-                RGrd.Worksheets(0).SetRangeDataFormat(RangePosition.FromCellPosition(erBc, 2, 1, 2), CellDataFormatFlag.Text)
-                For cellN As Integer = 0 To 5 : RGrd.Worksheets(0)(erBc, cellN) = StrExlInfo1(irxcd, cellN) : Next cellN
-                erBc += 1
-                If erBc > 199 Then : RGrd.CurrentWorksheet.AppendRows(1) : End If
+                RGrd.Worksheets(0).SetRangeDataFormat(RangePosition.FromCellPosition(indxCurRow, 0, 1, 5), CellDataFormatFlag.General)
+                RGrd.Worksheets(0).SetRangeDataFormat(RangePosition.FromCellPosition(indxCurRow, 2, 1, 2), CellDataFormatFlag.Text)
+                For cellN As Integer = 0 To 5 : RGrd.Worksheets(0)(indxCurRow, cellN) = StrExlInfo1(irxcd, cellN) : Next cellN
+                indxCurRow += 1
+                If indxCurRow > 199 Then : RGrd.CurrentWorksheet.AppendRows(1) : End If
             End If
         Next irxcd
 
         PrBarAutoJob.Value = 48 : Application.DoEvents()
         For irxcd As Integer = 7 To StrExlIndx1
             If StrExlInfo1(irxcd, 2) = "3-4" Then
-                RGrd.Worksheets(0).SetRangeDataFormat(RangePosition.FromCellPosition(erBc, 0, 1, 5), CellDataFormatFlag.General)
-                RGrd.Worksheets(0).SetRangeDataFormat(RangePosition.FromCellPosition(erBc, 2, 1, 2), CellDataFormatFlag.Text)
-                For cellN As Integer = 0 To 5 : RGrd.Worksheets(0)(erBc, cellN) = StrExlInfo1(irxcd, cellN) : Next cellN
-                erBc += 1
-                If erBc > 199 Then : RGrd.CurrentWorksheet.AppendRows(1) : End If
+                RGrd.Worksheets(0).SetRangeDataFormat(RangePosition.FromCellPosition(indxCurRow, 0, 1, 5), CellDataFormatFlag.General)
+                RGrd.Worksheets(0).SetRangeDataFormat(RangePosition.FromCellPosition(indxCurRow, 2, 1, 2), CellDataFormatFlag.Text)
+                For cellN As Integer = 0 To 5 : RGrd.Worksheets(0)(indxCurRow, cellN) = StrExlInfo1(irxcd, cellN) : Next cellN
+                indxCurRow += 1
+                If indxCurRow > 199 Then : RGrd.CurrentWorksheet.AppendRows(1) : End If
             End If
         Next irxcd
 
         PrBarAutoJob.Value = 52 : Application.DoEvents()
         For irxcd As Integer = 7 To StrExlIndx1
             If StrExlInfo1(irxcd, 2) = "4" Then
-                RGrd.Worksheets(0).SetRangeDataFormat(RangePosition.FromCellPosition(erBc, 0, 1, 5), CellDataFormatFlag.General)
-                RGrd.Worksheets(0).SetRangeDataFormat(RangePosition.FromCellPosition(erBc, 2, 1, 2), CellDataFormatFlag.Text)
-                For cellN As Integer = 0 To 5 : RGrd.Worksheets(0)(erBc, cellN) = StrExlInfo1(irxcd, cellN) : Next cellN
-                erBc += 1
-                If erBc > 199 Then : RGrd.CurrentWorksheet.AppendRows(1) : End If
+                RGrd.Worksheets(0).SetRangeDataFormat(RangePosition.FromCellPosition(indxCurRow, 0, 1, 5), CellDataFormatFlag.General)
+                RGrd.Worksheets(0).SetRangeDataFormat(RangePosition.FromCellPosition(indxCurRow, 2, 1, 2), CellDataFormatFlag.Text)
+                For cellN As Integer = 0 To 5 : RGrd.Worksheets(0)(indxCurRow, cellN) = StrExlInfo1(irxcd, cellN) : Next cellN
+                indxCurRow += 1
+                If indxCurRow > 199 Then : RGrd.CurrentWorksheet.AppendRows(1) : End If
             End If
         Next irxcd
 
         PrBarAutoJob.Value = 56 : Application.DoEvents()
         For irxcd As Integer = 7 To StrExlIndx1
             If StrExlInfo1(irxcd, 2) = "4-5" Then
-                RGrd.Worksheets(0).SetRangeDataFormat(RangePosition.FromCellPosition(erBc, 0, 1, 5), CellDataFormatFlag.General)
-                RGrd.Worksheets(0).SetRangeDataFormat(RangePosition.FromCellPosition(erBc, 2, 1, 2), CellDataFormatFlag.Text)
-                For cellN As Integer = 0 To 5 : RGrd.Worksheets(0)(erBc, cellN) = StrExlInfo1(irxcd, cellN) : Next cellN
-                erBc += 1
-                If erBc > 199 Then : RGrd.CurrentWorksheet.AppendRows(1) : End If
+                RGrd.Worksheets(0).SetRangeDataFormat(RangePosition.FromCellPosition(indxCurRow, 0, 1, 5), CellDataFormatFlag.General)
+                RGrd.Worksheets(0).SetRangeDataFormat(RangePosition.FromCellPosition(indxCurRow, 2, 1, 2), CellDataFormatFlag.Text)
+                For cellN As Integer = 0 To 5 : RGrd.Worksheets(0)(indxCurRow, cellN) = StrExlInfo1(irxcd, cellN) : Next cellN
+                indxCurRow += 1
+                If indxCurRow > 199 Then : RGrd.CurrentWorksheet.AppendRows(1) : End If
             End If
         Next irxcd
 
         PrBarAutoJob.Value = 60 : Application.DoEvents()
         For irxcd As Integer = 7 To StrExlIndx1
             If StrExlInfo1(irxcd, 2) = "5" Then
-                RGrd.Worksheets(0).SetRangeDataFormat(RangePosition.FromCellPosition(erBc, 0, 1, 5), CellDataFormatFlag.General)
-                RGrd.Worksheets(0).SetRangeDataFormat(RangePosition.FromCellPosition(erBc, 2, 1, 2), CellDataFormatFlag.Text)
-                For cellN As Integer = 0 To 5 : RGrd.Worksheets(0)(erBc, cellN) = StrExlInfo1(irxcd, cellN) : Next cellN
-                erBc += 1
-                If erBc > 199 Then : RGrd.CurrentWorksheet.AppendRows(1) : End If
+                RGrd.Worksheets(0).SetRangeDataFormat(RangePosition.FromCellPosition(indxCurRow, 0, 1, 5), CellDataFormatFlag.General)
+                RGrd.Worksheets(0).SetRangeDataFormat(RangePosition.FromCellPosition(indxCurRow, 2, 1, 2), CellDataFormatFlag.Text)
+                For cellN As Integer = 0 To 5 : RGrd.Worksheets(0)(indxCurRow, cellN) = StrExlInfo1(irxcd, cellN) : Next cellN
+                indxCurRow += 1
+                If indxCurRow > 199 Then : RGrd.CurrentWorksheet.AppendRows(1) : End If
             End If
         Next irxcd
 
         PrBarAutoJob.Value = 64 : Application.DoEvents()
         For irxcd As Integer = 7 To StrExlIndx1
             If StrExlInfo1(irxcd, 2) = "5-6" Then
-                RGrd.Worksheets(0).SetRangeDataFormat(RangePosition.FromCellPosition(erBc, 0, 1, 5), CellDataFormatFlag.General)
-                RGrd.Worksheets(0).SetRangeDataFormat(RangePosition.FromCellPosition(erBc, 2, 1, 2), CellDataFormatFlag.Text)
-                For cellN As Integer = 0 To 5 : RGrd.Worksheets(0)(erBc, cellN) = StrExlInfo1(irxcd, cellN) : Next cellN
-                erBc += 1
-                If erBc > 199 Then : RGrd.CurrentWorksheet.AppendRows(1) : End If
+                RGrd.Worksheets(0).SetRangeDataFormat(RangePosition.FromCellPosition(indxCurRow, 0, 1, 5), CellDataFormatFlag.General)
+                RGrd.Worksheets(0).SetRangeDataFormat(RangePosition.FromCellPosition(indxCurRow, 2, 1, 2), CellDataFormatFlag.Text)
+                For cellN As Integer = 0 To 5 : RGrd.Worksheets(0)(indxCurRow, cellN) = StrExlInfo1(irxcd, cellN) : Next cellN
+                indxCurRow += 1
+                If indxCurRow > 199 Then : RGrd.CurrentWorksheet.AppendRows(1) : End If
             End If
         Next irxcd
 
         PrBarAutoJob.Value = 68 : Application.DoEvents()
         For irxcd As Integer = 7 To StrExlIndx1
             If StrExlInfo1(irxcd, 2) = "5-6-7" Then
-                RGrd.Worksheets(0).SetRangeDataFormat(RangePosition.FromCellPosition(erBc, 0, 1, 5), CellDataFormatFlag.General)
-                RGrd.Worksheets(0).SetRangeDataFormat(RangePosition.FromCellPosition(erBc, 2, 1, 2), CellDataFormatFlag.Text)
-                For cellN As Integer = 0 To 5 : RGrd.Worksheets(0)(erBc, cellN) = StrExlInfo1(irxcd, cellN) : Next cellN
-                erBc += 1
-                If erBc > 199 Then : RGrd.CurrentWorksheet.AppendRows(1) : End If
+                RGrd.Worksheets(0).SetRangeDataFormat(RangePosition.FromCellPosition(indxCurRow, 0, 1, 5), CellDataFormatFlag.General)
+                RGrd.Worksheets(0).SetRangeDataFormat(RangePosition.FromCellPosition(indxCurRow, 2, 1, 2), CellDataFormatFlag.Text)
+                For cellN As Integer = 0 To 5 : RGrd.Worksheets(0)(indxCurRow, cellN) = StrExlInfo1(irxcd, cellN) : Next cellN
+                indxCurRow += 1
+                If indxCurRow > 199 Then : RGrd.CurrentWorksheet.AppendRows(1) : End If
             End If
         Next irxcd
 
         PrBarAutoJob.Value = 72 : Application.DoEvents()
         For irxcd As Integer = 7 To StrExlIndx1
             If StrExlInfo1(irxcd, 2) = "5-6-7-8-9" Then
-                RGrd.Worksheets(0).SetRangeDataFormat(RangePosition.FromCellPosition(erBc, 0, 1, 5), CellDataFormatFlag.General)
-                RGrd.Worksheets(0).SetRangeDataFormat(RangePosition.FromCellPosition(erBc, 2, 1, 2), CellDataFormatFlag.Text)
-                For cellN As Integer = 0 To 5 : RGrd.Worksheets(0)(erBc, cellN) = StrExlInfo1(irxcd, cellN) : Next cellN
-                erBc += 1
-                If erBc > 199 Then : RGrd.CurrentWorksheet.AppendRows(1) : End If
+                RGrd.Worksheets(0).SetRangeDataFormat(RangePosition.FromCellPosition(indxCurRow, 0, 1, 5), CellDataFormatFlag.General)
+                RGrd.Worksheets(0).SetRangeDataFormat(RangePosition.FromCellPosition(indxCurRow, 2, 1, 2), CellDataFormatFlag.Text)
+                For cellN As Integer = 0 To 5 : RGrd.Worksheets(0)(indxCurRow, cellN) = StrExlInfo1(irxcd, cellN) : Next cellN
+                indxCurRow += 1
+                If indxCurRow > 199 Then : RGrd.CurrentWorksheet.AppendRows(1) : End If
             End If
         Next irxcd
 
         PrBarAutoJob.Value = 76 : Application.DoEvents()
         For irxcd As Integer = 7 To StrExlIndx1
             If StrExlInfo1(irxcd, 2) = "6" Then
-                RGrd.Worksheets(0).SetRangeDataFormat(RangePosition.FromCellPosition(erBc, 0, 1, 5), CellDataFormatFlag.General)
-                RGrd.Worksheets(0).SetRangeDataFormat(RangePosition.FromCellPosition(erBc, 2, 1, 2), CellDataFormatFlag.Text)
-                For cellN As Integer = 0 To 5 : RGrd.Worksheets(0)(erBc, cellN) = StrExlInfo1(irxcd, cellN) : Next cellN
-                erBc += 1
-                If erBc > 199 Then : RGrd.CurrentWorksheet.AppendRows(1) : End If
+                RGrd.Worksheets(0).SetRangeDataFormat(RangePosition.FromCellPosition(indxCurRow, 0, 1, 5), CellDataFormatFlag.General)
+                RGrd.Worksheets(0).SetRangeDataFormat(RangePosition.FromCellPosition(indxCurRow, 2, 1, 2), CellDataFormatFlag.Text)
+                For cellN As Integer = 0 To 5 : RGrd.Worksheets(0)(indxCurRow, cellN) = StrExlInfo1(irxcd, cellN) : Next cellN
+                indxCurRow += 1
+                If indxCurRow > 199 Then : RGrd.CurrentWorksheet.AppendRows(1) : End If
             End If
         Next irxcd
 
         PrBarAutoJob.Value = 80 : Application.DoEvents()
         For irxcd As Integer = 7 To StrExlIndx1
             If StrExlInfo1(irxcd, 2) = "6-7" Then
-                RGrd.Worksheets(0).SetRangeDataFormat(RangePosition.FromCellPosition(erBc, 0, 1, 5), CellDataFormatFlag.General)
-                RGrd.Worksheets(0).SetRangeDataFormat(RangePosition.FromCellPosition(erBc, 2, 1, 2), CellDataFormatFlag.Text)
-                For cellN As Integer = 0 To 5 : RGrd.Worksheets(0)(erBc, cellN) = StrExlInfo1(irxcd, cellN) : Next cellN
-                erBc += 1
-                If erBc > 199 Then : RGrd.CurrentWorksheet.AppendRows(1) : End If
+                RGrd.Worksheets(0).SetRangeDataFormat(RangePosition.FromCellPosition(indxCurRow, 0, 1, 5), CellDataFormatFlag.General)
+                RGrd.Worksheets(0).SetRangeDataFormat(RangePosition.FromCellPosition(indxCurRow, 2, 1, 2), CellDataFormatFlag.Text)
+                For cellN As Integer = 0 To 5 : RGrd.Worksheets(0)(indxCurRow, cellN) = StrExlInfo1(irxcd, cellN) : Next cellN
+                indxCurRow += 1
+                If indxCurRow > 199 Then : RGrd.CurrentWorksheet.AppendRows(1) : End If
             End If
         Next irxcd
 
         PrBarAutoJob.Value = 84 : Application.DoEvents()
         For irxcd As Integer = 7 To StrExlIndx1
             If StrExlInfo1(irxcd, 2) = "7" Then
-                RGrd.Worksheets(0).SetRangeDataFormat(RangePosition.FromCellPosition(erBc, 0, 1, 5), CellDataFormatFlag.General)
-                RGrd.Worksheets(0).SetRangeDataFormat(RangePosition.FromCellPosition(erBc, 2, 1, 2), CellDataFormatFlag.Text)
-                For cellN As Integer = 0 To 5 : RGrd.Worksheets(0)(erBc, cellN) = StrExlInfo1(irxcd, cellN) : Next cellN
-                erBc += 1
-                If erBc > 199 Then : RGrd.CurrentWorksheet.AppendRows(1) : End If
+                RGrd.Worksheets(0).SetRangeDataFormat(RangePosition.FromCellPosition(indxCurRow, 0, 1, 5), CellDataFormatFlag.General)
+                RGrd.Worksheets(0).SetRangeDataFormat(RangePosition.FromCellPosition(indxCurRow, 2, 1, 2), CellDataFormatFlag.Text)
+                For cellN As Integer = 0 To 5 : RGrd.Worksheets(0)(indxCurRow, cellN) = StrExlInfo1(irxcd, cellN) : Next cellN
+                indxCurRow += 1
+                If indxCurRow > 199 Then : RGrd.CurrentWorksheet.AppendRows(1) : End If
             End If
         Next irxcd
 
         PrBarAutoJob.Value = 88 : Application.DoEvents()
         For irxcd As Integer = 7 To StrExlIndx1
             If StrExlInfo1(irxcd, 2) = "7-8" Then
-                RGrd.Worksheets(0).SetRangeDataFormat(RangePosition.FromCellPosition(erBc, 0, 1, 5), CellDataFormatFlag.General)
-                RGrd.Worksheets(0).SetRangeDataFormat(RangePosition.FromCellPosition(erBc, 2, 1, 2), CellDataFormatFlag.Text)
-                For cellN As Integer = 0 To 5 : RGrd.Worksheets(0)(erBc, cellN) = StrExlInfo1(irxcd, cellN) : Next cellN
-                erBc += 1
-                If erBc > 199 Then : RGrd.CurrentWorksheet.AppendRows(1) : End If
+                RGrd.Worksheets(0).SetRangeDataFormat(RangePosition.FromCellPosition(indxCurRow, 0, 1, 5), CellDataFormatFlag.General)
+                RGrd.Worksheets(0).SetRangeDataFormat(RangePosition.FromCellPosition(indxCurRow, 2, 1, 2), CellDataFormatFlag.Text)
+                For cellN As Integer = 0 To 5 : RGrd.Worksheets(0)(indxCurRow, cellN) = StrExlInfo1(irxcd, cellN) : Next cellN
+                indxCurRow += 1
+                If indxCurRow > 199 Then : RGrd.CurrentWorksheet.AppendRows(1) : End If
             End If
         Next irxcd
 
         PrBarAutoJob.Value = 92 : Application.DoEvents()
         For irxcd As Integer = 7 To StrExlIndx1
             If StrExlInfo1(irxcd, 2) = "7-8-9" Then
-                RGrd.Worksheets(0).SetRangeDataFormat(RangePosition.FromCellPosition(erBc, 0, 1, 5), CellDataFormatFlag.General)
-                RGrd.Worksheets(0).SetRangeDataFormat(RangePosition.FromCellPosition(erBc, 2, 1, 2), CellDataFormatFlag.Text)
-                For cellN As Integer = 0 To 5 : RGrd.Worksheets(0)(erBc, cellN) = StrExlInfo1(irxcd, cellN) : Next cellN
-                erBc += 1
-                If erBc > 199 Then : RGrd.CurrentWorksheet.AppendRows(1) : End If
+                RGrd.Worksheets(0).SetRangeDataFormat(RangePosition.FromCellPosition(indxCurRow, 0, 1, 5), CellDataFormatFlag.General)
+                RGrd.Worksheets(0).SetRangeDataFormat(RangePosition.FromCellPosition(indxCurRow, 2, 1, 2), CellDataFormatFlag.Text)
+                For cellN As Integer = 0 To 5 : RGrd.Worksheets(0)(indxCurRow, cellN) = StrExlInfo1(irxcd, cellN) : Next cellN
+                indxCurRow += 1
+                If indxCurRow > 199 Then : RGrd.CurrentWorksheet.AppendRows(1) : End If
             End If
         Next irxcd
 
         PrBarAutoJob.Value = 96 : Application.DoEvents()
         For irxcd As Integer = 7 To StrExlIndx1
             If StrExlInfo1(irxcd, 2) = "8" Then
-                RGrd.Worksheets(0).SetRangeDataFormat(RangePosition.FromCellPosition(erBc, 0, 1, 5), CellDataFormatFlag.General)
-                RGrd.Worksheets(0).SetRangeDataFormat(RangePosition.FromCellPosition(erBc, 2, 1, 2), CellDataFormatFlag.Text)
-                For cellN As Integer = 0 To 5 : RGrd.Worksheets(0)(erBc, cellN) = StrExlInfo1(irxcd, cellN) : Next cellN
-                erBc += 1
-                If erBc > 199 Then : RGrd.CurrentWorksheet.AppendRows(1) : End If
+                RGrd.Worksheets(0).SetRangeDataFormat(RangePosition.FromCellPosition(indxCurRow, 0, 1, 5), CellDataFormatFlag.General)
+                RGrd.Worksheets(0).SetRangeDataFormat(RangePosition.FromCellPosition(indxCurRow, 2, 1, 2), CellDataFormatFlag.Text)
+                For cellN As Integer = 0 To 5 : RGrd.Worksheets(0)(indxCurRow, cellN) = StrExlInfo1(irxcd, cellN) : Next cellN
+                indxCurRow += 1
+                If indxCurRow > 199 Then : RGrd.CurrentWorksheet.AppendRows(1) : End If
             End If
         Next irxcd
 
         PrBarAutoJob.Value = 100 : Application.DoEvents()
         For irxcd As Integer = 7 To StrExlIndx1
             If StrExlInfo1(irxcd, 2) = "8-9" Then
-                RGrd.Worksheets(0).SetRangeDataFormat(RangePosition.FromCellPosition(erBc, 0, 1, 5), CellDataFormatFlag.General)
-                RGrd.Worksheets(0).SetRangeDataFormat(RangePosition.FromCellPosition(erBc, 2, 1, 2), CellDataFormatFlag.Text)
-                For cellN As Integer = 0 To 5 : RGrd.Worksheets(0)(erBc, cellN) = StrExlInfo1(irxcd, cellN) : Next cellN
-                erBc += 1
-                If erBc > 199 Then : RGrd.CurrentWorksheet.AppendRows(1) : End If
+                RGrd.Worksheets(0).SetRangeDataFormat(RangePosition.FromCellPosition(indxCurRow, 0, 1, 5), CellDataFormatFlag.General)
+                RGrd.Worksheets(0).SetRangeDataFormat(RangePosition.FromCellPosition(indxCurRow, 2, 1, 2), CellDataFormatFlag.Text)
+                For cellN As Integer = 0 To 5 : RGrd.Worksheets(0)(indxCurRow, cellN) = StrExlInfo1(irxcd, cellN) : Next cellN
+                indxCurRow += 1
+                If indxCurRow > 199 Then : RGrd.CurrentWorksheet.AppendRows(1) : End If
             End If
         Next irxcd
 
         PrBarAutoJob.Value = 104 : Application.DoEvents()
         For irxcd As Integer = 7 To StrExlIndx1
             If StrExlInfo1(irxcd, 2) = "9" Then
-                RGrd.Worksheets(0).SetRangeDataFormat(RangePosition.FromCellPosition(erBc, 0, 1, 5), CellDataFormatFlag.General)
-                RGrd.Worksheets(0).SetRangeDataFormat(RangePosition.FromCellPosition(erBc, 2, 1, 2), CellDataFormatFlag.Text)
-                For cellN As Integer = 0 To 5 : RGrd.Worksheets(0)(erBc, cellN) = StrExlInfo1(irxcd, cellN) : Next cellN
-                erBc += 1
-                If erBc > 199 Then : RGrd.CurrentWorksheet.AppendRows(1) : End If
+                RGrd.Worksheets(0).SetRangeDataFormat(RangePosition.FromCellPosition(indxCurRow, 0, 1, 5), CellDataFormatFlag.General)
+                RGrd.Worksheets(0).SetRangeDataFormat(RangePosition.FromCellPosition(indxCurRow, 2, 1, 2), CellDataFormatFlag.Text)
+                For cellN As Integer = 0 To 5 : RGrd.Worksheets(0)(indxCurRow, cellN) = StrExlInfo1(irxcd, cellN) : Next cellN
+                indxCurRow += 1
+                If indxCurRow > 199 Then : RGrd.CurrentWorksheet.AppendRows(1) : End If
             End If
         Next irxcd
 
         PrBarAutoJob.Value = 108 : Application.DoEvents()
         For irxcd As Integer = 7 To StrExlIndx1
             If StrExlInfo1(irxcd, 2) = "10" Then
-                RGrd.Worksheets(0).SetRangeDataFormat(RangePosition.FromCellPosition(erBc, 0, 1, 5), CellDataFormatFlag.General)
-                RGrd.Worksheets(0).SetRangeDataFormat(RangePosition.FromCellPosition(erBc, 2, 1, 2), CellDataFormatFlag.Text)
-                For cellN As Integer = 0 To 5 : RGrd.Worksheets(0)(erBc, cellN) = StrExlInfo1(irxcd, cellN) : Next cellN
-                erBc += 1
-                If erBc > 199 Then : RGrd.CurrentWorksheet.AppendRows(1) : End If
+                RGrd.Worksheets(0).SetRangeDataFormat(RangePosition.FromCellPosition(indxCurRow, 0, 1, 5), CellDataFormatFlag.General)
+                RGrd.Worksheets(0).SetRangeDataFormat(RangePosition.FromCellPosition(indxCurRow, 2, 1, 2), CellDataFormatFlag.Text)
+                For cellN As Integer = 0 To 5 : RGrd.Worksheets(0)(indxCurRow, cellN) = StrExlInfo1(irxcd, cellN) : Next cellN
+                indxCurRow += 1
+                If indxCurRow > 199 Then : RGrd.CurrentWorksheet.AppendRows(1) : End If
             End If
         Next irxcd
 
         PrBarAutoJob.Value = 112 : Application.DoEvents()
         For irxcd As Integer = 7 To StrExlIndx1
             If StrExlInfo1(irxcd, 2) = "10-11" Then
-                RGrd.Worksheets(0).SetRangeDataFormat(RangePosition.FromCellPosition(erBc, 0, 1, 5), CellDataFormatFlag.General)
-                RGrd.Worksheets(0).SetRangeDataFormat(RangePosition.FromCellPosition(erBc, 2, 1, 2), CellDataFormatFlag.Text)
-                For cellN As Integer = 0 To 5 : RGrd.Worksheets(0)(erBc, cellN) = StrExlInfo1(irxcd, cellN) : Next cellN
-                erBc += 1
-                If erBc > 199 Then : RGrd.Worksheets(0).AppendRows(1) : End If
+                RGrd.Worksheets(0).SetRangeDataFormat(RangePosition.FromCellPosition(indxCurRow, 0, 1, 5), CellDataFormatFlag.General)
+                RGrd.Worksheets(0).SetRangeDataFormat(RangePosition.FromCellPosition(indxCurRow, 2, 1, 2), CellDataFormatFlag.Text)
+                For cellN As Integer = 0 To 5 : RGrd.Worksheets(0)(indxCurRow, cellN) = StrExlInfo1(irxcd, cellN) : Next cellN
+                indxCurRow += 1
+                If indxCurRow > 199 Then : RGrd.Worksheets(0).AppendRows(1) : End If
             End If
         Next irxcd
 
         PrBarAutoJob.Value = 116 : Application.DoEvents()
         For irxcd As Integer = 7 To StrExlIndx1
             If StrExlInfo1(irxcd, 2) = "11" Then
-                RGrd.Worksheets(0).SetRangeDataFormat(RangePosition.FromCellPosition(erBc, 0, 1, 5), CellDataFormatFlag.General)
-                RGrd.Worksheets(0).SetRangeDataFormat(RangePosition.FromCellPosition(erBc, 2, 1, 2), CellDataFormatFlag.Text)
-                For cellN As Integer = 0 To 5 : RGrd.Worksheets(0)(erBc, cellN) = StrExlInfo1(irxcd, cellN) : Next cellN
-                erBc += 1
-                If erBc > 199 Then : RGrd.Worksheets(0).AppendRows(1) : End If
+                RGrd.Worksheets(0).SetRangeDataFormat(RangePosition.FromCellPosition(indxCurRow, 0, 1, 5), CellDataFormatFlag.General)
+                RGrd.Worksheets(0).SetRangeDataFormat(RangePosition.FromCellPosition(indxCurRow, 2, 1, 2), CellDataFormatFlag.Text)
+                For cellN As Integer = 0 To 5 : RGrd.Worksheets(0)(indxCurRow, cellN) = StrExlInfo1(irxcd, cellN) : Next cellN
+                indxCurRow += 1
+                If indxCurRow > 199 Then : RGrd.Worksheets(0).AppendRows(1) : End If
             End If
         Next irxcd
 
         PrBarAutoJob.Value = 120 : Application.DoEvents()
         For irxcd As Integer = 7 To StrExlIndx1
             If StrExlInfo1(irxcd, 2) = "12" Then
-                RGrd.Worksheets(0).SetRangeDataFormat(RangePosition.FromCellPosition(erBc, 0, 1, 5), CellDataFormatFlag.General)
-                RGrd.Worksheets(0).SetRangeDataFormat(RangePosition.FromCellPosition(erBc, 2, 1, 2), CellDataFormatFlag.Text)
-                For cellN As Integer = 0 To 5 : RGrd.Worksheets(0)(erBc, cellN) = StrExlInfo1(irxcd, cellN) : Next cellN
-                erBc += 1
-                If erBc > 199 Then : RGrd.Worksheets(0).AppendRows(1) : End If
+                RGrd.Worksheets(0).SetRangeDataFormat(RangePosition.FromCellPosition(indxCurRow, 0, 1, 5), CellDataFormatFlag.General)
+                RGrd.Worksheets(0).SetRangeDataFormat(RangePosition.FromCellPosition(indxCurRow, 2, 1, 2), CellDataFormatFlag.Text)
+                For cellN As Integer = 0 To 5 : RGrd.Worksheets(0)(indxCurRow, cellN) = StrExlInfo1(irxcd, cellN) : Next cellN
+                indxCurRow += 1
+                If indxCurRow > 199 Then : RGrd.Worksheets(0).AppendRows(1) : End If
             End If
         Next irxcd
 
