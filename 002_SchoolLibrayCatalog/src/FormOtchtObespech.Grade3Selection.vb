@@ -89,9 +89,9 @@ Partial Public Class FormOtchtObespech
                     ' kolvo, 5 obmnexp, 6 spisano, 7 predmet.
                     Dim Request = "SELECT " & RequestSpisn & "FROM ([SchoolBook] INNER JOIN [FPU] ON [FPU].[id]=[SchoolBook].[fpuid]) WHERE " & WhereKlass & WhereObmen & WhereOlded & WhereSpisn
                     Dim TMPRequest = New OleDb.OleDbCommand(Request, LclConStr)
-                    Dim rVippadkaAdapter = New OleDbDataAdapter(TMPRequest)
+                    Dim TMPAdapter = New OleDbDataAdapter(TMPRequest)
                     Dim SduT As New Data.DataTable
-                    rVippadkaAdapter.Fill(SduT)
+                    TMPAdapter.Fill(SduT)
                     If SduT.Rows.Count = 0 Then
                         MsgBox("Нет учебников на параллели 3-х классов." & vbCrLf & "Обеспеченность параллели - 0%.", vbOKOnly + vbInformation, "Школьная БИБЛИОТЕКА")
                         DGV_Klass03.DataSource = Nothing
@@ -150,9 +150,9 @@ Partial Public Class FormOtchtObespech
                     Application.DoEvents()
                     Dim Request = "SELECT " & RequestSpisn & "FROM ([SchoolBook] INNER JOIN [FPU] ON [FPU].[id]=[SchoolBook].[fpuid]) WHERE " & WhereKlass & WhereObmen & WhereOlded & WhereSpisn
                     Dim TMPRequest = New OleDb.OleDbCommand(Request, LclConStr)
-                    Dim rVippadkaAdapter = New OleDbDataAdapter(TMPRequest)
+                    Dim TMPAdapter = New OleDbDataAdapter(TMPRequest)
                     Dim SduT As New Data.DataTable
-                    rVippadkaAdapter.Fill(SduT)
+                    TMPAdapter.Fill(SduT)
 
                     Application.DoEvents()
 
