@@ -42,7 +42,7 @@ Partial Public Class FormOtchtObespech
                 Try
                     LogSW.WriteLine(TimeString & "  Не удалось получить список учебников  из ФПУ." & vbNewLine & Microsoft.VisualBasic.Left(LclEx.ToString, 300))
                 Finally
-                    If LogSW IsNot Nothing Then CType(LogSW, IDisposable).Dispose()
+                    If LogSW IsNot Nothing Then LogSW.Dispose()
                 End Try
             End If
         End Try
