@@ -485,22 +485,14 @@ Partial Public Class FormOtchtObespech
         RGrd.Reset()
         ' Fresh arrays replace the old ones, so every element starts empty or zero. VB bounds are
         ' inclusive: (13) gives 14 slots, and (100, 18) gives 101 by 19.
-        Dim ArrD1(0, 7) As String
-        StrExlInfo1 = ArrD1
-        Dim Array7(0) As Integer
-        IndxRowPool7 = Array7
-        Dim Array8(13) As Integer
-        ParallelUchKolvo = Array8
-        Dim Array9(13) As Integer
-        KlassInParallel = Array9
-        Dim Array10(20, 3) As Integer
-        PredmtArryInt = Array10
-        Dim Array11(20, 2) As String
-        PredmtArryTxt = Array11
-        Dim ArrD2(100, 18) As String
-        StrExlInfo2 = ArrD2
-        Dim Array18(100) As Integer
-        IndxRowPool18 = Array18
+        ReDim StrExlInfo1(0, 7)
+        ReDim IndxRowPool7(0)
+        ReDim ParallelUchKolvo(13)
+        ReDim KlassInParallel(13)
+        ReDim PredmtArryInt(20, 3)
+        ReDim PredmtArryTxt(20, 2)
+        ReDim StrExlInfo2(100, 18)
+        ReDim IndxRowPool18(100)
 
         Iteration = 0
         SameName = 0
