@@ -17,8 +17,7 @@ Partial Public Class FormOtchtObespech
         ' The Yes/No style offers only these two buttons, so vAutoModeUMK is always set here. -1
         ' marks auto mode, matching VB's True converted to Integer. The next-textbook button is
         ' disabled in auto mode because this method calls NextUchbnk itself.
-        Dim Kvo23 As Microsoft.VisualBasic.MsgBoxResult = MsgBox("Использовать автоматику для связки УМК с классами?", MsgBoxStyle.Question + vbYesNo, "Школьная БИБЛИОТЕКА")
-        Select Case Kvo23
+        Select Case MsgBox("Использовать автоматику для связки УМК с классами?", MsgBoxStyle.Question + vbYesNo, "Школьная БИБЛИОТЕКА")
             Case MsgBoxResult.Yes
                 vAutoModeUMK = -1
                 BttNextUchbnk.Enabled = False
