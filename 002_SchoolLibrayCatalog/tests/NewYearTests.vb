@@ -11,7 +11,7 @@ Public Class NewYearTests
 
     Public Sub New()
         general = CatalogEnv.Start()
-        ' What FormGeneral's start writes when the two files are missing (FormGeneral.7.vb).
+        ' What FormGeneral's start writes when the two files are missing (FormGeneral.FormLoad.vb).
         File.WriteAllText(VariablesKit.SetFilePth & "slf12.slf", "Klass0ExistsNo")
         File.WriteAllText(VariablesKit.SetFilePth & "slf13.slf", "Klass12ExistsNo")
         For Each fio In Teachers

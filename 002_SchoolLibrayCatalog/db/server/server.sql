@@ -1,5 +1,5 @@
 -- Central server of the catalog (JobConStr): exchange fund, all-schools reports, orders, versions, licence registry.
--- ProgramReg holds no key. StandBy says the server is open, Version names the newest FPU list the catalog knows (FormGeneral.8).
+-- ProgramReg holds no key. StandBy says the server is open, Version names the newest FPU list the catalog knows (FormGeneral.InfoTabsAndReports).
 SET NAMES utf8mb4;
 -- A booking (Ordered) goes with the offer it books (ObmenIzbtk): closing an offer closes its bookings.
 CREATE TABLE IF NOT EXISTS `StandBy` (`id` INT NOT NULL PRIMARY KEY, `dbonoff` BOOLEAN NOT NULL DEFAULT 1) ENGINE=InnoDB DEFAULT CHARSET=utf8mb4;
