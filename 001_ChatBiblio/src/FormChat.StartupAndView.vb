@@ -337,7 +337,6 @@ Partial Public Class FormChat
         BttAllDialogMsgGo.Enabled = False
         If TxtBoxAllDialogMsg.Text <> "" Then
             vBody = TxtBoxAllDialogMsg.Text
-            Dim MsgTime As Date = Now
             ' Date and time come from the server's CURDATE() and CURTIME(), not the local clock,
             ' so all clients share one time base.
             Dim RvrsVar02 As String = "INSERT INTO `OpenStreamMessags`(`MessOU`,`MessAutor`,`MessBody`,`MessDate`,`MessTime`) VALUES(@MessOU,@MessAutor,@MessBody,CURDATE(),CURTIME())"

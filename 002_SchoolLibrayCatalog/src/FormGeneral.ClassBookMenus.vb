@@ -67,9 +67,7 @@ Partial Public Class FormGeneral
                     ' stops a second menu action from starting.
                     Me.Enabled = False
                 Else
-                    Dim qs As MsgBoxResult
-                    qs = MsgBox("Отключиться от удаленной базы данных и переключиться в однопользовательский режим?", MsgBoxStyle.Question Or MsgBoxStyle.YesNo, "Школьная БИБЛИОТЕКА")
-                    If qs = MsgBoxResult.Yes Then
+                    If MsgBox("Отключиться от удаленной базы данных и переключиться в однопользовательский режим?", MsgBoxStyle.Question Or MsgBoxStyle.YesNo, "Школьная БИБЛИОТЕКА") = MsgBoxResult.Yes Then
                         ' File.Copy without an overwrite flag throws if the working copy already
                         ' exists, so that file must be absent before switching to single-user
                         ' mode.

@@ -178,8 +178,7 @@ Partial Public Class FormGeneral
                         End If
                     End If
                 Case 31
-                    Dim dyWk As Date = Now
-                    If Convert.ToInt32(dyWk.DayOfWeek) = 1 Then
+                    If Convert.ToInt32(Now.DayOfWeek) = 1 Then
                         RmnDlgDtOk = Today
                         ProcSaveSet()
                         If Not PanDolgi.Visible Then
@@ -189,8 +188,7 @@ Partial Public Class FormGeneral
                         End If
                     End If
                 Case 32
-                    Dim dyWk As Date = Now
-                    If Convert.ToInt32(dyWk.DayOfWeek) = 2 Then
+                    If Convert.ToInt32(Now.DayOfWeek) = 2 Then
                         RmnDlgDtOk = Today
                         ProcSaveSet()
                         If Not PanDolgi.Visible Then
@@ -200,8 +198,7 @@ Partial Public Class FormGeneral
                         End If
                     End If
                 Case 33
-                    Dim dyWk As Date = Now
-                    If Convert.ToInt32(dyWk.DayOfWeek) = 3 Then
+                    If Convert.ToInt32(Now.DayOfWeek) = 3 Then
                         RmnDlgDtOk = Today
                         ProcSaveSet()
                         If Not PanDolgi.Visible Then
@@ -211,8 +208,7 @@ Partial Public Class FormGeneral
                         End If
                     End If
                 Case 34
-                    Dim dyWk As Date = Now
-                    If Convert.ToInt32(dyWk.DayOfWeek) = 4 Then
+                    If Convert.ToInt32(Now.DayOfWeek) = 4 Then
                         RmnDlgDtOk = Today
                         ProcSaveSet()
                         If Not PanDolgi.Visible Then
@@ -222,8 +218,7 @@ Partial Public Class FormGeneral
                         End If
                     End If
                 Case 35
-                    Dim dyWk As Date = Now
-                    If Convert.ToInt32(dyWk.DayOfWeek) = 5 Then
+                    If Convert.ToInt32(Now.DayOfWeek) = 5 Then
                         RmnDlgDtOk = Today
                         ProcSaveSet()
                         If Not PanDolgi.Visible Then
@@ -233,8 +228,7 @@ Partial Public Class FormGeneral
                         End If
                     End If
                 Case 36
-                    Dim dyWk As Date = Now
-                    If Convert.ToInt32(dyWk.DayOfWeek) = 6 Then
+                    If Convert.ToInt32(Now.DayOfWeek) = 6 Then
                         RmnDlgDtOk = Today
                         ProcSaveSet()
                         If Not PanDolgi.Visible Then
@@ -249,14 +243,13 @@ Partial Public Class FormGeneral
     End Sub
 
     Sub NoDBFileExist()
-        Dim ErNo As MsgBoxResult = _
+        Select Case _
         MsgBox("Отсутствует файл базы данных. " & vbCrLf & _
         "Можно создать новый файл, попробовать восстановить базу данных из резервной копии, или выйти из программы..." _
        & vbCrLf & vbCrLf & "ДА - создать новый файл базы данных?" & _
         vbCrLf & "НЕТ - не создавать новый файл, восстановить из резерва." & _
         vbCrLf & "ОТМЕНА - выйти из программы.", _
         MsgBoxStyle.YesNoCancel + MsgBoxStyle.Information, "Школьная БИБЛИОТЕКА")
-        Select Case ErNo
             Case vbYes
                 If LogEnabled Then
                     Using sw As StreamWriter = New StreamWriter(LogFilePth, True, System.Text.Encoding.UTF8)
@@ -310,13 +303,12 @@ Partial Public Class FormGeneral
                     sw.WriteLine(TimeString & "  " & "Предложение об изменении дефлотных настроек выдано...")
                 End Using
             End If
-            Dim ErNo As MsgBoxResult = _
+            Select Case _
             MsgBox("Обратите внимание:" & vbCrLf & _
             vbCrLf & "Настройки программы, принятые по умолчанию, могут не соответствовать Вашим " & _
             "требованиям безопасности." & vbCrLf & vbCrLf & "Запустить модуль настроек после первого" & _
             " перезапуска программы?", _
             MsgBoxStyle.Information + MsgBoxStyle.YesNo, "Школьная БИБЛИОТЕКА")
-            Select Case ErNo
                 Case vbYes
                     If LogEnabled Then
                         Using sw As StreamWriter = New StreamWriter(LogFilePth, True, System.Text.Encoding.UTF8)

@@ -37,7 +37,6 @@ Partial Public Class FormGeneral
         Dim DtBkpDB As String = DateString         ' Определяем в переменную строковое значение текущей даты
         ' Colons are not allowed in Windows file names, so 14:05:09 becomes 14-05-09.
         Dim TimBkpDB As String = Replace(TimeString, ":", "-")    ' Определяем в переменную строковое значение текущего времени
-        Dim YrBkpDB As String = Microsoft.VisualBasic.Right(DtBkpDB, 4)  ' Узнаем текущий год
 
         ' The date and the dashed time make each backup name unique to the second, with the .slfr
         ' extension.

@@ -160,13 +160,11 @@ Partial Public Class FormGeneral
     Private Sub FormGeneral_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
         ' The working database is copied to the OLDED backup before it can be overwritten below,
         ' so OLDED holds the previous working copy.
-        Dim FlPnthBkpWrk As Boolean = IO.File.Exists(FlPthWrkDB)
-        If FlPnthBkpWrk = True Then IO.File.Copy(FlPthWrkDB, FlPthBkpDB & "SchLibDBWrk-OLDED.sldb", True) : Thread.Sleep(500) : Application.DoEvents()   'Делаем бекап рабочей базы данных во временную папку, если локальное подключение
+        If IO.File.Exists(FlPthWrkDB) Then IO.File.Copy(FlPthWrkDB, FlPthBkpDB & "SchLibDBWrk-OLDED.sldb", True) : Thread.Sleep(500) : Application.DoEvents()   'Делаем бекап рабочей базы данных во временную папку, если локальное подключение
         ' The run database is handled only when LanDbFirstConnct is False. It is backed up as
         ' TODAY and then copied over the working database. It is deleted only when UsngLanDB is
         ' False.
-        Dim FlPnthBkpRun As Boolean = IO.File.Exists(FlPthRunDB) And LanDbFirstConnct = False
-        If FlPnthBkpRun = True Then IO.File.Copy(FlPthRunDB, FlPthBkpDB & "SchLibDBWrk-TODAY.sldb", True) : Thread.Sleep(500) : Application.DoEvents() : IO.File.Copy(FlPthRunDB, FlPthWrkDB, True) : Thread.Sleep(500) : Application.DoEvents() : If UsngLanDB = False Then IO.File.Delete(FlPthRunDB) : Thread.Sleep(500) : Application.DoEvents()      'Делаем бекап звагрузочной базы данных во временную папку, если подключение выполняется к локальной базе данных
+        If IO.File.Exists(FlPthRunDB) And LanDbFirstConnct = False Then IO.File.Copy(FlPthRunDB, FlPthBkpDB & "SchLibDBWrk-TODAY.sldb", True) : Thread.Sleep(500) : Application.DoEvents() : IO.File.Copy(FlPthRunDB, FlPthWrkDB, True) : Thread.Sleep(500) : Application.DoEvents() : If UsngLanDB = False Then IO.File.Delete(FlPthRunDB) : Thread.Sleep(500) : Application.DoEvents()      'Делаем бекап звагрузочной базы данных во временную папку, если подключение выполняется к локальной базе данных
         ' The checks below form a priority order. Each branch ends the process with End, so only
         ' the first matching condition acts.
         If NewKeyActivate = True Then

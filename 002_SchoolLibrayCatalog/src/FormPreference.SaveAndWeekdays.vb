@@ -5,7 +5,6 @@ Partial Public Class FormPreference
 
 #Region "Обработчики событий"
     Private Sub BttOK_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles BttOK.Click
-        Dim nClr As Color
         Me.Enabled = False
         ProcNameOU()
 
