@@ -666,15 +666,15 @@ Partial Public Class FormGeneral
 
     Private Sub elmHTML_Click(ByVal sender As Object, ByVal e As HtmlElementEventArgs)
         'проверяем, что нажато, на какую строку таблицы и какую ячейку этой строки нажали
-        Dim titles As String = Strings.Right(CType(sender, HtmlElement).Id, 4)
+        Dim NoteRow As String = Strings.Right(CType(sender, HtmlElement).Id, 4)
         ' The suffix is tried from four characters down to one until it is numeric. For an id
         ' "del125", the four-character "l125" fails and "125" is taken. An id ending in a
         ' five-digit number yields only its last four digits.
-        If Not IsNumeric(titles) Then titles = Strings.Right(CType(sender, HtmlElement).Id, 3)
-        If Not IsNumeric(titles) Then titles = Strings.Right(CType(sender, HtmlElement).Id, 2)
-        If Not IsNumeric(titles) Then titles = Strings.Right(CType(sender, HtmlElement).Id, 1)
-        'если IsNumeric(titles), то нажали на номер id коллонки таблицы записей в Общей ленте
-        Dim idt As Integer = DTNotes(CType(titles, Integer))(0)
+        If Not IsNumeric(NoteRow) Then NoteRow = Strings.Right(CType(sender, HtmlElement).Id, 3)
+        If Not IsNumeric(NoteRow) Then NoteRow = Strings.Right(CType(sender, HtmlElement).Id, 2)
+        If Not IsNumeric(NoteRow) Then NoteRow = Strings.Right(CType(sender, HtmlElement).Id, 1)
+        'если IsNumeric(NoteRow), то нажали на номер id коллонки таблицы записей в Общей ленте
+        Dim idt As Integer = DTNotes(CType(NoteRow, Integer))(0)
 
         Dim cdmp As New OleDb.OleDbCommand("DELETE FROM [MyNotes] WHERE ([id]=?)", LclMsgStr)
         ' OleDb binds "?" placeholders by position, so the name "@id" plays no part in matching;

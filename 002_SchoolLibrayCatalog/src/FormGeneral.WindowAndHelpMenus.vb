@@ -528,14 +528,14 @@ Partial Public Class FormGeneral
     End Sub
 
     Private Sub mnuDelBD_Click(sender As Object, e As System.EventArgs) Handles mnuDelBD.Click
-        Dim rm1 As MsgBoxResult
+        Dim DelDbAns As MsgBoxResult
 
         ' Logging is optional. The attempt is written before anything else, including when the
         ' user later cancels.
         If LogEnabled = True Then
-            Using rm2 = New StreamWriter(VariablesKit.LogFilePth,
+            Using LogDelDb = New StreamWriter(VariablesKit.LogFilePth,
                         True, System.Text.Encoding.UTF8)
-                rm2.WriteLine(TimeString & "  " & "Попытка очистки локальной базы данных...")
+                LogDelDb.WriteLine(TimeString & "  " & "Попытка очистки локальной базы данных...")
             End Using
         End If
 
@@ -545,7 +545,7 @@ Partial Public Class FormGeneral
 
         If DeleteDB = False Then Exit Sub
 
-        rm1 = MsgBox("ПРЕДУПРЕЖДЕНИЕ" & vbNewLine & vbNewLine &
+        DelDbAns = MsgBox("ПРЕДУПРЕЖДЕНИЕ" & vbNewLine & vbNewLine &
         "Если продолжить, рабочая база данных будет безвозватно удалена. " &
         "Вам будет предложено создать новую базу данных или восстановить " &
         "резервную копию, если она есть." & vbNewLine & vbNewLine &
@@ -555,7 +555,7 @@ Partial Public Class FormGeneral
 
         ' The confirmation comes before the lock check, so a locked user still sees the warning
         ' first and is then refused.
-        If rm1 = MsgBoxResult.Cancel Then Exit Sub
+        If DelDbAns = MsgBoxResult.Cancel Then Exit Sub
 
         If FrmSetBlck = True Then
             MsgBox("Вы трижды ввели ошибочный ПИН-код." & vbNewLine &
@@ -589,8 +589,8 @@ Partial Public Class FormGeneral
         End If
 
         If LogEnabled = True Then
-            Using rm3 = New StreamWriter(VariablesKit.LogFilePth, True, System.Text.Encoding.UTF8)
-                rm3.WriteLine(TimeString & "  " & "Очистка локальной базы данных выполнена.")
+            Using LogDelDb = New StreamWriter(VariablesKit.LogFilePth, True, System.Text.Encoding.UTF8)
+                LogDelDb.WriteLine(TimeString & "  " & "Очистка локальной базы данных выполнена.")
             End Using
         End If
     End Sub
