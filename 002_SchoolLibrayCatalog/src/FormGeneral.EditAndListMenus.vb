@@ -600,7 +600,7 @@ Partial Public Class FormGeneral
     End Sub
 
     '++ 1.2.5. Кнопка "Обмен с др. учреждением в отчётный период (только в авто режиме, т.к. файл программы для будущего или прошл.года)"
-    Private Sub mnuObmenOutAuto_Click(sender As System.Object, e As System.EventArgs) Handles mnuObmenOutSrv.Click
+    Private Sub mnuObmenOutSrv_Click(sender As System.Object, e As System.EventArgs) Handles mnuObmenOutSrv.Click
 
         'Проверка блокировки
         If FrmSetBlck = True Then

@@ -131,7 +131,7 @@ Partial Public Class FormGeneral
     End Sub
 
     'При выборки захолустья пред.блока - читатели              
-    Private Sub BttSeeDlgAbnmUchn_Click(sender As Object, e As EventArgs) Handles BttSeeDlgAbnmUch.Click
+    Private Sub BttSeeDlgAbnmUch_Click(sender As Object, e As EventArgs) Handles BttSeeDlgAbnmUch.Click
         LblDolgSeeInfo.Visible = False
         DGVDlgKlss.Visible = False
         DGVDlgAbnmPrpd.Visible = False

@@ -110,11 +110,7 @@ Partial Public Class FormGeneral
         ToolTip1.SetToolTip(BttMnuSelectionBooks32, "Подбор учебников")
     End Sub
 
-    ''' <summary>
-    ''' This handler is bound by its Handles clause, not by its name, and it serves
-    ''' BttMnuDolgInfo32.
-    ''' </summary>
-    Private Sub ButtonTPanelDolgInformation32_MouseEnter(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BttMnuDolgInfo32.MouseEnter
+    Private Sub BttMnuDolgInfo32_MouseEnter(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BttMnuDolgInfo32.MouseEnter
         ToolTip1.SetToolTip(BttMnuDolgInfo32, "Сведения о должниках")
     End Sub
 
@@ -134,10 +130,7 @@ Partial Public Class FormGeneral
         ToolTip1.SetToolTip(BttMnuSpisanie32, "Списание")
     End Sub
 
-    ''' <summary>
-    ''' This handler is bound by Handles to BttMnuOtchtObespech32, despite the "2" in its name.
-    ''' </summary>
-    Private Sub BttMnuOtchtObespech2_MouseEnter(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BttMnuOtchtObespech32.MouseEnter
+    Private Sub BttMnuOtchtObespech32_MouseEnter(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BttMnuOtchtObespech32.MouseEnter
         ToolTip1.SetToolTip(BttMnuOtchtObespech32, "Книгообеспеченность")
     End Sub
 
@@ -447,10 +440,7 @@ Partial Public Class FormGeneral
 
 #Region "Блокировка выбранной записи от удаления"
 
-    ''' <summary>
-    ''' This handler is bound by Handles to BttBlackRec32.
-    ''' </summary>
-    Private Sub BttBlackRec_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BttBlackRec32.Click
+    Private Sub BttBlackRec32_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BttBlackRec32.Click
         mnuBlackRec.PerformClick()
     End Sub
 
