@@ -13,8 +13,7 @@ Public Class FormScreenSize
     End Sub
 
     Private Sub FormScreenSize_Load(sender As Object, e As EventArgs) Handles Me.Load
-        Dim WorkArea As Rectangle = Screen.FromControl(Me).WorkingArea
-        Bounds = WorkArea
+        Bounds = Screen.FromControl(Me).WorkingArea
         FrmSZSizX = Width : FrmSZSizY = Height
     End Sub
 End Class
