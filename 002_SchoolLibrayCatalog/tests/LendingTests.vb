@@ -299,7 +299,7 @@ Public Class LendingTests
         Assert.Equal("Mukhin Denis", CStr(dolg.DGVAbnmUchn.Rows(0).Cells(4).Value))
         Assert.Equal("Задолженность учеников(абнмт): позиций - 1 (количество учебников - 1)", dolg.LblStatInfo.Text)
         dolg.BttDolgClear.PerformClick()
-        Assert.Equal(CInt(id), dolg.TrUchbnId)
+        Assert.Equal(id, dolg.TrUchbnId)
         Assert.Equal(CInt(pupil), dolg.TrUchnkId)
         Assert.True(Application.OpenForms.Cast(Of Form)().Any(Function(f) f.Name = "FormAbnmntUchn"))
     End Sub
