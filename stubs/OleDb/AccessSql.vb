@@ -26,7 +26,7 @@ Namespace Global.System.Data.OleDb
                                             If m.Value.StartsWith("[") Then Return m.Value.Replace(".", "].[")
                                             Return m.Value
                                         End Function)
-            Return If(limit Is Nothing, s, s.TrimEnd(" "c, ";"c, ChrW(13), ChrW(10)) & limit)
+            Return If(limit Is Nothing, s, s.TrimEnd(" "c, ";"c, ControlChars.Cr, ControlChars.Lf) & limit)
         End Function
 
         Friend Shared Function Julian(d As Date) As Double

@@ -396,9 +396,9 @@ Namespace unvell.ReoGrid
 
         ''' <summary>Writes the clipboard's text table from the selection's first cell on.</summary>
         Public Sub Paste()
-            Dim lines = Clipboard.GetText().Replace(vbCrLf, vbLf).TrimEnd(ChrW(10)).Split(ChrW(10))
+            Dim lines = Clipboard.GetText().Replace(vbCrLf, vbLf).TrimEnd(ControlChars.Lf).Split(ControlChars.Lf)
             For i = 0 To lines.Length - 1
-                Dim parts = lines(i).Split(ChrW(9))
+                Dim parts = lines(i).Split(ControlChars.Tab)
                 For j = 0 To parts.Length - 1
                     Item(Selection.Row + i, Selection.Col + j) = parts(j)
                 Next
