@@ -299,23 +299,23 @@ Partial Public Class FormOtchtPotrebnost
                     End If
                     Dim Ttl01NmUch(DgDt0102UchPrd0102.Rows.Count - 1) As String
                     Dim Ttl02NmAvt(DgDt0102UchPrd0102.Rows.Count - 1) As String
-                    Dim Ttl03NmIzd(DgDt0102UchPrd0102.Rows.Count - 1) As String
-                    Dim Ttl04IzoPdg(DgDt0102UchPrd0102.Rows.Count - 1) As Integer
-                    Dim Ttl14PrdID(DgDt0102UchPrd0102.Rows.Count - 1) As Integer
+                    Dim Ttl03NmKls(DgDt0102UchPrd0102.Rows.Count - 1) As String
+                    Dim Ttl04Kolvo(DgDt0102UchPrd0102.Rows.Count - 1) As Integer
+                    Dim Ttl00IdBook(DgDt0102UchPrd0102.Rows.Count - 1) As Integer
                     Dim CntVstna As Integer = 0 '//Совпадение учебников//
                     Dim DrDt0102UchBook(DgDt0102UchPrd0102.Rows.Count - 1) As DataRow
-                    Dim Pram2(DgDt0102UchPrd0102.Rows.Count - 1) As String
+                    Dim Ttl07PrdID(DgDt0102UchPrd0102.Rows.Count - 1) As String
                     ' The arrays are filled in result order. Ttl01NmUch is column 1, Ttl02NmAvt
-                    ' column 2, Ttl03NmIzd column 3, Ttl04IzoPdg the count in column 4, and Pram2
+                    ' column 2, Ttl03NmKls column 3, Ttl04Kolvo the count in column 4, and Ttl07PrdID
                     ' the subject id in column 7.
                     For i As Integer = 0 To DgDt0102UchPrd0102.Rows.Count - 1
                         CntVstna += 1
-                        Ttl14PrdID(i) = DgDt0102UchPrd0102(i)(0)
+                        Ttl00IdBook(i) = DgDt0102UchPrd0102(i)(0)
                         Ttl01NmUch(i) = DgDt0102UchPrd0102(i)(1)
                         Ttl02NmAvt(i) = DgDt0102UchPrd0102(i)(2)
-                        Ttl03NmIzd(i) = DgDt0102UchPrd0102(i)(3)
-                        Ttl04IzoPdg(i) = DgDt0102UchPrd0102(i)(4)
-                        Pram2(i) = DgDt0102UchPrd0102(i)(7)
+                        Ttl03NmKls(i) = DgDt0102UchPrd0102(i)(3)
+                        Ttl04Kolvo(i) = DgDt0102UchPrd0102(i)(4)
+                        Ttl07PrdID(i) = DgDt0102UchPrd0102(i)(7)
                     Next
                     For d = 0 To CntVstna - 1
                         ' An empty title marks a row already merged into an earlier one. A row
@@ -325,32 +325,32 @@ Partial Public Class FormOtchtPotrebnost
                             Dim KolvoKlsSm As Integer = DgDt0102UchPrd0102(d)(4)
                             ' Rows count as the same book when columns 1, 3 and 2, joined in that
                             ' order, give the same text.
-                            Dim NamePrm1 As String = Ttl01NmUch(d) & Ttl03NmIzd(d) & Ttl02NmAvt(d)
+                            Dim NamePrm1 As String = Ttl01NmUch(d) & Ttl03NmKls(d) & Ttl02NmAvt(d)
                             Dim NameBk As String = Ttl01NmUch(d)
-                            Dim AvtBk As String = Ttl03NmIzd(d)
-                            Dim IzBk As String = Ttl02NmAvt(d)
-                            Dim ChCount As Integer = Pram2(d)
+                            Dim KlsBk As String = Ttl03NmKls(d)
+                            Dim AvtBk As String = Ttl02NmAvt(d)
+                            Dim PrdIdBk As Integer = Ttl07PrdID(d)
                             ' Only later rows are compared, and each match is blanked so the outer
                             ' loop skips it. Example: three matching rows with counts 20, 15 and 5
                             ' become one row with 40.
                             For p = d + 1 To CntVstna - 1
-                                Dim NamePrm2 As String = Ttl01NmUch(p) & Ttl03NmIzd(p) & Ttl02NmAvt(p)
+                                Dim NamePrm2 As String = Ttl01NmUch(p) & Ttl03NmKls(p) & Ttl02NmAvt(p)
                                 If NamePrm1 = NamePrm2 Then
-                                    KolvoKlsSm += Ttl04IzoPdg(p)
+                                    KolvoKlsSm += Ttl04Kolvo(p)
                                     Ttl01NmUch(p) = ""
                                 End If
                             Next
-                            ' In the insert, title takes column 1, autor takes column 2 (IzBk) and
-                            ' klass takes column 3 (AvtBk). obmnexp and spisano are written as 0
+                            ' In the insert, title takes column 1, autor takes column 2 (AvtBk) and
+                            ' klass takes column 3 (KlsBk). obmnexp and spisano are written as 0
                             ' for merged rows.
                             Dim QqAddToBase As New OleDbCommand("INSERT INTO [Tr_00] ([title],[autor],[klass],[kolvo],[obmnexp],[spisano],[predmtid]) VALUES (?,?,?,?,0,0,?)", TmpConStr)
                             QqAddToBase.Parameters.AddWithValue("@title", NameBk)
-                            QqAddToBase.Parameters.AddWithValue("@autor", IzBk)
-                            QqAddToBase.Parameters.AddWithValue("@klass", AvtBk)
+                            QqAddToBase.Parameters.AddWithValue("@autor", AvtBk)
+                            QqAddToBase.Parameters.AddWithValue("@klass", KlsBk)
                             QqAddToBase.Parameters.AddWithValue("@kolvo", KolvoKlsSm)
-                            ' Pram2 holds the id as a string; it is converted to Integer when
-                            ' assigned to ChCount.
-                            QqAddToBase.Parameters.AddWithValue("@predmtid", ChCount)
+                            ' Ttl07PrdID holds the id as a string; it is converted to Integer when
+                            ' assigned to PrdIdBk.
+                            QqAddToBase.Parameters.AddWithValue("@predmtid", PrdIdBk)
                             TmpConStr.Open()
                             QqAddToBase.ExecuteNonQuery()
                             TmpConStr.Close()

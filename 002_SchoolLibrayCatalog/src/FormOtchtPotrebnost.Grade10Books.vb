@@ -333,52 +333,52 @@ Partial Public Class FormOtchtPotrebnost
                     ' Each array has one slot per source row, so index Mfx matches row Mfx of
                     ' TblLcl.
                     ReDim Preserve ID_10x11(Math.Max(40, TblLcl.Rows.Count - 1)), Kolvo_10x11(Math.Max(40, TblLcl.Rows.Count - 1)), ObmenKolvo_10x11(Math.Max(40, TblLcl.Rows.Count - 1)), ObmenUse_10x11(Math.Max(40, TblLcl.Rows.Count - 1))
-                    Dim IDBook(TblLcl.Rows.Count - 1) As String
                     Dim Nazvani(TblLcl.Rows.Count - 1) As String
+                    Dim Klass(TblLcl.Rows.Count - 1) As String
                     Dim Avtor(TblLcl.Rows.Count - 1) As String
                     Dim ObwiOstatok(TblLcl.Rows.Count - 1) As Integer
-                    Dim OldKolvo(TblLcl.Rows.Count - 1) As Integer
+                    Dim IDBook(TblLcl.Rows.Count - 1) As Integer
                     Dim LclCount As Integer = 0
                     Dim rowsLcl(TblLcl.Rows.Count - 1) As DataRow
-                    Dim Klass(TblLcl.Rows.Count - 1) As String
+                    Dim PredmtID(TblLcl.Rows.Count - 1) As String
                     For Mfx As Integer = 0 To TblLcl.Rows.Count - 1
                         LclCount += 1
-                        OldKolvo(Mfx) = TblLcl(Mfx)(0)
-                        IDBook(Mfx) = TblLcl(Mfx)(1)
+                        IDBook(Mfx) = TblLcl(Mfx)(0)
+                        Nazvani(Mfx) = TblLcl(Mfx)(1)
                         Avtor(Mfx) = TblLcl(Mfx)(2)
-                        Nazvani(Mfx) = TblLcl(Mfx)(3)
+                        Klass(Mfx) = TblLcl(Mfx)(3)
                         ObwiOstatok(Mfx) = TblLcl(Mfx)(4)
-                        Klass(Mfx) = TblLcl(Mfx)(7)
+                        PredmtID(Mfx) = TblLcl(Mfx)(7)
                     Next
                     For i As Integer = 0 To LclCount - 1
-                        ' Rows whose IDBook was cleared as duplicates of an earlier row are
+                        ' Rows whose Nazvani was cleared as duplicates of an earlier row are
                         ' skipped here.
-                        If Not IDBook(i) = "" Then
+                        If Not Nazvani(i) = "" Then
                             ' The starting count is column 4 of this row, the same value as
                             ' ObwiOstatok(i). Duplicates add their column 4 to it.
                             Dim OldKolvoLcl As Integer = TblLcl(i)(4)  ' Вносим данные о количестве предыдущего книгообеспечения
-                            Dim OldIdentDataLcl As String = IDBook(i) + Nazvani(i) + Avtor(i)
-                            Dim LclTitle As String = IDBook(i)
-                            Dim LclAutor As String = Nazvani(i)
-                            Dim LclNazvani As String = Avtor(i)
-                            ' Klass holds column 7, the value inserted as [predmtid].
-                            Dim LclPredmtID As Integer = Klass(i)
+                            Dim OldIdentDataLcl As String = Nazvani(i) + Klass(i) + Avtor(i)
+                            Dim LclTitle As String = Nazvani(i)
+                            Dim LclKlass As String = Klass(i)
+                            Dim LclAutor As String = Avtor(i)
+                            ' PredmtID holds column 7, the value inserted as [predmtid].
+                            Dim LclPredmtID As Integer = PredmtID(i)
                             For p As Integer = i + 1 To LclCount - 1
                                 ' The key joins the three text fields; equal keys fold into the
                                 ' first occurrence.
-                                Dim NewIdentDataLcl As String = IDBook(p) + Nazvani(p) + Avtor(p) ' При сравнении используем наименование, автора и название дисциплины
+                                Dim NewIdentDataLcl As String = Nazvani(p) + Klass(p) + Avtor(p) ' При сравнении используем наименование, автора и название дисциплины
                                 If OldIdentDataLcl = NewIdentDataLcl Then ' При совпадении данных, суммируем количество, для устранения повтора записи
                                     OldKolvoLcl = OldKolvoLcl + ObwiOstatok(p) ' При совпадении суммируем количество
-                                    ' Clearing IDBook marks the later duplicate as consumed, so
+                                    ' Clearing Nazvani marks the later duplicate as consumed, so
                                     ' the outer loop skips it and it is never inserted on its own.
-                                    IDBook(p) = ""
+                                    Nazvani(p) = ""
                                 End If
                             Next
                             ' Блок проверки исключения сдвоенных строк на одной параллели, в противном случае корректно рассчитает количество
                             If AutoCreateFill = True Then   ' Затираем совпадение строк для сдвоенных книг параллели 11-х
-                                ' LclAutor holds column 3 of the row, the value that is inserted
+                                ' LclKlass holds column 3 of the row, the value that is inserted
                                 ' as [klass], so this picks the titles shared by 10 and 11.
-                                If LclAutor = "10-11" Then
+                                If LclKlass = "10-11" Then
                                     ' Copies above the grade-10 pupil count are set aside. The row
                                     ' keeps PrlUchnkKlv(10), and the excess goes into Kolvo_10x11
                                     ' at the current slot. Example: 70 copies and 50 pupils leave
@@ -419,8 +419,8 @@ Partial Public Class FormOtchtPotrebnost
                             ' the source row as in Case 0.
                             Dim CmndTmpInsrt As New OleDbCommand("INSERT INTO [Tr_10] ([title],[autor],[klass],[kolvo],[obmnexp],[spisano],[predmtid]) VALUES (?,?,?,?,0,0,?)", TmpConStr)
                             CmndTmpInsrt.Parameters.AddWithValue("@title", LclTitle)
-                            CmndTmpInsrt.Parameters.AddWithValue("@autor", LclNazvani)
-                            CmndTmpInsrt.Parameters.AddWithValue("@klass", LclAutor)
+                            CmndTmpInsrt.Parameters.AddWithValue("@autor", LclAutor)
+                            CmndTmpInsrt.Parameters.AddWithValue("@klass", LclKlass)
                             CmndTmpInsrt.Parameters.AddWithValue("@kolvo", OldKolvoLcl)
                             CmndTmpInsrt.Parameters.AddWithValue("@predmtid", LclPredmtID)
                             TmpConStr.Open()

@@ -349,35 +349,35 @@ Partial Public Class FormOtchtPotrebnost
                     '##################### заполнение временной таблицы выборки по обеспеченности #####################################
                     Dim Uchbnk(DTviborka.Rows.Count - 1) As String
                     Dim Avtor(DTviborka.Rows.Count - 1) As String
-                    Dim Title(DTviborka.Rows.Count - 1) As String
+                    Dim Klass(DTviborka.Rows.Count - 1) As String
                     Dim Kolvo(DTviborka.Rows.Count - 1) As Integer
                     Dim Id(DTviborka.Rows.Count - 1) As Integer
                     Dim KolStr = 0
                     Dim DtRows(DTviborka.Rows.Count - 1) As DataRow
-                    Dim TypType(DTviborka.Rows.Count - 1) As String
+                    Dim PrdID(DTviborka.Rows.Count - 1) As String
                     For I1 = 0 To DTviborka.Rows.Count - 1
                         KolStr = KolStr + 1
                         Id(I1) = DTviborka(I1)(0)
                         Uchbnk(I1) = DTviborka(I1)(1)
                         Avtor(I1) = DTviborka(I1)(2)
-                        Title(I1) = DTviborka(I1)(3)
+                        Klass(I1) = DTviborka(I1)(3)
                         Kolvo(I1) = DTviborka(I1)(4)
-                        TypType(I1) = DTviborka(I1)(7)
+                        PrdID(I1) = DTviborka(I1)(7)
                     Next
-                    ' Books with the same Uchbnk, Title and Avtor are folded into their first
+                    ' Books with the same Uchbnk, Klass and Avtor are folded into their first
                     ' occurrence. The later ones are blanked so this check skips them.
                     For I2 = 0 To KolStr - 1
                         ' A row whose column 1 is empty is never written to Tr_11.
                         If Uchbnk(I2) <> "" Then
                             ' Example: three matching rows of 25, 25 and 30 become one row of 80.
                             Dim Kl As Integer = DTviborka(I2)(4)
-                            Dim Uchbnk2 = Uchbnk(I2) & Title(I2) & Avtor(I2)
+                            Dim Uchbnk2 = Uchbnk(I2) & Klass(I2) & Avtor(I2)
                             Dim Uch = Uchbnk(I2)
-                            Dim Ttl = Title(I2)
+                            Dim Kls = Klass(I2)
                             Dim Avt = Avtor(I2)
-                            Dim IdPrd As Integer = TypType(I2)
+                            Dim IdPrd As Integer = PrdID(I2)
                             For C6 = I2 + 1 To KolStr - 1
-                                Dim Uchbnk3 = Uchbnk(C6) & Title(C6) & Avtor(C6)
+                                Dim Uchbnk3 = Uchbnk(C6) & Klass(C6) & Avtor(C6)
                                 If Uchbnk2 = Uchbnk3 Then
                                     Kl = Kl + Kolvo(C6)
                                     Uchbnk(C6) = ""
@@ -386,7 +386,7 @@ Partial Public Class FormOtchtPotrebnost
 
                             '###### заполнение временной таблицы выборки, проведение автозаполнения учебниками ARМ-10х11 ###############
                             If AutoCreateFill = True Then
-                                If Ttl = "10-11" Then
+                                If Kls = "10-11" Then
                                     Kl = Kolvo_10x11(Indx_10x11)
                                     Indx_10x11 += 1
                                 End If
@@ -394,14 +394,14 @@ Partial Public Class FormOtchtPotrebnost
                             '##########################################################################################################################
 
                             'заполнение временной таблицы выборки
-                            Dim QueryDelTrTabl7 = New OleDbCommand("INSERT INTO [Tr_11] ([title],[autor],[klass],[kolvo],[obmnexp],[spisano],[predmtid]) VALUES (?,?,?,?,0,0,?)", VariablesKit.TmpConStr)
-                            QueryDelTrTabl7.Parameters.AddWithValue("@title", Uch)
-                            QueryDelTrTabl7.Parameters.AddWithValue("@autor", Avt)
-                            QueryDelTrTabl7.Parameters.AddWithValue("@klass", Ttl)
-                            QueryDelTrTabl7.Parameters.AddWithValue("@kolvo", Kl)
-                            QueryDelTrTabl7.Parameters.AddWithValue("@predmtid", IdPrd)
+                            Dim QueryInsTrTabl11 = New OleDbCommand("INSERT INTO [Tr_11] ([title],[autor],[klass],[kolvo],[obmnexp],[spisano],[predmtid]) VALUES (?,?,?,?,0,0,?)", VariablesKit.TmpConStr)
+                            QueryInsTrTabl11.Parameters.AddWithValue("@title", Uch)
+                            QueryInsTrTabl11.Parameters.AddWithValue("@autor", Avt)
+                            QueryInsTrTabl11.Parameters.AddWithValue("@klass", Kls)
+                            QueryInsTrTabl11.Parameters.AddWithValue("@kolvo", Kl)
+                            QueryInsTrTabl11.Parameters.AddWithValue("@predmtid", IdPrd)
                             VariablesKit.TmpConStr.Open()
-                            QueryDelTrTabl7.ExecuteNonQuery()
+                            QueryInsTrTabl11.ExecuteNonQuery()
                             VariablesKit.TmpConStr.Close()
                             Application.DoEvents()
                         End If
@@ -410,17 +410,17 @@ Partial Public Class FormOtchtPotrebnost
 
                     '################################# 2-й список ####################################################################################################################################
                     'заполнение выборки
-                    Dim QueryTrTabl8 = New OleDbCommand("SELECT * FROM [Tr_11]", VariablesKit.TmpConStr)
-                    Dim DATrTabl8 As OleDbDataAdapter
-                    DATrTabl8 = New OleDbDataAdapter(QueryTrTabl8)
-                    Dim DTTrTabl8 As DataTable
-                    DTTrTabl8 = New DataTable
-                    DATrTabl8.Fill(DTTrTabl8)
+                    Dim QueryTrTabl11 = New OleDbCommand("SELECT * FROM [Tr_11]", VariablesKit.TmpConStr)
+                    Dim DATrTabl11 As OleDbDataAdapter
+                    DATrTabl11 = New OleDbDataAdapter(QueryTrTabl11)
+                    Dim DTTrTabl11 As DataTable
+                    DTTrTabl11 = New DataTable
+                    DATrTabl11.Fill(DTTrTabl11)
 
                     Application.DoEvents()
                     ' Rebinding replaces the grid contents, so the filters below work on freshly
                     ' grouped rows.
-                    DGV_Klass11.DataSource = DTTrTabl8
+                    DGV_Klass11.DataSource = DTTrTabl11
                     '########################### фильтр результатов по достаточности количества A5 и не перешедших учебников ###########################################
                     If RbttNoIzo.Checked Then
                         For I3 = DGV_Klass11.RowCount - 1 To 0 Step -1

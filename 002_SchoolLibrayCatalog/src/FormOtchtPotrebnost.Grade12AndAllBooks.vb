@@ -237,7 +237,7 @@ Partial Public Class FormOtchtPotrebnost
                     ' count.
                     Dim NazvUchb(DataTableKlass12All17.Rows.Count - 1) As String
                     Dim AutorUchb(DataTableKlass12All17.Rows.Count - 1) As String
-                    Dim IzdatUchb(DataTableKlass12All17.Rows.Count - 1) As String
+                    Dim KlassUchb(DataTableKlass12All17.Rows.Count - 1) As String
                     Dim KOLVOUchb(DataTableKlass12All17.Rows.Count - 1) As Integer
                     Dim IDOUchb(DataTableKlass12All17.Rows.Count - 1) As Integer
                     Dim Kolvo As Integer = 0
@@ -249,7 +249,7 @@ Partial Public Class FormOtchtPotrebnost
                         NazvUchb(k) = DataTableKlass12All17.Rows(k).Item(1)
                         AutorUchb(k) = DataTableKlass12All17.Rows(k).Item(2)
                         ' The value from column 3 is what gets written into [klass] below.
-                        IzdatUchb(k) = DataTableKlass12All17.Rows(k).Item(3)
+                        KlassUchb(k) = DataTableKlass12All17.Rows(k).Item(3)
                         KOLVOUchb(k) = DataTableKlass12All17.Rows(k).Item(4)
                         PrdmtIDUchb(k) = DataTableKlass12All17.Rows(k).Item(7)
                     Next
@@ -258,22 +258,22 @@ Partial Public Class FormOtchtPotrebnost
                         ' whose title is empty in the source is skipped as well.
                         If NazvUchb(p) <> "" Then
                             ' The running total starts from this row's own kolvo.
-                            Dim Clled As Integer = DataTableKlass12All17.Rows(p).Item(4)
+                            Dim KolvoSumUchb As Integer = DataTableKlass12All17.Rows(p).Item(4)
                             ' The merge key is title, klass value and author joined with no
                             ' separator, for example "Algebra" & "12" & "Ivanov" gives
                             ' "Algebra12Ivanov".
-                            Dim strt = NazvUchb(p) & IzdatUchb(p) & AutorUchb(p)
+                            Dim strt = NazvUchb(p) & KlassUchb(p) & AutorUchb(p)
                             Dim NazvUchbs = NazvUchb(p)
-                            Dim IzdatUchbs = IzdatUchb(p)
+                            Dim KlassUchbs = KlassUchb(p)
                             Dim AutorUchbs = AutorUchb(p)
                             Dim PrdIDUchb As Integer = PrdmtIDUchb(p)
                             For o = p + 1 To Kolvo - 1 Step 1
-                                Dim stph = NazvUchb(o) & IzdatUchb(o) & AutorUchb(o)
+                                Dim stph = NazvUchb(o) & KlassUchb(o) & AutorUchb(o)
                                 ' A later row with the same key adds its kolvo and is blanked so
                                 ' the outer loop skips it. Three matching rows with kolvo 5, 3 and
                                 ' 2 become one row with 10.
                                 If strt = stph Then
-                                    Clled += KOLVOUchb(o)
+                                    KolvoSumUchb += KOLVOUchb(o)
                                     NazvUchb(o) = ""
                                 End If
                             Next
@@ -282,8 +282,8 @@ Partial Public Class FormOtchtPotrebnost
                             Dim CommandAllIns17 As New OleDbCommand("INSERT INTO [Tr_12] ([title],[autor],[klass],[kolvo],[obmnexp],[spisano],[predmtid]) VALUES (?,?,?,?,0,0,?)", TmpConStr)
                             CommandAllIns17.Parameters.AddWithValue("@title", NazvUchbs)
                             CommandAllIns17.Parameters.AddWithValue("@autor", AutorUchbs)
-                            CommandAllIns17.Parameters.AddWithValue("@klass", IzdatUchbs)
-                            CommandAllIns17.Parameters.AddWithValue("@kolvo", Clled)
+                            CommandAllIns17.Parameters.AddWithValue("@klass", KlassUchbs)
+                            CommandAllIns17.Parameters.AddWithValue("@kolvo", KolvoSumUchb)
                             CommandAllIns17.Parameters.AddWithValue("@predmtid", PrdIDUchb)
                             TmpConStr.Open()
                             CommandAllIns17.ExecuteNonQuery()

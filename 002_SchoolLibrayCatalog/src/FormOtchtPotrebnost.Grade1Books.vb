@@ -171,7 +171,7 @@ Partial Public Class FormOtchtPotrebnost
                         ' These edits and the row removals below change only the grid's DataTbl.
                         ' Nothing here writes them back to Tr_01.
                         If ChkBoxAzbukaType.Checked = True Then
-                            Dim qypp As Boolean = False
+                            Dim AzbukaFound As Boolean = False
                             For kp = 0 To DGV_Klass01.Rows.Count - 1
                                 ' This matches titles that start or end with "Азбука", with either
                                 ' case of the first letter. Left and Right also cover a title that
@@ -183,13 +183,13 @@ Partial Public Class FormOtchtPotrebnost
                                     ' same id, and that id lands at position id - 1, which the
                                     ' subject-join lookup relies on.
                                     DGV_Klass01.Rows(kp).Cells(7).Value = DT_UchPrdmt.Rows.Count + 1
-                                    qypp = True
+                                    AzbukaFound = True
                                 End If
                             Next
                             ' One DT_UchPrdmt row is added per run that finds a match. DT_UchPrdmt
                             ' is not cleared here, so a later run numbers its row from the grown
                             ' table.
-                            If qypp = True Then
+                            If AzbukaFound = True Then
                                 Dim RowDT As DataRow = DT_UchPrdmt.NewRow()
                                 RowDT.Item("id") = DT_UchPrdmt.Rows.Count + 1
                                 RowDT.Item("predmet") = "Азбука"
@@ -584,30 +584,30 @@ Partial Public Class FormOtchtPotrebnost
                     Else
                         ReDim Preserve ID_1x2(Math.Max(10, DTSelectSpisok.Rows.Count - 1)), Kolvo_1x2(Math.Max(10, DTSelectSpisok.Rows.Count - 1)), ObmenKolvo_1x2(Math.Max(10, DTSelectSpisok.Rows.Count - 1)), ObmenUse_1x2(Math.Max(10, DTSelectSpisok.Rows.Count - 1))
                         ReDim Preserve ID_1x2x3x4(Math.Max(5, DTSelectSpisok.Rows.Count - 1)), Kolvo_1x2x3x4(Math.Max(5, DTSelectSpisok.Rows.Count - 1)), ObmenKolvo_1x2x3x4(Math.Max(5, DTSelectSpisok.Rows.Count - 1)), ObmenUse_1x2x3x4(Math.Max(5, DTSelectSpisok.Rows.Count - 1))
-                        Dim IDStrArr0x As Integer
+                        Dim CntStrArr0x As Integer
                         Dim TitleStrArr0x As String()
                         Dim AutorStrArr0x As String()
                         Dim KlassStrArr0x As String()
                         Dim KolvoStrArr0x As Integer()
-                        Dim PrdmtStrArr0x As Integer()
-                        Dim ObmenStrArr0x As String()
+                        Dim IDStrArr0x As Integer()
+                        Dim PrdmtStrArr0x As String()
                         TitleStrArr0x = New String(DTSelectSpisok.Rows.Count - 1) {}
                         KlassStrArr0x = New String(DTSelectSpisok.Rows.Count - 1) {}
                         AutorStrArr0x = New String(DTSelectSpisok.Rows.Count - 1) {}
                         KolvoStrArr0x = New Integer(DTSelectSpisok.Rows.Count - 1) {}
-                        PrdmtStrArr0x = New Integer(DTSelectSpisok.Rows.Count - 1) {}
-                        IDStrArr0x = 0
+                        IDStrArr0x = New Integer(DTSelectSpisok.Rows.Count - 1) {}
+                        CntStrArr0x = 0
                         Dim DRM0x As DataRow() = New DataRow(DTSelectSpisok.Rows.Count - 1) {}
-                        ObmenStrArr0x = New String(DTSelectSpisok.Rows.Count - 1) {}
-                        ' IDStrArr0x ends equal to the row count and bounds the merge loop below.
+                        PrdmtStrArr0x = New String(DTSelectSpisok.Rows.Count - 1) {}
+                        ' CntStrArr0x ends equal to the row count and bounds the merge loop below.
                         For i0x = 0 To DTSelectSpisok.Rows.Count - 1
-                            IDStrArr0x = IDStrArr0x + 1
-                            PrdmtStrArr0x(i0x) = DTSelectSpisok(i0x).Item(0)
+                            CntStrArr0x = CntStrArr0x + 1
+                            IDStrArr0x(i0x) = DTSelectSpisok(i0x).Item(0)
                             TitleStrArr0x(i0x) = DTSelectSpisok(i0x).Item(1)
                             AutorStrArr0x(i0x) = DTSelectSpisok(i0x).Item(2)
                             KlassStrArr0x(i0x) = DTSelectSpisok(i0x).Item(3)
                             KolvoStrArr0x(i0x) = DTSelectSpisok(i0x).Item(4)
-                            ObmenStrArr0x(i0x) = DTSelectSpisok(i0x).Item(7)
+                            PrdmtStrArr0x(i0x) = DTSelectSpisok(i0x).Item(7)
                         Next
 
 
@@ -616,7 +616,7 @@ Partial Public Class FormOtchtPotrebnost
                         Dim AutorStr01 As String
                         Dim KlassStr01 As String
                         Dim KolvoStr01 As Integer
-                        Dim ObmenStr01 As Integer
+                        Dim PrdmtStr01 As Integer
                         Dim StrTitlAutr05 As String
                         ' Rows whose title, grade and author concatenate to the same key are
                         ' merged, and their counts are summed into the first occurrence. Later
@@ -624,15 +624,15 @@ Partial Public Class FormOtchtPotrebnost
                         ' three rows with one title, grade "1" and author, holding 10, 5 and 3
                         ' copies, become one row of 18. A row whose title is already empty is
                         ' skipped and never inserted.
-                        For i1x1 = 0 To IDStrArr0x - 1 '1
+                        For i1x1 = 0 To CntStrArr0x - 1 '1
                             If TitleStrArr0x(i1x1) <> "" Then '2
                                 KolvoStr01 = DTSelectSpisok(i1x1).Item(4)
                                 StrTitlAutr = TitleStrArr0x(i1x1) & KlassStrArr0x(i1x1) & AutorStrArr0x(i1x1)
                                 TitleStr01 = TitleStrArr0x(i1x1)
                                 KlassStr01 = KlassStrArr0x(i1x1)
                                 AutorStr01 = AutorStrArr0x(i1x1)
-                                ObmenStr01 = ObmenStrArr0x(i1x1)
-                                For i1x2 = i1x1 + 1 To IDStrArr0x - 1 '3
+                                PrdmtStr01 = PrdmtStrArr0x(i1x1)
+                                For i1x2 = i1x1 + 1 To CntStrArr0x - 1 '3
                                     StrTitlAutr05 = TitleStrArr0x(i1x2) & KlassStrArr0x(i1x2) & AutorStrArr0x(i1x2)
                                     If StrTitlAutr = StrTitlAutr05 Then '4
                                         KolvoStr01 += KolvoStrArr0x(i1x2)
@@ -717,13 +717,13 @@ Partial Public Class FormOtchtPotrebnost
                                     End If
                                 End If
                                 ' Unlike ReqType 0, obmnexp and spisano are written as 0. predmtid
-                                ' gets ObmenStr01, which holds item 7 of the query row.
+                                ' gets PrdmtStr01, which holds item 7 of the query row.
                                 Dim InsertQueryText As New OleDbCommand("INSERT INTO [Tr_01] ([title],[autor],[klass],[kolvo],[obmnexp],[spisano],[predmtid]) VALUES (?,?,?,?,0,0,?)", TmpConStr)
                                 InsertQueryText.Parameters.AddWithValue("@title", TitleStr01)
                                 InsertQueryText.Parameters.AddWithValue("@autor", AutorStr01)
                                 InsertQueryText.Parameters.AddWithValue("@klass", KlassStr01)
                                 InsertQueryText.Parameters.AddWithValue("@kolvo", KolvoStr01)
-                                InsertQueryText.Parameters.AddWithValue("@predmtid", ObmenStr01)
+                                InsertQueryText.Parameters.AddWithValue("@predmtid", PrdmtStr01)
                                 TmpConStr.Open()
                                 InsertQueryText.ExecuteNonQuery()
                                 TmpConStr.Close()
@@ -740,15 +740,15 @@ Partial Public Class FormOtchtPotrebnost
                         ' This is the same Азбука renaming as in ReqType 0, applied to the merged
                         ' rows.
                         If ChkBoxAzbukaType.Checked = True Then
-                            Dim qypp As Boolean = False
+                            Dim AzbukaFound As Boolean = False
                             For kp = 0 To DGV_Klass01.Rows.Count - 1
                                 If Strings.Right(DGV_Klass01.Rows(kp).Cells(1).Value, 6) = "Азбука" Or Strings.Right(DGV_Klass01.Rows(kp).Cells(1).Value, 6) = "азбука" Or Strings.Left(DGV_Klass01.Rows(kp).Cells(1).Value, 6) = "Азбука" Or Strings.Left(DGV_Klass01.Rows(kp).Cells(1).Value, 6) = "азбука" Or DGV_Klass01.Rows(kp).Cells(1).Value = "Азбука" Or DGV_Klass01.Rows(kp).Cells(1).Value = "азбука" Then
                                     DGV_Klass01.Rows(kp).Cells(1).Value = "Азбука"
                                     DGV_Klass01.Rows(kp).Cells(7).Value = DT_UchPrdmt.Rows.Count + 1
-                                    qypp = True
+                                    AzbukaFound = True
                                 End If
                             Next
-                            If qypp = True Then
+                            If AzbukaFound = True Then
                                 Dim RowDT As DataRow = DT_UchPrdmt.NewRow()
                                 RowDT.Item("id") = DT_UchPrdmt.Rows.Count + 1
                                 RowDT.Item("predmet") = "Азбука"

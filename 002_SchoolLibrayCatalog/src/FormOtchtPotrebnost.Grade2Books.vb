@@ -22,9 +22,9 @@ Partial Public Class FormOtchtPotrebnost
             Dim Indx_p, varRow, J_start, WhrKlss02, KolvoStrok As Integer
             Dim CmndDlt As OleDbCommand
             Dim OsnvaName(), AutorName(), KlassName(), FullUchName() As String
-            Dim KolvoRow04(), ID_Prdmt() As Integer
+            Dim KolvoRow04(), ID_Book02() As Integer
             Dim IDroww_1x2x3x4() As DataRow
-            Dim IDPrdmt As Integer
+            Dim KolvoBook02 As Integer
             Dim CmndSelect2, CmndSelect03 As OleDbCommand
             Dim DtAdptr2, DTadptr03 As OleDbDataAdapter
             Dim DtTble2, DtTble03 As DataTable
@@ -32,7 +32,7 @@ Partial Public Class FormOtchtPotrebnost
             Dim KolvoRow02 As Integer
             Dim TmpFilename2 As String
             Dim fullUchb02, fullUchb As String
-            Dim TmpText09, TmpText10, TmpText11 As String
+            Dim TmpKlass02, TmpTitle02, TmpAutor02 As String
             Dim idPredmt02, ukvo_1x2, ukvo_1x2x3x4, ukvo_5, kolvoUchebn02, kolvoUchebnik, klassUchebn02, klassUchebnik, IndxRow, IndxCol As Integer
             Dim CmndSelect02 As OleDbCommand
             Dim DtAdptr02 As OleDbDataAdapter
@@ -41,7 +41,7 @@ Partial Public Class FormOtchtPotrebnost
             Dim cm As DataGridViewCell
             Dim razdelPUtxt() As String
             Dim razdelPUint() As Integer
-            Dim DvnHext(,) As Double
+            Dim KabntArr(,) As Double
 #Disable Warning BC42105 ' Функция не всех путей возвращает значение
 #Disable Warning BC42105 ' Функция не всех путей возвращает значение
 
@@ -185,18 +185,18 @@ Partial Public Class FormOtchtPotrebnost
                             ' Only rows for grade "2" alone move into the classroom totals. Shared
                             ' 1-2 and 1-2-3-4 sets of the same subject stay in the grid.
                             If DGV_Klass02.Rows(i).Cells(7).Value = 10 And DGV_Klass02.Rows(i).Cells(3).Value = "2" Then
-                                ' Arrays are reference types, so DvnHext points at IzoKabnt itself
+                                ' Arrays are reference types, so KabntArr points at IzoKabnt itself
                                 ' and the additions change IzoKabnt. Row 2 is grade 2: column 0
                                 ' gathers copies, and column 1 gets the classroom count from
                                 ' UpDwnKlvIzo.
-                                DvnHext = IzoKabnt
-                                DvnHext(2, 0) += DGV_Klass02.Rows(i).Cells(4).Value
+                                KabntArr = IzoKabnt
+                                KabntArr(2, 0) += DGV_Klass02.Rows(i).Cells(4).Value
                                 ' KolvoIzo is local and starts at 0, so the classroom count is
                                 ' added once per run of this handler, on the first matching row
                                 ' only.
                                 If KolvoIzo = 0 Then
-                                    DvnHext = IzoKabnt
-                                    DvnHext(2, 1) = DvnHext(2, 1) + UpDwnKlvIzo.Value
+                                    KabntArr = IzoKabnt
+                                    KabntArr(2, 1) = KabntArr(2, 1) + UpDwnKlvIzo.Value
                                 End If
                                 DGV_Klass02.Rows.RemoveAt(i)
                                 KolvoIzo += 1
@@ -208,11 +208,11 @@ Partial Public Class FormOtchtPotrebnost
                     If RbttKlvMus.Checked = True Then
                         For i = DGV_Klass02.RowCount - 1 To 0 Step -1
                             If DGV_Klass02.Rows(i).Cells(7).Value = 21 And DGV_Klass02.Rows(i).Cells(3).Value = "2" Then
-                                DvnHext = MusKabnt
-                                DvnHext(2, 0) += DGV_Klass02.Rows(i).Cells(4).Value
+                                KabntArr = MusKabnt
+                                KabntArr(2, 0) += DGV_Klass02.Rows(i).Cells(4).Value
                                 If KolvoMus = 0 Then
-                                    DvnHext = MusKabnt
-                                    DvnHext(2, 1) = DvnHext(2, 1) + UpDwnKlvMusic.Value
+                                    KabntArr = MusKabnt
+                                    KabntArr(2, 1) = KabntArr(2, 1) + UpDwnKlvMusic.Value
                                 End If
                                 DGV_Klass02.Rows.RemoveAt(i)
                                 KolvoMus += 1
@@ -222,11 +222,11 @@ Partial Public Class FormOtchtPotrebnost
                     If RbttKlvTech.Checked = True Then
                         For i = DGV_Klass02.RowCount - 1 To 0 Step -1
                             If DGV_Klass02.Rows(i).Cells(7).Value = 34 And DGV_Klass02.Rows(i).Cells(3).Value = "2" Then
-                                DvnHext = TehKabnt
-                                DvnHext(2, 0) += DGV_Klass02.Rows(i).Cells(4).Value
+                                KabntArr = TehKabnt
+                                KabntArr(2, 0) += DGV_Klass02.Rows(i).Cells(4).Value
                                 If KolvoTech = 0 Then
-                                    DvnHext = TehKabnt
-                                    DvnHext(2, 1) = DvnHext(2, 1) + UpDwnKlvTechno.Value
+                                    KabntArr = TehKabnt
+                                    KabntArr(2, 1) = KabntArr(2, 1) + UpDwnKlvTechno.Value
                                 End If
                                 DGV_Klass02.Rows.RemoveAt(i)
                                 KolvoTech += 1
@@ -236,11 +236,11 @@ Partial Public Class FormOtchtPotrebnost
                     If RbttKlvFiz.Checked = True Then
                         For i = DGV_Klass02.RowCount - 1 To 0 Step -1
                             If DGV_Klass02.Rows(i).Cells(7).Value = 36 And DGV_Klass02.Rows(i).Cells(3).Value = "2" Then
-                                DvnHext = FizKabnt
-                                DvnHext(2, 0) += DGV_Klass02.Rows(i).Cells(4).Value
+                                KabntArr = FizKabnt
+                                KabntArr(2, 0) += DGV_Klass02.Rows(i).Cells(4).Value
                                 If KolvoFiz = 0 Then
-                                    DvnHext = FizKabnt
-                                    DvnHext(2, 1) = DvnHext(2, 1) + UpDwnKlvFizra.Value
+                                    KabntArr = FizKabnt
+                                    KabntArr(2, 1) = KabntArr(2, 1) + UpDwnKlvFizra.Value
                                 End If
                                 DGV_Klass02.Rows.RemoveAt(i)
                                 KolvoFiz += 1
@@ -344,7 +344,7 @@ Partial Public Class FormOtchtPotrebnost
                     ReDim KlassName(0 To Klss02DtTble.Rows.Count - 1)
                     ReDim AutorName(0 To Klss02DtTble.Rows.Count - 1)
                     ReDim KolvoRow04(0 To Klss02DtTble.Rows.Count - 1)
-                    ReDim ID_Prdmt(0 To Klss02DtTble.Rows.Count - 1)
+                    ReDim ID_Book02(0 To Klss02DtTble.Rows.Count - 1)
                     KolvoStrok = 0
                     ReDim IDroww_1x2x3x4(0 To Klss02DtTble.Rows.Count - 1)
                     ReDim razdelPUtxt(0 To Klss02DtTble.Rows.Count - 1)
@@ -353,7 +353,7 @@ Partial Public Class FormOtchtPotrebnost
 
                         KolvoStrok += 1
                         ' Класс
-                        ID_Prdmt(Indx_p) = Klss02DtTble.Rows(Indx_p).Item(0)
+                        ID_Book02(Indx_p) = Klss02DtTble.Rows(Indx_p).Item(0)
                         OsnvaName(Indx_p) = Klss02DtTble.Rows(Indx_p).Item(1)
                         AutorName(Indx_p) = Klss02DtTble.Rows(Indx_p).Item(2)
                         KlassName(Indx_p) = Klss02DtTble.Rows(Indx_p).Item(3)
@@ -369,17 +369,17 @@ Partial Public Class FormOtchtPotrebnost
 
                         If Not OsnvaName(Indx_p) = "" Then
 
-                            ' IDPrdmt holds a copy count here. It starts from column 4 of the
+                            ' KolvoBook02 holds a copy count here. It starts from column 4 of the
                             ' first occurrence and then gathers the counts of the later
                             ' duplicates.
-                            IDPrdmt = Klss02DtTble.Rows(Indx_p).Item(4)
+                            KolvoBook02 = Klss02DtTble.Rows(Indx_p).Item(4)
                             ' Rows count as duplicates when title, grade and author joined
                             ' together are equal. The first occurrence keeps its subject id, and
                             ' later matches are added into it.
                             fullUchb02 = OsnvaName(Indx_p) & KlassName(Indx_p) & AutorName(Indx_p)
-                            TmpText10 = OsnvaName(Indx_p)
-                            TmpText09 = KlassName(Indx_p)
-                            TmpText11 = AutorName(Indx_p)
+                            TmpTitle02 = OsnvaName(Indx_p)
+                            TmpKlass02 = KlassName(Indx_p)
+                            TmpAutor02 = AutorName(Indx_p)
 
                             ' The subject id arrives from column 7 as text and is converted with
                             ' CInt, so a non-numeric value throws here.
@@ -389,7 +389,7 @@ Partial Public Class FormOtchtPotrebnost
                                 fullUchb = OsnvaName(B) & KlassName(B) & AutorName(B)
 
                                 If fullUchb02 = fullUchb Then
-                                    IDPrdmt += KolvoRow04(B)
+                                    KolvoBook02 += KolvoRow04(B)
                                     ' An empty title marks a row as already merged, so the outer
                                     ' loop skips it.
                                     OsnvaName(B) = ""
@@ -398,45 +398,45 @@ Partial Public Class FormOtchtPotrebnost
                             Next B
                             ' Autocreate без параегр.Добавить книгу=Выбранной !!!! 
                             If AutoCreateFill = True Then
-                                If TmpText09 = "1-2" Then
+                                If TmpKlass02 = "1-2" Then
                                     ' Indx_1x2 and Indx_1x2x3x4 start at 0 on each run and advance
                                     ' once per shared row. The n-th shared row met here therefore
                                     ' takes the n-th entry of its Kolvo array, and a different row
                                     ' order from the query changes which entry each set gets.
-                                    IDPrdmt = CInt(Kolvo_1x2(Indx_1x2))
+                                    KolvoBook02 = CInt(Kolvo_1x2(Indx_1x2))
                                     Indx_1x2 += 1
-                                ElseIf TmpText09 = "1-2-3-4" Then
+                                ElseIf TmpKlass02 = "1-2-3-4" Then
                                     ' Shared 1-2-3-4 sets are handed out grade by grade. Grade 2
                                     ' takes at most its pupil count PrlUchnkKlv(2), and the rest
                                     ' stays in Kolvo_1x2x3x4 for the next grade. Example: 100
                                     ' copies for 27 pupils give 27 here and leave 73.
-                                    IDPrdmt = CInt(Kolvo_1x2x3x4(Indx_1x2x3x4))
+                                    KolvoBook02 = CInt(Kolvo_1x2x3x4(Indx_1x2x3x4))
 
-                                    If IDPrdmt >= PrlUchnkKlv(2) Then
-                                        Kolvo_1x2x3x4(Indx_1x2x3x4) = IDPrdmt - PrlUchnkKlv(2)
+                                    If KolvoBook02 >= PrlUchnkKlv(2) Then
+                                        Kolvo_1x2x3x4(Indx_1x2x3x4) = KolvoBook02 - PrlUchnkKlv(2)
                                         ' ID_1x2x3x4 keeps column 0 of the source row for the
                                         ' shared set just handed out, whichever way the stock was
                                         ' split.
                                         ID_1x2x3x4(Indx_1x2x3x4) = Klss02DtTble.Rows(Indx_p).Item(0)
-                                        IDPrdmt = PrlUchnkKlv(2)
+                                        KolvoBook02 = PrlUchnkKlv(2)
                                         Indx_1x2x3x4 += 1
-                                    ElseIf IDPrdmt < PrlUchnkKlv(2) Then
+                                    ElseIf KolvoBook02 < PrlUchnkKlv(2) Then
                                         ' ОБМЕН = ДА для 1-2-3-4 , СПИСАНИЕ = НЕТ ~ Суммировать с обменным..(объединить)
                                         If ReqObmen = True And ObmenUse_1x2x3x4(Indx_1x2x3x4) = False Then
-                                            IDPrdmt += ObmenKolvo_1x2x3x4(Indx_1x2x3x4)
+                                            KolvoBook02 += ObmenKolvo_1x2x3x4(Indx_1x2x3x4)
                                         End If
                                         ' If the set is still short after exchange, grade 2 takes
                                         ' the whole stock. The shown count stays below the pupil
                                         ' count and nothing is carried on to the next grade.
-                                        If IDPrdmt < PrlUchnkKlv(2) Then
+                                        If KolvoBook02 < PrlUchnkKlv(2) Then
                                             Kolvo_1x2x3x4(Indx_1x2x3x4) = 0
                                             ID_1x2x3x4(Indx_1x2x3x4) = Klss02DtTble.Rows(Indx_p).Item(0)
                                             Indx_1x2x3x4 += 1
 
-                                        ElseIf IDPrdmt >= PrlUchnkKlv(2) Then
-                                            Kolvo_1x2x3x4(Indx_1x2x3x4) = IDPrdmt - PrlUchnkKlv(2)
+                                        ElseIf KolvoBook02 >= PrlUchnkKlv(2) Then
+                                            Kolvo_1x2x3x4(Indx_1x2x3x4) = KolvoBook02 - PrlUchnkKlv(2)
                                             ID_1x2x3x4(Indx_1x2x3x4) = Klss02DtTble.Rows(Indx_p).Item(0)
-                                            IDPrdmt = PrlUchnkKlv(2)
+                                            KolvoBook02 = PrlUchnkKlv(2)
                                             Indx_1x2x3x4 += 1
                                         End If
 
@@ -448,10 +448,10 @@ Partial Public Class FormOtchtPotrebnost
                             ' One Tr_02 row is written per distinct book, holding the summed or
                             ' shared count.
                             CmndTmpInsert = New OleDbCommand("INSERT INTO [Tr_02] ([title],[autor],[klass],[kolvo],[obmnexp],[spisano],[predmtid]) VALUES (?,?,?,?,?,?,?)", TmpConStr)
-                            CmndTmpInsert.Parameters.AddWithValue("@title", TmpText10)
-                            CmndTmpInsert.Parameters.AddWithValue("@autor", TmpText11)
-                            CmndTmpInsert.Parameters.AddWithValue("@klass", TmpText09)
-                            CmndTmpInsert.Parameters.AddWithValue("@kolvo", IDPrdmt)
+                            CmndTmpInsert.Parameters.AddWithValue("@title", TmpTitle02)
+                            CmndTmpInsert.Parameters.AddWithValue("@autor", TmpAutor02)
+                            CmndTmpInsert.Parameters.AddWithValue("@klass", TmpKlass02)
+                            CmndTmpInsert.Parameters.AddWithValue("@kolvo", KolvoBook02)
                             ' Merged rows carry no exchange or write-off data; both fields are
                             ' written as 0.
                             CmndTmpInsert.Parameters.AddWithValue("@obmnexp", 0)
@@ -514,11 +514,11 @@ Partial Public Class FormOtchtPotrebnost
                     If RbttKlvIzo.Checked = True Then
                         For i = DGV_Klass02.RowCount - 1 To 0 Step -1
                             If DGV_Klass02.Rows(i).Cells(7).Value = 10 And DGV_Klass02.Rows(i).Cells(3).Value = "2" Then
-                                DvnHext = IzoKabnt
-                                DvnHext(2, 0) += DGV_Klass02.Rows(i).Cells(4).Value
+                                KabntArr = IzoKabnt
+                                KabntArr(2, 0) += DGV_Klass02.Rows(i).Cells(4).Value
                                 If KolvoIzo = 0 Then
-                                    DvnHext = IzoKabnt
-                                    DvnHext(2, 1) = DvnHext(2, 1) + UpDwnKlvIzo.Value
+                                    KabntArr = IzoKabnt
+                                    KabntArr(2, 1) = KabntArr(2, 1) + UpDwnKlvIzo.Value
                                 End If
                                 DGV_Klass02.Rows.RemoveAt(i)
                                 KolvoIzo += 1
@@ -528,11 +528,11 @@ Partial Public Class FormOtchtPotrebnost
                     If RbttKlvMus.Checked = True Then
                         For i = DGV_Klass02.RowCount - 1 To 0 Step -1
                             If DGV_Klass02.Rows(i).Cells(7).Value = 21 And DGV_Klass02.Rows(i).Cells(3).Value = "2" Then
-                                DvnHext = MusKabnt
-                                DvnHext(2, 0) += DGV_Klass02.Rows(i).Cells(4).Value
+                                KabntArr = MusKabnt
+                                KabntArr(2, 0) += DGV_Klass02.Rows(i).Cells(4).Value
                                 If KolvoMus = 0 Then
-                                    DvnHext = MusKabnt
-                                    DvnHext(2, 1) = DvnHext(2, 1) + UpDwnKlvMusic.Value
+                                    KabntArr = MusKabnt
+                                    KabntArr(2, 1) = KabntArr(2, 1) + UpDwnKlvMusic.Value
                                 End If
                                 DGV_Klass02.Rows.RemoveAt(i)
                                 KolvoMus += 1
@@ -542,11 +542,11 @@ Partial Public Class FormOtchtPotrebnost
                     If RbttKlvTech.Checked = True Then
                         For i = DGV_Klass02.RowCount - 1 To 0 Step -1
                             If DGV_Klass02.Rows(i).Cells(7).Value = 34 And DGV_Klass02.Rows(i).Cells(3).Value = "2" Then
-                                DvnHext = TehKabnt
-                                DvnHext(2, 0) += DGV_Klass02.Rows(i).Cells(4).Value
+                                KabntArr = TehKabnt
+                                KabntArr(2, 0) += DGV_Klass02.Rows(i).Cells(4).Value
                                 If KolvoTech = 0 Then
-                                    DvnHext = TehKabnt
-                                    DvnHext(2, 1) = DvnHext(2, 1) + UpDwnKlvTechno.Value
+                                    KabntArr = TehKabnt
+                                    KabntArr(2, 1) = KabntArr(2, 1) + UpDwnKlvTechno.Value
                                 End If
                                 DGV_Klass02.Rows.RemoveAt(i)
                                 KolvoTech += 1
@@ -556,11 +556,11 @@ Partial Public Class FormOtchtPotrebnost
                     If RbttKlvFiz.Checked = True Then
                         For i = DGV_Klass02.RowCount - 1 To 0 Step -1
                             If DGV_Klass02.Rows(i).Cells(7).Value = 36 And DGV_Klass02.Rows(i).Cells(3).Value = "2" Then
-                                DvnHext = FizKabnt
-                                DvnHext(2, 0) += DGV_Klass02.Rows(i).Cells(4).Value
+                                KabntArr = FizKabnt
+                                KabntArr(2, 0) += DGV_Klass02.Rows(i).Cells(4).Value
                                 If KolvoFiz = 0 Then
-                                    DvnHext = FizKabnt
-                                    DvnHext(2, 1) = DvnHext(2, 1) + UpDwnKlvFizra.Value
+                                    KabntArr = FizKabnt
+                                    KabntArr(2, 1) = KabntArr(2, 1) + UpDwnKlvFizra.Value
                                 End If
                                 DGV_Klass02.Rows.RemoveAt(i)
                                 KolvoFiz += 1

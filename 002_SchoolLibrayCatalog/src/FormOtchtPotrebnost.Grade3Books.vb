@@ -383,21 +383,21 @@ Partial Public Class FormOtchtPotrebnost
                     ' valid.
                     ReDim Preserve ID_3x4(Math.Max(10, DTTbl03_1.Rows.Count - 1)), Kolvo_3x4(Math.Max(10, DTTbl03_1.Rows.Count - 1)), ObmenKolvo_3x4(Math.Max(10, DTTbl03_1.Rows.Count - 1)), ObmenUse_3x4(Math.Max(10, DTTbl03_1.Rows.Count - 1))
                     Dim NameBook() As String = New String(DTTbl03_1.Rows.Count - 1) {}
-                    Dim PredmtBook() As String = New String(DTTbl03_1.Rows.Count - 1) {}
+                    Dim KlassBook() As String = New String(DTTbl03_1.Rows.Count - 1) {}
                     Dim AvtorBook() As String = New String(DTTbl03_1.Rows.Count - 1) {}
                     Dim KolvoBook() As Integer = New Integer(DTTbl03_1.Rows.Count - 1) {}
-                    Dim IDPredmtsBook() As Integer = New Integer(DTTbl03_1.Rows.Count - 1) {}
+                    Dim IDBook() As Integer = New Integer(DTTbl03_1.Rows.Count - 1) {}
                     CountBook = 0
                     Dim NewWhereStr() As DataRow = New DataRow(DTTbl03_1.Rows.Count - 1) {}
-                    Dim IDPredmtsMinus() As String = New String(DTTbl03_1.Rows.Count - 1) {}
+                    Dim IDPredmtsBook() As String = New String(DTTbl03_1.Rows.Count - 1) {}
                     For n = 0 To DTTbl03_1.Rows.Count - 1 Step 1
                         CountBook = CountBook + 1
-                        IDPredmtsBook(n) = DTTbl03_1(n)(0)
+                        IDBook(n) = DTTbl03_1(n)(0)
                         NameBook(n) = DTTbl03_1(n)(1)
                         AvtorBook(n) = DTTbl03_1(n)(2)
-                        PredmtBook(n) = DTTbl03_1(n)(3)
+                        KlassBook(n) = DTTbl03_1(n)(3)
                         KolvoBook(n) = DTTbl03_1(n)(4)
-                        IDPredmtsMinus(n) = DTTbl03_1(n)(7)
+                        IDPredmtsBook(n) = DTTbl03_1(n)(7)
                     Next
                     ' Rows are handled in query order, and the first occurrence of each title
                     ' keeps the merged total.
@@ -408,13 +408,13 @@ Partial Public Class FormOtchtPotrebnost
                             Dim SumKolvoBooks As Integer = DTTbl03_1(n)(4)
                             ' The key joins title, class and author with no separator. Copies are
                             ' added together only when all three strings match.
-                            Dim BookStr As String = NameBook(n) & PredmtBook(n) & AvtorBook(n)
+                            Dim BookStr As String = NameBook(n) & KlassBook(n) & AvtorBook(n)
                             Dim MainNBook As String = NameBook(n)
-                            Dim MainPBook As String = PredmtBook(n)
+                            Dim MainKBook As String = KlassBook(n)
                             Dim MainABook As String = AvtorBook(n)
-                            Dim MainOBookID As Integer = IDPredmtsMinus(n)
+                            Dim MainPBookID As Integer = IDPredmtsBook(n)
                             For m = n + 1 To CountBook - 1 Step 1
-                                Dim BookStr2 As String = NameBook(m) & PredmtBook(m) & AvtorBook(m)
+                                Dim BookStr2 As String = NameBook(m) & KlassBook(m) & AvtorBook(m)
                                 If BookStr = BookStr2 Then
                                     SumKolvoBooks += KolvoBook(m)
                                     ' An empty name marks a row as already merged, so the outer
@@ -426,7 +426,7 @@ Partial Public Class FormOtchtPotrebnost
                             ' The carry-over between grades happens only during automatic filling.
                             ' Otherwise each title shows its own total.
                             If AutoCreateFill = True Then
-                                If MainPBook = "3-4" Then
+                                If MainKBook = "3-4" Then
                                     ' A shared "3-4" title serves grade 3 first, up to its pupil
                                     ' count, and the rest is kept in Kolvo_3x4 for grade 4.
                                     ' Example: 70 copies and 52 pupils show 52 here and keep 18.
@@ -457,7 +457,7 @@ Partial Public Class FormOtchtPotrebnost
                                             Indx_3x4 = Indx_3x4 + 1
                                         End If
                                     End If
-                                ElseIf MainPBook = "1-2-3-4" Then
+                                ElseIf MainKBook = "1-2-3-4" Then
                                     ' For a "1-2-3-4" title, this grade's own copy count is
                                     ' replaced by what earlier grades left in slot Indx_1x2x3x4.
                                     ' Slots pair by position, so the nth such title here reads the
@@ -497,9 +497,9 @@ Partial Public Class FormOtchtPotrebnost
                             Dim CommandInsert3_2 As New OleDbCommand("INSERT INTO [Tr_03] ([title],[autor],[klass],[kolvo],[obmnexp],[spisano],[predmtid]) VALUES (?,?,?,?,0,0,?)", TmpConStr)
                             CommandInsert3_2.Parameters.AddWithValue("@title", MainNBook)
                             CommandInsert3_2.Parameters.AddWithValue("@autor", MainABook)
-                            CommandInsert3_2.Parameters.AddWithValue("@klass", MainPBook)
+                            CommandInsert3_2.Parameters.AddWithValue("@klass", MainKBook)
                             CommandInsert3_2.Parameters.AddWithValue("@kolvo", SumKolvoBooks)
-                            CommandInsert3_2.Parameters.AddWithValue("@predmtid", MainOBookID)
+                            CommandInsert3_2.Parameters.AddWithValue("@predmtid", MainPBookID)
                             TmpConStr.Open()
                             CommandInsert3_2.ExecuteNonQuery()
                             TmpConStr.Close()

@@ -97,16 +97,16 @@ Partial Public Class FormOtchtPotrebnost
                     For index As Integer = 0 To DataTbl1.Rows.Count - 1
                         ' A new command and a separate open and close of TmpConStr are used for
                         ' every row.
-                        Dim DltCmnd1 As New OleDbCommand("INSERT INTO [Tr_04] ([title],[autor],[klass],[kolvo],[obmnexp],[spisano],[predmtid]) VALUES (?,?,?,?,?,?,?)", TmpConStr)
-                        DltCmnd1.Parameters.AddWithValue("@title", DataTbl1.AsEnumerable.ElementAtOrDefault(index)(1).ToString())
-                        DltCmnd1.Parameters.AddWithValue("@autor", DataTbl1.AsEnumerable.ElementAtOrDefault(index)(2).ToString())
-                        DltCmnd1.Parameters.AddWithValue("@klass", DataTbl1.AsEnumerable.ElementAtOrDefault(index)(3).ToString())
-                        DltCmnd1.Parameters.AddWithValue("@kolvo", DataTbl1.AsEnumerable.ElementAtOrDefault(index)(4))
-                        DltCmnd1.Parameters.AddWithValue("@obmnexp", DataTbl1.AsEnumerable.ElementAtOrDefault(index)(5))
-                        DltCmnd1.Parameters.AddWithValue("@spisano", DataTbl1.AsEnumerable.ElementAtOrDefault(index)(6))
-                        DltCmnd1.Parameters.AddWithValue("@predmtid", DataTbl1.AsEnumerable.ElementAtOrDefault(index)(7))
+                        Dim InsCmnd1 As New OleDbCommand("INSERT INTO [Tr_04] ([title],[autor],[klass],[kolvo],[obmnexp],[spisano],[predmtid]) VALUES (?,?,?,?,?,?,?)", TmpConStr)
+                        InsCmnd1.Parameters.AddWithValue("@title", DataTbl1.AsEnumerable.ElementAtOrDefault(index)(1).ToString())
+                        InsCmnd1.Parameters.AddWithValue("@autor", DataTbl1.AsEnumerable.ElementAtOrDefault(index)(2).ToString())
+                        InsCmnd1.Parameters.AddWithValue("@klass", DataTbl1.AsEnumerable.ElementAtOrDefault(index)(3).ToString())
+                        InsCmnd1.Parameters.AddWithValue("@kolvo", DataTbl1.AsEnumerable.ElementAtOrDefault(index)(4))
+                        InsCmnd1.Parameters.AddWithValue("@obmnexp", DataTbl1.AsEnumerable.ElementAtOrDefault(index)(5))
+                        InsCmnd1.Parameters.AddWithValue("@spisano", DataTbl1.AsEnumerable.ElementAtOrDefault(index)(6))
+                        InsCmnd1.Parameters.AddWithValue("@predmtid", DataTbl1.AsEnumerable.ElementAtOrDefault(index)(7))
                         TmpConStr.Open()
-                        DltCmnd1.ExecuteNonQuery()
+                        InsCmnd1.ExecuteNonQuery()
                         TmpConStr.Close()
                     Next
                     Application.DoEvents()
@@ -287,42 +287,42 @@ Partial Public Class FormOtchtPotrebnost
                     ReDim Preserve ObmenUse_4x5(Math.Max(10, DataTbl12.Rows.Count - 1))
                     ' The arrays are sized to the query's row count, so index i lines up with row
                     ' i of DataTbl12.
-                    Dim IDUch(DataTbl12.Rows.Count - 1) As String
+                    Dim TitleUch(DataTbl12.Rows.Count - 1) As String
+                    Dim KlassUch(DataTbl12.Rows.Count - 1) As String
                     Dim AutorUch(DataTbl12.Rows.Count - 1) As String
-                    Dim NameUch(DataTbl12.Rows.Count - 1) As String
                     Dim Kolvo(DataTbl12.Rows.Count - 1) As Integer
-                    Dim PrmtId(DataTbl12.Rows.Count - 1) As Integer
+                    Dim BookID(DataTbl12.Rows.Count - 1) As Integer
                     Dim otchtCntr As Integer = 0
                     Dim DataRowArr(DataTbl12.Rows.Count - 1) As DataRow
                     Dim IDPrmt(DataTbl12.Rows.Count - 1) As String
                     For i As Integer = 0 To DataTbl12.Rows.Count - 1
                         otchtCntr = otchtCntr + 1
-                        PrmtId(i) = DataTbl12.AsEnumerable.ElementAtOrDefault(i)(0)
-                        IDUch(i) = DataTbl12.AsEnumerable.ElementAtOrDefault(i)(1)
-                        NameUch(i) = DataTbl12.AsEnumerable.ElementAtOrDefault(i)(2)
-                        AutorUch(i) = DataTbl12.AsEnumerable.ElementAtOrDefault(i)(3)
+                        BookID(i) = DataTbl12.AsEnumerable.ElementAtOrDefault(i)(0)
+                        TitleUch(i) = DataTbl12.AsEnumerable.ElementAtOrDefault(i)(1)
+                        AutorUch(i) = DataTbl12.AsEnumerable.ElementAtOrDefault(i)(2)
+                        KlassUch(i) = DataTbl12.AsEnumerable.ElementAtOrDefault(i)(3)
                         Kolvo(i) = DataTbl12.AsEnumerable.ElementAtOrDefault(i)(4)
                         IDPrmt(i) = DataTbl12.AsEnumerable.ElementAtOrDefault(i)(7)
                     Next
                     ' Duplicates are found by joining columns 1, 3 and 2. Each later match adds
-                    ' its count to KNum and has its IDUch blanked, so it is skipped when the outer
+                    ' its count to KNum and has its TitleUch blanked, so it is skipped when the outer
                     ' loop reaches it. A row whose column 1 is already empty is never written to
                     ' Tr_04.
                     For index1 As Integer = 0 To otchtCntr - 1
-                        If IDUch(index1) <> "" Then
+                        If TitleUch(index1) <> "" Then
                             Dim KNum As Integer = DataTbl12.AsEnumerable.ElementAtOrDefault(index1)(4)
                             ' Column 3 holds the grade text, which is why it is compared with
                             ' "4-5" and written into klass.
-                            Dim strUch As String = IDUch(index1) + AutorUch(index1) + NameUch(index1)
-                            Dim SklStr1 As String = IDUch(index1)
-                            Dim SklStr2 As String = AutorUch(index1)
-                            Dim SklStr3 As String = NameUch(index1)
-                            Dim SklInt1 As Integer = IDPrmt(index1)
+                            Dim strUch As String = TitleUch(index1) + KlassUch(index1) + AutorUch(index1)
+                            Dim SklTitle As String = TitleUch(index1)
+                            Dim SklKlass As String = KlassUch(index1)
+                            Dim SklAutor As String = AutorUch(index1)
+                            Dim SklPrmtID As Integer = IDPrmt(index1)
                             For index2 As Integer = index1 + 1 To otchtCntr - 1
-                                Dim strUch1 As String = IDUch(index2) + AutorUch(index2) + NameUch(index2)
+                                Dim strUch1 As String = TitleUch(index2) + KlassUch(index2) + AutorUch(index2)
                                 If strUch = strUch1 Then
                                     KNum = KNum + Kolvo(index2)
-                                    IDUch(index2) = ""
+                                    TitleUch(index2) = ""
                                 End If
                             Next
                             ' For a book shared with grade 5 ("4-5"), grade 4 keeps at most
@@ -331,7 +331,7 @@ Partial Public Class FormOtchtPotrebnost
                             ' 25 keeps 25 here and stores "5" as surplus. A title that is still
                             ' short stores a surplus of 0.
                             If AutoCreateFill = True Then
-                                If SklStr2 = "4-5" Then
+                                If SklKlass = "4-5" Then
                                     If KNum >= PrlUchnkKlv(4) Then
                                         ID_4x5(Indx_4x5) = DataTbl12.AsEnumerable.ElementAtOrDefault(index1)(0)
                                         Kolvo_4x5(Indx_4x5) = KNum - PrlUchnkKlv(4)
@@ -356,23 +356,23 @@ Partial Public Class FormOtchtPotrebnost
                                             Indx_4x5 = Indx_4x5 + 1
                                         End If
                                     End If
-                                ElseIf SklStr2 = "3-4" Then
+                                ElseIf SklKlass = "3-4" Then
                                     KNum = Kolvo_3x4(Indx_3x4)
                                     Indx_3x4 = Indx_3x4 + 1
-                                ElseIf SklStr2 = "1-2-3-4" Then
+                                ElseIf SklKlass = "1-2-3-4" Then
                                     KNum = Kolvo_1x2x3x4(Indx_1x2x3x4)
                                     Indx_1x2x3x4 = Indx_1x2x3x4 + 1
                                 End If
                             End If
                             ' Merged rows are written with obmnexp and spisano fixed at 0.
-                            Dim DltCmnd2 As New OleDbCommand("INSERT INTO [Tr_04] ([title],[autor],[klass],[kolvo],[obmnexp],[spisano],[predmtid]) VALUES (?,?,?,?,0,0,?)", TmpConStr)
-                            DltCmnd2.Parameters.AddWithValue("@title", SklStr1)
-                            DltCmnd2.Parameters.AddWithValue("@autor", SklStr3)
-                            DltCmnd2.Parameters.AddWithValue("@klass", SklStr2)
-                            DltCmnd2.Parameters.AddWithValue("@kolvo", KNum)
-                            DltCmnd2.Parameters.AddWithValue("@predmtid", SklInt1)
+                            Dim InsCmnd2 As New OleDbCommand("INSERT INTO [Tr_04] ([title],[autor],[klass],[kolvo],[obmnexp],[spisano],[predmtid]) VALUES (?,?,?,?,0,0,?)", TmpConStr)
+                            InsCmnd2.Parameters.AddWithValue("@title", SklTitle)
+                            InsCmnd2.Parameters.AddWithValue("@autor", SklAutor)
+                            InsCmnd2.Parameters.AddWithValue("@klass", SklKlass)
+                            InsCmnd2.Parameters.AddWithValue("@kolvo", KNum)
+                            InsCmnd2.Parameters.AddWithValue("@predmtid", SklPrmtID)
                             TmpConStr.Open()
-                            DltCmnd2.ExecuteNonQuery()
+                            InsCmnd2.ExecuteNonQuery()
                             TmpConStr.Close()
                             Application.DoEvents()
                         End If

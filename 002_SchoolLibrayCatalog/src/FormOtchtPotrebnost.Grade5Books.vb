@@ -449,7 +449,7 @@ Partial Public Class FormOtchtPotrebnost
                     ReDim Preserve ID_5x6x7x8x9(Math.Max(5, DtblBook_05.Rows.Count - 1)), Kolvo_5x6x7x8x9(Math.Max(5, DtblBook_05.Rows.Count - 1)), ObmenKolvo_5x6x7x8x9(Math.Max(5, DtblBook_05.Rows.Count - 1)), ObmenUse_5x6x7x8x9(Math.Max(5, DtblBook_05.Rows.Count - 1))
                     Dim AllUchbId_05(DtblBook_05.Rows.Count - 1) As Integer
 
-                    Dim AllUchbSpisan_05(DtblBook_05.Rows.Count - 1) As String
+                    Dim AllUchbTitle_05(DtblBook_05.Rows.Count - 1) As String
                     Dim AllUchbAutor_05(DtblBook_05.Rows.Count - 1) As String
                     Dim AllUchbKlas_05(DtblBook_05.Rows.Count - 1) As String
                     Dim AllUchbKolvo_Spsn_05(DtblBook_05.Rows.Count - 1) As Integer
@@ -471,7 +471,7 @@ Partial Public Class FormOtchtPotrebnost
                     For i = 0 To DtblBook_05.Rows.Count - 1
                         DtblIndx_05 += 1
                         AllUchbId_05(i) = DtblBook_05(i)(0)
-                        AllUchbSpisan_05(i) = DtblBook_05(i)(1)
+                        AllUchbTitle_05(i) = DtblBook_05(i)(1)
                         AllUchbAutor_05(i) = DtblBook_05(i)(2)
                         AllUchbKlas_05(i) = DtblBook_05(i)(3)
                         AllUchbKolvo_Spsn_05(i) = DtblBook_05(i)(4)
@@ -483,22 +483,22 @@ Partial Public Class FormOtchtPotrebnost
                     ' skipped too and never written. Example: two matching records with 12 and 8
                     ' copies give one row of 20.
                     For i1 = 0 To DtblIndx_05 - 1
-                        If AllUchbSpisan_05(i1) <> "" Then
+                        If AllUchbTitle_05(i1) <> "" Then
                             'Суммарное Кол-во На Класс
                             'С Излишками Из Обменного Фонда(если таковой есть)
                             AllUchbKolvo_05 = DtblBook_05(i1)(4)
-                            AllUchbStrg_05 = AllUchbSpisan_05(i1) & AllUchbKlas_05(i1) & AllUchbAutor_05(i1)
+                            AllUchbStrg_05 = AllUchbTitle_05(i1) & AllUchbKlas_05(i1) & AllUchbAutor_05(i1)
 
-                            AllUchb_05 = AllUchbSpisan_05(i1)
+                            AllUchb_05 = AllUchbTitle_05(i1)
                             AllUchbKlss_05 = AllUchbKlas_05(i1)
                             AllUchbAutr_05 = AllUchbAutor_05(i1)
 
                             AllUchbPrd = AllUchbPrdmid_05(i1)
                             For i2 = i1 + 1 To DtblIndx_05 - 1
-                                AllUchbDoBl = AllUchbSpisan_05(i2) & AllUchbKlas_05(i2) & AllUchbAutor_05(i2)
+                                AllUchbDoBl = AllUchbTitle_05(i2) & AllUchbKlas_05(i2) & AllUchbAutor_05(i2)
                                 ' A folded duplicate adds its own count, and its blank title keeps
                                 ' it from being written a second time.
-                                If AllUchbStrg_05 = AllUchbDoBl Then AllUchbKolvo_05 += AllUchbKolvo_Spsn_05(i2) : AllUchbSpisan_05(i2) = ""
+                                If AllUchbStrg_05 = AllUchbDoBl Then AllUchbKolvo_05 += AllUchbKolvo_Spsn_05(i2) : AllUchbTitle_05(i2) = ""
                             Next
                             If AutoCreateFill = True Then
                                 ' Indx_5x6 advances exactly once per merged "5-6" title, whichever

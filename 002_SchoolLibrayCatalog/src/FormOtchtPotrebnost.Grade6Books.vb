@@ -353,11 +353,11 @@ Partial Public Class FormOtchtPotrebnost
                         Exit Sub
                     End If
 
-                    Dim AktivID As String() = New String(DT06.Rows.Count - 1) {}
-                    Dim AktivAutor As String() = New String(DT06.Rows.Count - 1) {}
                     Dim AktivTitle As String() = New String(DT06.Rows.Count - 1) {}
+                    Dim AktivKlass As String() = New String(DT06.Rows.Count - 1) {}
+                    Dim AktivAutor As String() = New String(DT06.Rows.Count - 1) {}
                     Dim AktivKolvo As Integer() = New Integer(DT06.Rows.Count - 1) {}
-                    Dim AktivObmnX As Integer() = New Integer(DT06.Rows.Count - 1) {}
+                    Dim AktivID As Integer() = New Integer(DT06.Rows.Count - 1) {}
 
                     Dim AktivCntr As Integer = 0
                     Dim AktivRows() As DataRow = New DataRow(DT06.Rows.Count - 1) {}
@@ -366,10 +366,10 @@ Partial Public Class FormOtchtPotrebnost
                     ' DT06, so index c refers to the same row in both.
                     For b As Integer = 0 To DT06.Rows.Count - 1
                         AktivCntr += 1
-                        AktivObmnX(b) = DT06(b)(0)
-                        AktivID(b) = DT06(b)(1)
-                        AktivTitle(b) = DT06(b)(2)
-                        AktivAutor(b) = DT06(b)(3)
+                        AktivID(b) = DT06(b)(0)
+                        AktivTitle(b) = DT06(b)(1)
+                        AktivAutor(b) = DT06(b)(2)
+                        AktivKlass(b) = DT06(b)(3)
                         AktivKolvo(b) = DT06(b)(4)
                         AktivPrdmt(b) = DT06(b)(7)
                     Next
@@ -377,29 +377,28 @@ Partial Public Class FormOtchtPotrebnost
                     For c As Integer = 0 To AktivCntr - 1
                         ' Rows already merged into an earlier one were blanked by the inner
                         ' loop and are skipped here.
-                        If AktivID(c) <> "" Then
+                        If AktivTitle(c) <> "" Then
                             ' Titl holds column 1, Autr holds column 2 and Klass holds column
-                            ' 3, the same order ReqType 0 inserts. Despite their names,
-                            ' AktivAutor holds column 3 and AktivTitle holds column 2.
+                            ' 3, the same order ReqType 0 inserts.
                             Dim Klva As Integer = DT06(c)(4)
                             ' The duplicate key is the concatenation of title, class label and
                             ' author. The first row of a group supplies the title, author and
                             ' subject kept.
-                            Dim Key As String = AktivID(c) + AktivAutor(c) + AktivTitle(c)
-                            Dim Titl As String = AktivID(c)
-                            Dim Klass As String = AktivAutor(c)
-                            Dim Autr As String = AktivTitle(c)
+                            Dim Key As String = AktivTitle(c) + AktivKlass(c) + AktivAutor(c)
+                            Dim Titl As String = AktivTitle(c)
+                            Dim Klass As String = AktivKlass(c)
+                            Dim Autr As String = AktivAutor(c)
                             ' AktivPrdmt holds column 7 as a string, so it is converted back
                             ' to Integer here.
-                            Dim Spsn As Integer = AktivPrdmt(c)
+                            Dim Prdm As Integer = AktivPrdmt(c)
 
                             For d As Integer = c + 1 To AktivCntr - 1
-                                Dim Key2 As String = AktivID(d) + AktivAutor(d) + AktivTitle(d)
+                                Dim Key2 As String = AktivTitle(d) + AktivKlass(d) + AktivAutor(d)
                                 If Key = Key2 Then
                                     ' The duplicate's count is added to this row, and its
                                     ' title is blanked so the outer loop skips it later.
                                     Klva += AktivKolvo(d)
-                                    AktivID(d) = ""
+                                    AktivTitle(d) = ""
                                 End If
                             Next
 
@@ -513,7 +512,7 @@ Partial Public Class FormOtchtPotrebnost
                             InsrtTr06.Parameters.AddWithValue("@autor", Autr)
                             InsrtTr06.Parameters.AddWithValue("@klass", Klass)
                             InsrtTr06.Parameters.AddWithValue("@kolvo", Klva)
-                            InsrtTr06.Parameters.AddWithValue("@predmtid", Spsn)
+                            InsrtTr06.Parameters.AddWithValue("@predmtid", Prdm)
                             TmpConStr.Open()
                             InsrtTr06.ExecuteNonQuery()
                             TmpConStr.Close()

@@ -343,14 +343,14 @@ Partial Class FormOtchtPotrebnost
                         PicBoxWait.Visible = False
                         Exit Sub
                     Else
-                        Dim MtrxAvtor07(SqlDatTabl07.Rows.Count - 1) As String
                         Dim MtrxName07(SqlDatTabl07.Rows.Count - 1) As String
-                        Dim MtrxPred07(SqlDatTabl07.Rows.Count - 1) As String
+                        Dim MtrxAvtor07(SqlDatTabl07.Rows.Count - 1) As String
+                        Dim MtrxKlass07(SqlDatTabl07.Rows.Count - 1) As String
                         Dim MtrxKolv07(SqlDatTabl07.Rows.Count - 1) As Integer
                         Dim MtrxID07(SqlDatTabl07.Rows.Count - 1) As Integer
                         Dim ArrayOver07 As Integer = 0
                         Dim SqlDtRow07(SqlDatTabl07.Rows.Count - 1) As DataRow
-                        Dim MtrxVidKniga07(SqlDatTabl07.Rows.Count - 1) As String
+                        Dim MtrxPred07(SqlDatTabl07.Rows.Count - 1) As String
                         Dim Ub78 As Integer = Math.Max(10, SqlDatTabl07.Rows.Count - 1)
                         Dim Ub789 As Integer = Math.Max(5, SqlDatTabl07.Rows.Count - 1)
                         ReDim Preserve ID_7x8(Ub78), Kolvo_7x8(Ub78), ObmenKolvo_7x8(Ub78), ObmenUse_7x8(Ub78)
@@ -358,41 +358,41 @@ Partial Class FormOtchtPotrebnost
                         For indx As Integer = 0 To SqlDatTabl07.Rows.Count - 1
                             ArrayOver07 += 1
                             MtrxID07(indx) = SqlDatTabl07(indx).Item(0)
-                            ' Item(1) lands in MtrxAvtor07 and Item(2) in MtrxName07. The insert
-                            ' then sends MtrxAvtor07 to title and MtrxName07 to autor, so title
+                            ' Item(1) lands in MtrxName07 and Item(2) in MtrxAvtor07. The insert
+                            ' then sends MtrxName07 to title and MtrxAvtor07 to autor, so title
                             ' still receives Item(1), as in the raw branch.
-                            MtrxAvtor07(indx) = SqlDatTabl07(indx).Item(1)
-                            MtrxName07(indx) = SqlDatTabl07(indx).Item(2)
-                            MtrxPred07(indx) = SqlDatTabl07(indx).Item(3)
+                            MtrxName07(indx) = SqlDatTabl07(indx).Item(1)
+                            MtrxAvtor07(indx) = SqlDatTabl07(indx).Item(2)
+                            MtrxKlass07(indx) = SqlDatTabl07(indx).Item(3)
                             MtrxKolv07(indx) = SqlDatTabl07(indx).Item(4)
-                            MtrxVidKniga07(indx) = SqlDatTabl07(indx).Item(7)
+                            MtrxPred07(indx) = SqlDatTabl07(indx).Item(7)
                         Next
                         ' A row whose first text field was emptied has already been merged into an
                         ' earlier row and is skipped. A row whose Item(1) is empty from the start
                         ' is skipped too, and never reaches Tr_07.
                         For idc As Integer = 0 To ArrayOver07 - 1
-                            If Not MtrxAvtor07(idc) = "" Then
+                            If Not MtrxName07(idc) = "" Then
 
                                 Dim SummaKolvo As Integer = SqlDatTabl07(idc).Item(4)
                                 ' The merge key joins Item(1), klass and Item(2), so the same
                                 ' title under "7" and under "7-8" stays as two rows. Example: two
                                 ' rows of 25 and 15 with equal keys give one row of 40.
-                                Dim TmpSumm07 As String = MtrxAvtor07(idc) & MtrxPred07(idc) & MtrxName07(idc)
-                                Dim SravnKniga07 As String = MtrxAvtor07(idc)
-                                Dim SravnPred07 As String = MtrxPred07(idc)
-                                Dim SravnAvtor07 As String = MtrxName07(idc)
-                                Dim UchkPredmto07 As Integer = MtrxVidKniga07(idc)
+                                Dim TmpSumm07 As String = MtrxName07(idc) & MtrxKlass07(idc) & MtrxAvtor07(idc)
+                                Dim SravnKniga07 As String = MtrxName07(idc)
+                                Dim SravnKlass07 As String = MtrxKlass07(idc)
+                                Dim SravnAvtor07 As String = MtrxAvtor07(idc)
+                                Dim UchkPredmto07 As Integer = MtrxPred07(idc)
                                 For idsmm07 As Integer = idc + 1 To ArrayOver07 - 1
-                                    Dim TmpSumm01 As String = MtrxAvtor07(idsmm07) & MtrxPred07(idsmm07) & MtrxName07(idsmm07)
+                                    Dim TmpSumm01 As String = MtrxName07(idsmm07) & MtrxKlass07(idsmm07) & MtrxAvtor07(idsmm07)
                                     If TmpSumm07 = TmpSumm01 Then
                                         SummaKolvo = SummaKolvo + MtrxKolv07(idsmm07)
-                                        MtrxAvtor07(idsmm07) = ""
+                                        MtrxName07(idsmm07) = ""
                                     End If
                                 Next
 
                                 If AutoCreateFill = True Then
 
-                                    If SravnPred07 = "7-8" Then
+                                    If SravnKlass07 = "7-8" Then
                                         ' Balancing for "7-8" sets: copies above the grade-7 pupil
                                         ' count PrlUchnkKlv(7) go into Kolvo_7x8 and the row is
                                         ' capped at that count. Example: 130 copies for 110 pupils
@@ -427,7 +427,7 @@ Partial Class FormOtchtPotrebnost
                                                     Indx_7x8 += 1
                                                 End If
                                         End Select
-                                    ElseIf SravnPred07 = "7-8-9" Then
+                                    ElseIf SravnKlass07 = "7-8-9" Then
                                         ' Same rules as the "7-8" branch, using the 7-8-9 arrays
                                         ' and index.
                                         Select Case SummaKolvo
@@ -452,7 +452,7 @@ Partial Class FormOtchtPotrebnost
                                                     Indx_7x8x9 += 1
                                                 End If
                                         End Select
-                                    ElseIf SravnPred07 = "5-6-7-8-9" Then
+                                    ElseIf SravnKlass07 = "5-6-7-8-9" Then
                                         ' For sets shared with grades 5 through 9, the starting
                                         ' count is the leftover already held in Kolvo_5x6x7x8x9 at
                                         ' the current slot, not this row's own total, so grade 7
@@ -486,13 +486,13 @@ Partial Class FormOtchtPotrebnost
                                                     Indx_5x6x7x8x9 += 1
                                                 End If
                                         End Select
-                                    ElseIf SravnPred07 = "5-6-7" Then
+                                    ElseIf SravnKlass07 = "5-6-7" Then
                                         ' Sets shared with grades 5 to 7 show the carried count as
                                         ' it stands, with no cap and nothing written back; only
                                         ' the slot index moves on.
                                         SummaKolvo = Kolvo_5x6x7(Indx_5x6x7)
                                         Indx_5x6x7 += 1
-                                    ElseIf SravnPred07 = "6-7" Then
+                                    ElseIf SravnKlass07 = "6-7" Then
                                         ' Same handling as the 5-6-7 sets, using the 6-7 count.
                                         SummaKolvo = Kolvo_6x7(Indx_6x7)
                                         Indx_6x7 += 1
@@ -504,7 +504,7 @@ Partial Class FormOtchtPotrebnost
                                 Dim InsertPotrebnost07 As New OleDb.OleDbCommand("INSERT INTO [Tr_07] ([title],[autor],[klass],[kolvo],[obmnexp],[spisano],[predmtid]) VALUES (?,?,?,?,0,0,?)", TmpConStr)
                                 InsertPotrebnost07.Parameters.AddWithValue("@title", SravnKniga07)
                                 InsertPotrebnost07.Parameters.AddWithValue("@autor", SravnAvtor07)
-                                InsertPotrebnost07.Parameters.AddWithValue("@klass", SravnPred07)
+                                InsertPotrebnost07.Parameters.AddWithValue("@klass", SravnKlass07)
                                 InsertPotrebnost07.Parameters.AddWithValue("@kolvo", SummaKolvo)
                                 InsertPotrebnost07.Parameters.AddWithValue("@predmtid", UchkPredmto07)
                                 TmpConStr.Open()

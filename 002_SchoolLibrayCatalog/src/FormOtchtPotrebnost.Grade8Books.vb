@@ -327,46 +327,46 @@ Partial Public Class FormOtchtPotrebnost
                         ReDim Preserve ObmenUse_8x9(DtTbl2.Rows.Count - 1)
                     End If
 
-                    ' X1 holds the title, X2 the klass, X3 the author, X4 kolvo, X5 id and X8
-                    ' predmtid. X2 and X3 come from columns 3 and 2 respectively.
-                    Dim X1(DtTbl2.Rows.Count - 1) As String
-                    Dim X2(DtTbl2.Rows.Count - 1) As String
-                    Dim X3(DtTbl2.Rows.Count - 1) As String
-                    Dim X4(DtTbl2.Rows.Count - 1) As Integer
-                    Dim X5(DtTbl2.Rows.Count - 1) As Integer
+                    ' XTitle holds the title, XKlass the klass, XAutor the author, XKolvo kolvo, XID id and XPrdmt
+                    ' predmtid. XKlass and XAutor come from columns 3 and 2 respectively.
+                    Dim XTitle(DtTbl2.Rows.Count - 1) As String
+                    Dim XKlass(DtTbl2.Rows.Count - 1) As String
+                    Dim XAutor(DtTbl2.Rows.Count - 1) As String
+                    Dim XKolvo(DtTbl2.Rows.Count - 1) As Integer
+                    Dim XID(DtTbl2.Rows.Count - 1) As Integer
                     Dim RowNewCount As Integer = 0
                     Dim DRR(DtTbl2.Rows.Count - 1) As DataRow
-                    Dim X8(DtTbl2.Rows.Count - 1) As String
+                    Dim XPrdmt(DtTbl2.Rows.Count - 1) As String
                     For i2 = 0 To DtTbl2.Rows.Count - 1
                         RowNewCount = RowNewCount + 1
-                        X5(i2) = CInt(DtTbl2(i2)(0))
-                        X1(i2) = CStr(DtTbl2(i2)(1))
-                        X3(i2) = CStr(DtTbl2(i2)(2))
-                        X2(i2) = CStr(DtTbl2(i2)(3))
-                        X4(i2) = CInt(DtTbl2(i2)(4))
-                        X8(i2) = CStr(DtTbl2(i2)(7)) 'Учебные предмет
+                        XID(i2) = CInt(DtTbl2(i2)(0))
+                        XTitle(i2) = CStr(DtTbl2(i2)(1))
+                        XAutor(i2) = CStr(DtTbl2(i2)(2))
+                        XKlass(i2) = CStr(DtTbl2(i2)(3))
+                        XKolvo(i2) = CInt(DtTbl2(i2)(4))
+                        XPrdmt(i2) = CStr(DtTbl2(i2)(7)) 'Учебные предмет
                     Next
                     'DataGrid Корректировака строк - Объединяем название, автора, автора
                     For j = 0 To RowNewCount - 1
                         ' Rows with a blank title are skipped. This covers rows merged into an
                         ' earlier one and any title that was empty in the data.
-                        If X1(j) <> "" Then
-                            ' This is the same value as X4(j). It is the starting total before
+                        If XTitle(j) <> "" Then
+                            ' This is the same value as XKolvo(j). It is the starting total before
                             ' later duplicates are added.
                             Dim Newitog As Integer = DtTbl2(j)(4)
                             ' Duplicates are found by joining title, klass and author into one
                             ' string. Matching later rows add their kolvo here and have their
                             ' title blanked, so the outer loop skips them.
-                            Dim Allstr As String = X1(j) & X2(j) & X3(j)
-                            Dim SpisItm As String = X1(j)
-                            Dim SpisInv As String = X2(j)
-                            Dim SpisAvtr As String = X3(j)
-                            ' predmtid is read as text into X8 and converted back to Integer here
+                            Dim Allstr As String = XTitle(j) & XKlass(j) & XAutor(j)
+                            Dim SpisItm As String = XTitle(j)
+                            Dim SpisKlss As String = XKlass(j)
+                            Dim SpisAvtr As String = XAutor(j)
+                            ' predmtid is read as text into XPrdmt and converted back to Integer here
                             ' for the insert.
-                            Dim SpisYrPrd As Integer = X8(j)
+                            Dim SpisPrdID As Integer = XPrdmt(j)
                             For k = j + 1 To RowNewCount - 1
-                                Dim Thisstr As String = X1(k) & X2(k) & X3(k)
-                                If Allstr = Thisstr Then Newitog = Newitog + X4(k) : X1(k) = ""
+                                Dim Thisstr As String = XTitle(k) & XKlass(k) & XAutor(k)
+                                If Allstr = Thisstr Then Newitog = Newitog + XKolvo(k) : XTitle(k) = ""
                             Next
 
                             ''--------------------------------------------------------------------------------------
@@ -378,7 +378,7 @@ Partial Public Class FormOtchtPotrebnost
                                 ' PrlUchnkKlv(8) copies and the rest goes into Kolvo_8x9 for the
                                 ' next grade. Example: 40 copies and 28 pupils gives 28 kept and
                                 ' 12 stored; with 20 copies and no exchange, 0 is stored.
-                                If SpisInv = "8-9" Then
+                                If SpisKlss = "8-9" Then
                                     If Newitog >= PrlUchnkKlv(8) Then
                                         ID_8x9(Indx_8x9) = DtTbl2(j)(0)
                                         Kolvo_8x9(Indx_8x9) = Newitog - PrlUchnkKlv(8)
@@ -405,7 +405,7 @@ Partial Public Class FormOtchtPotrebnost
                                         End If
                                     End If
 
-                                ElseIf SpisInv = "5-6-7-8-9" Then
+                                ElseIf SpisKlss = "5-6-7-8-9" Then
                                     ' For a "5-6-7-8-9" title the grade's own count is discarded.
                                     ' Newitog becomes the copies left in the shared slot by an
                                     ' earlier grade. Slots are taken strictly in row order from
@@ -438,7 +438,7 @@ Partial Public Class FormOtchtPotrebnost
                                         End If
                                     End If
 
-                                ElseIf SpisInv = "7-8-9" Then
+                                ElseIf SpisKlss = "7-8-9" Then
                                     Newitog = Kolvo_7x8x9(Indx_7x8x9)
                                     If Newitog >= PrlUchnkKlv(8) Then
                                         ID_7x8x9(Indx_7x8x9) = DtTbl2(j)(0)
@@ -462,7 +462,7 @@ Partial Public Class FormOtchtPotrebnost
                                         End If
                                     End If
 
-                                ElseIf SpisInv = "7-8" Then
+                                ElseIf SpisKlss = "7-8" Then
                                     ' A "7-8" title takes whatever the earlier grade left in its
                                     ' slot, with no cap at the pupil count. Nothing is passed on,
                                     ' since grade 8 is the last grade of that range.
@@ -480,9 +480,9 @@ Partial Public Class FormOtchtPotrebnost
                             & " VALUES (?,?,?,?,0,0,?)", TmpConStr)
                             Cmd.Parameters.AddWithValue("@title", SpisItm)
                             Cmd.Parameters.AddWithValue("@autor", SpisAvtr)
-                            Cmd.Parameters.AddWithValue("@klass", SpisInv)
+                            Cmd.Parameters.AddWithValue("@klass", SpisKlss)
                             Cmd.Parameters.AddWithValue("@kolvo", Newitog)
-                            Cmd.Parameters.AddWithValue("@predmtid", SpisYrPrd)
+                            Cmd.Parameters.AddWithValue("@predmtid", SpisPrdID)
                             TmpConStr.Open() : Cmd.ExecuteNonQuery() : TmpConStr.Close()
                             Application.DoEvents()
                         End If

@@ -316,13 +316,13 @@ Partial Public Class FormOtchtPotrebnost
                     Dim SqlAdapTr As OleDbDataAdapter
                     Dim DtTblTr09 As DataTable
                     Dim DtTblTr As DataTable                                                'Таблица
-                    Dim I, J, L, Kolvo, K_mfu, K_StrokPredmDel As Integer
+                    Dim I, J, PrdmID, Kolvo, K_mfu, K_StrokPredmDel As Integer
                     Dim KIz_VcZ, K_VcZm, K_VcZt, K_VcZf As Integer
-                    Dim str, str1, str2, str3, str4 As String
-                    Dim autor(), uchrdEndName(), Avtr() As String
-                    Dim KolvoSprvc(), idPrdm() As Integer
+                    Dim str, str1, strTitl, strKlass, strAvtr As String
+                    Dim Titl(), idPrdm(), Avtr() As String
+                    Dim KolvoSprvc(), idBook() As Integer
                     Dim ArrRwTr() As DataRow                                                                            'Создаем массив количества строк
-                    Dim URchSpisok() As String
+                    Dim KlassSpisok() As String
                     TmpConStr.Open()                        'Открыли соединение
                     SqlCmndDltTr09.ExecuteNonQuery()                        'Выполнили Команду
                     TmpConStr.Close()                       'Закрыли соединение
@@ -342,26 +342,26 @@ Partial Public Class FormOtchtPotrebnost
                         Exit Sub
                     End If
 
-                    ReDim autor(DtTblTr.Rows.Count - 1)
-                    ReDim URchSpisok(DtTblTr.Rows.Count - 1)
+                    ReDim Titl(DtTblTr.Rows.Count - 1)
+                    ReDim KlassSpisok(DtTblTr.Rows.Count - 1)
                     ReDim Avtr(DtTblTr.Rows.Count - 1)
                     ReDim KolvoSprvc(DtTblTr.Rows.Count - 1)                  'Ставим размерность массива в соответствии с количеством найденных строк
-                    ReDim idPrdm(DtTblTr.Rows.Count - 1)                  'Ставим размерность массива в соответствии с количеством найденных строк
+                    ReDim idBook(DtTblTr.Rows.Count - 1)                  'Ставим размерность массива в соответствии с количеством найденных строк
                     K_mfu = 0
                     ReDim ArrRwTr(DtTblTr.Rows.Count - 1)
-                    ReDim uchrdEndName(DtTblTr.Rows.Count - 1)
+                    ReDim idPrdm(DtTblTr.Rows.Count - 1)
                     ' A null in any of these query columns makes the conversion to String or
                     ' Integer throw.
                     For I = 0 To (DtTblTr.Rows.Count - 1)
                         K_mfu += 1
-                        idPrdm(I) = DtTblTr(I)(0)
-                        ' autor() holds query column 1, which is written as the title. Avtr()
+                        idBook(I) = DtTblTr(I)(0)
+                        ' Titl() holds query column 1, which is written as the title. Avtr()
                         ' holds column 2, which is written as the author.
-                        autor(I) = DtTblTr(I)(1)
+                        Titl(I) = DtTblTr(I)(1)
                         Avtr(I) = DtTblTr(I)(2)
-                        URchSpisok(I) = DtTblTr(I)(3)
+                        KlassSpisok(I) = DtTblTr(I)(3)
                         KolvoSprvc(I) = DtTblTr(I)(4)
-                        uchrdEndName(I) = DtTblTr(I)(7)
+                        idPrdm(I) = DtTblTr(I)(7)
                     Next
 
                     ' Rows with the same title, class string and author are merged into the first
@@ -369,18 +369,18 @@ Partial Public Class FormOtchtPotrebnost
                     ' loop skips them. Example: counts 10, 5 and 3 for one book give a single
                     ' Tr_09 row with 18. A row whose title is already empty is never inserted.
                     For I = 0 To K_mfu - 1
-                        If autor(I) <> "" Then
+                        If Titl(I) <> "" Then
                             Kolvo = DtTblTr(I)(4)
-                            str1 = autor(I) + URchSpisok(I) + Avtr(I)                              'Собираем строку для сравнения
-                            str2 = autor(I)
-                            str3 = URchSpisok(I)
-                            str4 = Avtr(I)
-                            L = uchrdEndName(I)
+                            str1 = Titl(I) + KlassSpisok(I) + Avtr(I)                              'Собираем строку для сравнения
+                            strTitl = Titl(I)
+                            strKlass = KlassSpisok(I)
+                            strAvtr = Avtr(I)
+                            PrdmID = idPrdm(I)
                             For J = I + 1 To K_mfu - 1
-                                str = autor(J) + URchSpisok(J) + Avtr(J)
+                                str = Titl(J) + KlassSpisok(J) + Avtr(J)
                                 If str1 = str Then
                                     Kolvo += KolvoSprvc(J)
-                                    autor(J) = ""
+                                    Titl(J) = ""
                                 End If
                             Next
 
@@ -390,13 +390,13 @@ Partial Public Class FormOtchtPotrebnost
                             ' needs at least as many elements as there are distinct such books, or
                             ' the indexing fails.
                             If AutoCreateFill = True Then
-                                If str3 = "5-6-7-8-9" Then
+                                If strKlass = "5-6-7-8-9" Then
                                     Kolvo = Kolvo_5x6x7x8x9(Indx_5x6x7x8x9)
                                     Indx_5x6x7x8x9 += 1
-                                ElseIf str3 = "7-8-9" Then
+                                ElseIf strKlass = "7-8-9" Then
                                     Kolvo = Kolvo_7x8x9(Indx_7x8x9)
                                     Indx_7x8x9 += 1
-                                ElseIf str3 = "8-9" Then
+                                ElseIf strKlass = "8-9" Then
                                     Kolvo = Kolvo_8x9(Indx_8x9)
                                     Indx_8x9 += 1
                                 End If
@@ -405,11 +405,11 @@ Partial Public Class FormOtchtPotrebnost
                             ' Only five values are bound; obmnexp and spisano are fixed at 0 for
                             ' every merged row.
                             SqlCmndIsrtTr = New OleDbCommand("INSERT INTO [Tr_09] ([title],[autor],[klass],[kolvo],[obmnexp],[spisano],[predmtid]) VALUES (?,?,?,?,0,0,?)", TmpConStr)
-                            SqlCmndIsrtTr.Parameters.AddWithValue("@title", str2)
-                            SqlCmndIsrtTr.Parameters.AddWithValue("@autor", str4)
-                            SqlCmndIsrtTr.Parameters.AddWithValue("@klass", str3)
+                            SqlCmndIsrtTr.Parameters.AddWithValue("@title", strTitl)
+                            SqlCmndIsrtTr.Parameters.AddWithValue("@autor", strAvtr)
+                            SqlCmndIsrtTr.Parameters.AddWithValue("@klass", strKlass)
                             SqlCmndIsrtTr.Parameters.AddWithValue("@kolvo", Kolvo)
-                            SqlCmndIsrtTr.Parameters.AddWithValue("@predmtid", L)
+                            SqlCmndIsrtTr.Parameters.AddWithValue("@predmtid", PrdmID)
                             TmpConStr.Open()                        'Открыли соединение
                             SqlCmndIsrtTr.ExecuteNonQuery()         'Выполнили Команду
                             TmpConStr.Close()

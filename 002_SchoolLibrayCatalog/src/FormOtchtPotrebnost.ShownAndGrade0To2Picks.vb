@@ -312,10 +312,10 @@ Partial Public Class FormOtchtPotrebnost
                 ' Reserve copies are a percentage of the column 4 count, rounded up. It is taken in
                 ' Decimal, so 28 copies at 25 percent give exactly 7. Example: 52 pupils at
                 ' 10 percent gives 5.2, which becomes 6.
-                Dim UgltiraGogolSkolkoNuznoSverh As Integer = CInt(Math.Ceiling(CDec(DGV_Klass00.Rows(RowGridSelect).Cells(4).Value) * UpDwnNewPercent.Value / 100))
+                Dim SkolkoNuznoSverh As Integer = CInt(Math.Ceiling(CDec(DGV_Klass00.Rows(RowGridSelect).Cells(4).Value) * UpDwnNewPercent.Value / 100))
                 ' Layout of each PrdmData row: column 0 is the grade index, column 1 the copies to
                 ' order, and column 2 the value from grid column 7.
-                PrdmData(StrExlIdPrdmt, 1) = Nndd4Uchbnk + UgltiraGogolSkolkoNuznoSverh
+                PrdmData(StrExlIdPrdmt, 1) = Nndd4Uchbnk + SkolkoNuznoSverh
                 PrdmData(StrExlIdPrdmt, 2) = DGV_Klass00.Rows(RowGridSelect).Cells(7).Value
                 ' StrExlIdPrdmt advances once per auto-filled row, so PrdmData rows follow the
                 ' order in which rows were added.
@@ -408,8 +408,8 @@ Partial Public Class FormOtchtPotrebnost
                 Dim Nndd4Uchbnk As Integer = PrlUchnkKlv(1) - DGV_Klass01.Rows(RowGridSelect).Cells(4).Value
                 If Nndd4Uchbnk < 0 Then Nndd4Uchbnk = 0
                 ' Same rounded-up reserve as grade 0, taken from the column 4 count.
-                Dim UgltiraGogolSkolkoNuznoSverh As Integer = CInt(Math.Ceiling(CDec(DGV_Klass01.Rows(RowGridSelect).Cells(4).Value) * UpDwnNewPercent.Value / 100))
-                PrdmData(StrExlIdPrdmt, 1) = Nndd4Uchbnk + UgltiraGogolSkolkoNuznoSverh
+                Dim SkolkoNuznoSverh As Integer = CInt(Math.Ceiling(CDec(DGV_Klass01.Rows(RowGridSelect).Cells(4).Value) * UpDwnNewPercent.Value / 100))
+                PrdmData(StrExlIdPrdmt, 1) = Nndd4Uchbnk + SkolkoNuznoSverh
                 PrdmData(StrExlIdPrdmt, 2) = DGV_Klass01.Rows(RowGridSelect).Cells(7).Value
                 StrExlIdPrdmt += 1
                 '.........................................................................................
@@ -496,8 +496,8 @@ Partial Public Class FormOtchtPotrebnost
                 Dim Nndd4Uchbnk As Integer = PrlUchnkKlv(2) - DGV_Klass02.Rows(RowGridSelect).Cells(4).Value
                 If Nndd4Uchbnk < 0 Then Nndd4Uchbnk = 0
                 ' Same rounded-up reserve as grade 0, taken from the column 4 count.
-                Dim UgltiraGogolSkolkoNuznoSverh As Integer = CInt(Math.Ceiling(CDec(DGV_Klass02.Rows(RowGridSelect).Cells(4).Value) * UpDwnNewPercent.Value / 100))
-                PrdmData(StrExlIdPrdmt, 1) = Nndd4Uchbnk + UgltiraGogolSkolkoNuznoSverh
+                Dim SkolkoNuznoSverh As Integer = CInt(Math.Ceiling(CDec(DGV_Klass02.Rows(RowGridSelect).Cells(4).Value) * UpDwnNewPercent.Value / 100))
+                PrdmData(StrExlIdPrdmt, 1) = Nndd4Uchbnk + SkolkoNuznoSverh
                 PrdmData(StrExlIdPrdmt, 2) = DGV_Klass02.Rows(RowGridSelect).Cells(7).Value
                 StrExlIdPrdmt += 1
                 '.........................................................................................
