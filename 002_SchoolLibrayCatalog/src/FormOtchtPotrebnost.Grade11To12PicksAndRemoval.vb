@@ -40,8 +40,7 @@ Partial Public Class FormOtchtPotrebnost
             Next i
             ' The list entry gets the four values as subitems in the same order: columns 1, 2, 3
             ' and 4.
-            Dim BufVwrDG As New ListViewItem(BufList)
-            LVwParallel11.Items.Add(BufVwrDG)
+            LVwParallel11.Items.Add(New ListViewItem(BufList))
         ElseIf ChkBoxJoinUchbPrdm.Checked = True Then
             ReDim BufList(3)
             If AutoCreateFill = True Then
@@ -85,8 +84,7 @@ Partial Public Class FormOtchtPotrebnost
                     MsgBox("Данный предмет уже внесен в список отчета по параллели 11-ых классов", MsgBoxStyle.Information, "Школьная БИБЛИОТЕКА") : Exit Sub
                 End If
             Next i
-            Dim BufVwrDG As New ListViewItem(BufList)
-            LVwParallel11.Items.Add(BufVwrDG)
+            LVwParallel11.Items.Add(New ListViewItem(BufList))
         End If
     End Sub
     ''' <summary>
@@ -122,8 +120,7 @@ Partial Public Class FormOtchtPotrebnost
                     MsgBox("Данный учебник уже внесен в список отчета по параллели 12-ых классов", MsgBoxStyle.Information, "Школьная БИБЛИОТЕКА") : Exit Sub
                 End If
             Next i
-            Dim BufVwrDG As New ListViewItem(BufList)
-            LVwParallel12.Items.Add(BufVwrDG)
+            LVwParallel12.Items.Add(New ListViewItem(BufList))
         ElseIf ChkBoxJoinUchbPrdm.Checked = True Then
             ReDim BufList(3)
             If AutoCreateFill = True Then
@@ -155,8 +152,7 @@ Partial Public Class FormOtchtPotrebnost
                     MsgBox("Данный предмет уже внесен в список отчета по параллели 12-ых классов", MsgBoxStyle.Information, "Школьная БИБЛИОТЕКА") : Exit Sub
                 End If
             Next i
-            Dim BufVwrDG As New ListViewItem(BufList)
-            LVwParallel12.Items.Add(BufVwrDG)
+            LVwParallel12.Items.Add(New ListViewItem(BufList))
         End If
     End Sub
 

@@ -39,8 +39,7 @@ Partial Public Class FormOtchtPotrebnost
                     Exit Sub
                 End If
             Next
-            Dim Li As New ListViewItem(itms)
-            LVwParallel3.Items.Add(Li)
+            LVwParallel3.Items.Add(New ListViewItem(itms))
         Else
             Dim itms(3) As String
             If AutoCreateFill = True Then
@@ -81,8 +80,7 @@ Partial Public Class FormOtchtPotrebnost
                     Exit Sub
                 End If
             Next
-            Dim Li As New ListViewItem(itms)
-            LVwParallel3.Items.Add(Li)
+            LVwParallel3.Items.Add(New ListViewItem(itms))
         End If
 
     End Sub
@@ -120,8 +118,7 @@ Partial Public Class FormOtchtPotrebnost
                 End If
             Next
             ' Внесение в таблицу автозаполнения
-            Dim Li As New ListViewItem(itms)
-            LVwParallel4.Items.Add(Li)
+            LVwParallel4.Items.Add(New ListViewItem(itms))
         Else
             Dim itms(3) As String
             If AutoCreateFill = True Then
@@ -161,8 +158,7 @@ Partial Public Class FormOtchtPotrebnost
                 End If
             Next
             ' Внесение в таблицу автозаполнения
-            Dim Li As New ListViewItem(itms)
-            LVwParallel4.Items.Add(Li)
+            LVwParallel4.Items.Add(New ListViewItem(itms))
         End If
 
     End Sub
@@ -201,8 +197,7 @@ Partial Public Class FormOtchtPotrebnost
                 End If
             Next
             ' Внесение в таблицу автозаполнения
-            Dim Li As New ListViewItem(itms)
-            LVwParallel5.Items.Add(Li)
+            LVwParallel5.Items.Add(New ListViewItem(itms))
         Else
             Dim itms(3) As String
             If AutoCreateFill = True Then
@@ -242,8 +237,7 @@ Partial Public Class FormOtchtPotrebnost
                 End If
             Next
             ' Внесение в таблицу автозаполнения
-            Dim Li As New ListViewItem(itms)
-            LVwParallel5.Items.Add(Li)
+            LVwParallel5.Items.Add(New ListViewItem(itms))
         End If
 
     End Sub
@@ -282,8 +276,7 @@ Partial Public Class FormOtchtPotrebnost
                 End If
             Next
             ' Внесение в таблицу автозаполнения
-            Dim Li As New ListViewItem(itms)
-            LVwParallel6.Items.Add(Li)
+            LVwParallel6.Items.Add(New ListViewItem(itms))
         Else
             Dim itms(3) As String
             If AutoCreateFill = True Then
@@ -323,8 +316,7 @@ Partial Public Class FormOtchtPotrebnost
                 End If
             Next
             ' Внесение в таблицу автозаполнения
-            Dim Li As New ListViewItem(itms)
-            LVwParallel6.Items.Add(Li)
+            LVwParallel6.Items.Add(New ListViewItem(itms))
         End If
 
     End Sub

@@ -100,8 +100,7 @@ Partial Public Class FormOtchtPotrebnost
                 End If
             Next
             'Передаем сформированный массив в новую строку списковой таблицы
-            Dim NewItemPrd = New ListViewItem(jrDataPrd)
-            LVwParallel7.Items.Add(NewItemPrd)
+            LVwParallel7.Items.Add(New ListViewItem(jrDataPrd))
         End If
     End Sub
 #End Region
@@ -134,8 +133,7 @@ Partial Public Class FormOtchtPotrebnost
                 End If
             Next
             'Передаем сформированный массив в новую строку списковой таблицы
-            Dim NewItem = New ListViewItem(jrData)
-            LVwParallel8.Items.Add(NewItem)
+            LVwParallel8.Items.Add(New ListViewItem(jrData))
         Else 'Если поля обрабатаываются совместно
             Dim jrDataPrd(3) As String 'Перменная массива предмета
             If AutoCreateFill Then 'Если автозаполнение 
@@ -169,8 +167,7 @@ Partial Public Class FormOtchtPotrebnost
                 End If
             Next
             'Передаем сформированный массив в новую строку списковой таблицы
-            Dim NewItemPrd = New ListViewItem(jrDataPrd)
-            LVwParallel8.Items.Add(NewItemPrd)
+            LVwParallel8.Items.Add(New ListViewItem(jrDataPrd))
         End If
     End Sub
 #End Region
@@ -203,8 +200,7 @@ Partial Public Class FormOtchtPotrebnost
                 End If
             Next
             'Передаем сформированный массив в новую строку списковой таблицы
-            Dim NewItem = New ListViewItem(jrData)
-            LVwParallel9.Items.Add(NewItem)
+            LVwParallel9.Items.Add(New ListViewItem(jrData))
         Else 'Если поля обрабатаываются совместно
             Dim jrDataPrd(3) As String 'Перменная массива предмета
             If AutoCreateFill Then 'Если автозаполнение 
@@ -238,8 +234,7 @@ Partial Public Class FormOtchtPotrebnost
                 End If
             Next
             'Передаем сформированный массив в новую строку списковой таблицы
-            Dim NewItemPrd = New ListViewItem(jrDataPrd)
-            LVwParallel9.Items.Add(NewItemPrd)
+            LVwParallel9.Items.Add(New ListViewItem(jrDataPrd))
         End If
     End Sub
 #End Region
@@ -272,8 +267,7 @@ Partial Public Class FormOtchtPotrebnost
                 End If
             Next
             'Передаем сформированный массив в новую строку списковой таблицы
-            Dim NewItem = New ListViewItem(jrData)
-            LVwParallel10.Items.Add(NewItem)
+            LVwParallel10.Items.Add(New ListViewItem(jrData))
         Else 'Если поля обрабатаываются совместно
             Dim jrDataPrd(3) As String 'Перменная массива предмета
             If AutoCreateFill Then 'Если автозаполнение 
@@ -308,8 +302,7 @@ Partial Public Class FormOtchtPotrebnost
                 End If
             Next
             'Передаем сформированный массив в новую строку списковой таблицы
-            Dim NewItemPrd = New ListViewItem(jrDataPrd)
-            LVwParallel10.Items.Add(NewItemPrd)
+            LVwParallel10.Items.Add(New ListViewItem(jrDataPrd))
         End If
     End Sub
 #End Region

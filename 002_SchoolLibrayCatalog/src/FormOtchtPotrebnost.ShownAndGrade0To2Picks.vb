@@ -282,8 +282,7 @@ Partial Public Class FormOtchtPotrebnost
                 End If
             Next
 
-            Dim lstvwSTR000 As ListViewItem = New ListViewItem(StrListParll)
-            LVwParallel0.Items.Add(lstvwSTR000)
+            LVwParallel0.Items.Add(New ListViewItem(StrListParll))
             '.......................................................................................
         Else ' Если таблица ... предметно-классная
 
@@ -343,9 +342,8 @@ Partial Public Class FormOtchtPotrebnost
 
                 End If
             Next
-            Dim lstvwSTR000 As ListViewItem = New ListViewItem(StrListParll)
 
-            LVwParallel0.Items.Add(lstvwSTR000)
+            LVwParallel0.Items.Add(New ListViewItem(StrListParll))
             '...................................................
         End If
 
@@ -384,8 +382,7 @@ Partial Public Class FormOtchtPotrebnost
                 End If
             Next
 
-            Dim lstvwSTR001 As ListViewItem = New ListViewItem(StrListParll)
-            LVwParallel1.Items.Add(lstvwSTR001)
+            LVwParallel1.Items.Add(New ListViewItem(StrListParll))
             '.......................................................................................
         Else ' Если таблица ... предметно-классная
 
@@ -432,9 +429,8 @@ Partial Public Class FormOtchtPotrebnost
 
                 End If
             Next
-            Dim lstvwSTR001 As ListViewItem = New ListViewItem(StrListParll)
 
-            LVwParallel1.Items.Add(lstvwSTR001)
+            LVwParallel1.Items.Add(New ListViewItem(StrListParll))
             '...................................................
         End If
     End Sub
@@ -472,8 +468,7 @@ Partial Public Class FormOtchtPotrebnost
                 End If
             Next
 
-            Dim lstvwSTR002 As ListViewItem = New ListViewItem(StrListParll)
-            LVwParallel2.Items.Add(lstvwSTR002)
+            LVwParallel2.Items.Add(New ListViewItem(StrListParll))
             '.......................................................................................
         Else ' Если таблица ... предметно-классная
 
@@ -520,9 +515,8 @@ Partial Public Class FormOtchtPotrebnost
 
                 End If
             Next
-            Dim lstvwSTR002 As ListViewItem = New ListViewItem(StrListParll)
 
-            LVwParallel2.Items.Add(lstvwSTR002)
+            LVwParallel2.Items.Add(New ListViewItem(StrListParll))
             '...................................................
         End If
     End Sub
