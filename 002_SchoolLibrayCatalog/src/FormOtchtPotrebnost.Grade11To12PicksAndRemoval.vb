@@ -47,7 +47,7 @@ Partial Public Class FormOtchtPotrebnost
                 BufList(0) = CStr(DGV_Klass11.Rows(RowGridSelect).Cells(1).Value)
                 ' In joined mode the second column is left blank, so the entry stands for the
                 ' whole subject rather than one textbook.
-                BufList(1) = CStr("")
+                BufList(1) = ""
                 BufList(2) = CStr(DGV_Klass11.Rows(RowGridSelect).Cells(3).Value)
                 BufList(3) = CStr(DGV_Klass11.Rows(RowGridSelect).Cells(4).Value)
                 ' In auto-fill mode each row writes one PrdmData record: the grade, the needed
@@ -70,7 +70,7 @@ Partial Public Class FormOtchtPotrebnost
                 StrExlIdPrdmt = StrExlIdPrdmt + 1
             ElseIf AutoCreateFill = False Then
                 BufList(0) = CStr(DGV_Klass11.CurrentRow.Cells(1).Value)
-                BufList(1) = CStr("")
+                BufList(1) = ""
                 BufList(2) = CStr(DGV_Klass11.CurrentRow.Cells(3).Value)
                 BufList(3) = CStr(DGV_Klass11.CurrentRow.Cells(4).Value)
             End If
@@ -125,7 +125,7 @@ Partial Public Class FormOtchtPotrebnost
             ReDim BufList(3)
             If AutoCreateFill = True Then
                 BufList(0) = CStr(DGV_Klass12.Rows(RowGridSelect).Cells(1).Value)
-                BufList(1) = CStr("")
+                BufList(1) = ""
                 BufList(2) = CStr(DGV_Klass12.Rows(RowGridSelect).Cells(3).Value)
                 BufList(3) = CStr(DGV_Klass12.Rows(RowGridSelect).Cells(4).Value)
                 ' Each auto-filled grade 12 row adds one PrdmData record, using the same layout
@@ -141,7 +141,7 @@ Partial Public Class FormOtchtPotrebnost
                 StrExlIdPrdmt = StrExlIdPrdmt + 1
             ElseIf AutoCreateFill = False Then
                 BufList(0) = CStr(DGV_Klass12.CurrentRow.Cells(1).Value)
-                BufList(1) = CStr("")
+                BufList(1) = ""
                 BufList(2) = CStr(DGV_Klass12.CurrentRow.Cells(3).Value)
                 BufList(3) = CStr(DGV_Klass12.CurrentRow.Cells(4).Value)
             End If

@@ -15,7 +15,7 @@ Partial Public Class FormOtchtPotrebnost
             Try
                 Log_sw.WriteLine(TimeString + "  " + "FormOtchtPotrebnost Load - Ok.")
             Finally
-                If Log_sw IsNot Nothing Then DirectCast(Log_sw, System.IDisposable).Dispose()
+                If Log_sw IsNot Nothing Then Log_sw.Dispose()
             End Try
         End If
 
@@ -66,7 +66,7 @@ Partial Public Class FormOtchtPotrebnost
                 Finally
                     ' The reader is disposed here, before the outer Catch runs, so the file is
                     ' closed by the time the defaults are written over it.
-                    If tmp_sr IsNot Nothing Then DirectCast(tmp_sr, System.IDisposable).Dispose()
+                    If tmp_sr IsNot Nothing Then tmp_sr.Dispose()
                 End Try
             Catch
                 '<Otchet Potrebnost>

@@ -190,8 +190,8 @@ Partial Public Class FormOtchtPotrebnostOtherOU
         ProcMonthNum()
         ' Builds a SQL fragment with its own quotes, from the first day of the chosen month to
         ' now(). For example, month "03" gives "'<year>-03-01 00:00:00' And now()".
-        ReqTimeInterval = "'" & CmbBoxYearSelect.Text.ToString & "-" & vMonthSelect.ToString & "-01 00:00:00' And now()"
-        LblPeriodSelected.Text = "Период выборки отчетов:  с 01." & vMonthSelect.ToString & "." & CmbBoxYearSelect.Text.ToString & " 00:00:00  по  " & Now.ToString
+        ReqTimeInterval = "'" & CmbBoxYearSelect.Text & "-" & vMonthSelect.ToString & "-01 00:00:00' And now()"
+        LblPeriodSelected.Text = "Период выборки отчетов:  с 01." & vMonthSelect.ToString & "." & CmbBoxYearSelect.Text & " 00:00:00  по  " & Now.ToString
         If VariablesKit.LogEnabled = True Then
             Using sw As New IO.StreamWriter(VariablesKit.LogFilePth, True, System.Text.Encoding.UTF8)
                 sw.WriteLine(TimeString & "  " & "Интервал выборки отчетов успешно сформирован (" & ReqTimeInterval & ").")
