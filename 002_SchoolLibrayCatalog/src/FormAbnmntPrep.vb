@@ -572,20 +572,20 @@ Public Class FormAbnmntPrep
                        & DGVPrepodSelect.CurrentRow.Cells(1).Value & vbNewLine & "" & vbNewLine & "ПОДТВЕРЖДАЕТЕ ВЫДАЧУ?", _
                        vbYesNo + vbInformation, "Школьная БИБЛИОТЕКА")
                 Case vbYes
-                    Dim LclStudntsReadWrd As OleDbCommand 'внесение новой записи в БД\АбонементПреподаватель
-                    LclStudntsReadWrd = New OleDbCommand("INSERT INTO [AbnmPrepd]([uchbid],[kolvo],[prepodid]," _
+                    Dim LclInsertAbnmntPrps As OleDbCommand 'внесение новой записи в БД\АбонементПреподаватель
+                    LclInsertAbnmntPrps = New OleDbCommand("INSERT INTO [AbnmPrepd]([uchbid],[kolvo],[prepodid]," _
                                                          & "[grantdate],[returndate],[reminder])" _
                                                          & " VALUES(?,?,?,?,?,True)", LclConStr)
-                    LclStudntsReadWrd.Parameters.AddWithValue("@uchbid", vUchebID)
-                    LclStudntsReadWrd.Parameters.AddWithValue("@kolvo", vKolvoVydachi)
-                    LclStudntsReadWrd.Parameters.AddWithValue("@prepodid", vPrepodID)
+                    LclInsertAbnmntPrps.Parameters.AddWithValue("@uchbid", vUchebID)
+                    LclInsertAbnmntPrps.Parameters.AddWithValue("@kolvo", vKolvoVydachi)
+                    LclInsertAbnmntPrps.Parameters.AddWithValue("@prepodid", vPrepodID)
                     ' Dates are sent as strings in the current culture's format and converted by
                     ' Jet. The reminder flag is always True on a new loan.
-                    LclStudntsReadWrd.Parameters.AddWithValue("@grantdate", CStr(vDataVydachi))
-                    LclStudntsReadWrd.Parameters.AddWithValue("@returndate", CStr(vDataReturn))
+                    LclInsertAbnmntPrps.Parameters.AddWithValue("@grantdate", CStr(vDataVydachi))
+                    LclInsertAbnmntPrps.Parameters.AddWithValue("@returndate", CStr(vDataReturn))
 
                     LclConStr.Open()
-                    LclStudntsReadWrd.ExecuteNonQuery()
+                    LclInsertAbnmntPrps.ExecuteNonQuery()
                     LclConStr.Close()
                     vUchebVydano = CInt(DGVUchebGrant.CurrentRow.Cells(8).Value + vKolvoVydachi)
                     vUchebSklad = CInt(DGVUchebGrant.CurrentRow.Cells(9).Value - vKolvoVydachi)
@@ -731,7 +731,7 @@ Public Class FormAbnmntPrep
     ''' Double-clicking cell content acts as the return button. PerformClick does nothing while that
     ''' button is disabled.
     ''' </summary>
-    Private Sub DGVPersonalCard_CellContentClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DGVPersonalCard.CellContentDoubleClick
+    Private Sub DGVPersonalCard_CellContentDoubleClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DGVPersonalCard.CellContentDoubleClick
 
         BttUchebReturn.PerformClick()
 
