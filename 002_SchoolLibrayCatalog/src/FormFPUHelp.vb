@@ -27,7 +27,7 @@ Public Class FormFPUHelp
     Private Sub BttClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BttClose.Click
         Me.Close()
     End Sub
-    Private Sub FormPerechHelp_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.LostFocus
+    Private Sub FormFPUHelp_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.LostFocus
         ' Any loss of focus closes the window, and every way of closing ends in FormClosed, which
         ' unlocks FormFPU.
         Me.Close()
