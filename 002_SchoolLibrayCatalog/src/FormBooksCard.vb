@@ -741,11 +741,11 @@ Public Class FormBooksCard
 		DGVUchenik.Focus()
 	End Sub
 
-	Private Sub DGVDGVSpisano_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles DGVSpisano.MouseEnter
+	Private Sub DGVSpisano_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles DGVSpisano.MouseEnter
 		DGVSpisano.Focus()
 	End Sub
 
-	Private Sub DGVDGVObmen_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles DGVObmen.MouseEnter
+	Private Sub DGVObmen_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles DGVObmen.MouseEnter
 		DGVObmen.Focus()
 	End Sub
 
