@@ -378,13 +378,10 @@ Public Class FormBooksCard
 															"[KlassCard].[grantdate]" +
 														   " FROM ([KlassCard] INNER JOIN [Prepody] ON [KlassCard].[prepodid]=[Prepody].[id])" +
 														   " WHERE ([KlassCard].[uchbnid]=" + UchebID.ToString + ")", LclConStr)
-				' Inside this block DA_ListDB and DT_ListDB are locals for the class query and
-				' hide the class-level fields. The batch list stays in the field tested just
-				' above.
-				Dim DA_ListDB As New OleDbDataAdapter(CmndViewDGVKlass)
-				Dim DT_ListDB As New DataTable
+				Dim KA_ListDB As New OleDbDataAdapter(CmndViewDGVKlass)
+				Dim KT_ListDB As New DataTable
 				Try
-					DA_ListDB.Fill(DT_ListDB)
+					KA_ListDB.Fill(KT_ListDB)
 				Catch ex As Exception
 					MsgBox("Произошла ошибка при обращении к базе данных" + Strings.Left(ex.ToString, 150))
 					If LogEnabled Then
@@ -396,7 +393,7 @@ Public Class FormBooksCard
 
 				' Bound even after a failed Fill. The previous batch's rows are replaced by an
 				' empty table and the tab goes grey instead of showing stale data.
-				DGVKlass.DataSource = DT_ListDB
+				DGVKlass.DataSource = KT_ListDB
 
 				' AllowUserToAddRows is off, so Rows.Count equals the number of fetched rows.
 				If DGVKlass.Rows.Count > 0 Then
@@ -644,10 +641,10 @@ Public Class FormBooksCard
 			' Only the row count is used. The Fill is outside any Try, so a database error
 			' propagates out of the click.
 			Dim CmndUchebnikChk As New OleDbCommand("SELECT [id] FROM [SchoolBook]", LclConStr)
-			Dim DA_ListDB As New OleDbDataAdapter(CmndUchebnikChk)
-			Dim DT_ListDB As New DataTable
-			DA_ListDB.Fill(DT_ListDB)
-			If DT_ListDB.Rows.Count = 0 Then
+			Dim DA_UchebnikChk As New OleDbDataAdapter(CmndUchebnikChk)
+			Dim DT_UchebnikChk As New DataTable
+			DA_UchebnikChk.Fill(DT_UchebnikChk)
+			If DT_UchebnikChk.Rows.Count = 0 Then
 				MsgBox("Таблица с данными об учебниках пуста." + vbNewLine +
 					   "Воспользуйтесь:" + vbNewLine +
 					   "Меню УЧЕБНИКИ >> СОЗДАТЬ КАРТОЧКУ УЧЕБНИКА" + vbNewLine +
@@ -673,10 +670,10 @@ Public Class FormBooksCard
 
 	Private Sub BttAbnmtUchnk_Click(sender As System.Object, e As System.EventArgs) Handles BttAbnmtUchnk.Click
 		Dim CmndUchebnikChk As New OleDbCommand("SELECT [id] FROM [SchoolBook]", LclConStr)
-		Dim DA_ListDB As New OleDbDataAdapter(CmndUchebnikChk)
-		Dim DT_ListDB As New DataTable
-		DA_ListDB.Fill(DT_ListDB)
-		If DT_ListDB.Rows.Count = 0 Then
+		Dim DA_UchebnikChk As New OleDbDataAdapter(CmndUchebnikChk)
+		Dim DT_UchebnikChk As New DataTable
+		DA_UchebnikChk.Fill(DT_UchebnikChk)
+		If DT_UchebnikChk.Rows.Count = 0 Then
 			MsgBox("Таблица с данными об учебниках пуста." + vbNewLine +
 				   "Воспользуйтесь:" + vbNewLine +
 				   "Меню УЧЕБНИКИ >> СОЗДАТЬ КАРТОЧКУ УЧЕБНИКА" + vbNewLine +
@@ -700,10 +697,10 @@ Public Class FormBooksCard
 
 	Private Sub BttAbnmtPrepd_Click(sender As System.Object, e As System.EventArgs) Handles BttAbnmtPrepd.Click
 		Dim CmndUchebnikChk As New OleDbCommand("SELECT [id] FROM [SchoolBook]", LclConStr)
-		Dim DA_ListDB As New OleDbDataAdapter(CmndUchebnikChk)
-		Dim DT_ListDB As New DataTable
-		DA_ListDB.Fill(DT_ListDB)
-		If DT_ListDB.Rows.Count = 0 Then
+		Dim DA_UchebnikChk As New OleDbDataAdapter(CmndUchebnikChk)
+		Dim DT_UchebnikChk As New DataTable
+		DA_UchebnikChk.Fill(DT_UchebnikChk)
+		If DT_UchebnikChk.Rows.Count = 0 Then
 			MsgBox("Таблица с данными об учебниках пуста." + vbNewLine +
 				   "Воспользуйтесь:" + vbNewLine +
 				   "Меню УЧЕБНИКИ >> СОЗДАТЬ КАРТОЧКУ УЧЕБНИКА" + vbNewLine +
