@@ -11,7 +11,7 @@ Public Class FormBooksDel
     ''' last selected id when a grid becomes empty. The SELECT queries return the id as the first
     ''' column.
     ''' </summary>
-    Private vIdString As Integer ' Идентификатор строки для удаления учебника
+    Private vIdRow As Integer ' Идентификатор строки для удаления учебника
     ''' <summary>
     ''' Zero until the two warnings for written-off books have been reached once. After that, they
     ''' are not shown again while this form instance lives.
@@ -95,7 +95,7 @@ Public Class FormBooksDel
             LblMsgSPS.Visible = False
             ' The first row is made current through Cells(1) because column 0 (id) is hidden, and
             ' a hidden cell cannot become current. This raises SelectionChanged, which loads
-            ' vIdString.
+            ' vIdRow.
             BttDelUch.Enabled = True
             ' Встанем на первую строку DGV...
             DGVMTO.CurrentCell = DGVMTO.Rows.Item(0).Cells(1)
@@ -143,7 +143,7 @@ Public Class FormBooksDel
         End Try
 
 
-        ' An empty written-off list shows its own message and blocks deletion, so vIdString from
+        ' An empty written-off list shows its own message and blocks deletion, so vIdRow from
         ' the other grid cannot be used here.
         If DT_SeeSps.Rows.Count <= 0 Then
             LblMsgMTO.Visible = False
@@ -421,12 +421,12 @@ Public Class FormBooksDel
     Private Sub DGVMTO_SelectionChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles DGVMTO.SelectionChanged
         ' CurrentRow is Nothing while the grid is being rebound or is empty.
         If Nothing Is DGVMTO.CurrentRow Then Exit Sub
-        vIdString = DGVMTO.CurrentRow.Cells(0).Value
+        vIdRow = DGVMTO.CurrentRow.Cells(0).Value
     End Sub
 
     Private Sub DGVSPS_SelectionChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles DGVSPS.SelectionChanged
         If Nothing Is DGVSPS.CurrentRow Then Exit Sub
-        vIdString = DGVSPS.CurrentRow.Cells(0).Value
+        vIdRow = DGVSPS.CurrentRow.Cells(0).Value
     End Sub
 
 
@@ -462,8 +462,8 @@ Public Class FormBooksDel
                         End Using
                     End If
                     Dim CmdDelLibrary As OleDbCommand
-                    ' vIdString is an Integer, so only digits are concatenated into the statement.
-                    CmdDelLibrary = New OleDbCommand("DELETE * FROM [SchoolBook] WHERE [SchoolBook].[id]= " & vIdString, LclConStr)
+                    ' vIdRow is an Integer, so only digits are concatenated into the statement.
+                    CmdDelLibrary = New OleDbCommand("DELETE * FROM [SchoolBook] WHERE [SchoolBook].[id]= " & vIdRow, LclConStr)
 
                     Try
                         ' Открываем соединияем...
@@ -472,7 +472,7 @@ Public Class FormBooksDel
 
                         LclConStr.Close() ' Закрыть соединение...
                         ' After the message, ProcTabMTO refills the grid. The deleted row
-                        ' disappears and the first row becomes current, which updates vIdString.
+                        ' disappears and the first row becomes current, which updates vIdRow.
                         If LogEnabled = True Then
                             Using LogStr As New StreamWriter(LogFilePth, True, System.Text.Encoding.UTF8)
                                 LogStr.WriteLine(TimeString & "  Выбранный учебник успешно удален из базы данных.")
@@ -519,7 +519,7 @@ Public Class FormBooksDel
                     ' Deletes only the one Spisanie row with the selected id; no other table is
                     ' touched here.
                     CmdDelSpis = New OleDbCommand("DELETE * FROM [Spisanie] " & _
-                                              " WHERE [Spisanie].[id]= " & vIdString, LclConStr)
+                                              " WHERE [Spisanie].[id]= " & vIdRow, LclConStr)
 
                     Try
                         ' Открываем соединияем...
