@@ -460,7 +460,7 @@ Public Class FormBooksEdit
     ''' </summary>
     Private Sub TxBoxSumm_LostFocus(sender As Object, e As EventArgs) Handles TxBoxSumm.LostFocus
         TxBoxSumm.BackColor = SystemColors.Window
-        Dim flag01 As Integer = 0
+        Dim CommaCount As Integer = 0
         Dim vSumm00 As String
         If TxBoxSumm.Text = "" Then
             TxBoxSumm.BackColor = Color.MistyRose
@@ -469,15 +469,15 @@ Public Class FormBooksEdit
         Else
             For i = 1 To TxBoxSumm.TextLength
                 If Mid(TxBoxSumm.Text, i, 1) = "," Then
-                    flag01 = flag01 + 1
+                    CommaCount = CommaCount + 1
                 End If
             Next
-            If flag01 > 1 Then
+            If CommaCount > 1 Then
                 TxBoxSumm.BackColor = Color.MistyRose
                 MsgBox("Слишком много разделителей в значении СТОИМОСТИ!", 48, "Школьная БИБЛИОТЕКА")
                 TxBoxSumm.Text = ""
                 TxBoxSumm.Focus()
-            ElseIf flag01 = 0 Then
+            ElseIf CommaCount = 0 Then
                 TxBoxSumm.Text = TxBoxSumm.Text & ",00"
             Else
                 vSumm00 = Strings.Right(TxBoxSumm.Text, 3)
