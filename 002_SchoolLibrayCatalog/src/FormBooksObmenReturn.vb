@@ -22,7 +22,7 @@ Public Class FormBooksObmenReturn
     Private evUchbId As Integer
     Private evKolvo As Integer
     Private evSklad As Integer
-    Private eCurUchbId As Integer
+    Private eCurObmenId As Integer
     ''' <summary>
     ''' vDateExp is also written to the dateimport column in the "imp" branches, and only
     ''' DGVSeeExport_SelectionChanged assigns it.
@@ -45,7 +45,7 @@ Public Class FormBooksObmenReturn
     Private ivUchbId As Integer
     Private ivKolvo As Integer
     Private ivSklad As Integer
-    Private iCurUchbId As Integer
+    Private iCurObmenId As Integer
 #End Region
 #End Region
 
@@ -328,7 +328,7 @@ Public Class FormBooksObmenReturn
         evSklad = CInt(DGVSeeExport.Rows(DGVSeeExport.CurrentRow.Index).Cells(7).Value)
         ' Column 8 is the ObmenExport row id used by the DELETE. Column 0 is the SchoolBook id
         ' used by the stock UPDATE.
-        eCurUchbId = CInt(DGVSeeExport.CurrentRow.Cells(8).Value)
+        eCurObmenId = CInt(DGVSeeExport.CurrentRow.Cells(8).Value)
 
     End Sub
 
@@ -345,7 +345,7 @@ Public Class FormBooksObmenReturn
         ivKolvo = CInt(DGVSeeImport.Rows(DGVSeeImport.CurrentRow.Index).Cells(5).Value)
         ivDonor = CStr(DGVSeeImport.Rows(DGVSeeImport.CurrentRow.Index).Cells(6).Value)
         ' Column 8 is the ObmenImport row id. Column 0 is the SchoolBook id that gets deleted.
-        iCurUchbId = CInt(DGVSeeImport.CurrentRow.Cells(8).Value)
+        iCurObmenId = CInt(DGVSeeImport.CurrentRow.Cells(8).Value)
         vDateRtrn = Today
     End Sub
 
@@ -393,7 +393,7 @@ Public Class FormBooksObmenReturn
                     End Try
 
                     Dim Cmd_62 As New OleDb.OleDbCommand("DELETE FROM [ObmenExport] WHERE [id]=?", LclConStr)
-                    Cmd_62.Parameters.AddWithValue("@id", eCurUchbId)
+                    Cmd_62.Parameters.AddWithValue("@id", eCurObmenId)
                     Cmd_62.Transaction = Trn
                     Try
                         Cmd_62.ExecuteNonQuery()
@@ -468,7 +468,7 @@ Public Class FormBooksObmenReturn
                 End Try
 
                 Dim Cmd_62 As New OleDb.OleDbCommand("DELETE FROM [ObmenExport] WHERE [id]=?", LclConStr)
-                Cmd_62.Parameters.AddWithValue("@id", eCurUchbId)
+                Cmd_62.Parameters.AddWithValue("@id", eCurObmenId)
                 Cmd_62.Transaction = Trn
                 Try
                     Cmd_62.ExecuteNonQuery()
@@ -531,7 +531,7 @@ Public Class FormBooksObmenReturn
                     End Try
 
                     Dim Cmd_62 As New OleDb.OleDbCommand("DELETE FROM [ObmenImport] WHERE ([id]=?)", LclConStr)
-                    Cmd_62.Parameters.AddWithValue("@id", iCurUchbId)
+                    Cmd_62.Parameters.AddWithValue("@id", iCurObmenId)
 
                     Try
                         LclConStr.Open()
@@ -593,7 +593,7 @@ Public Class FormBooksObmenReturn
                 End Try
 
                 Dim Cmd_62 As New OleDb.OleDbCommand("DELETE FROM [ObmenImport] WHERE ([id]=?)", LclConStr)
-                Cmd_62.Parameters.AddWithValue("@id", iCurUchbId)
+                Cmd_62.Parameters.AddWithValue("@id", iCurObmenId)
 
                 Try
                     LclConStr.Open()
