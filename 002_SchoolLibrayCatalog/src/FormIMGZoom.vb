@@ -93,7 +93,7 @@ Public Class FormIMGZoom
             Dim bmpFilez As System.Drawing.Bitmap = Nothing
             ' Stays False unless the size check passes, so the check at the end of this block
             ' exits both on an oversized image and on an exception.
-            Dim b As Boolean
+            Dim SizeOk As Boolean
             Try
                 bmpFilez = New System.Drawing.Bitmap(OpnFileDlg.FileName)
                 ' Limits are 400 px wide by 500 px high. For example, 400x500 passes, while
@@ -105,10 +105,10 @@ Public Class FormIMGZoom
                             Writer.WriteLine(vbCrLf & TimeString & "  Для обложки учебника выбран слишком большой файл. Изменения не приняты..." & ImgZoomCvr)
                         End Using
                     End If
-                    b = False
+                    SizeOk = False
                     Exit Try
                 Else
-                    b = True
+                    SizeOk = True
                 End If
             Catch ex As Exception
                 MsgBox("Не удалось открыть данный файл. Возможно он занят другим приложением.", vbExclamation, "Школьная БИБЛИОТЕКА")
@@ -122,7 +122,7 @@ Public Class FormIMGZoom
                     bmpFilez.Dispose()
                 End If
             End Try
-            If b = False Then
+            If SizeOk = False Then
                 Exit Sub
             End If
             ' Exact match on the last four characters: "a.jpg" passes, but "a.jpeg" and "a.JPG" do
