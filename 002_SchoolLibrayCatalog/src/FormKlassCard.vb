@@ -297,7 +297,7 @@ Public Class FormKlassCard
     End Sub
 
     Private Sub BttBooksReturn_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BttBooksReturn.Click
-        Dim CmdSBData As OleDbCommand
+        Dim CmdDelKlassCard As OleDbCommand
         Dim CmdUpdtSB As OleDbCommand
         Dim MsgReult As MsgBoxResult
         ' The single-row path only confirms and opens the quantity panel here; the database is
@@ -357,11 +357,11 @@ Public Class FormKlassCard
                         LclConStr.Close()
                     End Try
                     Application.DoEvents()
-                    CmdSBData = New OleDbCommand("DELETE FROM [KlassCard] WHERE [KlassCard].[id]=?", LclConStr)
-                    CmdSBData.Parameters.AddWithValue("@id", DGV.CurrentRow.Cells(2).Value)
+                    CmdDelKlassCard = New OleDbCommand("DELETE FROM [KlassCard] WHERE [KlassCard].[id]=?", LclConStr)
+                    CmdDelKlassCard.Parameters.AddWithValue("@id", DGV.CurrentRow.Cells(2).Value)
                     LclConStr.Open()
                     Try
-                        CmdSBData.ExecuteNonQuery()
+                        CmdDelKlassCard.ExecuteNonQuery()
                     Finally
                         LclConStr.Close()
                     End Try
@@ -624,7 +624,7 @@ Public Class FormKlassCard
             End Try
         End If
     End Sub
-    Private Sub КопироватьСЗаголовкамиToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CntxtMenuCopyRowsAndHdr.Click
+    Private Sub CntxtMenuCopyRowsAndHdr_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CntxtMenuCopyRowsAndHdr.Click
         Me.DGV.ClipboardCopyMode = DataGridViewClipboardCopyMode.EnableAlwaysIncludeHeaderText
         If Me.DGV.SelectedCells.Count > 0 Then
             Try
