@@ -10,7 +10,7 @@ Public Class FormKlassCardEdit
     Private Sub LoadDGVKlassy()
         Dim MyDataAdapter As OleDbDataAdapter
         Dim MyCommand As OleDbCommand         'Объявляем переменную где будет хранится наш запрос
-        Dim MyDataSet As DataTable            'Объявляем новую таблицу
+        Dim MyDataTable As DataTable            'Объявляем новую таблицу
 
         ' The column order is relied on by index throughout the form: 0 prepodid, 1 period, 2 fio,
         ' 3 photo, 4 klass, 5 uchnkolvo. Reordering the SELECT breaks every Cells(n) below.
@@ -20,10 +20,10 @@ Public Class FormKlassCardEdit
 
         MyDataAdapter = New OleDbDataAdapter(MyCommand)
 
-        MyDataSet = New DataTable
-        MyDataAdapter.Fill(MyDataSet)
+        MyDataTable = New DataTable
+        MyDataAdapter.Fill(MyDataTable)
 
-        DGV_Klassy.DataSource = MyDataSet
+        DGV_Klassy.DataSource = MyDataTable
 
         ' Column 2 is used because columns 0 and 1 are hidden, and a hidden cell cannot become the
         ' current cell.
@@ -164,7 +164,7 @@ Public Class FormKlassCardEdit
 
         Dim MyDataAdapter As OleDbDataAdapter
         Dim MyCommand As OleDbCommand         'Объявляем переменную где будет хранится наш запрос
-        Dim MyDataSet As DataTable            'Объявляем новую таблицу
+        Dim MyDataTable As DataTable            'Объявляем новую таблицу
 
         ' Columns by index are 0 SchoolBook id, 1 title, 2 klass, 3 autor, 4 izdatel, 5 kolvo and
         ' 6 KlassCard id. The single parameter is the prepodid of the selected class.
@@ -175,10 +175,10 @@ Public Class FormKlassCardEdit
         MyCommand.Parameters.AddWithValue("?", DGV_Klassy.CurrentRow.Cells(0).Value)
 
         MyDataAdapter = New OleDbDataAdapter(MyCommand)
-        MyDataSet = New DataTable
-        MyDataAdapter.Fill(MyDataSet)
+        MyDataTable = New DataTable
+        MyDataAdapter.Fill(MyDataTable)
 
-        DGV_Uchebnik.DataSource = MyDataSet
+        DGV_Uchebnik.DataSource = MyDataTable
 
         ' Column 1 is the first visible column, since column 0 is hidden below.
         If DGV_Uchebnik.Rows.Count > 0 Then _
@@ -209,16 +209,16 @@ Public Class FormKlassCardEdit
 
         Dim MyDataAdapter2 As OleDbDataAdapter
         Dim MyCommand2 As OleDbCommand         'Объявляем переменную где будет хранится наш запрос
-        Dim MyDataSet2 As DataTable            'Объявляем новую таблицу
+        Dim MyDataTable2 As DataTable            'Объявляем новую таблицу
 
         ' SELECT * depends on the table's own column order. Column 0 is used as the teacher id and
         ' column 3 as the photo file name. A column added in front of them shifts these indexes.
         MyCommand2 = New OleDbCommand("SELECT * FROM [Prepody]", LclConStr)
         MyDataAdapter2 = New OleDbDataAdapter(MyCommand2)
-        MyDataSet2 = New DataTable
-        MyDataAdapter2.Fill(MyDataSet2)
+        MyDataTable2 = New DataTable
+        MyDataAdapter2.Fill(MyDataTable2)
 
-        DGV_NewPrepod.DataSource = MyDataSet2
+        DGV_NewPrepod.DataSource = MyDataTable2
 
         DGV_NewPrepod.ColumnHeadersHeight = 35
         DGV_NewPrepod.ColumnHeadersDefaultCellStyle.BackColor = Color.LightSkyBlue
@@ -305,7 +305,7 @@ Public Class FormKlassCardEdit
         ' Проверяем есть ли на старом руководителе учебники задолженности
         Dim MyDataAdapter As OleDbDataAdapter
         Dim MyCommand As OleDbCommand         'Объявляем переменную где будет хранится наш запрос
-        Dim MyDataSet As DataTable            'Объявляем новую таблицу
+        Dim MyDataTable As DataTable            'Объявляем новую таблицу
 
         ' The old teacher's KlassCard rows are counted first. The count only decides between
         ' transferring the books and showing an informational message.
@@ -313,8 +313,8 @@ Public Class FormKlassCardEdit
         MyCommand.Parameters.AddWithValue("?", DGV_Klassy.CurrentRow.Cells(0).Value)
 
         MyDataAdapter = New OleDbDataAdapter(MyCommand)
-        MyDataSet = New DataTable
-        MyDataAdapter.Fill(MyDataSet)
+        MyDataTable = New DataTable
+        MyDataAdapter.Fill(MyDataTable)
         'Проверка ----------------------------------------------------------------------------
         Dim Kl As String = DGV_Klassy.CurrentRow.Cells(4).Value
 
@@ -324,7 +324,7 @@ Public Class FormKlassCardEdit
             ' Проверяем чтобы новый руководитель класса не был классным в другом классе
             Dim MyDataAdapter1 As OleDbDataAdapter
             Dim MyCommand1 As OleDbCommand         'Объявляем переменную где будет хранится наш запрос
-            Dim MyDataSet1 As DataTable            'Объявляем новую таблицу
+            Dim MyDataTable1 As DataTable            'Объявляем новую таблицу
 
             ' Any UchGod row for the new teacher blocks the handover. The message names only the
             ' first class found.
@@ -333,11 +333,11 @@ Public Class FormKlassCardEdit
             MyCommand1.Parameters.AddWithValue("?", DGV_NewPrepod.CurrentRow.Cells(0).Value)
 
             MyDataAdapter1 = New OleDbDataAdapter(MyCommand1)
-            MyDataSet1 = New DataTable
-            MyDataAdapter1.Fill(MyDataSet1)
-            If MyDataSet1.Rows.Count > 0 Then
+            MyDataTable1 = New DataTable
+            MyDataAdapter1.Fill(MyDataTable1)
+            If MyDataTable1.Rows.Count > 0 Then
                 MsgBox("Выбранный преподаватель является классным руководителем" & vbNewLine &
-                       "в " & MyDataSet1.Rows(0).Item(1) & " классе" & vbNewLine &
+                       "в " & MyDataTable1.Rows(0).Item(1) & " классе" & vbNewLine &
                        vbNewLine &
                        "Выберите другого преподавателя в нижнем списке.",
                        MsgBoxStyle.Information, "Школьная БИБЛИОТЕКА")
@@ -345,7 +345,7 @@ Public Class FormKlassCardEdit
             End If
             ' ----------------------------------------------------------------------------------
             ' Производим запись о передаче в профильную таблицу и у фрейма:
-            If MyDataSet.Rows.Count > 0 Then
+            If MyDataTable.Rows.Count > 0 Then
                 ' Передача учебников от преп. к преп. в таблице "KlassCard"
                 Dim MyCommand2 As OleDbCommand
                 ' Every KlassCard row of the old teacher moves to the new one, not only the rows
@@ -375,7 +375,7 @@ Public Class FormKlassCardEdit
                     ' On failure the UchGod update is skipped, so the class keeps its old teacher.
                     Exit Sub
                 End Try
-            ElseIf MyDataSet.Rows.Count = 0 Then    ' Если задолж. нет то просто пишем лог, инфо-сообщение не выводим.. и делаем передачу классного рук-ва
+            ElseIf MyDataTable.Rows.Count = 0 Then    ' Если задолж. нет то просто пишем лог, инфо-сообщение не выводим.. и делаем передачу классного рук-ва
                 If LogEnabled Then
                     Using LogWriter As New IO.StreamWriter(LogFilePth, True, System.Text.Encoding.UTF8)
                         LogWriter.WriteLine(TimeString & "  " & "Выбранному преподавателю (в класс) выдача учебников не осуществлялась. Задолженностей не обнаружено. Будет произведена простая передача классного руководства.")
@@ -480,7 +480,7 @@ Public Class FormKlassCardEdit
         Dim CrID As Integer = DGV_Klassy.CurrentRow.Index
         ' The class name is kept before the list is reloaded, because the reload resets the
         ' current row.
-        Dim KlCrID As String = DGV_Klassy.Rows(DGV_Klassy.CurrentRow.Index).Cells(4).Value
+        Dim KlCrName As String = DGV_Klassy.Rows(DGV_Klassy.CurrentRow.Index).Cells(4).Value
 
         Dim MyCommand As OleDbCommand         'Объявляем переменную где будет хранится наш запрос
 
@@ -489,7 +489,7 @@ Public Class FormKlassCardEdit
         MyCommand = New OleDbCommand("UPDATE [UchGod] SET [uchnkolvo] = ?" &
                                      " WHERE [UchGod].[klass] = ?", LclConStr)
         MyCommand.Parameters.AddWithValue("?", NumUpDownObuchKlv.Value)
-        MyCommand.Parameters.AddWithValue("?", KlCrID)
+        MyCommand.Parameters.AddWithValue("?", KlCrName)
 
         Try
             LclConStr.Open()
@@ -501,11 +501,11 @@ Public Class FormKlassCardEdit
 
             If LogEnabled Then
                 Using LogWriter As New IO.StreamWriter(LogFilePth, True, System.Text.Encoding.UTF8)
-                    LogWriter.WriteLine(TimeString & "  " & "Не удалось изменить количество обучающихся в " & KlCrID & " классе..." & vbNewLine & Strings.Left(ex.ToString, 250))
+                    LogWriter.WriteLine(TimeString & "  " & "Не удалось изменить количество обучающихся в " & KlCrName & " классе..." & vbNewLine & Strings.Left(ex.ToString, 250))
                 End Using
             End If
 
-            MsgBox("Не удалось изменить количество обучающихся в " & KlCrID & " классе..." & vbNewLine & Strings.Left(ex.ToString, 200), MsgBoxStyle.Information, "Школьная БИБЛИОТЕКА")
+            MsgBox("Не удалось изменить количество обучающихся в " & KlCrName & " классе..." & vbNewLine & Strings.Left(ex.ToString, 200), MsgBoxStyle.Information, "Школьная БИБЛИОТЕКА")
 
             ' The failure path restores the same state as the cancel button.
             PanObuchKlv.Visible = False
@@ -520,10 +520,10 @@ Public Class FormKlassCardEdit
         End Try
         If LogEnabled Then
             Using LogWriter As New IO.StreamWriter(LogFilePth, True, System.Text.Encoding.UTF8)
-                LogWriter.WriteLine(TimeString & "  " & "В " & KlCrID & " классе количество обучающихся исправлено на " & NumUpDownObuchKlv.Value)
+                LogWriter.WriteLine(TimeString & "  " & "В " & KlCrName & " классе количество обучающихся исправлено на " & NumUpDownObuchKlv.Value)
             End Using
         End If
-        MsgBox("В " & KlCrID & " классе количество обучающихся исправлено на " & NumUpDownObuchKlv.Value, MsgBoxStyle.Information, "Школьная БИБЛИОТЕКА")
+        MsgBox("В " & KlCrName & " классе количество обучающихся исправлено на " & NumUpDownObuchKlv.Value, MsgBoxStyle.Information, "Школьная БИБЛИОТЕКА")
 
         PanObuchKlv.Visible = False
         PanObuchKlv.Enabled = False
