@@ -118,19 +118,19 @@ Public Class FormNoteCreate
         Dim NewNote As String = "INSERT INTO [MyNotes]([datecreate],[header],[body],[ps],[notes],[datenotes]) " & _
             "VALUES (?, ?, ?, ?, ?, ?)"
 
-        Dim UpdMinStr As OleDbCommand = New OleDbCommand(NewNote, LclMsgStr)
-        UpdMinStr.Parameters.AddWithValue("@datecreate", CStr(Today.Date))
-        UpdMinStr.Parameters.AddWithValue("@header", TxtBoxHeader.Text)
-        UpdMinStr.Parameters.AddWithValue("@body", TxtBoxBody.Text)
-        UpdMinStr.Parameters.AddWithValue("@ps", TxtBoxPS.Text)
+        Dim CmdNewNote As OleDbCommand = New OleDbCommand(NewNote, LclMsgStr)
+        CmdNewNote.Parameters.AddWithValue("@datecreate", CStr(Today.Date))
+        CmdNewNote.Parameters.AddWithValue("@header", TxtBoxHeader.Text)
+        CmdNewNote.Parameters.AddWithValue("@body", TxtBoxBody.Text)
+        CmdNewNote.Parameters.AddWithValue("@ps", TxtBoxPS.Text)
         ' Stores 1 when the reminder is on and 0 when it is off.
-        UpdMinStr.Parameters.AddWithValue("@notes", CInt(ChkBoxNotes.CheckState))
+        CmdNewNote.Parameters.AddWithValue("@notes", CInt(ChkBoxNotes.CheckState))
         ' The picker's time is saved even with the reminder off, and the notes flag decides
         ' whether it is used.
-        UpdMinStr.Parameters.AddWithValue("@datenotes", CStr(DTPicer.Value))
+        CmdNewNote.Parameters.AddWithValue("@datenotes", CStr(DTPicer.Value))
         Try
             LclMsgStr.Open()
-            UpdMinStr.ExecuteNonQuery()
+            CmdNewNote.ExecuteNonQuery()
             LclMsgStr.Close()
             MsgBox("Новая заметка успешно сформирована.", MsgBoxStyle.Information, "Школьная БИБЛИОТЕКА")
         Catch ex As Exception
