@@ -399,11 +399,11 @@ Public Class FormPrepody
         TxBoxFIO.BackColor = SystemColors.Window
     End Sub
 
-    Private Sub TxBoxIMG_GotFocus(sender As System.Object, e As System.EventArgs) Handles TxBoxPHOTO.GotFocus
+    Private Sub TxBoxPHOTO_GotFocus(sender As System.Object, e As System.EventArgs) Handles TxBoxPHOTO.GotFocus
         TxBoxPHOTO.BackColor = Color.LightGoldenrodYellow
     End Sub
 
-    Private Sub TxBoxIMG_LostFocus(sender As System.Object, e As System.EventArgs) Handles TxBoxPHOTO.LostFocus
+    Private Sub TxBoxPHOTO_LostFocus(sender As System.Object, e As System.EventArgs) Handles TxBoxPHOTO.LostFocus
         TxBoxPHOTO.BackColor = SystemColors.Window
     End Sub
 
@@ -714,10 +714,10 @@ Public Class FormPrepody
 
                     'Удаляем запись о педагоге из базы данных:
                     strSql = "DELETE FROM [Prepody] WHERE ([id]=" & DGV.CurrentRow.Cells(0).Value & ")"
-                    Dim AddCommand As New OleDb.OleDbCommand(strSql, LclConStr)
+                    Dim DelCommand As New OleDb.OleDbCommand(strSql, LclConStr)
                     Try
                         LclConStr.Open()
-                        AddCommand.ExecuteNonQuery()
+                        DelCommand.ExecuteNonQuery()
                         LclConStr.Close()
                     Catch ex As Exception
                         If LclConStr.State = ConnectionState.Open Then LclConStr.Close()
