@@ -481,7 +481,7 @@ Public Class FormAbnmntPrep
             MsgBox("Дата выдачи и дата возврата совпадают. Учебник не выдан!", vbInformation, "Школьная БИБЛИОТЕКА")
             Exit Sub
         End If
-        vDataReturn = CDate(DtTimPickUchebReturn.Value)
+        vDataReturn = DtTimPickUchebReturn.Value
 
         Dim LclUpdateAbnmntPrps As OleDbCommand
         Dim LclAbnmtPrepodGrant As OleDbDataAdapter 'проверка наличия учебника в записях преподавателя

@@ -307,7 +307,7 @@ Public Class FormBooksAdd
         ' Typing accepts only digits, the comma and Backspace (code 8). The comma is the only
         ' decimal separator accepted, so Convert.ToDecimal in BttOK depends on a culture that
         ' reads the comma as the decimal point.
-        If Char.IsDigit(e.KeyChar) = False And e.KeyChar <> CStr(",") And Asc(e.KeyChar) <> 8 Then
+        If Char.IsDigit(e.KeyChar) = False And e.KeyChar <> "," And Asc(e.KeyChar) <> 8 Then
             e.Handled = True
         End If
     End Sub
@@ -325,7 +325,7 @@ Public Class FormBooksAdd
             TxBoxPrice.Focus()
         Else
             For i As Integer = 1 To TxBoxPrice.TextLength
-                If Mid(TxBoxPrice.Text, i, 1) = CStr(",") Then
+                If Mid(TxBoxPrice.Text, i, 1) = "," Then
                     Count += 1
                 End If
             Next
@@ -340,13 +340,13 @@ Public Class FormBooksAdd
             Else
                 If Count = 0 Then
                     ' A whole number gets kopecks appended: "150" becomes "150,00".
-                    TxBoxPrice.Text = TxBoxPrice.Text & CStr(",00")
+                    TxBoxPrice.Text = TxBoxPrice.Text & ",00"
                 End If
                 ' The last three characters must start with the comma, so exactly two kopeck
                 ' digits are needed: "150,5" is refused and "150,50" passes. Only a passing value
                 ' reaches TxBoxSumm2.
                 CopName = Microsoft.VisualBasic.Right(TxBoxPrice.Text, 3)
-                If Microsoft.VisualBasic.Left(CopName, 1) <> CStr(",") Then
+                If Microsoft.VisualBasic.Left(CopName, 1) <> "," Then
                     TxBoxPrice.BackColor = Color.MistyRose
                     TxBoxPrice.Focus()
                     MsgBox("Проверьте правильность ввода копеек в значении СТОИМОСТИ!", MsgBoxStyle.Exclamation, "Школьная БИБЛИОТЕКА")

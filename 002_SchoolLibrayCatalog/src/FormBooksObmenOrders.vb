@@ -128,7 +128,7 @@ Public Class FormBooksObmenOrders
         ' Sends the form a non-client left-button-down on its caption area (WM_NCLBUTTONDOWN with
         ' HTCAPTION = 2), so Windows drags the borderless window. Mouse capture is released on the
         ' next line so that drag can take over.
-        Me.WndProc(Message.Create(Me.Handle, &HA1, CType(New IntPtr(2), System.IntPtr), IntPtr.Zero))
+        Me.WndProc(Message.Create(Me.Handle, &HA1, New IntPtr(2), IntPtr.Zero))
         Me.Capture = False
     End Sub
 #End Region 'Перетаскивание

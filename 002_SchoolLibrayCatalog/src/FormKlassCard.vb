@@ -92,7 +92,7 @@ Public Class FormKlassCard
             DGV_KlassSelect.CurrentCell = DGV_KlassSelect(2, 0)
         End If
         ' With no classes the method stops here, so the column headers and widths are not set.
-        If CType(DGV_KlassSelect.CurrentRow, DataGridViewRow) Is Nothing Then
+        If DGV_KlassSelect.CurrentRow Is Nothing Then
             Exit Sub
         End If
         If File.Exists(FlPthPhoto & DGV_KlassSelect.CurrentRow.Cells(3).Value) = True Then
@@ -126,7 +126,7 @@ Public Class FormKlassCard
         BttKlassSelect.PerformClick()
     End Sub
     Private Sub DGV_KlassSelect_SelectionChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles DGV_KlassSelect.SelectionChanged
-        If CType(DGV_KlassSelect.CurrentRow, DataGridViewRow) Is Nothing Then
+        If DGV_KlassSelect.CurrentRow Is Nothing Then
             Exit Sub
         End If
         ' This is the same photo loading as in Load; a missing file clears the picture.
@@ -158,7 +158,7 @@ Public Class FormKlassCard
 
 
     Private Sub BttKlassSelect_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BttKlassSelect.Click
-        If CType(DGV_KlassSelect.CurrentRow, DataGridViewRow) Is Nothing Then
+        If DGV_KlassSelect.CurrentRow Is Nothing Then
             Exit Sub
         End If
         PicBoxCOVERmin.Image = Nothing
@@ -280,7 +280,7 @@ Public Class FormKlassCard
     End Sub
 
     Private Sub DGV_SelectionChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles DGV.SelectionChanged
-        If CType(DGV.CurrentRow, DataGridViewRow) Is Nothing Then
+        If DGV.CurrentRow Is Nothing Then
             Exit Sub
         End If
         ' The cover file is named after the FPU number with every "*" stripped. For example,

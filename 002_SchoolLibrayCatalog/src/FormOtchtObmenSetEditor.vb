@@ -6,7 +6,7 @@ Public Class FormOtchtObmenSetEditor
         If e.Button <> MouseButtons.Left Then Exit Sub
         ' Sends WM_NCLBUTTONDOWN with HTCAPTION (2), so a press anywhere on the form drags the
         ' window like its title bar.
-        Call Me.WndProc(Message.Create(Me.Handle, &HA1, CType(New IntPtr(2), IntPtr), IntPtr.Zero))
+        Call Me.WndProc(Message.Create(Me.Handle, &HA1, New IntPtr(2), IntPtr.Zero))
         ' Releases mouse capture so the window system, not this form, handles the drag.
         Me.Capture = False
     End Sub
@@ -55,7 +55,7 @@ Public Class FormOtchtObmenSetEditor
     End Sub
     Private Sub FormOtchtObmenSetEditor_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseMove
         If e.Button <> MouseButtons.Left Then Exit Sub
-        Call Me.WndProc(Message.Create(Me.Handle, &HA1, CType(New IntPtr(2), IntPtr), IntPtr.Zero))
+        Call Me.WndProc(Message.Create(Me.Handle, &HA1, New IntPtr(2), IntPtr.Zero))
         Me.Capture = False
     End Sub
 
