@@ -6,8 +6,7 @@ Public Class FormBooksDelInfo
         ' &HA1 is WM_NCLBUTTONDOWN and 2 is HTCAPTION, so a mouse move on the client area drags
         ' the window like a title bar. Releasing capture afterwards returns the mouse to normal
         ' handling.
-        Dim l As System.Windows.Forms.Message = System.Windows.Forms.Message.Create(Me.Handle, &HA1, CType(2, IntPtr), IntPtr.Zero)
-        Me.WndProc(l)
+        Me.WndProc(System.Windows.Forms.Message.Create(Me.Handle, &HA1, CType(2, IntPtr), IntPtr.Zero))
         Me.Capture = False
     End Sub 'Окно собственное
 

@@ -90,8 +90,7 @@ Public Class FormBooksObmenReturn
         ' drag as if the caption were grabbed, which is how this captionless tool window can be
         ' moved.
         If e.Button <> MouseButtons.Left Then Exit Sub
-        Dim Message As System.Windows.Forms.Message = System.Windows.Forms.Message.Create(Handle, &HA1, CType(2, IntPtr), IntPtr.Zero)
-        WndProc(Message)
+        WndProc(System.Windows.Forms.Message.Create(Handle, &HA1, CType(2, IntPtr), IntPtr.Zero))
         Capture = False
     End Sub
 

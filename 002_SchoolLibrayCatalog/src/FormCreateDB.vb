@@ -31,8 +31,7 @@ Public Class FormCreateDB
     Private Sub Me_MouseMove(sender As Object, e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseMove
         'Обеспечивает перетаскивание формы мышью
         If e.Button <> MouseButtons.Left Then Exit Sub
-        Dim msg As Message = Message.Create(Me.Handle, &HA1, New IntPtr(2), New IntPtr(0))
-        Me.WndProc(msg)
+        Me.WndProc(Message.Create(Me.Handle, &HA1, New IntPtr(2), New IntPtr(0)))
         Me.Capture = False
     End Sub
 

@@ -277,8 +277,7 @@ Public Class FormFPU
         ' &HA1 with 2 sends WM_NCLBUTTONDOWN on the caption. Windows then treats the press as a
         ' title-bar drag, so the window moves with the mouse.
         If e.Button <> MouseButtons.Left Then Exit Sub
-        Dim MsgMove As Message = Message.Create(Me.Handle, &HA1, New IntPtr(2), IntPtr.Zero)
-        Me.WndProc(MsgMove)
+        Me.WndProc(Message.Create(Me.Handle, &HA1, New IntPtr(2), IntPtr.Zero))
         Me.Capture = False
     End Sub
     Private Sub FormFPU_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load

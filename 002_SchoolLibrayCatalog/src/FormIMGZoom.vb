@@ -9,8 +9,7 @@ Public Class FormIMGZoom
         ' Runs on mouse moves over the form with the left button held and passes this message to the form's own
         ' WndProc, then releases mouse capture.
         If e.Button <> System.Windows.Forms.MouseButtons.Left Then Exit Sub
-        Dim msg As System.Windows.Forms.Message = System.Windows.Forms.Message.Create(Me.Handle, 161, New IntPtr(2), IntPtr.Zero)
-        Me.WndProc(msg)
+        Me.WndProc(System.Windows.Forms.Message.Create(Me.Handle, 161, New IntPtr(2), IntPtr.Zero))
         Me.Capture = False
     End Sub
     Private Sub FormIMGZoom_FormClosed(sender As Object, e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed

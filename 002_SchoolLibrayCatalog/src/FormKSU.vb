@@ -188,8 +188,7 @@ Public Class FormKSU
         ' &HA1 with wParam 2 is the Windows non-client left-button-down on the caption. Passing it
         ' to WndProc starts a window move, so this form, which shows no title bar, can be dragged
         ' by its body. Releasing Capture hands the mouse to that move.
-        Dim Msg As Message = Message.Create(Me.Handle, &HA1, New IntPtr(2), IntPtr.Zero)
-        Me.WndProc(Msg)
+        Me.WndProc(Message.Create(Me.Handle, &HA1, New IntPtr(2), IntPtr.Zero))
         Me.Capture = False
     End Sub
     Private Sub FormKSU_Resize(sender As Object, e As EventArgs) Handles MyBase.Resize

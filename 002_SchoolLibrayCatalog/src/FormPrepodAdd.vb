@@ -15,8 +15,7 @@ Public Class FormPrepodAdd
         If e.Button <> MouseButtons.Left Then Exit Sub
         ' Sends WM_NCLBUTTONDOWN with HTCAPTION (2), so Windows treats a press anywhere on the
         ' form as a press on the title bar and drags the window.
-        Dim Msg As Message = Message.Create(Me.Handle, &HA1, CType(2, IntPtr), CType(0, IntPtr))
-        Me.WndProc(Msg)
+        Me.WndProc(Message.Create(Me.Handle, &HA1, CType(2, IntPtr), CType(0, IntPtr)))
         ' Releasing the capture hands the mouse over to the system move loop.
         Me.Capture = False
     End Sub

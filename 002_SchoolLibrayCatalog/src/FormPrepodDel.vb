@@ -2,11 +2,10 @@ Public Class FormPrepodDel
     Dim DT_PrepodyAll As New DataTable
 
     Private Sub Me_MouseMove(sender As Object, e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseMove
-        Dim Msg As System.Windows.Forms.Message
         ' &HA1 is WM_NCLBUTTONDOWN and 2 is HTCAPTION. The window treats the mouse as pressed on
         ' its title bar, so the form without a control box can be moved by its body.
         If e.Button = MouseButtons.Left Then
-            Me.WndProc(Msg.Create(Me.Handle, &HA1, 2, 0))
+            Me.WndProc(Message.Create(Me.Handle, &HA1, 2, 0))
             Me.Capture() = False
         End If
     End Sub

@@ -24,8 +24,7 @@ Public Class FormUpdate
 
     Private Sub Me_MouseMove(sender As Object, e As MouseEventArgs) Handles Me.MouseMove
         If e.Button <> MouseButtons.Left Then Exit Sub
-        Dim Msg As Message = Message.Create(Me.Handle, 161, New IntPtr(2), IntPtr.Zero)
-        Me.WndProc(Msg)
+        Me.WndProc(Message.Create(Me.Handle, 161, New IntPtr(2), IntPtr.Zero))
         Me.Capture = False
     End Sub
 
