@@ -608,9 +608,8 @@ Public Class FormBooksAdd
         Else
             ' Same positional binding as the repeat-batch insert. sklad starts equal to kolvo, and
             ' grantou, grantobm and spisano start at 0.
-            Dim SaveBook_CMDTXT As String = "INSERT INTO [SchoolBook]([fpuid],[numlocal],[izdan],[kuplen],[actual],[rate],[summ],[kolvo],[grantou],[grantobm],[spisano],[sklad],[moreparty],[registration],[obmen]) VALUES (" &
-                    FrmFpuID & ",?,?,?,?,?,?,?,0,0,0,?," & vMoreParty & ",?," & ObmenState & ")"
-            Dim SaveBook_CMD As New OleDbCommand(SaveBook_CMDTXT, LclConStr)
+            Dim SaveBook_CMD As New OleDbCommand("INSERT INTO [SchoolBook]([fpuid],[numlocal],[izdan],[kuplen],[actual],[rate],[summ],[kolvo],[grantou],[grantobm],[spisano],[sklad],[moreparty],[registration],[obmen]) VALUES (" &
+                    FrmFpuID & ",?,?,?,?,?,?,?,0,0,0,?," & vMoreParty & ",?," & ObmenState & ")", LclConStr)
             SaveBook_CMD.Parameters.AddWithValue("@numlocal", LblKatalog.Text)
             SaveBook_CMD.Parameters.AddWithValue("@izdan", TxBoxIzdan2.Text)
             SaveBook_CMD.Parameters.AddWithValue("@kuplen", TxBoxKuplen2.Text)

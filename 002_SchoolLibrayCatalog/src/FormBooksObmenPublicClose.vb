@@ -234,8 +234,7 @@ Public Class FormBooksObmenPublicClose
         Select Case sm
             Case MsgBoxResult.Yes
                 'ВЫПОЛНИТЬ УДАЛЕНИЕ ВЫБРАННОГО УЧЕБНИКА
-                Dim cmdSQLTxt As String = "DELETE LOW_PRIORITY FROM `ObmenIzbtk` WHERE `id`=@id"
-                Dim MysCmd As New MySql.Data.MySqlClient.MySqlCommand(cmdSQLTxt, JobConStr)
+                Dim MysCmd As New MySql.Data.MySqlClient.MySqlCommand("DELETE LOW_PRIORITY FROM `ObmenIzbtk` WHERE `id`=@id", JobConStr)
                 ' The id comes from hidden column 0, the exchange-pool row key, not the catalogue
                 ' id in column 2.
                 MysCmd.Parameters.AddWithValue("@id", DGV.CurrentRow.Cells(0).Value)
@@ -335,10 +334,7 @@ Public Class FormBooksObmenPublicClose
                     '3. «DELETE LOW_PRIORITY FROM `ObmenIzbtk` WHERE `id`=код;»
                 Next
 
-                Dim cmdSQLTxt As String
-
-                cmdSQLTxt = BulkStr
-                Dim MysCmd As New MySql.Data.MySqlClient.MySqlCommand(cmdSQLTxt, JobConStr)
+                Dim MysCmd As New MySql.Data.MySqlClient.MySqlCommand(BulkStr, JobConStr)
                 For x As Integer = 0 To DGV.Rows.Count - 1
                     ' These names must match the ones in the SQL built above, so both loops run
                     ' over the same rows in the same order.
@@ -393,10 +389,7 @@ Public Class FormBooksObmenPublicClose
                 'Нет свободных от брони учебников - удалять нечего
                 If BulkStr = "" Then Exit Sub
 
-                Dim cmdSQLTxt As String
-
-                cmdSQLTxt = BulkStr
-                Dim MysCmd As New MySql.Data.MySqlClient.MySqlCommand(cmdSQLTxt, JobConStr)
+                Dim MysCmd As New MySql.Data.MySqlClient.MySqlCommand(BulkStr, JobConStr)
                 For x As Integer = 0 To DGV.Rows.Count - 1
                     ' This must use the same reserved-copies test as the loop that built the SQL,
                     ' or a statement would refer to a parameter that was never added.

@@ -50,8 +50,7 @@ Public Class FormCreateDB
         End If
 
         ' Only the first column of the first row is read.
-        Dim strProcStandBy As String = "SELECT `StandBy`.`dbonoff` FROM `StandBy`"
-        Dim comProcStandBy As MySqlCommand = New MySqlCommand(strProcStandBy, JobConStr)
+        Dim comProcStandBy As MySqlCommand = New MySqlCommand("SELECT `StandBy`.`dbonoff` FROM `StandBy`", JobConStr)
         Dim adpProcStandBy As MySqlDataAdapter = New MySqlDataAdapter(comProcStandBy)
         Dim dtblProcStandBy As DataTable = New DataTable
         Try
@@ -296,8 +295,7 @@ Public Class FormCreateDB
             End Using
         End If
 
-        Dim strComFpuver As String = "SELECT `Version`.`fpuversn` FROM `Version`"
-        Dim comFpuver As MySqlCommand = New MySqlCommand(strComFpuver, JobConStr)
+        Dim comFpuver As MySqlCommand = New MySqlCommand("SELECT `Version`.`fpuversn` FROM `Version`", JobConStr)
         Dim adpFpuver As MySqlDataAdapter = New MySqlDataAdapter(comFpuver)
         Dim dtblFpuver As DataTable = New DataTable
         Try

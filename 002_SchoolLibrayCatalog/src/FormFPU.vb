@@ -72,8 +72,7 @@ Public Class FormFPU
         ' Each filter fragment starts with a space and, when set, is followed by " And". The
         ' [inoutfpu] clause always closes the list, so the WHERE is never empty. Example: type 1
         ' with no other filters gives "SELECT * FROM [FPU] WHERE [type]=1 And [inoutfpu]=?".
-        Dim Qury As String = ("SELECT * FROM [FPU] WHERE" & FPUType & And1 & FPULvlOO & And2 & FPUOblst & And3 & FPUPrdmt & And4 & " [inoutfpu]=?")
-        Dim LclConRd As New OleDb.OleDbCommand(Qury, LclConStr)
+        Dim LclConRd As New OleDb.OleDbCommand("SELECT * FROM [FPU] WHERE" & FPUType & And1 & FPULvlOO & And2 & FPUOblst & And3 & FPUPrdmt & And4 & " [inoutfpu]=?", LclConStr)
         ' OleDb binds parameters by position, not by name. The single "?" takes FPUSost.
         LclConRd.Parameters.AddWithValue("@inoutfpu", FPUSost)
         Dim OblsDA As New OleDb.OleDbDataAdapter(LclConRd)

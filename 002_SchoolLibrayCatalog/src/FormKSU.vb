@@ -136,10 +136,8 @@ Public Class FormKSU
 
         '^^^^^^^^^^^^^^^^^^^^^^^^^^^^^^^^^^^^^^^^^^^^^^^^^^^^^^         1
         '1. ПОДГОТОВИМ ДАННЫЕ О ПОСТУПЛЕНИИ УЧЕБНИКОВ В БИБЛИОТЕКУ
-        Dim SQLinG As String = "SELECT [SchoolBook].[kuplen],[SchoolBook].[id],[SchoolBook].[registration],[SchoolBook].[kolvo],[SchoolBook].[summ] " & _
-                                "FROM [SchoolBook] WHERE [SchoolBook].[obmen] = FALSE ORDER BY [SchoolBook].[kuplen]"
-
-        Dim DbComInG As OleDbCommand = New OleDbCommand(SQLinG, LclConStr)
+        Dim DbComInG As OleDbCommand = New OleDbCommand("SELECT [SchoolBook].[kuplen],[SchoolBook].[id],[SchoolBook].[registration],[SchoolBook].[kolvo],[SchoolBook].[summ] " & _
+                                "FROM [SchoolBook] WHERE [SchoolBook].[obmen] = FALSE ORDER BY [SchoolBook].[kuplen]", LclConStr)
         Dim DbDtAdptrG As OleDbDataAdapter = New OleDbDataAdapter(DbComInG)
         Me.DtIn = New DataTable
 
@@ -158,11 +156,9 @@ Public Class FormKSU
         End Try
         '^^^^^^^^^^^^^^^^^^^^^^^^^^^^^^^^^^^^^^^^^^^^^^^^^^         2
         '2. ПОДГОТОВИМ ДАННЫЕ О ВЫБЫТИИ УЧЕБНИКОВ ИЗ БИБЛИОТЕКИ
-        Dim SQLoutG As String = "SELECT [Spisanie].[trashdate],[Spisanie].[id],[Spisanie].[kolvo],[Spisanie].[summ] " & _
+        Dim DbComOutG As OleDbCommand = New OleDbCommand("SELECT [Spisanie].[trashdate],[Spisanie].[id],[Spisanie].[kolvo],[Spisanie].[summ] " & _
                                 "FROM [Spisanie]" & _
-                                "ORDER BY [Spisanie].[trashdate]"
-
-        Dim DbComOutG As OleDbCommand = New OleDbCommand(SQLoutG, LclConStr)
+                                "ORDER BY [Spisanie].[trashdate]", LclConStr)
         Dim DbDtAdptrOutG As OleDbDataAdapter = New OleDbDataAdapter(DbComOutG)
         Me.DtOut = New DataTable
 

@@ -115,10 +115,8 @@ Public Class FormNoteCreate
 
         ' OleDb binds parameters by position, not by name, so the AddWithValue calls below must
         ' follow this column order.
-        Dim NewNote As String = "INSERT INTO [MyNotes]([datecreate],[header],[body],[ps],[notes],[datenotes]) " & _
-            "VALUES (?, ?, ?, ?, ?, ?)"
-
-        Dim CmdNewNote As OleDbCommand = New OleDbCommand(NewNote, LclMsgStr)
+        Dim CmdNewNote As OleDbCommand = New OleDbCommand("INSERT INTO [MyNotes]([datecreate],[header],[body],[ps],[notes],[datenotes]) " & _
+            "VALUES (?, ?, ?, ?, ?, ?)", LclMsgStr)
         CmdNewNote.Parameters.AddWithValue("@datecreate", CStr(Today.Date))
         CmdNewNote.Parameters.AddWithValue("@header", TxtBoxHeader.Text)
         CmdNewNote.Parameters.AddWithValue("@body", TxtBoxBody.Text)

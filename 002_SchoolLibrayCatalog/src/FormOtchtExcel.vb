@@ -99,8 +99,7 @@ Public Class FormOtchtExcel
 
             ' The extension check ignores case, so "report.XLSX" is accepted.
             If LCase(Microsoft.VisualBasic.Right(ExelFlPthSelected, 5)) <> ".xlsx" Then
-                Dim msg As String = "Вы пытаетесь открыть файл недопустимого формата." + vbNewLine + "Возможно открытие только таблиц MicroSoft Officce Excel не старше 2007 года (формат .xlsx)"
-                MsgBox(msg, MsgBoxStyle.Information, "Школьная БИБЛИОТЕКА")
+                MsgBox("Вы пытаетесь открыть файл недопустимого формата." + vbNewLine + "Возможно открытие только таблиц MicroSoft Officce Excel не старше 2007 года (формат .xlsx)", MsgBoxStyle.Information, "Школьная БИБЛИОТЕКА")
                 OpenFile = False
                 Exit Sub
 
@@ -263,9 +262,8 @@ Public Class FormOtchtExcel
 
         ' Only one print module may be open at a time, whichever form called it.
         If FormXPrintOpen Then
-            Dim MSG As String = "Модуль печати уже вызван с другой формы." + vbNewLine + _
-                "Чтобы распечатать данные с текущей формы, предварительно закройте открытый ранее модуль подготовки к печати."
-            MsgBox(MSG, MsgBoxStyle.Information, "Школьная БИБЛИОТЕКА")
+            MsgBox("Модуль печати уже вызван с другой формы." + vbNewLine + _
+                "Чтобы распечатать данные с текущей формы, предварительно закройте открытый ранее модуль подготовки к печати.", MsgBoxStyle.Information, "Школьная БИБЛИОТЕКА")
         Else
             FormOtchtExcelPrint = True
             ' This form stays disabled while the print module is shown.

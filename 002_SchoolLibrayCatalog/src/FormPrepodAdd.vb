@@ -212,7 +212,6 @@ Public Class FormPrepodAdd
         Dim MySqlDaInsertNewElement As OleDbDataAdapter
         ' The duplicate check compares the whole name exactly as typed.
         Dim SQLStrExist As String = "SELECT [fio] FROM [Prepody] WHERE [Prepody].[fio]=?"
-        Dim SQLStrInsert As String
         Dim MySqlCmdExist As OleDbCommand
         MySqlCmdExist = New OleDbCommand(SQLStrExist, LclConStr)
         MySqlCmdExist.Parameters.AddWithValue("@fio", Me.TxBoxFIO.Text)
@@ -226,8 +225,7 @@ Public Class FormPrepodAdd
         Else 'обработка INSERT INTO
             ' OleDb binds the ? markers by position, so the parameters must be added in the column
             ' order listed here.
-            SQLStrInsert = "INSERT INTO [Prepody] ([fio],[kabinet],[photo]) VALUES (?,?,?)"
-            MySqlCmdInsertNewElement = New OleDbCommand(SQLStrInsert, LclConStr)
+            MySqlCmdInsertNewElement = New OleDbCommand("INSERT INTO [Prepody] ([fio],[kabinet],[photo]) VALUES (?,?,?)", LclConStr)
             MySqlCmdInsertNewElement.Parameters.AddWithValue("@fio", Me.TxBoxFIO.Text)
             MySqlCmdInsertNewElement.Parameters.AddWithValue("@kabinet", Me.TxBoxKABINET.Text)
             MySqlCmdInsertNewElement.Parameters.AddWithValue("@photo", Me.TxBoxPHOTO.Text)

@@ -418,7 +418,6 @@ Public Class FormPrepody
 
     Private Sub BttAcceptChangeListPrepod_Click(sender As System.Object, e As System.EventArgs) Handles BttAcceptChangeListPrepod.Click
         Dim AddCommand As OleDb.OleDbCommand
-        Dim TextSQL As String
         Dim CheckCommand As OleDb.OleDbCommand
         Dim TableCheckDataAdapter As OleDb.OleDbDataAdapter
         Dim TableCheck As DataTable
@@ -516,8 +515,7 @@ Public Class FormPrepody
                 FileNameDop = False
                 Exit Sub
             Else
-                TextSQL = "INSERT INTO [Prepody] ([fio],[kabinet],[photo]) VALUES (?,?,?)"
-                AddCommand = New OleDb.OleDbCommand(TextSQL, LclConStr)
+                AddCommand = New OleDb.OleDbCommand("INSERT INTO [Prepody] ([fio],[kabinet],[photo]) VALUES (?,?,?)", LclConStr)
                 AddCommand.Parameters.AddWithValue("@fio", TxBoxFIO.Text)
                 AddCommand.Parameters.AddWithValue("@kabinet", TxBoxKabinet.Text)
                 AddCommand.Parameters.AddWithValue("@photo", TxBoxPHOTO.Text)
@@ -580,7 +578,6 @@ Public Class FormPrepody
         Dim LclCommand1, LclCommand2, LclCommand3 As OleDb.OleDbCommand
         Dim IdPrp As Integer
         Dim SummPrp, SummAbn As Integer
-        Dim strSql As String
         Dim MgBox As MsgBoxResult
 
         If LogEnabled Then
@@ -713,8 +710,7 @@ Public Class FormPrepody
                     End If
 
                     'Удаляем запись о педагоге из базы данных:
-                    strSql = "DELETE FROM [Prepody] WHERE ([id]=" & DGV.CurrentRow.Cells(0).Value & ")"
-                    Dim DelCommand As New OleDb.OleDbCommand(strSql, LclConStr)
+                    Dim DelCommand As New OleDb.OleDbCommand("DELETE FROM [Prepody] WHERE ([id]=" & DGV.CurrentRow.Cells(0).Value & ")", LclConStr)
                     Try
                         LclConStr.Open()
                         DelCommand.ExecuteNonQuery()
