@@ -747,8 +747,7 @@ Public Class FormAbnmntPrep
         ' June through December the end of the school year is 31 May of next year; in January
         ' through May it is 31 May of this year. The result must lie within MinDate..MaxDate set
         ' in Shown.
-        Dim DT As Date = CDate("31.5." & OY.ToString & " 0:00:00")
-        DtTimPickUchebReturn.Value = DT
+        DtTimPickUchebReturn.Value = CDate("31.5." & OY.ToString & " 0:00:00")
     End Sub
 
     Private Sub BttPrint_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BttPrint.Click

@@ -531,8 +531,7 @@ Public Class FormBooksObmen
         Else
             If DtTmPicExportDateReturn.Value = Today Then
                 Dim vYear = DtTmPicExportDateReturn.Value.Year
-                Dim vMonth = DtTmPicExportDateReturn.Value.Month
-                Select Case vMonth
+                Select Case DtTmPicExportDateReturn.Value.Month
                     Case 6, 7, 8, 9, 10, 11, 12
                         vYear = vYear + 1
                 End Select

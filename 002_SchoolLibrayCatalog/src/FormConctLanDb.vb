@@ -134,9 +134,8 @@ Public Class FormConctLanDb
                 FlPthBkpDB = upto34Dbbkp
                 FlPthRunDB = upto34Dbrun
                 FlPthWrkDB = upto34Dbwrkng
-                Dim txt = upto34Dbwrkng & vbNewLine & upto34Dbrun & vbNewLine & upto34Dbbkp
                 ' slf34.slf keeps three lines in this order: working, run, backup.
-                System.IO.File.WriteAllText(SetFilePth + "slf34.slf", txt, System.Text.Encoding.UTF8)
+                System.IO.File.WriteAllText(SetFilePth + "slf34.slf", upto34Dbwrkng & vbNewLine & upto34Dbrun & vbNewLine & upto34Dbbkp, System.Text.Encoding.UTF8)
                 ' The old run database is saved under the old backup folder before it is deleted;
                 ' ":", " " and "." in the timestamp are replaced so the name stays valid.
                 System.IO.File.Copy(old34Dbrun, old34DbBkp + "mono-" + Now.ToString.Replace(":", "-").Replace("/", "-").Replace(" ", "-").Replace("#", "").Replace(".", "-") + ".slfr")
@@ -214,8 +213,7 @@ Public Class FormConctLanDb
             FlPthRunDB = upto34Dbrun
             FlPthWrkDB = upto34Dbwrkng
 
-            Dim txt = upto34Dbwrkng & vbNewLine & upto34Dbrun & vbNewLine & upto34Dbbkp
-            System.IO.File.WriteAllText(SetFilePth + "slf34.slf", txt, System.Text.Encoding.UTF8)
+            System.IO.File.WriteAllText(SetFilePth + "slf34.slf", upto34Dbwrkng & vbNewLine & upto34Dbrun & vbNewLine & upto34Dbbkp, System.Text.Encoding.UTF8)
             ' The backup folder was already copied at the line above, so this new timestamped file
             ' exists only in the old backup folder.
             System.IO.File.Copy(old34Dbrun, old34DbBkp + "mono-" + Now.ToString.Replace(":", "-").Replace("/", "-").Replace(" ", "-").Replace("#", "").Replace(".", "-") + ".slfr")

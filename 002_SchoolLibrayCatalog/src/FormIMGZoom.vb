@@ -126,8 +126,7 @@ Public Class FormIMGZoom
             End If
             ' Exact match on the last four characters: "a.jpg" passes, but "a.jpeg" and "a.JPG" do
             ' not.
-            Dim fl As String = Strings.Right(FlPth, 4)
-            Select Case fl
+            Select Case Strings.Right(FlPth, 4)
                 Case ".jpg", ".bmp"
                 Case Else
                     MsgBox("Вы пытаетесь открыть файл недопустимого формата." & vbCrLf & "Возможно выбрать только графические файлы (формат .jpg и .bmp)", vbInformation, "Школьная БИБЛИОТЕКА")

@@ -125,10 +125,8 @@ Public Class FormKSU
         FormGeneral.mnuKSU.Enabled = False
 
         ' Add and show default empty worksheet.
-        Dim Wk1 = RGrid.CreateWorksheet()
-        RGrid.AddWorksheet(Wk1)
-        Dim Wk2 = RGrid.CreateWorksheet()
-        RGrid.AddWorksheet(Wk2)
+        RGrid.AddWorksheet(RGrid.CreateWorksheet())
+        RGrid.AddWorksheet(RGrid.CreateWorksheet())
         RGrid.Worksheets(0).Name = "Поступление"
         RGrid.Worksheets(1).Name = "Выбытие"
         RGrid.Worksheets(2).Name = "Итоги учета"
@@ -431,12 +429,11 @@ Public Class FormKSU
         End If
     End Sub
     Private Sub BttFileSave_Click(sender As Object, e As EventArgs) Handles BttFileSave.Click
-        ' Reset clears any opened workbook and leaves the control with one sheet. Adding Wk3 gives
+        ' Reset clears any opened workbook and leaves the control with one sheet. Adding one gives
         ' the two sheets named below, and the third is added before section 3. The rebuild happens
         ' before the save dialog, so cancelling still leaves this export on the viewing tab.
         RGrid.Reset()
-        Dim Wk3 = RGrid.CreateWorksheet()
-        RGrid.AddWorksheet(Wk3)
+        RGrid.AddWorksheet(RGrid.CreateWorksheet())
 
         RGrid.Worksheets(0).Name = "Поступление"
         RGrid.Worksheets(1).Name = "Выбытие"
@@ -590,8 +587,7 @@ Public Class FormKSU
         Next
         '^^^^^^^^^^^^^^^^^^^^^^^^^^^^^^^^^^^^^^^^^^^^^^^^^^
         '3. ЗАПОЛНИМ ВОРКШИТ просмотра КС - итоги учета фонда учебников.
-        Dim Wk4 = RGrid.CreateWorksheet()
-        RGrid.AddWorksheet(Wk4)
+        RGrid.AddWorksheet(RGrid.CreateWorksheet())
         RGrid.Worksheets(2).Name = "Итоги учета"
 
         df = RGrid.Worksheets(2).RowCount - (Me.DgvItg.Rows.Count + 6)

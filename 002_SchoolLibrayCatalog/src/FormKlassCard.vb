@@ -596,11 +596,9 @@ Public Class FormKlassCard
         FormX_Print.DGV_Print.Columns(4).DefaultCellStyle.Alignment = DataGridViewContentAlignment.TopRight
         FmtPrepare(4) = 3 'Align right (для 4 упр)
 
-        Dim tmpChngeShrt As Integer
         Dim tmpChngeNext As Integer
         For tmpChngeNext = 0 To FmtPrepare.Count - 1
-            tmpChngeShrt = FmtPrepare(tmpChngeNext)
-            FormX_Print.ListBoxColsIndex.Items.Add(tmpChngeShrt)
+            FormX_Print.ListBoxColsIndex.Items.Add(FmtPrepare(tmpChngeNext))
         Next
         FormX_Print.Visible = True
         FormX_Print.Activate()

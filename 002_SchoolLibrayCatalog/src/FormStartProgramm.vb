@@ -297,8 +297,7 @@ Public Class FormStartProgramm
             If DaysPassed >= LogClrTerm Then
                 If Directory.GetFiles(LogingPath).Length > LogFileMax Then
                     Do Until Directory.GetFiles(LogingPath).Length = LogFileMax
-                        Dim fileOld As String = Directory.GetFiles(LogingPath).First()
-                        File.Delete(fileOld)
+                        File.Delete(Directory.GetFiles(LogingPath).First())
                     Loop
                 End If
             End If
