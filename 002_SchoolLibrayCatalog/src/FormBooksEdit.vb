@@ -69,7 +69,7 @@ Public Class FormBooksEdit
                     sw.WriteLine(TimeString & "  Произошла ошибка при попытке получения сведений о выбранном учебнике." & Strings.Left(ex.ToString, 250))
                 End Using
             End If
-            MsgBox("Произошла ошибка при попытке получения сведений о выбранном учебнике." & vbNewLine & vbNewLine & Strings.Left(ex.ToString, 150), 48, "Школьная БИБЛИОТЕКА")
+            MsgBox("Произошла ошибка при попытке получения сведений о выбранном учебнике." & vbNewLine & vbNewLine & Strings.Left(ex.ToString, 150), MsgBoxStyle.Exclamation, "Школьная БИБЛИОТЕКА")
             Exit Sub
         End Try
 
@@ -81,7 +81,7 @@ Public Class FormBooksEdit
         If DT_CenaKolvo.Rows.Count <= 0 Then
             MsgBox("Данная форма позволит Вам отредактировать сведения лишь тех учебников, которые еще не выдавались в классы." & vbNewLine & _
                    "Если необходимо отредактировать данные учебника, который находится на руках - оформите полный возврат посредством КАРТОЧКИ КЛАССА и вернитесь к данному редактору сведений об учебнике.", _
-                   64, "Школьная БИБЛИОТЕКА")
+                   MsgBoxStyle.Information, "Школьная БИБЛИОТЕКА")
             BttOk.Enabled = False
             TxBoxIzdan.Enabled = False
             CmBoxFPU.Enabled = False
@@ -199,7 +199,7 @@ Public Class FormBooksEdit
                     sw.WriteLine(TimeString & "  Произошла ошибка при попытке получения сведений о выбранном учебнике." & Strings.Left(ex.ToString, 250), 48, "Школьная БИБЛИОТЕКА")
                 End Using
             End If
-            MsgBox("Произошла ошибка при попытке получения сведений о выбранном учебнике." & vbNewLine & vbNewLine & Strings.Left(ex.ToString, 150), 48, "Школьная БИБЛИОТЕКА")
+            MsgBox("Произошла ошибка при попытке получения сведений о выбранном учебнике." & vbNewLine & vbNewLine & Strings.Left(ex.ToString, 150), MsgBoxStyle.Exclamation, "Школьная БИБЛИОТЕКА")
             Exit Sub
         End Try
 
@@ -208,7 +208,7 @@ Public Class FormBooksEdit
 
         ' Disables the same shared controls as ProcTabCenaKolvo does when empty.
         If DT_Prochee.Rows.Count <= 0 Then
-            MsgBox("Нет учебников, доступных для редактирования...", 64, "Школьная БИБЛИОТЕКА")
+            MsgBox("Нет учебников, доступных для редактирования...", MsgBoxStyle.Information, "Школьная БИБЛИОТЕКА")
             BttOk.Enabled = False
             TxBoxIzdan.Enabled = False
             CmBoxFPU.Enabled = False
@@ -384,21 +384,21 @@ Public Class FormBooksEdit
         TxBoxIzdan.BackColor = SystemColors.Window
         If TxBoxIzdan.Text = "" Then
             TxBoxIzdan.BackColor = Color.MistyRose
-            MsgBox("Год издания учебника не указан!", 48, "Школьная БИБЛИОТЕКА")
+            MsgBox("Год издания учебника не указан!", MsgBoxStyle.Exclamation, "Школьная БИБЛИОТЕКА")
             TxBoxIzdan.Focus()
         ElseIf TxBoxIzdan.TextLength < 4 Then
             TxBoxIzdan.BackColor = Color.MistyRose
-            MsgBox("Год издания учебника указан с ошибкой!", 48, "Школьная БИБЛИОТЕКА")
+            MsgBox("Год издания учебника указан с ошибкой!", MsgBoxStyle.Exclamation, "Школьная БИБЛИОТЕКА")
             TxBoxIzdan.Text = ""
             TxBoxIzdan.Focus()
         ElseIf CDbl(TxBoxIzdan.Text) > Year(Today) Then
             TxBoxIzdan.BackColor = Color.MistyRose
-            MsgBox("Год издания учебника не может превысить текущий!", 48, "Школьная БИБЛИОТЕКА")
+            MsgBox("Год издания учебника не может превысить текущий!", MsgBoxStyle.Exclamation, "Школьная БИБЛИОТЕКА")
             TxBoxIzdan.Text = ""
             TxBoxIzdan.Focus()
         ElseIf CDbl(TxBoxIzdan.Text) < 2010 Then
             TxBoxIzdan.BackColor = Color.MistyRose
-            MsgBox("Ограничение: Год издания учебника не может быть меньше 2010г!", 48, "Школьная БИБЛИОТЕКА")
+            MsgBox("Ограничение: Год издания учебника не может быть меньше 2010г!", MsgBoxStyle.Exclamation, "Школьная БИБЛИОТЕКА")
             TxBoxIzdan.Text = ""
             TxBoxIzdan.Focus()
         Else
@@ -432,11 +432,11 @@ Public Class FormBooksEdit
         TxBoxActualnost.BackColor = SystemColors.Window
         If TxBoxActualnost.Text = "" Then
             TxBoxActualnost.BackColor = Color.MistyRose
-            MsgBox("Срок актуальности учебника не указан!", 48, "Школьная БИБЛИОТЕКА")
+            MsgBox("Срок актуальности учебника не указан!", MsgBoxStyle.Exclamation, "Школьная БИБЛИОТЕКА")
             TxBoxActualnost.Focus()
         ElseIf CDbl(TxBoxActualnost.Text) = 0 Then
             TxBoxActualnost.BackColor = Color.MistyRose
-            MsgBox("Срок актуальности учебника не может иметь нулевое значение!", 48, "Школьная БИБЛИОТЕКА")
+            MsgBox("Срок актуальности учебника не может иметь нулевое значение!", MsgBoxStyle.Exclamation, "Школьная БИБЛИОТЕКА")
             TxBoxActualnost.Text = ""
             TxBoxActualnost.Focus()
         Else
@@ -464,7 +464,7 @@ Public Class FormBooksEdit
         Dim vSumm00 As String
         If TxBoxSumm.Text = "" Then
             TxBoxSumm.BackColor = Color.MistyRose
-            MsgBox("Стоимость учебника не указана!", 48, "Школьная БИБЛИОТЕКА")
+            MsgBox("Стоимость учебника не указана!", MsgBoxStyle.Exclamation, "Школьная БИБЛИОТЕКА")
             TxBoxSumm.Focus()
         Else
             For i = 1 To TxBoxSumm.TextLength
@@ -474,7 +474,7 @@ Public Class FormBooksEdit
             Next
             If CommaCount > 1 Then
                 TxBoxSumm.BackColor = Color.MistyRose
-                MsgBox("Слишком много разделителей в значении СТОИМОСТИ!", 48, "Школьная БИБЛИОТЕКА")
+                MsgBox("Слишком много разделителей в значении СТОИМОСТИ!", MsgBoxStyle.Exclamation, "Школьная БИБЛИОТЕКА")
                 TxBoxSumm.Text = ""
                 TxBoxSumm.Focus()
             ElseIf CommaCount = 0 Then
@@ -484,7 +484,7 @@ Public Class FormBooksEdit
                 If Strings.Left(vSumm00, 1) <> "," Then
                     TxBoxSumm.BackColor = Color.MistyRose
                     TxBoxSumm.Focus()
-                    MsgBox("Проверьте правильность ввода копеек в значении стоимости партии!", 48, "Школьная БИБЛИОТЕКА")
+                    MsgBox("Проверьте правильность ввода копеек в значении стоимости партии!", MsgBoxStyle.Exclamation, "Школьная БИБЛИОТЕКА")
                 Else
                     LblBlitsHelp.Text = "БЛИЦ-СПРАВКА"
                 End If
@@ -507,12 +507,12 @@ Public Class FormBooksEdit
         ' the count ranges from 1 to 9999.
         If TxBoxKolvo.Text <> "" AndAlso CDbl(TxBoxKolvo.Text) = 0 Then
             TxBoxKolvo.BackColor = Color.MistyRose
-            MsgBox("Количество учебников не может быть нулевым!", 48, "Школьная БИБЛИОТЕКА")
+            MsgBox("Количество учебников не может быть нулевым!", MsgBoxStyle.Exclamation, "Школьная БИБЛИОТЕКА")
             TxBoxKolvo.Text = ""
             TxBoxKolvo.Focus()
         ElseIf TxBoxKolvo.Text = "" Then
             TxBoxKolvo.BackColor = Color.MistyRose
-            MsgBox("Количество учебников не указано!", 48, "Школьная БИБЛИОТЕКА")
+            MsgBox("Количество учебников не указано!", MsgBoxStyle.Exclamation, "Школьная БИБЛИОТЕКА")
             TxBoxKolvo.Focus()
         End If
         LblBlitsHelp.Text = "БЛИЦ-СПРАВКА"
@@ -565,9 +565,7 @@ Public Class FormBooksEdit
                         End Using
                     End If
 
-                    ' 36 is MsgBoxStyle.Question (32) plus YesNo (4). Elsewhere 48 is Exclamation
-                    ' and 64 is Information.
-                    Dim chancel As MsgBoxResult = MsgBox("Будут внесены изменения в запись об учебнике:" & vbNewLine & DGVCenaKolvo.CurrentRow.Cells(2).Value & vbNewLine & DGVCenaKolvo.CurrentRow.Cells(3).Value & " кл." & vbNewLine & DGVCenaKolvo.CurrentRow.Cells(4).Value & vbNewLine & vbNewLine & "ИЗМЕНИТЬ ДАННЫЕ?", 36, "Школьная БИБЛИОТЕКА")
+                    Dim chancel As MsgBoxResult = MsgBox("Будут внесены изменения в запись об учебнике:" & vbNewLine & DGVCenaKolvo.CurrentRow.Cells(2).Value & vbNewLine & DGVCenaKolvo.CurrentRow.Cells(3).Value & " кл." & vbNewLine & DGVCenaKolvo.CurrentRow.Cells(4).Value & vbNewLine & vbNewLine & "ИЗМЕНИТЬ ДАННЫЕ?", MsgBoxStyle.Question + MsgBoxStyle.YesNo, "Школьная БИБЛИОТЕКА")
                     If chancel = MsgBoxResult.Yes Then
                         If LogEnabled = True Then
                             Using sw As New System.IO.StreamWriter(LogFilePth, True, System.Text.Encoding.UTF8)
@@ -588,7 +586,7 @@ Public Class FormBooksEdit
                                     sw.WriteLine(TimeString & "  Сведения о выбранном учебнике (" & DGVCenaKolvo.CurrentRow.Cells(2).Value & ") успешно исправлены.")
                                 End Using
                             End If
-                            MsgBox("Сведения об учебнике:" & vbNewLine & DGVCenaKolvo.CurrentRow.Cells(2).Value & vbNewLine & DGVCenaKolvo.CurrentRow.Cells(3).Value & " кл." & vbNewLine & DGVCenaKolvo.CurrentRow.Cells(4).Value & vbNewLine & vbNewLine & "успешно изменены.", 64, "Школьная БИБЛИОТЕКА")
+                            MsgBox("Сведения об учебнике:" & vbNewLine & DGVCenaKolvo.CurrentRow.Cells(2).Value & vbNewLine & DGVCenaKolvo.CurrentRow.Cells(3).Value & " кл." & vbNewLine & DGVCenaKolvo.CurrentRow.Cells(4).Value & vbNewLine & vbNewLine & "успешно изменены.", MsgBoxStyle.Information, "Школьная БИБЛИОТЕКА")
                         Catch ex As Exception
                             If LclConStr.State = ConnectionState.Open Then
                                 LclConStr.Close()
@@ -598,7 +596,7 @@ Public Class FormBooksEdit
                                     sw.WriteLine(TimeString & "  Произошла ошибка при попытке исправления сведений о выбранном учебнике." & Strings.Left(ex.ToString, 200), 48, "Школьная БИБЛИОТЕКА")
                                 End Using
                             End If
-                            MsgBox("Произошла ошибка при попытке исправления сведений о выбранном учебнике." & Strings.Left(ex.ToString, 150), 64, "Школьная БИБЛИОТЕКА")
+                            MsgBox("Произошла ошибка при попытке исправления сведений о выбранном учебнике." & Strings.Left(ex.ToString, 150), MsgBoxStyle.Information, "Школьная БИБЛИОТЕКА")
                             Exit Sub
                         End Try
                         ' Reloading resets the selection to the first row, via the CurrentCell
@@ -637,7 +635,7 @@ Public Class FormBooksEdit
                         End Using
                     End If
 
-                    Dim chancel As MsgBoxResult = MsgBox("Будут внесены изменения в запись об учебнике:" & vbNewLine & DGVProchee.CurrentRow.Cells(3).Value & vbNewLine & DGVProchee.CurrentRow.Cells(4).Value & " кл." & vbNewLine & DGVProchee.CurrentRow.Cells(5).Value & vbNewLine & vbNewLine & "ИЗМЕНИТЬ ДАННЫЕ?", 36, "Школьная БИБЛИОТЕКА")
+                    Dim chancel As MsgBoxResult = MsgBox("Будут внесены изменения в запись об учебнике:" & vbNewLine & DGVProchee.CurrentRow.Cells(3).Value & vbNewLine & DGVProchee.CurrentRow.Cells(4).Value & " кл." & vbNewLine & DGVProchee.CurrentRow.Cells(5).Value & vbNewLine & vbNewLine & "ИЗМЕНИТЬ ДАННЫЕ?", MsgBoxStyle.Question + MsgBoxStyle.YesNo, "Школьная БИБЛИОТЕКА")
                     If chancel = MsgBoxResult.Yes Then
                         If LogEnabled = True Then
                             Using sw As New System.IO.StreamWriter(LogFilePth, True, System.Text.Encoding.UTF8)
@@ -664,7 +662,7 @@ Public Class FormBooksEdit
                                     sw.WriteLine(TimeString & "  Сведения о выбранном учебнике (" & DGVProchee.CurrentRow.Cells(3).Value & ") успешно исправлены.")
                                 End Using
                             End If
-                            MsgBox("Сведения об учебнике:" & vbNewLine & DGVProchee.CurrentRow.Cells(3).Value & vbNewLine & DGVProchee.CurrentRow.Cells(4).Value & " кл." & vbNewLine & DGVProchee.CurrentRow.Cells(5).Value & vbNewLine & vbNewLine & "успешно изменены.", 64, "Школьная БИБЛИОТЕКА")
+                            MsgBox("Сведения об учебнике:" & vbNewLine & DGVProchee.CurrentRow.Cells(3).Value & vbNewLine & DGVProchee.CurrentRow.Cells(4).Value & " кл." & vbNewLine & DGVProchee.CurrentRow.Cells(5).Value & vbNewLine & vbNewLine & "успешно изменены.", MsgBoxStyle.Information, "Школьная БИБЛИОТЕКА")
                         Catch ex As Exception
                             If LclConStr.State = ConnectionState.Open Then
                                 LclConStr.Close()
@@ -674,7 +672,7 @@ Public Class FormBooksEdit
                                     sw.WriteLine(TimeString & "  Произошла ошибка при попытке исправления сведений о выбранном учебнике." & Strings.Left(ex.ToString, 200), 64, "Школьная БИБЛИОТЕКА")
                                 End Using
                             End If
-                            MsgBox("Произошла ошибка при попытке исправления сведений о выбранном учебнике." & Strings.Left(ex.ToString, 150), 64, "Школьная БИБЛИОТЕКА")
+                            MsgBox("Произошла ошибка при попытке исправления сведений о выбранном учебнике." & Strings.Left(ex.ToString, 150), MsgBoxStyle.Information, "Школьная БИБЛИОТЕКА")
                             Exit Sub
                         End Try
                         ' Reloads only tab 2. Tab 1 keeps the rows it already had.
