@@ -142,9 +142,9 @@ Partial Public Class FormAbnmntUchn
         Dim ComDGVUchenikSelect As New OleDb.OleDbCommand(
                                  "SELECT * FROM [Uchenik] ORDER BY [Uchenik].[Klass],[Uchenik].[fio]", LclConStr)
         Dim DtAdapterDGVUchenik As New OleDb.OleDbDataAdapter(ComDGVUchenikSelect)
-        DT_Uchebniki = New DataTable
-        DtAdapterDGVUchenik.Fill(DT_Uchebniki)
-        DGVUchenikSelect.DataSource = DT_Uchebniki
+        DT_Ucheniki = New DataTable
+        DtAdapterDGVUchenik.Fill(DT_Ucheniki)
+        DGVUchenikSelect.DataSource = DT_Ucheniki
         ProcUchnikView()
         If DGVUchenikSelect.Rows.Count > 0 Then
             ' Cell 1 is used because column 0 (the pupil id) is hidden by ProcUchnikView.

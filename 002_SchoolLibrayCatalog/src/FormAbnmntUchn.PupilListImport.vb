@@ -65,7 +65,7 @@ Partial Public Class FormAbnmntUchn
             Exit Sub
         End Try
 
-        Dim sht_Уророк(DGV.Rows.Count - 1) As String
+        Dim sht_fio(DGV.Rows.Count - 1) As String
         Dim sht_klass(DGV.Rows.Count - 1) As String
         For ii = 0 To DGV.Rows.Count - 1
             ' Column 1 holds the class. Spaces are removed first, so "10 Б" becomes "10Б" before
@@ -74,7 +74,7 @@ Partial Public Class FormAbnmntUchn
             ' This quick pre-check requires a leading digit and a trailing non-digit before the
             ' exact list below is consulted. "5" or "А5" fail here.
             If IsNumeric(Strings.Left(tmpSTR, 1)) And Not IsNumeric(Strings.Right(tmpSTR, 1)) Then
-                Dim NtHaveCorClsSgn As Boolean = False
+                Dim HaveCorClsSgn As Boolean = False
                 ' Only listed values pass. Grades 0 and 12 allow letters А–Д, grades 1–11 allow
                 ' А–К without Й.
                 Select Case tmpSTR
@@ -91,10 +91,10 @@ Partial Public Class FormAbnmntUchn
                          "10А", "10Б", "10В", "10Г", "10Д", "10Е", "10Ж", "10З", "10И", "10К",
                          "11А", "11Б", "11В", "11Г", "11Д", "11Е", "11Ж", "11З", "11И", "11К",
                          "12А", "12Б", "12В", "12Г", "12Д"
-                        NtHaveCorClsSgn = True
+                        HaveCorClsSgn = True
                 End Select
 
-                If NtHaveCorClsSgn Then
+                If HaveCorClsSgn Then
                     sht_klass(ii) = tmpSTR
                 Else
                     If VariablesKit.LogEnabled Then
@@ -120,7 +120,7 @@ Partial Public Class FormAbnmntUchn
               "Импорт данных остановлен.", MsgBoxStyle.Exclamation, "Школьная БИБЛИОТЕКА")
                 For iii = 0 To DGV.Rows.Count - 1
                     sht_klass(ii) = ""
-                    sht_Уророк(ii) = ""
+                    sht_fio(ii) = ""
                 Next iii
                 shDtSet.Clear()
                 Exit Sub
@@ -130,7 +130,7 @@ Partial Public Class FormAbnmntUchn
             ' file.
             tmpSTR = Convert.ToString(DGV.Rows(ii).Cells(0).Value).Trim
             If Not IsNumeric(tmpSTR) Then
-                sht_Уророк(ii) = tmpSTR
+                sht_fio(ii) = tmpSTR
             Else
                 If VariablesKit.LogEnabled Then
                     Dim flLogWrtr As New IO.StreamWriter(VariablesKit.LogFilePth, True, System.Text.Encoding.UTF8)
@@ -144,7 +144,7 @@ Partial Public Class FormAbnmntUchn
               "Импорт данных остановлен.", MsgBoxStyle.Exclamation, "Школьная БИБЛИОТЕКА")
                 For jjj = 0 To DGV.Rows.Count - 1
                     sht_klass(ii) = ""
-                    sht_Уророк(ii) = ""
+                    sht_fio(ii) = ""
                 Next jjj
                 shDtSet.Clear()
                 Exit Sub

@@ -64,7 +64,7 @@ Partial Public Class FormAbnmntUchn
     ''' Each form instance has its own copies of these fields, and every DataTable is Nothing until
     ''' it is assigned, so a table must be checked before it is read.
     ''' </summary>
-    Private DT_Uchebniki As DataTable           'Таблица учебного фонда
+    Private DT_Ucheniki As DataTable            'Таблица учебного фонда
     Private DT_UchnikAbntUchbnk As DataTable    'Таблица информации при абонирвании учебника
     ''' <summary>
     ''' These Integer fields start at 0 until assigned, so 0 cannot be told apart from an unset
