@@ -1,6 +1,6 @@
-Imports ns = System.Data.OleDb
-Imports ns1 = System.Data
-Imports ns2 = System.IO
+Imports System.Data.OleDb
+Imports System.Data
+Imports System.IO
 Imports MySql.Data.MySqlClient
 Imports System.Text
 Imports System.Threading.Thread
@@ -350,12 +350,12 @@ Partial Public Class FormBooksAddHand
         System.Windows.Forms.Application.DoEvents()
 
         '=========================================================================== ВЫЯСНЯЕМ ID предмета учебника
-        Dim cmd1 As New ns.OleDbCommand("SELECT [UchPredmet].[id] FROM [UchPredmet] WHERE [predmet]=?", LclConStr) 'Команда на выборку
+        Dim cmd1 As New OleDbCommand("SELECT [UchPredmet].[id] FROM [UchPredmet] WHERE [predmet]=?", LclConStr) 'Команда на выборку
         ' OLE DB parameters are positional. The "?" name is ignored, and only the order of
         ' AddWithValue calls binds values to placeholders.
         cmd1.Parameters.AddWithValue("?", TxBoxPredmt2.Text)
-        Dim da1 As New ns.OleDbDataAdapter(cmd1) 'Адаптер - передаточное устройство БД (ADO)
-        Dim dt1 As New ns1.DataTable() 'Таблица для хранения и обработки выборки
+        Dim da1 As New OleDbDataAdapter(cmd1) 'Адаптер - передаточное устройство БД (ADO)
+        Dim dt1 As New DataTable() 'Таблица для хранения и обработки выборки
 
         System.Windows.Forms.Application.DoEvents()
 
@@ -366,7 +366,7 @@ Partial Public Class FormBooksAddHand
             ' The log file is opened in append mode. The exception text is cut to its first 200
             ' characters to keep each entry short.
             If LogEnabled = True Then
-                Using wrtr As New ns2.StreamWriter(LogFilePth, True, System.Text.Encoding.UTF8)
+                Using wrtr As New StreamWriter(LogFilePth, True, System.Text.Encoding.UTF8)
                     wrtr.WriteLine(TimeString & "  Не удалось выяснить ID предмета. Сбой при подключении к БД." & vbNewLine & Microsoft.VisualBasic.Left(ex.ToString, 200))
                 End Using
             End If
@@ -384,10 +384,10 @@ Partial Public Class FormBooksAddHand
         System.Windows.Forms.Application.DoEvents()
 
         '=========================================================================== ВЫЯСНЯЕМ ID учебной области учебника
-        Dim cmd2 As New ns.OleDbCommand("SELECT [UchOblast].[id] FROM [UchOblast] WHERE [oblast]=?", LclConStr) 'Команда на выборку
+        Dim cmd2 As New OleDbCommand("SELECT [UchOblast].[id] FROM [UchOblast] WHERE [oblast]=?", LclConStr) 'Команда на выборку
         cmd2.Parameters.AddWithValue("?", TxBoxPredmtOblast2.Text)
-        Dim da2 As New ns.OleDbDataAdapter(cmd2) 'Адаптер - передаточное устройство БД (ADO)
-        Dim dt2 As New ns1.DataTable() 'Таблица для хранения и обработки выборки
+        Dim da2 As New OleDbDataAdapter(cmd2) 'Адаптер - передаточное устройство БД (ADO)
+        Dim dt2 As New DataTable() 'Таблица для хранения и обработки выборки
 
         System.Windows.Forms.Application.DoEvents()
 
@@ -396,7 +396,7 @@ Partial Public Class FormBooksAddHand
 
         Catch ex As Exception
             If LogEnabled = True Then
-                Using wrtr As New ns2.StreamWriter(LogFilePth, True, System.Text.Encoding.UTF8)
+                Using wrtr As New StreamWriter(LogFilePth, True, System.Text.Encoding.UTF8)
                     wrtr.WriteLine(TimeString & "  Не удалось выяснить ID предметной области. Сбой при подключении к БД." & vbNewLine & Microsoft.VisualBasic.Left(ex.ToString, 200))
                 End Using
             End If
@@ -412,7 +412,7 @@ Partial Public Class FormBooksAddHand
         '==========================================================================================================КОНЕЦ БЛОКА
 
         '=========================================================================== Ищем в рабочей БД аналогичные добавляемому учебники
-        Dim cmd3 As New ns.OleDbCommand("SELECT [FPU].[id],[FPU].[number],[FPU].[autor],[FPU].[title],[FPU].[klass] FROM [FPU] WHERE ([FPU].[autor]=?) Or ([FPU].[autor]=? And [FPU].[title]=?) Or ([FPU].[autor]=? And [FPU].[oblastid]=?) Or ([FPU].[autor]=? And [FPU].[predmetid]=?) Or ([FPU].[title]=? And [FPU].[klass]=?) Or ([FPU].[predmetid]=? And [FPU].[klass]=?)", LclConStr) 'Команда на выборку
+        Dim cmd3 As New OleDbCommand("SELECT [FPU].[id],[FPU].[number],[FPU].[autor],[FPU].[title],[FPU].[klass] FROM [FPU] WHERE ([FPU].[autor]=?) Or ([FPU].[autor]=? And [FPU].[title]=?) Or ([FPU].[autor]=? And [FPU].[oblastid]=?) Or ([FPU].[autor]=? And [FPU].[predmetid]=?) Or ([FPU].[title]=? And [FPU].[klass]=?) Or ([FPU].[predmetid]=? And [FPU].[klass]=?)", LclConStr) 'Команда на выборку
         cmd3.Parameters.AddWithValue("?", TxBoxAutor2.Text)
         cmd3.Parameters.AddWithValue("?", TxBoxAutor2.Text)
         cmd3.Parameters.AddWithValue("?", TxBoxUchbn2.Text)
@@ -426,8 +426,8 @@ Partial Public Class FormBooksAddHand
         cmd3.Parameters.AddWithValue("?", TxBoxKlass2.Text)
         cmd3.Parameters.AddWithValue("?", dt1(0)(0))
         cmd3.Parameters.AddWithValue("?", TxBoxKlass2.Text)
-        Dim da3 As New ns.OleDbDataAdapter(cmd3) 'Адаптер - передаточное устройство БД (ADO)
-        Dim dt3 As New ns1.DataTable() 'Таблица для хранения и обработки выборки
+        Dim da3 As New OleDbDataAdapter(cmd3) 'Адаптер - передаточное устройство БД (ADO)
+        Dim dt3 As New DataTable() 'Таблица для хранения и обработки выборки
 
 
         System.Windows.Forms.Application.DoEvents()
@@ -438,12 +438,12 @@ Partial Public Class FormBooksAddHand
         Catch ex As Exception
 
             ' Closes the shared connection if Fill left it open.
-            If LclConStr.State = ns1.ConnectionState.Open Then
+            If LclConStr.State = ConnectionState.Open Then
                 LclConStr.Close()
             End If
 
             If LogEnabled = True Then
-                Using wrtr As New ns2.StreamWriter(LogFilePth, True, System.Text.Encoding.UTF8)
+                Using wrtr As New StreamWriter(LogFilePth, True, System.Text.Encoding.UTF8)
                     wrtr.WriteLine(TimeString & "  Не удалось определить наличие добавляемого учебника в рабочей базе данных. Сбой при подключении к БД." & vbNewLine & Microsoft.VisualBasic.Left(ex.ToString, 200))
                 End Using
             End If
