@@ -165,11 +165,11 @@ Partial Public Class FormBooksAddHand
         TxBoxISBN.BackColor = Color.WhiteSmoke
     End Sub
 
-    Private Sub TxBoxDocs_GotFocus(sender As Object, e As System.EventArgs) Handles TxBoxNote.GotFocus
+    Private Sub TxBoxNote_GotFocus(sender As Object, e As System.EventArgs) Handles TxBoxNote.GotFocus
         TxBoxNote.BackColor = Color.Ivory
     End Sub
 
-    Private Sub TxBoxDocs_LostFocus(sender As Object, e As System.EventArgs) Handles TxBoxNote.LostFocus
+    Private Sub TxBoxNote_LostFocus(sender As Object, e As System.EventArgs) Handles TxBoxNote.LostFocus
         TxBoxNote.BackColor = Color.WhiteSmoke
     End Sub
 
