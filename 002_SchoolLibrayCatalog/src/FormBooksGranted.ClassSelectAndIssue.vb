@@ -291,9 +291,9 @@ Partial Public Class FormBooksGranted
     ''' </summary>
     Private Sub BttGRANTED_Click(sender As System.Object, e As System.EventArgs) Handles BttGRANTED.Click
         'Проверка - выдавался ли уже этот учебник этому классу
-        Dim DataSetTwo = New OleDbCommand("SELECT [kolvo] FROM [KlassCard] WHERE [KlassCard].[klass] = ? AND [KlassCard].[prepodid] = " & DGVKlassSelect.CurrentRow.Cells(5).Value & " AND [KlassCard].[uchbnid] = " & DGVGrantedBooks.CurrentRow.Cells(0).Value, LclConStr)
-        DataSetTwo.Parameters.AddWithValue("@klass", Convert.ToString(DGVKlassSelect.CurrentRow.Cells(2).Value))
-        Dim DataAdapterTwo = New OleDbDataAdapter(DataSetTwo)
+        Dim CommandTwo = New OleDbCommand("SELECT [kolvo] FROM [KlassCard] WHERE [KlassCard].[klass] = ? AND [KlassCard].[prepodid] = " & DGVKlassSelect.CurrentRow.Cells(5).Value & " AND [KlassCard].[uchbnid] = " & DGVGrantedBooks.CurrentRow.Cells(0).Value, LclConStr)
+        CommandTwo.Parameters.AddWithValue("@klass", Convert.ToString(DGVKlassSelect.CurrentRow.Cells(2).Value))
+        Dim DataAdapterTwo = New OleDbDataAdapter(CommandTwo)
         Dim DataTableTwo = New DataTable()
         DataAdapterTwo.Fill(DataTableTwo)
 
@@ -366,14 +366,14 @@ Partial Public Class FormBooksGranted
                         ' OLE DB binds the ? markers by position, so the two parameters must be
                         ' added in the order uchgod, then klass. The If(x, "") pass an empty
                         ' string instead of Nothing.
-                        Dim cmdAdmSendRightSets As String = "INSERT INTO [KlassCard] ([uchgod],[klass],[prepodid],[uchbnid],[kolvo],[grantdate],[obmen]) VALUES (?,?," & _
-                                                            vIDprepodaGrand & "," & vIDuchebnikaGrand & "," & _
-                                                            vKolvoGrand & ",'" & vDataVydachi & "'," & vObmenStatus & ")"
-                        Dim CmdAdmSendRightSet As New OleDbCommand(cmdAdmSendRightSets, LclConStr)
-                        CmdAdmSendRightSet.Parameters.AddWithValue("@uchgod", If(vUchGodGrand, ""))
-                        CmdAdmSendRightSet.Parameters.AddWithValue("@klass", If(vKlassGrand, ""))
+                        Dim KlassInsertSql As String = "INSERT INTO [KlassCard] ([uchgod],[klass],[prepodid],[uchbnid],[kolvo],[grantdate],[obmen]) VALUES (?,?," & _
+                                                       vIDprepodaGrand & "," & vIDuchebnikaGrand & "," & _
+                                                       vKolvoGrand & ",'" & vDataVydachi & "'," & vObmenStatus & ")"
+                        Dim CmdKlassInsert As New OleDbCommand(KlassInsertSql, LclConStr)
+                        CmdKlassInsert.Parameters.AddWithValue("@uchgod", If(vUchGodGrand, ""))
+                        CmdKlassInsert.Parameters.AddWithValue("@klass", If(vKlassGrand, ""))
                         LclConStr.Open()
-                        CmdAdmSendRightSet.ExecuteNonQuery()
+                        CmdKlassInsert.ExecuteNonQuery()
                         LclConStr.Close()
 
                     Case Is <> 0
