@@ -379,7 +379,7 @@ Partial Public Class FormBooksGranted
                     Case Is <> 0
                         Dim UchKolvoKlassUPD As Integer = vKolvoGrand + UchKolvoKlass
                         Dim CmdKlassUpdate = New OleDbCommand("UPDATE [KlassCard] SET [kolvo]=" & UchKolvoKlassUPD & " WHERE [KlassCard].[uchbnid]=" & vIDuchebnikaGrand & " AND [KlassCard].[prepodid]=" & vIDprepodaGrand & " AND [KlassCard].[klass]=?", LclConStr)
-                        CmdKlassUpdate.Parameters.AddWithValue("@klass", Convert.ToString(vKlassGrand))
+                        CmdKlassUpdate.Parameters.AddWithValue("@klass", vKlassGrand)
                         LclConStr.Open()
                         CmdKlassUpdate.ExecuteNonQuery()
                         LclConStr.Close()

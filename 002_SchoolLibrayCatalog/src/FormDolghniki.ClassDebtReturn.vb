@@ -157,7 +157,7 @@ Partial Public Class FormDolghniki
     Private Sub DGVKlass_SelectionChanged(ByVal sender As Object, ByVal e As EventArgs) Handles DGVKlass.SelectionChanged
         ' SelectionChanged can fire when the grid is emptied or rebound. With no current row there
         ' is nothing to read.
-        If CBool(Me.DGVKlass.CurrentRow Is Nothing) = True Then Exit Sub
+        If Me.DGVKlass.CurrentRow Is Nothing = True Then Exit Sub
 
         ' The cell indices follow the DGVKlass column layout: 1 teacher, 2 title, 3 class, 4
         ' author, 5 publisher, 6 count, 8 SchoolBook id, 10 Dolgi id. Changing the column order
@@ -217,8 +217,8 @@ Partial Public Class FormDolghniki
                         ' Maximum must be set before Value, because a NumericUpDown throws when
                         ' Value is above Maximum. Setting Maximum to the owed count also keeps a
                         ' partial return from exceeding it.
-                        Me.NmUpDnKlssRetrn.Maximum = CInt(Me.klassKolvo)
-                        Me.NmUpDnKlssRetrn.Value = CInt(Me.klassKolvo)
+                        Me.NmUpDnKlssRetrn.Maximum = Me.klassKolvo
+                        Me.NmUpDnKlssRetrn.Value = Me.klassKolvo
 
                         Me.RBttKlssRetrnSelect.Checked = False
                         Me.RBttKlssRetrnAll.Checked = True
@@ -252,7 +252,7 @@ Partial Public Class FormDolghniki
             Me.NmUpDnKlssRetrn.Enabled = False
             ' Switching back to All resets the spinner, so a full return always uses the whole
             ' owed count.
-            Me.NmUpDnKlssRetrn.Value = CInt(Me.klassKolvo)
+            Me.NmUpDnKlssRetrn.Value = Me.klassKolvo
         End If
     End Sub
     Private Sub BttKlssRetrnAccpt_Click(ByVal sender As Object, ByVal e As EventArgs) Handles BttKlssRetrnAccpt.Click
