@@ -6,8 +6,7 @@ Partial Public Class FormAbnmntUchn
         ' grabbed, so the borderless window can be dragged from any point on its surface.
         If e.Button = MouseButtons.Left Then
             Capture = False
-            Dim msg As Message = Message.Create(Handle, 161, New IntPtr(2), IntPtr.Zero)
-            WndProc(msg)
+            WndProc(Message.Create(Handle, 161, New IntPtr(2), IntPtr.Zero))
         End If
     End Sub
 

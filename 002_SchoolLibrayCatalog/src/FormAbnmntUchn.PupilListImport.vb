@@ -182,9 +182,8 @@ Partial Public Class FormAbnmntUchn
         For i = 0 To DGV.RowCount - 1
             ' OLE DB binds "?" placeholders by position, not by name, so the AddWithValue calls
             ' must stay in the fio, Klass, note order.
-            Dim s As String = _
-                  "INSERT INTO [Uchenik] ([fio],[Klass],[note]) VALUES (?, ?, ?)"
-            Dim CustomCMD As New OleDbCommand(s, VariablesKit.LclConStr, importTrn)
+            Dim CustomCMD As New OleDbCommand( _
+                  "INSERT INTO [Uchenik] ([fio],[Klass],[note]) VALUES (?, ?, ?)", VariablesKit.LclConStr, importTrn)
             CustomCMD.Parameters.AddWithValue("@fio", Convert.ToString(DGV.Rows(i).Cells(0).Value))
             CustomCMD.Parameters.AddWithValue("@klass", sht_klass(i))
             ' The note column receives the import date as a short date string in the current

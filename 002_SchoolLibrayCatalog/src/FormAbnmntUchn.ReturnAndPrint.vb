@@ -121,8 +121,7 @@ Partial Public Class FormAbnmntUchn
 
         ' The string is converted with the current culture, so it relies on a day-first date
         ' format.
-        Dim ES As DateTime = CType("31.5." & YrCalendar.ToString & " 0:00:00", DateTime)
-        DtTimPickUchebReturn.Value = ES
+        DtTimPickUchebReturn.Value = CType("31.5." & YrCalendar.ToString & " 0:00:00", DateTime)
     End Sub
 
     Private Sub BttPrint_Click(sender As System.Object, e As System.EventArgs) Handles BttPrint.Click

@@ -226,8 +226,7 @@ Partial Public Class FormOtchtObmen
         ' Sends the window a non-client left-button-down on the caption (WM_NCLBUTTONDOWN,
         ' HTCAPTION), so dragging anywhere on the form moves it like the title bar does.
         If e.Button = MouseButtons.Left Then
-            Dim WinMsg As Message = Message.Create(Me.Handle, &HA1, New IntPtr(2), New IntPtr(0))
-            Me.WndProc(WinMsg)
+            Me.WndProc(Message.Create(Me.Handle, &HA1, New IntPtr(2), New IntPtr(0)))
 
             ' Releases mouse capture so the drag message is not followed by captured mouse events on
             ' the form.

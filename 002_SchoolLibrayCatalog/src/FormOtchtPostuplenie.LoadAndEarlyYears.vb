@@ -201,8 +201,7 @@ Partial Public Class FormOtchtPostuplenie
         If e.Button = MouseButtons.Left Then
             ' Release the mouse capture the form took first, so Windows can start the drag.
             Capture = False
-            Dim msg As Message = Message.Create(Handle, &HA1, New IntPtr(2), IntPtr.Zero)
-            Me.WndProc(msg)
+            Me.WndProc(Message.Create(Handle, &HA1, New IntPtr(2), IntPtr.Zero))
         End If
     End Sub
 

@@ -260,15 +260,12 @@ Partial Public Class FormOtchtSpisanie
     End Sub
     ''' <summary>Переключение оконных состояний максимизация/нормализация</summary>
     Private Sub BttWinState_Click(sender As Object, e As EventArgs) Handles BttWinState.Click
-        Dim uaWinState As FormWindowState
         ' MinMax is updated by the Resize handler when WindowState changes, so each click switches
         ' to the other state.
         If MinMax = False Then
-            uaWinState = FormWindowState.Maximized
-            Me.WindowState = uaWinState
+            Me.WindowState = FormWindowState.Maximized
         Else
-            uaWinState = FormWindowState.Normal
-            Me.WindowState = uaWinState
+            Me.WindowState = FormWindowState.Normal
         End If
     End Sub
 
@@ -302,8 +299,7 @@ Partial Public Class FormOtchtSpisanie
         ' press on its client area as a press on the title bar and the system starts a window
         ' drag. Clearing Capture afterwards gives the mouse back to the system.
         If e.Button = MouseButtons.Left Then
-            Dim msg As Message = Message.Create(Me.Handle, 161, New IntPtr(2), IntPtr.Zero)
-            Me.WndProc(msg)
+            Me.WndProc(Message.Create(Me.Handle, 161, New IntPtr(2), IntPtr.Zero))
             Me.Capture = False
         End If
     End Sub

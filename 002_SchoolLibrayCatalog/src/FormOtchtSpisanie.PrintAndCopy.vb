@@ -27,8 +27,7 @@ Partial Public Class FormOtchtSpisanie
         ' This always renames the last worksheet, using the sheet count. With three sheets, the
         ' one at index 2 becomes "Лист3".
         Dim inttab As Integer = RGrid.Worksheets.Count
-        Dim strlabelDefaultName As String = "Лист" & inttab
-        RGrid.Worksheets(inttab - 1).Name = strlabelDefaultName
+        RGrid.Worksheets(inttab - 1).Name = "Лист" & inttab
     End Sub
     Private Sub BttOtchetSaveAs_Click(sender As Object, e As System.EventArgs) Handles BttOtchetSaveAs.Click
         If SaveFileDialog.ShowDialog() = Windows.Forms.DialogResult.OK Then
