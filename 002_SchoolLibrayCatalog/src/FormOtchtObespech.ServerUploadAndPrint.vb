@@ -100,8 +100,8 @@ Partial Public Class FormOtchtObespech
                 If vbResult = vbNo Then Exit Sub
 
                 'Process: передача информации на коллективный сервер.
-                Dim vInsertRow, vQntHoods As String
-                vQntHoods = ""
+                Dim vInsertRow, vInsertBatch As String
+                vInsertBatch = ""
                 Dim sPrms As New List(Of MySqlParameter)
                 ' Data rows start at index 7. Rows marked 1 or 2 in IndxRowPool7 are not sent.
                 For iRow = 7 To StrExlIndx1 - 1
@@ -116,13 +116,13 @@ Partial Public Class FormOtchtObespech
                         sPrms.Add(New MySqlParameter("@kolvouchb" & iRow, StrExlInfo1(iRow, 4)))
                         sPrms.Add(New MySqlParameter("@parallel" & iRow, StrExlInfo1(iRow, 2)))
                         sPrms.Add(New MySqlParameter("@kolvouchn" & iRow, StrExlInfo1(iRow, 3)))
-                        vQntHoods = vQntHoods & vInsertRow
+                        vInsertBatch = vInsertBatch & vInsertRow
                         ' Statements are joined with semicolons and run as one batch in a single
                         ' ExecuteNonQuery.
-                        If iRow < StrExlIndx1 - 1 Then vQntHoods = vQntHoods & ";" & ControlChars.NewLine
+                        If iRow < StrExlIndx1 - 1 Then vInsertBatch = vInsertBatch & ";" & ControlChars.NewLine
                     End If
                 Next iRow
-                Dim sCmd1 As MySqlCommand = New MySqlCommand(vQntHoods, JobConStr)
+                Dim sCmd1 As MySqlCommand = New MySqlCommand(vInsertBatch, JobConStr)
                 sCmd1.Parameters.AddRange(sPrms.ToArray())
                 Try
                     ' ExecuteNonQuery needs an open connection, unlike Fill above.
@@ -181,8 +181,8 @@ Partial Public Class FormOtchtObespech
                 End If
 
                 'Process: передача информации на коллективный сервер.
-                Dim vInsertRow, vQntHoods As String
-                vQntHoods = "" : Dim idprdmt As Integer
+                Dim vInsertRow, vInsertBatch As String
+                vInsertBatch = "" : Dim idprdmt As Integer
                 ' Cells 1 to 17 go in order to kls00..kls04, itg0-4, kls05..kls09, itg5-9,
                 ' kls10..kls12, itg10-12 and itgall. Cell 18 holds idprdmt.
                 Dim v00, v01, v02, v03, v04, vItg1, v05, v06, v07, v08, v09, vItg2, v10, v11, v12, vItg3, vItg4 As Integer
@@ -220,11 +220,11 @@ Partial Public Class FormOtchtObespech
                         ' concatenation and takes no parameters.
                         vInsertRow = "INSERT INTO `OtchtObspPrdmt`(`cardid`,`idprdmt`,`kls00`,`kls01`,`kls02`,`kls03`,`kls04`,`itg0-4`,`kls05`,`kls06`,`kls07`,`kls08`,`kls09`,`itg5-9`,`kls10`,`kls11`,`kls12`,`itg10-12`,`itgall`,`uchgod`) " & _
                         "values(" & vMyCardID & "," & idprdmt & "," & v00 & "," & v01 & "," & v02 & "," & v03 & "," & v04 & "," & vItg1 & "," & v05 & "," & v06 & "," & v07 & "," & v08 & "," & v09 & "," & vItg2 & "," & v10 & "," & v11 & "," & v12 & "," & vItg3 & "," & vItg4 & "," & vUchYear & ")"
-                        vQntHoods = vQntHoods & vInsertRow
-                        If iRow < StrExlIndx2 - 1 Then vQntHoods = vQntHoods & ";" & ControlChars.NewLine
+                        vInsertBatch = vInsertBatch & vInsertRow
+                        If iRow < StrExlIndx2 - 1 Then vInsertBatch = vInsertBatch & ";" & ControlChars.NewLine
                     End If
                 Next iRow
-                Dim sCmd1 As MySqlCommand = New MySqlCommand(vQntHoods, JobConStr)
+                Dim sCmd1 As MySqlCommand = New MySqlCommand(vInsertBatch, JobConStr)
                 Try
                     JobConStr.Open() : sCmd1.ExecuteNonQuery() : JobConStr.Close()
                 Catch ex As Exception

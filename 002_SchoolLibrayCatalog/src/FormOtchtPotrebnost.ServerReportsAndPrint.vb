@@ -196,13 +196,13 @@ Partial Public Class FormOtchtPotrebnost
         End If
         If MsgBox("Будет произведена выгрузка результатов отчета на коллективный сервер." & vbCrLf & vbCrLf & "Продолжить?", MsgBoxStyle.YesNo + MsgBoxStyle.Question, "Школьная БИБЛИОТЕКА") = MsgBoxResult.No Then Exit Sub
 
-        Dim vQntHoods As New StringBuilder
+        Dim vInsertBatch As New StringBuilder
         Dim sCmd1 As New MySqlCommand("", JobConStr)
         sCmd1.Parameters.AddWithValue("@cardid", vMyCardID)
         ' Grade rows hold the grade number in column 0; headings and totals hold text there.
         For iRow = 8 To StrExlIdParll - 1
             If IsNumeric(StrExlInfoParll(iRow, 0)) And IdRowPool4Parll(iRow) <> 1 Then
-                vQntHoods.Append("INSERT INTO `OtchtPotrbParallel`(`cardid`,`parallel`,`prdmtname`,`klvis`,`klvmin`,`klvnew`) VALUES(@cardid,@p" & iRow & "_0,@p" & iRow & "_2,@p" & iRow & "_5,@p" & iRow & "_6,@p" & iRow & "_8);")
+                vInsertBatch.Append("INSERT INTO `OtchtPotrbParallel`(`cardid`,`parallel`,`prdmtname`,`klvis`,`klvmin`,`klvnew`) VALUES(@cardid,@p" & iRow & "_0,@p" & iRow & "_2,@p" & iRow & "_5,@p" & iRow & "_6,@p" & iRow & "_8);")
                 For Each iCol In {0, 2, 5, 6, 8}
                     sCmd1.Parameters.AddWithValue("@p" & iRow & "_" & iCol, StrExlInfoParll(iRow, iCol))
                 Next
@@ -214,17 +214,17 @@ Partial Public Class FormOtchtPotrebnost
         Dim KlCells() As Integer = If(ChkBoxItog.Checked, {1, 2, 3, 4, 5, 7, 8, 9, 10, 11, 13, 14, 15}, {1, 2, 3, 4, 5, 6, 7, 8, 9, 10, 11, 12, 13})
         For iRow = 0 To DgvPrdmt.Rows.Count - 1
             If IdRowPool17Prdmt(iRow + 7) <> 1 Then
-                vQntHoods.Append("INSERT INTO `OtchtPotrbPredmet`(`cardid`,`prdmtname`,`kl00`,`kl01`,`kl02`,`kl03`,`kl04`,`kl05`,`kl06`,`kl07`,`kl08`,`kl09`,`kl10`,`kl11`,`kl12`) VALUES(@cardid,@s" & iRow)
+                vInsertBatch.Append("INSERT INTO `OtchtPotrbPredmet`(`cardid`,`prdmtname`,`kl00`,`kl01`,`kl02`,`kl03`,`kl04`,`kl05`,`kl06`,`kl07`,`kl08`,`kl09`,`kl10`,`kl11`,`kl12`) VALUES(@cardid,@s" & iRow)
                 sCmd1.Parameters.AddWithValue("@s" & iRow, DgvPrdmt.Rows(iRow).Cells(0).Value)
                 For iKl = 0 To 12
                     Dim vKl As Object = DgvPrdmt.Rows(iRow).Cells(KlCells(iKl)).Value
-                    vQntHoods.Append(",@s" & iRow & "_" & iKl)
+                    vInsertBatch.Append(",@s" & iRow & "_" & iKl)
                     sCmd1.Parameters.AddWithValue("@s" & iRow & "_" & iKl, If(IsNumeric(vKl), CInt(vKl), 0))
                 Next
-                vQntHoods.Append(");")
+                vInsertBatch.Append(");")
             End If
         Next iRow
-        sCmd1.CommandText = vQntHoods.ToString
+        sCmd1.CommandText = vInsertBatch.ToString
         Try
             JobConStr.Open() : sCmd1.ExecuteNonQuery() : JobConStr.Close()
         Catch ex As Exception
