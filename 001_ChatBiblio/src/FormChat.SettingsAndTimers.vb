@@ -453,7 +453,8 @@ Partial Public Class FormChat
             Using LogFileStream As New StreamWriter(LogFilePth, True, System.Text.Encoding.UTF8)
                 LogFileStream.WriteLine(TimeString & "  Выполняем попытку сверить пароль для доступа к отправке уведомлений...")
             End Using
-            Dim cmd As New MySqlCommand("SELECT * FROM `UserCheck`", SqlConnect)
+            Dim cmd As New MySqlCommand("SELECT COUNT(*) FROM `UserCheck` WHERE `UserPass` = BINARY @UserPass", SqlConnect)
+            cmd.Parameters.AddWithValue("@UserPass", TxtBoxPrvDialogMsg.Text)
             Dim dataAdpt As New MySqlDataAdapter(cmd)
             Dim kolvo As New DataTable
             Try
@@ -476,7 +477,7 @@ Partial Public Class FormChat
 
             End Try
 
-            If TxtBoxPrvDialogMsg.Text = kolvo(0)(0) Then
+            If kolvo(0)(0) > 0 Then
 
                 Using LogFileStream As New StreamWriter(LogFilePth, True, System.Text.Encoding.UTF8)
                     LogFileStream.WriteLine(TimeString & "  Пароль введен верно. Получен доступ к отправке уведомлений...")

@@ -427,7 +427,8 @@ Partial Public Class FormGeneral
         Loop
 
         'Обработка случая, если пароль подтвержден 
-        If PINtxtBody = "123456" Then
+        ' The PIN is compared by its SHA-256 digest, so the program holds no copy of the PIN.
+        If BitConverter.ToString(System.Security.Cryptography.SHA256.Create().ComputeHash(System.Text.Encoding.UTF8.GetBytes(PINtxtBody))) = "8D-96-9E-EF-6E-CA-D3-C2-9A-3A-62-92-80-E6-86-CF-0C-3F-5D-5A-86-AF-F3-CA-12-02-0C-92-3A-DC-6C-92" Then
 
             'Очистка
             PINtxtBody = ""
