@@ -524,6 +524,7 @@ Public Class FormUpdate
                         FileWriter.WriteLine(TimeString & "  Получено согласие. Предпринимаем повторную попытку...")
                     End Using
                 End If
+                BttUPDATE.Enabled = True
                 BttUPDATE.PerformClick()
             End If
         End If

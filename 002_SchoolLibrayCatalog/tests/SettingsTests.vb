@@ -322,6 +322,42 @@ Public Class SettingsTests
         Assert.Equal({"True", "False"}, File.ReadAllLines(VariablesKit.SysFilePth))
     End Sub
 
+    ''' <summary>The download of a newer federal list fails once; the user asks to try again and it comes.</summary>
+    <Fact>
+    Public Sub AFailedDownloadOfTheListIsTriedAgainWhenTheUserAsks()
+        Dim general = CatalogEnv.Start()
+        VariablesKit.IpAdrSite = "127.0.0.1"
+        VariablesKit.intLclVersSlc = 1000 : VariablesKit.intNewVersSlc = 0
+        VariablesKit.intLclVersFPU = 202105 : VariablesKit.intNewVersFPU = 202205
+        File.Copy(GetType(FormGeneral).Assembly.Location, VariablesKit.StrtFlSLC & "SLC.exe", True)
+        Dim free As New Net.Sockets.TcpListener(Net.IPAddress.Loopback, 0)
+        free.Start() : Dim port = CType(free.LocalEndpoint, Net.IPEndPoint).Port : free.Stop()
+        CatalogEnv.Server("UPDATE `Version` SET `fpuaddress`='http://127.0.0.1:" & port & "/SLCPrh.exe'")
+        ' The site answers the first request with an error and the second with the list.
+        Using web As New Net.HttpListener
+            web.Prefixes.Add("http://127.0.0.1:" & port & "/")
+            web.Start()
+            Threading.Tasks.Task.Run(Sub()
+                                         For n = 1 To 2
+                                             Dim c = web.GetContext()
+                                             Dim body = Text.Encoding.UTF8.GetBytes("federal list")
+                                             If n = 1 Then c.Response.StatusCode = 500 Else c.Response.ContentLength64 = body.Length : c.Response.OutputStream.Write(body, 0, body.Length)
+                                             c.Response.Close()
+                                         Next
+                                     End Sub)
+            general.mnuUpdate.PerformClick()
+            CatalogEnv.Pump(300)
+            Dim seen = CatalogEnv.Answering(Sub()
+                                                Frm.FormUpdate.BttUPDATE.PerformClick()
+                                                CatalogEnv.Pump(3000)
+                                            End Sub, "Yes")
+            Assert.Contains(seen, Function(t) t.StartsWith("Произошла ошибка при загрузке файла обновления перечня"))
+            Assert.Contains(seen, Function(t) t.StartsWith("Все необходимые файлы обновлений загружены"))
+        End Using
+        Assert.Equal("federal list", File.ReadAllText(VariablesKit.DownPthPrh))
+        Assert.Equal({"False", "True"}, File.ReadAllLines(VariablesKit.SysFilePth))
+    End Sub
+
     <Fact>
     Public Sub WithNoNewerVersionOnTheServerThereIsNothingToUpdate()
         Dim general = CatalogEnv.Start()
