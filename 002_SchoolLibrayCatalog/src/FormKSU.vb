@@ -399,14 +399,14 @@ Public Class FormKSU
     End Sub
 
     ''' <summary>
-    ''' Worksheets 0 to 2 must exist for the resets. Both Load and BttFileSave_Click leave three
-    ''' sheets.
+    ''' Load and BttFileSave_Click leave three sheets, an opened workbook as many as its file has,
+    ''' so sheets 1 and 2 are reset only where they exist.
     ''' </summary>
     Private Sub BttFileOpen_Click(sender As Object, e As EventArgs) Handles BttFileOpen.Click
         If OpenFileDialog.ShowDialog = Windows.Forms.DialogResult.OK Then
             RGrid.Worksheets(0).Reset()
-            RGrid.Worksheets(1).Reset()
-            RGrid.Worksheets(2).Reset()
+            If RGrid.Worksheets.Count > 1 Then RGrid.Worksheets(1).Reset()
+            If RGrid.Worksheets.Count > 2 Then RGrid.Worksheets(2).Reset()
             Me.ExelFlPthSelected = OpenFileDialog.FileName
             Try
                 RGrid.Load(Me.ExelFlPthSelected, IO.FileFormat.Excel2007, System.Text.Encoding.UTF8)

@@ -160,6 +160,22 @@ Public Class ReportsTests
     End Sub
 
     <Fact>
+    Public Sub TheLedgerViewerOpensAOneSheetWorkbookTwice()
+        Dim general = School()
+        Dim book As New unvell.ReoGrid.ReoGridControl
+        book.CurrentWorksheet(0, 0) = "Алгебра"
+        Dim file = Path.Combine(VariablesKit.TmpFilePth, "odin.xlsx")
+        book.Save(file, unvell.ReoGrid.IO.FileFormat.Excel2007)
+        CatalogEnv.Answering(Sub() general.mnuKSU.PerformClick())
+        Dim f = Forms.FormKSU
+        f.TabContrl.SelectedIndex = 3
+        CatalogEnv.Answering(Sub() f.BttFileOpen.PerformClick(), dialog:=Sub(d) PickFile(d, file))
+        CatalogEnv.Answering(Sub() f.BttFileOpen.PerformClick(), dialog:=Sub(d) PickFile(d, file))
+        Assert.Equal(1, f.RGrid.Worksheets.Count)
+        Assert.Equal("Алгебра", CStr(f.RGrid.Worksheets(0)(0, 0)))
+    End Sub
+
+    <Fact>
     Public Sub ASheetAddedToAWorkbookFromExcelGetsAFreeNameAndTheBookSaves()
         Dim general = School()
         ' A workbook whose first sheet was deleted in Excel: its sheets are «Лист2» and «Лист3».
