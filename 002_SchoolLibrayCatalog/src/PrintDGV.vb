@@ -120,9 +120,9 @@ Public Class PrintDGV
         Dim dr As DataGridViewRow
         Dim xm As Single
         Dim BCell As DataGridViewCell
-        If start Then
-            ' The grid needs at least one row, because the header borrows the cell sizes of row
-            ' mRow.
+        If start AndAlso DGV.RowCount > 0 Then
+            ' The header borrows the cell sizes of row mRow, so a grid without rows prints no
+            ' table.
             dr = DGV.Rows(mRow)
             xm = xL + dx
             hgt = 0.0

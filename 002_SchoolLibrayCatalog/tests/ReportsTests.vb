@@ -282,6 +282,27 @@ Public Class ReportsTests
         p.Close()
     End Sub
 
+    ''' <summary>A school that has written nothing off previews the ledger's write-off tab without an error.</summary>
+    <Fact>
+    Public Sub TheLedgerOfASchoolWithoutWriteOffsPreviewsItsWriteOffTab()
+        Dim general = CatalogEnv.Start()
+        CatalogEnv.Answering(Sub() general.mnuKSU.PerformClick())
+        Dim f = Forms.FormKSU
+        f.TabContrl.SelectedIndex = 1
+        f.BttPrint.PerformClick()
+        Dim p = Forms.FormX_Print
+        Assert.Equal(0, p.DGV_Print.RowCount)
+        ' The preview tells of a page that failed in a message box, answered here.
+        Dim seen As List(Of String) = Nothing
+        CatalogEnv.Answering(Sub() p.BttPrintSee.PerformClick(), dialog:=Sub(d)
+                                                                            seen = CatalogEnv.Answering(Sub() CatalogEnv.Pump(1000), dialog:=Sub(x) x.Activate())
+                                                                            d.Close()
+                                                                        End Sub)
+        Assert.Equal({p.PrintPreviewDialog1.Name}, seen)
+        p.Close()
+        Assert.True(f.Enabled)
+    End Sub
+
     ''' <summary>A table whose last row fills the page to its bottom margin prints on that one page.</summary>
     <Fact>
     Public Sub ATableThatFillsThePageNeedsNoSecondPage()
