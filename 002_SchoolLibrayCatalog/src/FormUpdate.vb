@@ -130,7 +130,12 @@ Public Class FormUpdate
         End If
 
         If vObryv Then '...............................................................................................
-            ' пусто
+            ' Отпускаем главное окно
+            If Not FormLicKeyCntrlOpen Then
+                FormGeneral.Enabled = True : FormGeneral.Focus()
+            Else
+                FormLicKeyCntrl.Focus()
+            End If
         ElseIf KernUpdtGo Then '..........................................................................................
 
             Using FileWriter As New IO.StreamWriter(SysFilePth, False, System.Text.Encoding.UTF8)
