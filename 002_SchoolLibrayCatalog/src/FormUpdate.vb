@@ -236,6 +236,7 @@ Public Class FormUpdate
         FormUpdateOpen = True
 
         LanCableTest()
+        If Me.IsDisposed Then Exit Sub
 
         PingInet()
 
@@ -310,6 +311,7 @@ Public Class FormUpdate
         Windows.Forms.Application.DoEvents()
 
         LanCableTest()
+        If Me.IsDisposed Then Exit Sub
 
         PingInet()
 
