@@ -130,7 +130,12 @@ Public Class FormUpdate
         End If
 
         If vObryv Then '...............................................................................................
-            ' пусто
+            ' Отпускаем главное окно
+            If Not FormLicKeyCntrlOpen Then
+                FormGeneral.Enabled = True : FormGeneral.Focus()
+            Else
+                FormLicKeyCntrl.Focus()
+            End If
         ElseIf KernUpdtGo Then '..........................................................................................
 
             Using FileWriter As New IO.StreamWriter(SysFilePth, False, System.Text.Encoding.UTF8)
@@ -231,6 +236,7 @@ Public Class FormUpdate
         FormUpdateOpen = True
 
         LanCableTest()
+        If Me.IsDisposed Then Exit Sub
 
         PingInet()
 
@@ -305,6 +311,7 @@ Public Class FormUpdate
         Windows.Forms.Application.DoEvents()
 
         LanCableTest()
+        If Me.IsDisposed Then Exit Sub
 
         PingInet()
 
@@ -524,6 +531,7 @@ Public Class FormUpdate
                         FileWriter.WriteLine(TimeString & "  Получено согласие. Предпринимаем повторную попытку...")
                     End Using
                 End If
+                BttUPDATE.Enabled = True
                 BttUPDATE.PerformClick()
             End If
         End If

@@ -160,6 +160,22 @@ Public Class ReportsTests
     End Sub
 
     <Fact>
+    Public Sub TheLedgerViewerOpensAOneSheetWorkbookTwice()
+        Dim general = School()
+        Dim book As New unvell.ReoGrid.ReoGridControl
+        book.CurrentWorksheet(0, 0) = "Алгебра"
+        Dim file = Path.Combine(VariablesKit.TmpFilePth, "odin.xlsx")
+        book.Save(file, unvell.ReoGrid.IO.FileFormat.Excel2007)
+        CatalogEnv.Answering(Sub() general.mnuKSU.PerformClick())
+        Dim f = Forms.FormKSU
+        f.TabContrl.SelectedIndex = 3
+        CatalogEnv.Answering(Sub() f.BttFileOpen.PerformClick(), dialog:=Sub(d) PickFile(d, file))
+        CatalogEnv.Answering(Sub() f.BttFileOpen.PerformClick(), dialog:=Sub(d) PickFile(d, file))
+        Assert.Equal(1, f.RGrid.Worksheets.Count)
+        Assert.Equal("Алгебра", CStr(f.RGrid.Worksheets(0)(0, 0)))
+    End Sub
+
+    <Fact>
     Public Sub ASheetAddedToAWorkbookFromExcelGetsAFreeNameAndTheBookSaves()
         Dim general = School()
         ' A workbook whose first sheet was deleted in Excel: its sheets are «Лист2» and «Лист3».
@@ -264,6 +280,27 @@ Public Class ReportsTests
         rows.RemoveAt(2)
         Assert.Equal(rows, texts())
         p.Close()
+    End Sub
+
+    ''' <summary>A school that has written nothing off previews the ledger's write-off tab without an error.</summary>
+    <Fact>
+    Public Sub TheLedgerOfASchoolWithoutWriteOffsPreviewsItsWriteOffTab()
+        Dim general = CatalogEnv.Start()
+        CatalogEnv.Answering(Sub() general.mnuKSU.PerformClick())
+        Dim f = Forms.FormKSU
+        f.TabContrl.SelectedIndex = 1
+        f.BttPrint.PerformClick()
+        Dim p = Forms.FormX_Print
+        Assert.Equal(0, p.DGV_Print.RowCount)
+        ' The preview tells of a page that failed in a message box, answered here.
+        Dim seen As List(Of String) = Nothing
+        CatalogEnv.Answering(Sub() p.BttPrintSee.PerformClick(), dialog:=Sub(d)
+                                                                            seen = CatalogEnv.Answering(Sub() CatalogEnv.Pump(1000), dialog:=Sub(x) x.Activate())
+                                                                            d.Close()
+                                                                        End Sub)
+        Assert.Equal({p.PrintPreviewDialog1.Name}, seen)
+        p.Close()
+        Assert.True(f.Enabled)
     End Sub
 
     ''' <summary>A table whose last row fills the page to its bottom margin prints on that one page.</summary>
