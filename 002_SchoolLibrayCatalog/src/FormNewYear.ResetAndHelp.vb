@@ -10,8 +10,7 @@ Partial Public Class FormNewYear
     ''' </summary>
     Private Sub BttDataReset_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BttDataReset.Click
         ' Reads only the ids from KlassCard to learn whether any textbooks are issued. If Fill
-        ' fails, the error is logged, Data11 stays empty, and the code goes on as if no books were
-        ' issued.
+        ' fails, the error is logged, the user is told, and the sub exits with the data unchanged.
         Dim SqlCommand11 As New OleDb.OleDbCommand("SELECT [KlassCard].[id] FROM [KlassCard]", LclConStr)
         Dim DataAdapt11 As New OleDb.OleDbDataAdapter(SqlCommand11)
         Dim Data11 As New DataTable
@@ -29,6 +28,8 @@ Partial Public Class FormNewYear
                                    Strings.Left(ex.ToString, 250))
             End Using
         End If
+        MsgBox("Не удалось определить, выдавались ли в классы учебники. Данные учебного года не удалены.", MsgBoxStyle.Exclamation, "Школьная БИБЛИОТЕКА")
+        Exit Sub
         End Try
         ' "And" does not short-circuit, so both sides are always evaluated. When UchGodVal is
         ' empty, neither branch runs and control falls through to UchGodNumCreate with no prompt.

@@ -129,4 +129,19 @@ Public Class NewYearTests
         Assert.Equal(0, CatalogEnv.Local("SELECT [id] FROM [UchGod]").Rows.Count)
         Assert.Equal("", VariablesKit.UchGodVal)
     End Sub
+
+    ''' <summary>When the class cards cannot be read, the year and its issued books stay as they are.</summary>
+    <Fact>
+    Public Sub AnUnreadableClassCardTableLeavesTheYearFormed()
+        CatalogEnv.Local("INSERT INTO [UchGod] ([period],[klass],[prepodid],[uchnkolvo]) VALUES (?,?,?,?)", "2024-2025", "7А", 1, 25)
+        CatalogEnv.Local("INSERT INTO [KlassCard] ([uchgod],[klass],[prepodid],[uchbnid],[kolvo],[grantdate]) VALUES (?,?,?,?,?,?)", "2024-2025", "7А", 1, 1, 25, Today)
+        VariablesKit.UchGodVal = "2024-2025"
+        CatalogEnv.Answering(Sub() general.mnuDelAllKlass.PerformClick())
+        Dim f = Global.SchoolLibrayCatalog.My.MyProject.Forms.FormNewYear
+        CatalogEnv.Local("ALTER TABLE [KlassCard] RENAME TO [KlassCardHeld]")
+        Dim seen = CatalogEnv.Answering(Sub() f.BttDataReset.PerformClick(), "Yes")
+        Assert.Contains(seen, Function(t) t.StartsWith("Не удалось определить, выдавались ли в классы учебники."))
+        Assert.Equal(1, CatalogEnv.Local("SELECT [id] FROM [UchGod]").Rows.Count)
+        Assert.Equal("2024-2025", VariablesKit.UchGodVal)
+    End Sub
 End Class
