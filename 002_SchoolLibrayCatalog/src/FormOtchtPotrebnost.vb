@@ -56,9 +56,10 @@ Partial Public Class FormOtchtPotrebnost
 
     ''' <summary>
     ''' Class-level Dim fields are Private to this form. They start at 0, False or Nothing until
-    ''' something assigns them.
+    ''' something assigns them, except vParallelPotrebSelect: it starts at 13, the all-grades view,
+    ''' so the filters set in Load re-read no grade.
     ''' </summary>
-    Dim vParallelPotrebSelect As Integer
+    Dim vParallelPotrebSelect As Integer = 13
     Dim vParallelSelectedHeader As Integer
 
     Dim ExelFlPthSaved As String
