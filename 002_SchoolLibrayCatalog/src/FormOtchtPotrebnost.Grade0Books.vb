@@ -55,10 +55,10 @@ Partial Public Class FormOtchtPotrebnost
 
             ' Lets the wait picture paint before the database work blocks the UI thread.
             Application.DoEvents()
-            ' The WHERE text is built by plain concatenation, so WhereKlass, WhereOlded and
+            ' The WHERE text is built by plain concatenation, so WhereObmen, WhereOlded and
             ' WhereSpisn2 must carry their own AND joins. WhereSpisn must end with a space,
             ' because "FROM" is appended directly after it.
-            WhereObmen = "([FPU].[klass]='0')"
+            WhereKlass = "([FPU].[klass]='0')"
             Select Case ReqType
                 Case 0 ' Free_I_S_R_V //Kolvo//
                     ' Tr_00 is emptied first so the view below shows only the rows copied in this
