@@ -77,7 +77,7 @@ Public Class FormBooksEdit
         Application.DoEvents()
 
         ' The OK button and input boxes on both tabs are shared, so an empty result disables
-        ' editing on both tabs.
+        ' editing on both tabs until tab 2 loads rows of its own.
         If DT_CenaKolvo.Rows.Count <= 0 Then
             MsgBox("Данная форма позволит Вам отредактировать сведения лишь тех учебников, которые еще не выдавались в классы." & vbNewLine & _
                    "Если необходимо отредактировать данные учебника, который находится на руках - оформите полный возврат посредством КАРТОЧКИ КЛАССА и вернитесь к данному редактору сведений об учебнике.", _
@@ -126,7 +126,7 @@ Public Class FormBooksEdit
 
     End Sub
     Private Sub DGVCenaKolvo_SelectionChanged(sender As Object, e As EventArgs) Handles DGVCenaKolvo.SelectionChanged
-        If DGVCenaKolvo.CurrentRow Is Nothing Then
+        If If(TabControl1.SelectedIndex = 0, DGVCenaKolvo, DGVProchee).CurrentRow Is Nothing Then
         Else
             TxBoxSumm.Text = DGVCenaKolvo.CurrentRow.Cells(5).Value
             TxBoxKolvo.Text = DGVCenaKolvo.CurrentRow.Cells(6).Value
@@ -220,7 +220,15 @@ Public Class FormBooksEdit
             TxBoxOsnovanieUcheta.Enabled = False
             TxBoxCatalogNum.Enabled = False
         Else
+            ' Rows here enable tab 2's boxes again, which an empty tab 1 disabled.
             BttOk.Enabled = True
+            TxBoxIzdan.Enabled = True
+            CmBoxFPU.Enabled = True
+            DtTime.Enabled = True
+            TxBoxActualnost.Enabled = True
+            CmBoxKlass.Enabled = True
+            TxBoxOsnovanieUcheta.Enabled = True
+            TxBoxCatalogNum.Enabled = True
         End If
 
         '  убрать видимость лишних полей; назначить ширину полей; назначить заголовки на русском
@@ -532,7 +540,7 @@ Public Class FormBooksEdit
     End Sub
 
     Private Sub BttOk_Click(sender As Object, e As EventArgs) Handles BttOk.Click
-        If DGVCenaKolvo.CurrentRow Is Nothing Then
+        If If(TabControl1.SelectedIndex = 0, DGVCenaKolvo, DGVProchee).CurrentRow Is Nothing Then
             Exit Sub
         Else
             ' редактируем сведения на вкладке №1  -   Цена и количество учебников в партии

@@ -350,4 +350,22 @@ Public Class BooksTests
         Assert.False(del.DGVMTO.Columns(0).Visible)
         Assert.Equal("Учебник", del.DGVMTO.Columns(2).HeaderText)
     End Sub
+
+    <Fact>
+    Public Sub EditOfABookHandedOutToClassesSavesItsOtherDetails()
+        Stock("Математика", 30)
+        ' Every copy is with the classes, as FormBooksGranted leaves the party: the first tab lists nothing.
+        CatalogEnv.Local("UPDATE [SchoolBook] SET [grantou]=[kolvo],[sklad]=0")
+        CatalogEnv.Answering(Sub() general.mnuBooksEdit.PerformClick())
+        Dim edit = Open(Of FormBooksEdit)()
+        edit.TabControl1.SelectedIndex = 1
+        CatalogEnv.Pump(100)
+        Choose(edit.DGVProchee, "Математика")
+        Assert.True(edit.TxBoxCatalogNum.Enabled)
+        Type(edit.TxBoxCatalogNum, "K-77")
+        edit.BttOk.Focus()
+        Dim seen = CatalogEnv.Answering(Sub() edit.BttOk.PerformClick(), "Yes")
+        Assert.StartsWith("Будут внесены изменения в запись об учебнике:" & vbNewLine & "Математика", seen(0))
+        Assert.Equal("K-77", CStr(Book("Математика")("numlocal")))
+    End Sub
 End Class
