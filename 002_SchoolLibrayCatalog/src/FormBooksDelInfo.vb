@@ -55,17 +55,18 @@ Public Class FormBooksDelInfo
                 Exit Sub
             End Try
 
-            ' This assumes the id matched a row. An empty result throws here, and so does a null
-            ' column when it is converted to Text.
+            ' This assumes the id matched a row; an empty result throws here. The FPU columns are
+            ' copied from the server's list as they are and may be null, so they go to Text through
+            ' ToString.
             TxtKTLG.Text = DBDt(0)(0)
-            TxtFPU.Text = DBDt(0)(1)
-            TxtISBN.Text = DBDt(0)(2)
-            LblUchbnk.Text = DBDt(0)(3)
-            TxtKlass.Text = DBDt(0)(4)
-            LblAutor.Text = DBDt(0)(5)
+            TxtFPU.Text = DBDt(0)(1).ToString
+            TxtISBN.Text = DBDt(0)(2).ToString
+            LblUchbnk.Text = DBDt(0)(3).ToString
+            TxtKlass.Text = DBDt(0)(4).ToString
+            LblAutor.Text = DBDt(0)(5).ToString
 
 
-            TxtIzdtl.Text = DBDt(0)(6)
+            TxtIzdtl.Text = DBDt(0)(6).ToString
             TxtIzdan.Text = DBDt(0)(7)
             TxtKuplen.Text = DBDt(0)(8)
             Txt1Rate.Text = DBDt(0)(9)
@@ -106,14 +107,14 @@ Public Class FormBooksDelInfo
             End Try
 
             TxtKTLG2.Text = DBDt(0)(0)
-            TxtFPU2.Text = DBDt(0)(1)
-            TxtISBN2.Text = DBDt(0)(2)
-            LblUchbnk2.Text = DBDt(0)(3)
-            TxtKlass2.Text = DBDt(0)(4)
-            LblAutor2.Text = DBDt(0)(5)
+            TxtFPU2.Text = DBDt(0)(1).ToString
+            TxtISBN2.Text = DBDt(0)(2).ToString
+            LblUchbnk2.Text = DBDt(0)(3).ToString
+            TxtKlass2.Text = DBDt(0)(4).ToString
+            LblAutor2.Text = DBDt(0)(5).ToString
 
 
-            TxtIzdtl2.Text = DBDt(0)(6)
+            TxtIzdtl2.Text = DBDt(0)(6).ToString
             TxtParty.Text = DBDt(0)(7)
             TxtSpsKolvo.Text = DBDt(0)(8)
             TxtSpsSumm.Text = DBDt(0)(9)

@@ -368,4 +368,30 @@ Public Class BooksTests
         Assert.StartsWith("Будут внесены изменения в запись об учебнике:" & vbNewLine & "Математика", seen(0))
         Assert.Equal("K-77", CStr(Book("Математика")("numlocal")))
     End Sub
+
+    <Fact>
+    Public Sub DetailsShowABookWhoseListEntryHasNoIsbn()
+        ' FormCreateDB copies the server's list as it is: an entry without an ISBN keeps it NULL.
+        CatalogEnv.Local("UPDATE [FPU] SET [isbn]=NULL")
+        Stock("Математика", 30)
+        Stock("Математика", 10)
+        general.mnuWriteOff.PerformClick()
+        Dim spis = Open(Of FormBooksSpisanie)()
+        Choose(Grid(spis), "Математика")
+        spis.NmUpDnKolvo.Value = 3
+        spis.TxBoxReason.Text = "Ветхость"
+        CatalogEnv.Answering(Sub() spis.BttOk.PerformClick())
+        spis.BttESC.PerformClick()
+        general.mnuBooksDel.PerformClick()
+        Dim del = Open(Of FormBooksDel)()
+        Choose(del.DGVMTO, "Математика")
+        del.BttSharedInfo.PerformClick()
+        Dim info = Open(Of FormBooksDelInfo)()
+        Assert.Equal({"Математика", "", "10"}, {info.LblUchbnk.Text, info.TxtISBN.Text, info.TxtKolvoSklad.Text})
+        info.BttClose.PerformClick()
+        del.BttSPS.PerformClick()
+        del.BttSharedInfo.PerformClick()
+        info = Open(Of FormBooksDelInfo)()
+        Assert.Equal({"Математика", "", "Ветхость"}, {info.LblUchbnk2.Text, info.TxtISBN2.Text, info.TxtReason.Text})
+    End Sub
 End Class
