@@ -24,8 +24,9 @@ Public Class FormBooksObmenReturn
     Private evSklad As Integer
     Private eCurObmenId As Integer
     ''' <summary>
-    ''' vDateExp is also written to the dateimport column in the "imp" branches, and only
-    ''' DGVSeeExport_SelectionChanged assigns it.
+    ''' vDateExp is also written to the dateimport column in the "imp" branches.
+    ''' DGVSeeExport_SelectionChanged sets it to the export date, DGVSeeImport_SelectionChanged to
+    ''' the day the borrowed book was taken in.
     ''' </summary>
     Private vDateExp As Date
     Private vDateRtrn As Date
@@ -343,6 +344,8 @@ Public Class FormBooksObmenReturn
         ivKlass = CStr(DGVSeeImport.Rows(DGVSeeImport.CurrentRow.Index).Cells(4).Value)
         ivKolvo = CInt(DGVSeeImport.Rows(DGVSeeImport.CurrentRow.Index).Cells(5).Value)
         ivDonor = CStr(DGVSeeImport.Rows(DGVSeeImport.CurrentRow.Index).Cells(6).Value)
+        ' Column 7 is kuplen, which FormBooksAdd fills with the day a borrowed book was taken in.
+        vDateExp = CDate(DGVSeeImport.Rows(DGVSeeImport.CurrentRow.Index).Cells(7).Value)
         ' Column 8 is the ObmenImport row id. Column 0 is the SchoolBook id that gets deleted.
         iCurObmenId = CInt(DGVSeeImport.CurrentRow.Cells(8).Value)
         vDateRtrn = Today

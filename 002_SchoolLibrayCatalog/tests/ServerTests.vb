@@ -381,7 +381,7 @@ Public Class ServerTests
     <Fact>
     Public Sub ChosenBooksGoBackByHand()
         Dim b = School(SchoolB)
-        CatalogEnv.Local("INSERT INTO [SchoolBook]([fpuid],[izdan],[kolvo],[sklad],[grantobm]) VALUES (1,2020,2,2,0),(2,2019,3,3,0),(1,2018,5,3,2),(2,2018,4,3,1)")
+        CatalogEnv.Local("INSERT INTO [SchoolBook]([fpuid],[izdan],[kuplen],[kolvo],[sklad],[grantobm]) VALUES (1,2020,Date(),2,2,0),(2,2019,Date(),3,3,0),(1,2018,Date(),5,3,2),(2,2018,Date(),4,3,1)")
         CatalogEnv.Local("INSERT INTO [ObmenImport]([uchebid],[numfpu],[kolvo],[donor]) VALUES (1,'SRV-1',2,'School A'),(2,'SRV-2',3,'School C')")
         CatalogEnv.Local("INSERT INTO [ObmenExport]([uchebid],[numfpu],[kolvo],[accept]) VALUES (3,'SRV-1',2,'Передан в School D. 01.09.2024'),(4,'SRV-2',1,'Передан в School E. 01.09.2024')")
         CatalogEnv.Answering(Sub() b.mnuObmenReturnForeignHands.PerformClick())
@@ -402,5 +402,19 @@ Public Class ServerTests
         Assert.Contains("Учебник успешно возвращен на склад библиотеки.", seen)
         Assert.Equal({"3|3|2", "4|4|0"}, CatalogEnv.Local("SELECT [id],[sklad],[grantobm] FROM [SchoolBook] WHERE [id]>2 ORDER BY [id]").Rows.Cast(Of DataRow).Select(Function(r) String.Join("|", r.ItemArray)).ToArray())
         Assert.Equal("SRV-1", CatalogEnv.Local("SELECT [numfpu] FROM [ObmenExport]").Rows.Cast(Of DataRow).Single()(0))
+    End Sub
+
+    ''' <summary>Borrowed books go back to their owners: the history keeps the day each came in.</summary>
+    <Fact>
+    Public Sub BorrowedBooksGoBackWithTheDayTheyCameIn()
+        Dim b = School(SchoolB)
+        CatalogEnv.Local("INSERT INTO [SchoolBook]([fpuid],[numlocal],[izdan],[kuplen],[kolvo],[sklad],[grantobm]) VALUES (1,'Обмен',2020,?,2,2,0)", New Date(2024, 3, 15))
+        CatalogEnv.Local("INSERT INTO [ObmenImport]([uchebid],[numfpu],[kolvo],[donor]) VALUES (1,'SRV-1',2,'School A')")
+        CatalogEnv.Answering(Sub() b.mnuObmenReturnForeignAuto.PerformClick())
+        Dim seen = CatalogEnv.Answering(Sub() Frm.FormBooksObmenReturn.BttReturn.PerformClick(), "Yes")
+        Assert.Contains("Все учебники успешно возвращены их владельцам.", seen)
+        Dim his As New DataTable
+        CallByName(CatalogEnv.OleDb("OleDbDataAdapter", CatalogEnv.OleDb("OleDbCommand", "SELECT [donor],[dateimport] FROM [Import]", VariablesKit.HisConStr)), "Fill", CallType.Method, his)
+        Assert.Equal("School A " & New Date(2024, 3, 15), his.Rows(0)(0) & " " & CDate(his.Rows(0)(1)))
     End Sub
 End Class
