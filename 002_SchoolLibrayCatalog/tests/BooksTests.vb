@@ -350,4 +350,48 @@ Public Class BooksTests
         Assert.False(del.DGVMTO.Columns(0).Visible)
         Assert.Equal("Учебник", del.DGVMTO.Columns(2).HeaderText)
     End Sub
+
+    <Fact>
+    Public Sub EditOfABookHandedOutToClassesSavesItsOtherDetails()
+        Stock("Математика", 30)
+        ' Every copy is with the classes, as FormBooksGranted leaves the party: the first tab lists nothing.
+        CatalogEnv.Local("UPDATE [SchoolBook] SET [grantou]=[kolvo],[sklad]=0")
+        CatalogEnv.Answering(Sub() general.mnuBooksEdit.PerformClick())
+        Dim edit = Open(Of FormBooksEdit)()
+        edit.TabControl1.SelectedIndex = 1
+        CatalogEnv.Pump(100)
+        Choose(edit.DGVProchee, "Математика")
+        Assert.True(edit.TxBoxCatalogNum.Enabled)
+        Type(edit.TxBoxCatalogNum, "K-77")
+        edit.BttOk.Focus()
+        Dim seen = CatalogEnv.Answering(Sub() edit.BttOk.PerformClick(), "Yes")
+        Assert.StartsWith("Будут внесены изменения в запись об учебнике:" & vbNewLine & "Математика", seen(0))
+        Assert.Equal("K-77", CStr(Book("Математика")("numlocal")))
+    End Sub
+
+    <Fact>
+    Public Sub DetailsShowABookWhoseListEntryHasNoIsbn()
+        ' FormCreateDB copies the server's list as it is: an entry without an ISBN keeps it NULL.
+        CatalogEnv.Local("UPDATE [FPU] SET [isbn]=NULL")
+        Stock("Математика", 30)
+        Stock("Математика", 10)
+        general.mnuWriteOff.PerformClick()
+        Dim spis = Open(Of FormBooksSpisanie)()
+        Choose(Grid(spis), "Математика")
+        spis.NmUpDnKolvo.Value = 3
+        spis.TxBoxReason.Text = "Ветхость"
+        CatalogEnv.Answering(Sub() spis.BttOk.PerformClick())
+        spis.BttESC.PerformClick()
+        general.mnuBooksDel.PerformClick()
+        Dim del = Open(Of FormBooksDel)()
+        Choose(del.DGVMTO, "Математика")
+        del.BttSharedInfo.PerformClick()
+        Dim info = Open(Of FormBooksDelInfo)()
+        Assert.Equal({"Математика", "", "10"}, {info.LblUchbnk.Text, info.TxtISBN.Text, info.TxtKolvoSklad.Text})
+        info.BttClose.PerformClick()
+        del.BttSPS.PerformClick()
+        del.BttSharedInfo.PerformClick()
+        info = Open(Of FormBooksDelInfo)()
+        Assert.Equal({"Математика", "", "Ветхость"}, {info.LblUchbnk2.Text, info.TxtISBN2.Text, info.TxtReason.Text})
+    End Sub
 End Class
