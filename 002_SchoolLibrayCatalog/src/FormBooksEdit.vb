@@ -126,7 +126,7 @@ Public Class FormBooksEdit
 
     End Sub
     Private Sub DGVCenaKolvo_SelectionChanged(sender As Object, e As EventArgs) Handles DGVCenaKolvo.SelectionChanged
-        If If(TabControl1.SelectedIndex = 0, DGVCenaKolvo, DGVProchee).CurrentRow Is Nothing Then
+        If DGVCenaKolvo.CurrentRow Is Nothing Then
         Else
             TxBoxSumm.Text = DGVCenaKolvo.CurrentRow.Cells(5).Value
             TxBoxKolvo.Text = DGVCenaKolvo.CurrentRow.Cells(6).Value
