@@ -58,11 +58,11 @@ Public Class FormBackUp
                 ' FlPthBkpDB is joined without a separator, so it must already end with a
                 ' backslash.
                 vDateName = VariablesKit.FlPthBkpDB & "SchLibDBWrk (" & vNewName & " " & vNewTime & ").slfr" 'Формируем переменную с полным путем к папке назначения, имени и расширения сохраняемой бд
-                ' These fields are extended in place, so before the first save they hold a folder
-                ' and after it they hold a full file path. Code that reads them later, such as the
-                ' restore dialog's start folder, gets whichever value is current.
-                vDocPatch = vDocPatch & "\SchLibDBWrk (" & vNewName & " " & vNewTime & ").slfr"
-                vDTpPatch = vDTpPatch & "\SchLibDBWrk (" & vNewName & " " & vNewTime & ").slfr"
+                ' Before the first save these fields hold a folder and after it a full file path.
+                ' They are built from vFolderPatch on every save, so a retry after a failed save
+                ' does not add its file name to the last one.
+                vDocPatch = vFolderPatch & "\Documents\SchoolLibrayCatalog\BackUps\SchLibDBWrk (" & vNewName & " " & vNewTime & ").slfr"
+                vDTpPatch = vFolderPatch & "\Desktop\SchLibDBWrk (" & vNewName & " " & vNewTime & ").slfr"
 
                 ' Unchecked saves to FlPthBkpDB and checked saves to the Documents folder. The
                 ' desktop copy is always an extra copy on top of one of these.
@@ -139,8 +139,8 @@ Public Class FormBackUp
                 vNewTime = Replace(vNewTime, ":", "-")
 
                 vDateName = VariablesKit.FlPthBkpDB & "SchLibDBWrk (" & vNewName & " " & vNewTime & ").slfr" 'Формируем переменную с полным путем к папке назначения, имени и расширения сохраняемой бд
-                vDocPatch = vDocPatch & "\SchLibDBWrk (" & vNewName & " " & vNewTime & ").slfr"
-                vDTpPatch = vDTpPatch & "\SchLibDBWrk (" & vNewName & " " & vNewTime & ").slfr"
+                vDocPatch = vFolderPatch & "\Documents\SchoolLibrayCatalog\BackUps\SchLibDBWrk (" & vNewName & " " & vNewTime & ").slfr"
+                vDTpPatch = vFolderPatch & "\Desktop\SchLibDBWrk (" & vNewName & " " & vNewTime & ").slfr"
 
                 If Not ChkBoxPatch.Checked Then
                     Try
@@ -219,7 +219,7 @@ Public Class FormBackUp
                 End If
 
                 ' The dialog starts in the same folder the checkbox currently selects for saving.
-                If ChkBoxPatch.Checked Then OpenFileBD.InitialDirectory = vDocPatch
+                If ChkBoxPatch.Checked Then OpenFileBD.InitialDirectory = vFolderPatch & "\Documents\SchoolLibrayCatalog\BackUps"
                 If Not ChkBoxPatch.Checked Then OpenFileBD.InitialDirectory = VariablesKit.FlPthBkpDB
 
                 If OpenFileBD.ShowDialog() = Windows.Forms.DialogResult.OK Then

@@ -205,6 +205,33 @@ Public Class SettingsTests
         Assert.Equal("Сидорова А.А.", CatalogEnv.Local("SELECT [fio] FROM [Prepody]").Rows(0)(0))
     End Sub
 
+    ''' <summary>
+    ''' A save that failed (the back-up folder was gone) leaves the window open: the restore then
+    ''' starts in the Documents back-up folder, and the next save to that folder succeeds.
+    ''' </summary>
+    <Fact>
+    Public Sub ASaveTriedAgainAfterAFailureSucceeds()
+        Dim general = CatalogEnv.Start()
+        CatalogEnv.Answering(Sub() general.mnuBackUpsBD.PerformClick())
+        Dim backUp = Frm.FormBackUp
+        backUp.ChkBoxPatch.Checked = False
+        Directory.Delete(VariablesKit.FlPthBkpDB, True)
+        Dim seen = CatalogEnv.Answering(Sub() backUp.BttCopyReserv.PerformClick())
+        Assert.Contains(seen, Function(t) t.StartsWith("Произошла непредвиденная ошибка при попытке выполнить резервное копирование"))
+        backUp.ChkBoxPatch.Checked = True
+        Dim start As String = Nothing
+        CatalogEnv.Answering(Sub() backUp.BttBackUp.PerformClick(), "Yes",
+            Sub(f)
+                start = backUp.OpenFileBD.InitialDirectory
+                f.Close()
+            End Sub)
+        Assert.True(Directory.Exists(start))
+        Dim before = Directory.GetFiles(start, "SchLibDBWrk (*).slfr")
+        seen = CatalogEnv.Answering(Sub() backUp.BttCopyReserv.PerformClick())
+        Assert.Contains(seen, Function(t) t.StartsWith("Сохранена резервная копия базы данных"))
+        File.Delete(Directory.GetFiles(start, "SchLibDBWrk (*).slfr").Except(before).Single())
+    End Sub
+
     <Fact>
     Public Sub ANoteWithAReminderComesDue()
         Dim general = CatalogEnv.Start()
