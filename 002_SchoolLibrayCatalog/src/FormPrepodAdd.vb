@@ -132,6 +132,9 @@ Public Class FormPrepodAdd
     End Sub
     '
     Private Sub BttPhotoSelect_Click(sender As Object, e As EventArgs) Handles BttPhotoSelect.Click
+        ' The photo kept so far, put back when a clashing name is not renamed.
+        vPrepodPhoto = Me.TxBoxPHOTO.Text
+        FilePathMoveStart = Me.OFDPhotoSelect.FileName
         If Me.OFDPhotoSelect.ShowDialog() = Windows.Forms.DialogResult.OK Then
             ' SafeFileName is only the file name; the copy later uses the full FileName.
             Me.TxBoxPHOTO.Text = Me.OFDPhotoSelect.SafeFileName
@@ -162,6 +165,8 @@ Public Class FormPrepodAdd
                         Me.TxBoxNewNamePhoto.Focus()
                         Exit Sub
                     ElseIf VOpenInExpl = MsgBoxResult.Cancel Then
+                        Me.TxBoxPHOTO.Text = vPrepodPhoto
+                        Me.OFDPhotoSelect.FileName = FilePathMoveStart
                         Exit Sub
                     End If
                 Else 'Нет таких файлов на диске.
@@ -243,6 +248,7 @@ Public Class FormPrepodAdd
             'Копируем выбранный файл в каталог с фотографиями - при условии, что фотографии не было.
             If Me.TxBoxPHOTO.Text <> "no-image-prepod.png" Then
                 'Копируем файл с новым именем в каталог с фотографиями
+                ' The record is in already, so a failed copy is reported and the add goes on.
                 File.Copy(Me.OFDPhotoSelect.FileName, FlPthPhoto & Me.TxBoxPHOTO.Text)
                 Application.DoEvents()
             End If
@@ -255,6 +261,8 @@ Public Class FormPrepodAdd
     '
     'BUTTON ApplYNewNamePhoto CANCEL
     Private Sub ButtonNewNamePhotoCancel_Click(sender As Object, e As EventArgs) Handles ButtonNewNamePhotoCancel.Click
+        Me.TxBoxPHOTO.Text = vPrepodPhoto
+        Me.OFDPhotoSelect.FileName = FilePathMoveStart
         Me.PanelNewNamePhoto.Enabled = False
         Me.PanelNewNamePhoto.Visible = False
         Me.PanelNewNamePhotoShadow.Enabled = False

@@ -399,6 +399,53 @@ Public Class LendingTests
         Assert.True(File.Exists(VariablesKit.FlPthPhoto & "petrova.png"))
     End Sub
 
+    ''' <summary>
+    ''' Choose for a picture: Mono's file dialog makes thumbnails of the pictures of the folder typed in
+    ''' and hangs when Open is pressed before they are done, so they are given time first.
+    ''' </summary>
+    Private Shared Function ChoosePicture(file As String) As Action(Of Form)
+        Return Sub(dialog)
+                   dialog.Controls.Cast(Of Control)().SelectMany(Function(c) c.Controls.Cast(Of Control)().Prepend(c)).OfType(Of ComboBox)().First(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown).Text = file
+                   CatalogEnv.Pump(500)
+                   Choose(file)(dialog)
+               End Sub
+    End Function
+
+    ''' <summary>
+    ''' A new teacher's photo is chosen, then one whose name another teacher's photo has, which is
+    ''' not renamed (refused, or the rename panel cancelled): the teacher is added with the first photo.
+    ''' </summary>
+    <Fact>
+    Public Sub ClashingPhotoNotRenamedLeavesTheOneChosenBefore()
+        Dim general = School()
+        File.Copy(VariablesKit.FlPthPhoto & "no-image-prepod.png", VariablesKit.FlPthPhoto & "portrait.png")
+        ' The dialog gives the pictures' paths with the system's separator, as the picture box needs them.
+        Dim folder = VariablesKit.TmpFilePth.Replace("\"c, Path.DirectorySeparatorChar)
+        Dim clash = Path.Combine(folder, "portrait.png")
+        File.Copy(VariablesKit.FlPthPhoto & "no-image-prepod.png", clash)
+        For Each fio In {"Petrova Anna", "Sidorov Ivan"}
+            Dim own = Path.Combine(folder, fio.Split(" "c)(1) & ".png")
+            Using b As New System.Drawing.Bitmap(fio.Length, 4)
+                b.Save(own, System.Drawing.Imaging.ImageFormat.Png)
+            End Using
+            general.mnuAddOnePrepod.PerformClick()
+            Dim add = Forms.FormPrepodAdd
+            add.TxBoxFIO.Text = fio
+            add.TxBoxKABINET.Text = "21"
+            CatalogEnv.Answering(Sub() add.BttPhotoSelect.PerformClick(), dialog:=ChoosePicture(own))
+            If fio = "Petrova Anna" Then
+                CatalogEnv.Answering(Sub() add.BttPhotoSelect.PerformClick(), "Cancel", ChoosePicture(clash))
+            Else
+                CatalogEnv.Answering(Sub() add.BttPhotoSelect.PerformClick(), "OK", ChoosePicture(clash))
+                add.ButtonNewNamePhotoCancel.PerformClick()
+            End If
+            Dim seen = CatalogEnv.Answering(Sub() add.ButtonAddAccept.PerformClick())
+            Assert.Equal({"Новые сведения успешно внесены в базу данных."}, seen)
+            Assert.Equal(Path.GetFileName(own), CStr(CatalogEnv.Local("SELECT [photo] FROM [Prepody] WHERE [fio]=?", fio).Rows(0)(0)))
+            Assert.Equal(File.ReadAllBytes(own), File.ReadAllBytes(VariablesKit.FlPthPhoto & Path.GetFileName(own)))
+        Next
+    End Sub
+
     ''' <summary>After one book of a disbanded class is partly returned, «return all» clears every debt and stocks the rest once.</summary>
     <Fact>
     Public Sub ClassDebtsAreAllReturnedAfterAPartialReturn()
