@@ -249,7 +249,11 @@ Public Class FormPrepodAdd
             If Me.TxBoxPHOTO.Text <> "no-image-prepod.png" Then
                 'Копируем файл с новым именем в каталог с фотографиями
                 ' The record is in already, so a failed copy is reported and the add goes on.
-                File.Copy(Me.OFDPhotoSelect.FileName, FlPthPhoto & Me.TxBoxPHOTO.Text)
+                Try
+                    File.Copy(Me.OFDPhotoSelect.FileName, FlPthPhoto & Me.TxBoxPHOTO.Text)
+                Catch ex As Exception
+                    MsgBox("Не удалось скопировать фотографию преподавателя в каталог фотографий." & vbCrLf & vbCrLf & ex.ToString, MsgBoxStyle.Information, "Школьная БИБЛИОТЕКА")
+                End Try
                 Application.DoEvents()
             End If
             'MSG.Informational

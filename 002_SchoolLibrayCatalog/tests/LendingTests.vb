@@ -446,6 +446,26 @@ Public Class LendingTests
         Next
     End Sub
 
+    ''' <summary>The chosen photo is moved away before the teacher is added: the teacher is added and the failed copy is told.</summary>
+    <Fact>
+    Public Sub TeacherIsAddedWhenItsPhotoCannotBeCopied()
+        Dim general = School()
+        ' The dialog gives the picture's path with the system's separator, as the picture box needs it.
+        Dim photo = Path.Combine(VariablesKit.TmpFilePth.Replace("\"c, Path.DirectorySeparatorChar), "orlova.png")
+        File.Copy(VariablesKit.FlPthPhoto & "no-image-prepod.png", photo)
+        general.mnuAddOnePrepod.PerformClick()
+        Dim add = Forms.FormPrepodAdd
+        add.TxBoxFIO.Text = "Orlova Vera"
+        add.TxBoxKABINET.Text = "21"
+        CatalogEnv.Answering(Sub() add.BttPhotoSelect.PerformClick(), dialog:=ChoosePicture(photo))
+        File.Move(photo, photo & ".moved")
+        Dim seen = CatalogEnv.Answering(Sub() add.ButtonAddAccept.PerformClick())
+        Assert.StartsWith("Не удалось скопировать фотографию преподавателя", seen(0))
+        Assert.Equal("Новые сведения успешно внесены в базу данных.", seen(1))
+        Assert.Equal(1, CatalogEnv.Local("SELECT [fio] FROM [Prepody]").Rows.Count)
+        Assert.True(add.IsDisposed)
+    End Sub
+
     ''' <summary>After one book of a disbanded class is partly returned, «return all» clears every debt and stocks the rest once.</summary>
     <Fact>
     Public Sub ClassDebtsAreAllReturnedAfterAPartialReturn()
