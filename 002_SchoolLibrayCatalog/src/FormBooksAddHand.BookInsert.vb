@@ -105,9 +105,9 @@ Partial Public Class FormBooksAddHand
                 ' 41 gives 41 / 7 ≈ 5.86, rounded to week 6.
                 Dim Dayz As Integer = CInt((DateDiff(DateInterval.Day, (DateSerial(Year(Today), 1, 0)), Today)) / 7)
                 ' The ID joins vUchStupen (not the UchStupen text), the year's last digit, the
-                ' week plus the weekday number (0 is Sunday), and the last digits of hour, minute
-                ' and second. Week 6 on a Tuesday at 14:23:47 gives "…62.4.37".
-                vNumFPU = "s." & vUchStupen.ToString & "." & Strings.Right(Today.Year, 1) & "." & Dayz & Today.DayOfWeek & "." & Strings.Right(Now.Hour, 1) & "." & Strings.Right(Now.Minute, 1) & Strings.Right(Now.Second, 1)
+                ' week plus the weekday number (0 is Sunday), and the hour, minute and second.
+                ' Week 6 on a Tuesday at 14:23:47 gives "…62.14.2347".
+                vNumFPU = "s." & vUchStupen.ToString & "." & Strings.Right(Today.Year, 1) & "." & Dayz & Today.DayOfWeek & "." & Format(Now, "H.mmss")
                 ' OleDb binds "?" placeholders by position and ignores the names, so the
                 ' AddWithValue calls must follow the column order. The area and subject IDs, type
                 ' 2 and False go into the SQL text directly.
