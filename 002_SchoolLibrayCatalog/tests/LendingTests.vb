@@ -115,7 +115,7 @@ Public Class LendingTests
         general.mnuEditPhotoPrepod.PerformClick()
         Dim list = Forms.FormPrepody
         list.BttEditPrepod.PerformClick()
-        CatalogEnv.Answering(Sub() list.BttPhotoSelect.PerformClick(), dialog:=Choose(photo))
+        CatalogEnv.Answering(Sub() list.BttPhotoSelect.PerformClick(), dialog:=ChoosePicture(photo))
         Dim seen = CatalogEnv.Answering(Sub() list.BttAcceptChangeListPrepod.PerformClick())
         Assert.Contains("Исправленные сведения успешно внесены в базу данных.", seen)
         Assert.Equal("petrova.png", CStr(CatalogEnv.Local("SELECT [photo] FROM [Prepody]").Rows(0)(0)))
