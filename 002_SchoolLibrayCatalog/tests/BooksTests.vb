@@ -62,6 +62,17 @@ Public Class BooksTests
                          "SELECT [id],'K-'||[id],2020,?,5,50,50*?,?,0,0,0,?,1,'Накладная',False FROM [FPU] WHERE [title]=?", CStr(Today), kolvo, kolvo, kolvo, title)
     End Sub
 
+    ''' <summary>Writes off copies of a title for wear, through FormBooksSpisanie as the menu opens it.</summary>
+    Private Sub WriteOff(title As String, kolvo As Integer)
+        general.mnuWriteOff.PerformClick()
+        Dim spis = Open(Of FormBooksSpisanie)()
+        Choose(Grid(spis), title)
+        spis.NmUpDnKolvo.Value = kolvo
+        spis.TxBoxReason.Text = "Ветхость"
+        CatalogEnv.Answering(Sub() spis.BttOk.PerformClick())
+        spis.BttESC.PerformClick()
+    End Sub
+
     Private Shared Function Book(title As String) As DataRow
         Return CatalogEnv.Local("SELECT [SchoolBook].* FROM [SchoolBook] INNER JOIN [FPU] ON [FPU].[id]=[SchoolBook].[fpuid] WHERE [FPU].[title]=?", title).Rows.Cast(Of DataRow).FirstOrDefault()
     End Function
@@ -304,13 +315,7 @@ Public Class BooksTests
     <Fact>
     Public Sub EditOfAPartlyWrittenOffPartyKeepsTheWrittenOffCopiesOutOfStore()
         Stock("Математика", 40)
-        general.mnuWriteOff.PerformClick()
-        Dim spis = Open(Of FormBooksSpisanie)()
-        Choose(Grid(spis), "Математика")
-        spis.NmUpDnKolvo.Value = 4
-        spis.TxBoxReason.Text = "Ветхость"
-        CatalogEnv.Answering(Sub() spis.BttOk.PerformClick())
-        spis.BttESC.PerformClick()
+        WriteOff("Математика", 4)
         general.mnuBooksEdit.PerformClick()
         CatalogEnv.Pump(200)
         Dim edit = Open(Of FormBooksEdit)()
@@ -375,13 +380,7 @@ Public Class BooksTests
         CatalogEnv.Local("UPDATE [FPU] SET [isbn]=NULL")
         Stock("Математика", 30)
         Stock("Математика", 10)
-        general.mnuWriteOff.PerformClick()
-        Dim spis = Open(Of FormBooksSpisanie)()
-        Choose(Grid(spis), "Математика")
-        spis.NmUpDnKolvo.Value = 3
-        spis.TxBoxReason.Text = "Ветхость"
-        CatalogEnv.Answering(Sub() spis.BttOk.PerformClick())
-        spis.BttESC.PerformClick()
+        WriteOff("Математика", 3)
         general.mnuBooksDel.PerformClick()
         Dim del = Open(Of FormBooksDel)()
         Choose(del.DGVMTO, "Математика")
