@@ -560,9 +560,9 @@ Public Class FormX_Print
         ' outside 10 to 40. The first row's height must lie in that range.
         NumUpDwnHeightRowDGV.Minimum = 10
         NumUpDwnHeightRowDGV.Maximum = 40
-        ' Reads row 0, so the grid needs at least one row here.
-        NumUpDwnHeightRowDGV.Value = DGV_Print.Rows.Item(0).Height
-        RowHeightOld = DGV_Print.Rows.Item(0).Height
+        ' Reads row 0; a grid without rows keeps the height the box shows.
+        If DGV_Print.Rows.Count > 0 Then NumUpDwnHeightRowDGV.Value = DGV_Print.Rows.Item(0).Height
+        RowHeightOld = NumUpDwnHeightRowDGV.Value
     End Sub
     '-------------------------------------------------------------------------------------------------------
 

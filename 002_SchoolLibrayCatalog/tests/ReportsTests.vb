@@ -282,7 +282,7 @@ Public Class ReportsTests
         p.Close()
     End Sub
 
-    ''' <summary>A school that has written nothing off previews the ledger's write-off tab without an error.</summary>
+    ''' <summary>A school that has written nothing off previews the ledger's write-off tab, and sets its font, without an error.</summary>
     <Fact>
     Public Sub TheLedgerOfASchoolWithoutWriteOffsPreviewsItsWriteOffTab()
         Dim general = CatalogEnv.Start()
@@ -299,6 +299,9 @@ Public Class ReportsTests
                                                                             d.Close()
                                                                         End Sub)
         Assert.Equal({p.PrintPreviewDialog1.Name}, seen)
+        p.BttFontSet.PerformClick()
+        p.BttFontSetEsc.PerformClick()
+        Assert.True(p.PanPrintData.Enabled)
         p.Close()
         Assert.True(f.Enabled)
     End Sub
