@@ -618,7 +618,7 @@ Public Class FormUpdate
 
             IO.File.Copy(vAPPLOCAL & "\SchoolLibray\Run\SLC.exe", vAPPLOCAL & "\SchoolLibray\tmp\update\SLCOLD.tmp", True)
 
-            If UpdatePrg Then
+            If UpdatePrg And Not (WC1 IsNot Nothing AndAlso WC1.IsBusy) Then
                 BttESC.Enabled = False
                 BttUPDATE.Enabled = False
                 BttClose.Enabled = False
@@ -675,7 +675,7 @@ Public Class FormUpdate
 
             '_______________________________________________________________________________________________________________________________
 
-            If UpdatePrh Then
+            If UpdatePrh And Not (WC2 IsNot Nothing AndAlso WC2.IsBusy) Then
                 BttESC.Enabled = False
                 BttUPDATE.Enabled = False
                 BttClose.Enabled = False

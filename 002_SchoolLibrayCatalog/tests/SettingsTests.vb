@@ -385,6 +385,53 @@ Public Class SettingsTests
         Assert.Equal({"False", "True"}, File.ReadAllLines(VariablesKit.SysFilePth))
     End Sub
 
+    ''' <summary>The program's download fails while the list's is still coming: trying again fetches the program alone.</summary>
+    <Fact>
+    Public Sub AProgramDownloadTriedAgainLeavesTheRunningListDownloadAlone()
+        Dim general = CatalogEnv.Start()
+        VariablesKit.IpAdrSite = "127.0.0.1"
+        VariablesKit.intLclVersSlc = 1000 : VariablesKit.intNewVersSlc = 2000
+        VariablesKit.intLclVersFPU = 202105 : VariablesKit.intNewVersFPU = 202205
+        File.Copy(GetType(FormGeneral).Assembly.Location, VariablesKit.StrtFlSLC & "SLC.exe", True)
+        Dim free As New Net.Sockets.TcpListener(Net.IPAddress.Loopback, 0)
+        free.Start() : Dim port = CType(free.LocalEndpoint, Net.IPEndPoint).Port : free.Stop()
+        Dim site = "http://127.0.0.1:" & port & "/"
+        CatalogEnv.Server("UPDATE `Version` SET `bibladrs`='" & site & "SLC.exe', `fpuaddress`='" & site & "SLCPrh.exe'")
+        ' The site fails the program's first request and holds the list until the program is asked for again.
+        Dim asked As New Collections.Concurrent.ConcurrentQueue(Of String)
+        Dim again As New Threading.ManualResetEventSlim
+        Using web As New Net.HttpListener
+            web.Prefixes.Add(site)
+            web.Start()
+            Threading.Tasks.Task.Run(Sub()
+                                         For n = 1 To 4
+                                             Dim c = web.GetContext()
+                                             asked.Enqueue(c.Request.Url.AbsolutePath)
+                                             Dim program = c.Request.Url.AbsolutePath = "/SLC.exe"
+                                             Dim first = asked.Where(Function(a) a = "/SLC.exe").Count = 1
+                                             Threading.Tasks.Task.Run(Sub()
+                                                                          Dim body = Text.Encoding.UTF8.GetBytes(If(program, "program", "federal list"))
+                                                                          If program And Not first Then again.Set()
+                                                                          If Not program Then again.Wait(10000)
+                                                                          If program And first Then c.Response.StatusCode = 500 Else c.Response.ContentLength64 = body.Length : c.Response.OutputStream.Write(body, 0, body.Length)
+                                                                          c.Response.Close()
+                                                                      End Sub)
+                                         Next
+                                     End Sub)
+            general.mnuUpdate.PerformClick()
+            CatalogEnv.Pump(300)
+            Dim seen = CatalogEnv.Answering(Sub()
+                                                Frm.FormUpdate.BttUPDATE.PerformClick()
+                                                CatalogEnv.Pump(4000)
+                                            End Sub, "Yes")
+            Assert.Contains(seen, Function(t) t.StartsWith("Произошла ошибка при загрузке файла обновления прораммы"))
+            Assert.Contains(seen, Function(t) t.StartsWith("Все необходимые файлы обновлений загружены"))
+        End Using
+        Assert.Equal(1, asked.Where(Function(a) a = "/SLCPrh.exe").Count)
+        Assert.Equal("program", File.ReadAllText(VariablesKit.DownPthExe))
+        Assert.Equal("federal list", File.ReadAllText(VariablesKit.DownPthPrh))
+    End Sub
+
     <Fact>
     Public Sub WithNoNewerVersionOnTheServerThereIsNothingToUpdate()
         Dim general = CatalogEnv.Start()
