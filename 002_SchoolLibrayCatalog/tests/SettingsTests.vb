@@ -349,38 +349,48 @@ Public Class SettingsTests
         Assert.Equal({"True", "False"}, File.ReadAllLines(VariablesKit.SysFilePth))
     End Sub
 
-    ''' <summary>The download of a newer federal list fails once; the user asks to try again and it comes.</summary>
-    <Fact>
-    Public Sub AFailedDownloadOfTheListIsTriedAgainWhenTheUserAsks()
+    ''' <summary>
+    ''' The server names a newer list, and a newer program when <paramref name="newVersSlc"/> is above 1000, both on a local
+    ''' site whose requests <paramref name="serve"/> answers; Update is pressed and every question answered Yes.
+    ''' </summary>
+    ''' <returns>The texts of the message boxes shown.</returns>
+    Private Shared Function UpdateFromLocalSite(newVersSlc As Integer, serve As Action(Of Net.HttpListener)) As List(Of String)
         Dim general = CatalogEnv.Start()
         VariablesKit.IpAdrSite = "127.0.0.1"
-        VariablesKit.intLclVersSlc = 1000 : VariablesKit.intNewVersSlc = 0
+        VariablesKit.intLclVersSlc = 1000 : VariablesKit.intNewVersSlc = newVersSlc
         VariablesKit.intLclVersFPU = 202105 : VariablesKit.intNewVersFPU = 202205
         File.Copy(GetType(FormGeneral).Assembly.Location, VariablesKit.StrtFlSLC & "SLC.exe", True)
         Dim free As New Net.Sockets.TcpListener(Net.IPAddress.Loopback, 0)
         free.Start() : Dim port = CType(free.LocalEndpoint, Net.IPEndPoint).Port : free.Stop()
-        CatalogEnv.Server("UPDATE `Version` SET `fpuaddress`='http://127.0.0.1:" & port & "/SLCPrh.exe'")
-        ' The site answers the first request with an error and the second with the list.
+        Dim site = "http://127.0.0.1:" & port & "/"
+        CatalogEnv.Server("UPDATE `Version` SET `bibladrs`='" & site & "SLC.exe', `fpuaddress`='" & site & "SLCPrh.exe'")
         Using web As New Net.HttpListener
-            web.Prefixes.Add("http://127.0.0.1:" & port & "/")
+            web.Prefixes.Add(site)
             web.Start()
-            Threading.Tasks.Task.Run(Sub()
-                                         For n = 1 To 2
-                                             Dim c = web.GetContext()
-                                             Dim body = Text.Encoding.UTF8.GetBytes("federal list")
-                                             If n = 1 Then c.Response.StatusCode = 500 Else c.Response.ContentLength64 = body.Length : c.Response.OutputStream.Write(body, 0, body.Length)
-                                             c.Response.Close()
-                                         Next
-                                     End Sub)
+            Threading.Tasks.Task.Run(Sub() serve(web))
             general.mnuUpdate.PerformClick()
             CatalogEnv.Pump(300)
-            Dim seen = CatalogEnv.Answering(Sub()
-                                                Frm.FormUpdate.BttUPDATE.PerformClick()
-                                                CatalogEnv.Pump(3000)
-                                            End Sub, "Yes")
-            Assert.Contains(seen, Function(t) t.StartsWith("Произошла ошибка при загрузке файла обновления перечня"))
-            Assert.Contains(seen, Function(t) t.StartsWith("Все необходимые файлы обновлений загружены"))
+            Return CatalogEnv.Answering(Sub()
+                                            Frm.FormUpdate.BttUPDATE.PerformClick()
+                                            CatalogEnv.Pump(4000)
+                                        End Sub, "Yes")
         End Using
+    End Function
+
+    ''' <summary>The download of a newer federal list fails once; the user asks to try again and it comes.</summary>
+    <Fact>
+    Public Sub AFailedDownloadOfTheListIsTriedAgainWhenTheUserAsks()
+        ' The site answers the first request with an error and the second with the list.
+        Dim seen = UpdateFromLocalSite(0, Sub(web)
+                                              For n = 1 To 2
+                                                  Dim c = web.GetContext()
+                                                  Dim body = Text.Encoding.UTF8.GetBytes("federal list")
+                                                  If n = 1 Then c.Response.StatusCode = 500 Else c.Response.ContentLength64 = body.Length : c.Response.OutputStream.Write(body, 0, body.Length)
+                                                  c.Response.Close()
+                                              Next
+                                          End Sub)
+        Assert.Contains(seen, Function(t) t.StartsWith("Произошла ошибка при загрузке файла обновления перечня"))
+        Assert.Contains(seen, Function(t) t.StartsWith("Все необходимые файлы обновлений загружены"))
         Assert.Equal("federal list", File.ReadAllText(VariablesKit.DownPthPrh))
         Assert.Equal({"False", "True"}, File.ReadAllLines(VariablesKit.SysFilePth))
     End Sub
@@ -388,45 +398,26 @@ Public Class SettingsTests
     ''' <summary>The program's download fails while the list's is still coming: trying again fetches the program alone.</summary>
     <Fact>
     Public Sub AProgramDownloadTriedAgainLeavesTheRunningListDownloadAlone()
-        Dim general = CatalogEnv.Start()
-        VariablesKit.IpAdrSite = "127.0.0.1"
-        VariablesKit.intLclVersSlc = 1000 : VariablesKit.intNewVersSlc = 2000
-        VariablesKit.intLclVersFPU = 202105 : VariablesKit.intNewVersFPU = 202205
-        File.Copy(GetType(FormGeneral).Assembly.Location, VariablesKit.StrtFlSLC & "SLC.exe", True)
-        Dim free As New Net.Sockets.TcpListener(Net.IPAddress.Loopback, 0)
-        free.Start() : Dim port = CType(free.LocalEndpoint, Net.IPEndPoint).Port : free.Stop()
-        Dim site = "http://127.0.0.1:" & port & "/"
-        CatalogEnv.Server("UPDATE `Version` SET `bibladrs`='" & site & "SLC.exe', `fpuaddress`='" & site & "SLCPrh.exe'")
         ' The site fails the program's first request and holds the list until the program is asked for again.
         Dim asked As New Collections.Concurrent.ConcurrentQueue(Of String)
         Dim again As New Threading.ManualResetEventSlim
-        Using web As New Net.HttpListener
-            web.Prefixes.Add(site)
-            web.Start()
-            Threading.Tasks.Task.Run(Sub()
-                                         For n = 1 To 4
-                                             Dim c = web.GetContext()
-                                             asked.Enqueue(c.Request.Url.AbsolutePath)
-                                             Dim program = c.Request.Url.AbsolutePath = "/SLC.exe"
-                                             Dim first = asked.Where(Function(a) a = "/SLC.exe").Count = 1
-                                             Threading.Tasks.Task.Run(Sub()
-                                                                          Dim body = Text.Encoding.UTF8.GetBytes(If(program, "program", "federal list"))
-                                                                          If program And Not first Then again.Set()
-                                                                          If Not program Then again.Wait(10000)
-                                                                          If program And first Then c.Response.StatusCode = 500 Else c.Response.ContentLength64 = body.Length : c.Response.OutputStream.Write(body, 0, body.Length)
-                                                                          c.Response.Close()
-                                                                      End Sub)
-                                         Next
-                                     End Sub)
-            general.mnuUpdate.PerformClick()
-            CatalogEnv.Pump(300)
-            Dim seen = CatalogEnv.Answering(Sub()
-                                                Frm.FormUpdate.BttUPDATE.PerformClick()
-                                                CatalogEnv.Pump(4000)
-                                            End Sub, "Yes")
-            Assert.Contains(seen, Function(t) t.StartsWith("Произошла ошибка при загрузке файла обновления прораммы"))
-            Assert.Contains(seen, Function(t) t.StartsWith("Все необходимые файлы обновлений загружены"))
-        End Using
+        Dim seen = UpdateFromLocalSite(2000, Sub(web)
+                                                 For n = 1 To 4
+                                                     Dim c = web.GetContext()
+                                                     asked.Enqueue(c.Request.Url.AbsolutePath)
+                                                     Dim program = c.Request.Url.AbsolutePath = "/SLC.exe"
+                                                     Dim first = asked.Where(Function(a) a = "/SLC.exe").Count = 1
+                                                     Threading.Tasks.Task.Run(Sub()
+                                                                                  Dim body = Text.Encoding.UTF8.GetBytes(If(program, "program", "federal list"))
+                                                                                  If program And Not first Then again.Set()
+                                                                                  If Not program Then again.Wait(10000)
+                                                                                  If program And first Then c.Response.StatusCode = 500 Else c.Response.ContentLength64 = body.Length : c.Response.OutputStream.Write(body, 0, body.Length)
+                                                                                  c.Response.Close()
+                                                                              End Sub)
+                                                 Next
+                                             End Sub)
+        Assert.Contains(seen, Function(t) t.StartsWith("Произошла ошибка при загрузке файла обновления прораммы"))
+        Assert.Contains(seen, Function(t) t.StartsWith("Все необходимые файлы обновлений загружены"))
         Assert.Equal(1, asked.Where(Function(a) a = "/SLCPrh.exe").Count)
         Assert.Equal("program", File.ReadAllText(VariablesKit.DownPthExe))
         Assert.Equal("federal list", File.ReadAllText(VariablesKit.DownPthPrh))
